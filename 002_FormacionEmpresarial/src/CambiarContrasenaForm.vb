@@ -1,0 +1,4 @@
+Public Class CambiarContrasenaForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormCambiarContrasena
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class PrincipalForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormPrincipal
+
+End Class
