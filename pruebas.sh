@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds the whole solution and runs the NUnit tests under Mono and Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build FormacionEmpresarial.sln -nologo -clp:ErrorsOnly
+export MONO_IOMAP=all
+xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
+  tests/FormacionEmpresarial.Tests/bin/Debug/FormacionEmpresarial.Tests.dll --noresult
