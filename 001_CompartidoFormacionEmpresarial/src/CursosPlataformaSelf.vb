@@ -633,7 +633,7 @@ Public Class CursosPlataformaSelf
             If Not String.IsNullOrEmpty(sProcSelect) Then
                 ' The table is replaced by a new query result, so rows added or removed and not
                 ' yet saved are discarded.
-                myDataTable = [Select](sProcSelect, myGestorParametrosSelect.Parametros.Clonar)
+                myDataTable = Datos.Select(sProcSelect, myGestorParametrosSelect.Parametros.Clonar)
                 If Not myDataTable Is Nothing Then
                     CargaGrid(myDataTable, uxgrd)
                 End If

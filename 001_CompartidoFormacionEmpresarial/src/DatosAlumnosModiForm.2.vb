@@ -1,22 +1,7 @@
 Imports Recursos.Comun
 
 Partial Public Class DatosAlumnosModiForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
-
-    Friend WithEvents uxColumnIdCursoAlumnoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnIdCursoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnIdAlumnoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnAnoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ucColumnCodigoAccionZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ucColumnDenominacionZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnCodigoCursoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnFechaInicioZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnFechaFinZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ucColumnHorasTotalesZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnTelefonoAlumnoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnTelefonoMovilAlumnoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxColumnTelefonoCentroTrabajoZENRAVIA As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents uxMenuGridCursosZENRAVIA As Recursos.MenuGrid
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
 
 #Region " PROPIEDADES "
 
@@ -88,10 +73,6 @@ Partial Public Class DatosAlumnosModiForm
 
 #Region " Threads de Refresco "
 
-#Region " Grupo ZENRAVIA - Cursos "
-    Private WithEvents myThreadCursosZENRAVIA As Recursos.Comun.Threads.ThreadConsulta
-#End Region
-
 #Region " General - Cursos "
     Private WithEvents myThreadCursosFG As Recursos.Comun.Threads.ThreadConsulta
 #End Region
@@ -138,9 +119,9 @@ Partial Public Class DatosAlumnosModiForm
     Public Overrides Sub CargarControles()
         Try
 
-            ' Both loads share one Try, so an exception in the ZENRAVIA load also skips the
+            ' Both loads share one Try, so an exception in the FEMP load also skips the
             ' general course load. Only the first failure is logged.
-            ActualizaCursosZENRAVIA()
+            ActualizaCursosFEMP()
             ActualizaCursosFG()
 
         Catch ex As Exception
@@ -186,12 +167,12 @@ Partial Public Class DatosAlumnosModiForm
 
     End Sub
 
-    Private Sub uxgrdCursosZENRAVIA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxgrdCursosZENRAVIA.Click
+    Private Sub uxgrdCursosFEMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxgrdCursosFEMP.Click
         Try
             ' Grid clicks are ignored until the Load handler sets bCargado, so clicks raised while
             ' the grids are being filled do not refresh anything.
             If bCargado Then
-                Dim dr As DataRow = ControlUX.CogeRegistroActual(uxgrdCursosZENRAVIA)
+                Dim dr As DataRow = ControlUX.CogeRegistroActual(uxgrdCursosFEMP)
 
                 If dr IsNot Nothing Then
                     ' Cells are converted implicitly to Integer. A DBNull or non-numeric value
@@ -220,12 +201,12 @@ Partial Public Class DatosAlumnosModiForm
             If bCargado Then
                 Dim dr As DataRow = ControlUX.CogeRegistroActual(uxgrdCursosFG)
 
-                ' Unlike the ZENRAVIA grid, a pick here only updates the ids. The document forms
+                ' Unlike the FEMP grid, a pick here only updates the ids. The document forms
                 ' keep showing the last course picked elsewhere.
                 If dr IsNot Nothing Then
                     iIdCurso = dr("IdCurso")
                     ' This grid's source names the course-student key column idalumnocurso, not
-                    ' IdCursoAlumno as in the ZENRAVIA grid. Each handler must read its own grid's
+                    ' IdCursoAlumno as in the FEMP grid. Each handler must read its own grid's
                     ' name.
                     iIdCursoAlumno = dr("idalumnocurso")
                 End If

@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Imports Recursos.Recursos_FG
 Imports Recursos.Declaraciones.FuncionesAuxiliares
 Imports Recursos.Recursos_SSIS
-Imports CompartidoFormacionEmpresarial.RecursosFE
+Imports RecursosFE
 Imports Recursos.RecursosStrings
 
 #End Region

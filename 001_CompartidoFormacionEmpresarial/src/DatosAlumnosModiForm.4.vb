@@ -3,7 +3,7 @@ Imports Recursos.Comun.ControlUX
 Imports Recursos.Comun.ControlErrores
 
 Partial Public Class DatosAlumnosModiForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
 
 #Region "Enumeraciones"
     Private Enum AplicacionDatos

@@ -4,7 +4,7 @@ Imports Recursos.Comun.ControlUX
 Public Class EncuestasForm
     Inherits GalvaraFormBusqueda20
 
-    Public Property VerTabGesFemxa As Boolean = True
+    Public Property VerTabGesTelrivel As Boolean = True
     Public Property VerTabFormacionEmpresarial As Boolean = True
 
     Public Overrides Sub PreInicializacion()
@@ -14,7 +14,7 @@ Public Class EncuestasForm
         EliminaBotonBarra(Me.uxToolStripGeneral, Me.uxToolStripButtonVer)
         ' These flags only take effect if they are set before this runs. Filters on a removed tab
         ' are still read in CogeInformacionFiltros, but they contribute only while checked.
-        If Not VerTabGesFemxa Then
+        If Not VerTabGesTelrivel Then
             uxTabFiltros.TabPages.Remove(uxTabPageGesfemxa)
         End If
         If Not VerTabFormacionEmpresarial Then

@@ -26,7 +26,7 @@ Public Module Modulo
         'OBTENER CURSOS DE CAMPUS
         Public Shared Function GetCampusCourses(ByVal campusId As Integer) As DataTable
             Dim bLogoutRequired As Boolean
-            Dim oSelf As New Global.CompartidoFormacionEmpresarial.PlataformaSelf.SelfUsersMgmt
+            Dim oSelf As New Global.RecursosFE.PlataformaSelf.SelfUsersMgmt
             Dim oDatosResultado As New DataSet
             Dim oTotalRequerimiento As DataTable
 
@@ -75,6 +75,7 @@ Public Module Modulo
     ''' <remarks></remarks>
     Public Interface IFormularioRefrescable
         Sub Refrescar(ByVal valorIdCurso As Integer, ByVal valorIdCursoAlumno As Integer)
+        Property IdCurso() As Integer
     End Interface
 
     ''' <summary>
@@ -93,6 +94,18 @@ Public Module Modulo
     Public Interface IFormularioBusquedaRefrescable
         Sub ActualizaValorPropiedad(ByVal valorPropiedad As Object)
     End Interface
+#End Region
+
+#Region "Procedimientos almacenados"
+    ''' <summary>
+    ''' Nombres de procedimientos almacenados usados por los formularios.
+    ''' </summary>
+    Public Class StoredProcedures
+        Public Class CursosAlumnos
+            ''' <summary>Un alumno de curso por @IdCursoAlumno, con las columnas del grid de alumnos del curso.</summary>
+            Public Const SELECT_ALUMNOS_BuscaCursoAlumno As String = "up_fe_CursosAlumnos_Select"
+        End Class
+    End Class
 #End Region
 
 End Module

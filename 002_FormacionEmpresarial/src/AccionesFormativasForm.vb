@@ -64,6 +64,15 @@ Public Class AccionesFormativasForm
     End Enum
 
     ''' <summary>
+    ''' Accion preset by the type of the quote that opens this form as a lookup (PresupuestosModiForm).
+    ''' </summary>
+    Public Enum PorDefecto
+        Grupo = Accion.Catalogo
+        Servicio = Accion.Medida
+        MaterialDidactico = Accion.Todos
+    End Enum
+
+    ''' <summary>
     ''' The value is stored and compared as an Accion value.
     ''' </summary>
     Public Property AccionFormativa() As Integer

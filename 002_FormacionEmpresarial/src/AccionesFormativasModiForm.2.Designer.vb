@@ -810,7 +810,7 @@ Partial Class AccionesFormativasModiForm
         Me.uxfltNumeroMaterial.Size = New System.Drawing.Size(235, 24)
         Me.uxfltNumeroMaterial.TabIndex = 8
         Me.uxfltNumeroMaterial.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.uxfltNumeroMaterial.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.TipoComparacion.Igual
+        Me.uxfltNumeroMaterial.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Igual
         Me.uxfltNumeroMaterial.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Numerico
         '
         'uxfltTipoManual

@@ -71,7 +71,7 @@ Partial Public Class AccionesFormativasModiForm
 		End Try
 	End Sub
 
-	Private Sub uxbtnBuscarEncuestas_Click(sender As System.Object, e As System.EventArgs)
+	Private Sub uxbtnBuscarEncuestas_Click(sender As System.Object, e As System.EventArgs) Handles uxbtnBuscarEncuestas.Click
 		Try
 			Cursor = Cursors.WaitCursor
 

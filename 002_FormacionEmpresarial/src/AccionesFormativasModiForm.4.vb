@@ -7,7 +7,7 @@ Partial Public Class AccionesFormativasModiForm
 
 #Region " Atributos "
     'Para la subida del archivo
-    Private WithEvents myUploader As UploaderAsync
+    Private WithEvents myUploader As New UploaderAsync
 #End Region
 
 #Region " Metodos y Datos "
@@ -15,7 +15,7 @@ Partial Public Class AccionesFormativasModiForm
     ''' The campus combo stays enabled only while no course rows are current, so the campus cannot
     ''' change once courses are assigned for it.
     ''' </summary>
-    Private Sub myDataGridViewPlataforma_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs)
+    Private Sub myDataGridViewPlataforma_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles myDataGridViewPlataforma.RowsAdded
         Dim objdv As New DataView(Me.uxCursosPlataformaSelf.DataTable)
         ' CurrentRows leaves out deleted rows, so removing the last course turns the combo back on
         ' even before the changes are saved.
@@ -24,7 +24,7 @@ Partial Public Class AccionesFormativasModiForm
         objdv.RowStateFilter = DataViewRowState.None
     End Sub
 
-    Private Sub myDataGridViewPlataforma_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs)
+    Private Sub myDataGridViewPlataforma_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles myDataGridViewPlataforma.RowsRemoved
         Dim objdv As New DataView(Me.uxCursosPlataformaSelf.DataTable)
         objdv.RowStateFilter = DataViewRowState.CurrentRows
         Me.uxcmbCampus.Enabled = (objdv.Count = 0)
@@ -145,7 +145,7 @@ Partial Public Class AccionesFormativasModiForm
         End Try
     End Sub
 
-    Private Sub myUploader_InicioSubida(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub myUploader_InicioSubida(ByVal sender As Object, ByVal e As System.EventArgs) Handles myUploader.InicioSubida
         Try
             Me.uxlblPorcentaje.Text = "0 %"
             Me.uxProgressBar.Value = 0
@@ -155,7 +155,7 @@ Partial Public Class AccionesFormativasModiForm
         End Try
     End Sub
 
-    Private Sub myUploader_ProgresoRealizado(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub myUploader_ProgresoRealizado(ByVal sender As Object, ByVal e As System.EventArgs) Handles myUploader.ProgresoRealizado
         Try
             Me.uxlblPorcentaje.Text = myUploader.PorcentajeCompletado & " %"
             ' A value outside the bar's range throws here, and that is caught and logged.
@@ -165,7 +165,7 @@ Partial Public Class AccionesFormativasModiForm
         End Try
     End Sub
 
-    Private Sub myUploader_FinSubida(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub myUploader_FinSubida(ByVal sender As Object, ByVal e As System.EventArgs) Handles myUploader.FinSubida
         Try
             If myUploader.Excepcion IsNot Nothing Then
                 ' Rethrowing sends an upload failure to the same log and skips the success

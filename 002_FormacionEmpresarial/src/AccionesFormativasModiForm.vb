@@ -9,7 +9,6 @@ Imports Recursos.Galvara
 Imports Recursos
 Imports CompartidoFormacionEmpresarial
 Imports System.Web
-Imports sConn = CompartidoFormacionEmpresarial.CompartidoFormacionEmpresarial
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -50,5 +49,20 @@ Partial Public Class AccionesFormativasModiForm
     Friend WithEvents myDataGridViewPlataforma As DataGridView
     Private bLatam As Boolean
     Private bArchivoModificado As Boolean
+
+    Public Sub New()
+        InitializeComponent()
+        ' Before the platform control loads its courses, so their rows reach the handlers.
+        myDataGridViewPlataforma = uxCursosPlataformaSelf.Grid
+    End Sub
+
+    ''' <summary>
+    ''' Set by AccionesFormativasForm before Load: ValidarDatos then checks the code for the Latam prefix LA.
+    ''' </summary>
+    Public WriteOnly Property Latam() As Boolean
+        Set(ByVal value As Boolean)
+            bLatam = value
+        End Set
+    End Property
 
 End Class

@@ -10,7 +10,7 @@ Imports Recursos.Comun
 Partial Public Class AgrupacionesModiForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormModi
 
-    Private Sub PlantillaModiForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PlantillaModiForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Comun.ControlUX.CargaIconos(Me)
 

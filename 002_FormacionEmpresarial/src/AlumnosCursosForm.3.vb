@@ -365,7 +365,7 @@ Partial Public Class AlumnosCursosForm
     Public Overrides Sub ActualizaContador()
         uxToolStripStatusLabelRegistros.Text = "Mostrando " & myDataTable.Rows.Count & " registro(s)"
     End Sub
-    Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs) Handles myThreadConsulta.FinBusqueda
         ' The table is swapped before the pivot and formatting run, so both work on the new
         ' results. ActualizaContador also counts this table.
         myDataTable = myThreadConsulta.DataTable

@@ -4,13 +4,6 @@ Option Strict On
 Partial Public Class AplicacionesWebModiForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
 
-#Region "Declaraciones"
-    Private Enum TipoAccionLinea
-        Nuevo
-        Modificar
-    End Enum
-#End Region
-
 #Region "Funciones"
 
 ''' <summary>

@@ -601,7 +601,7 @@ Public Class ClientesAgrupacionModiForm
     'Procedimiento que asigna un cnae
     '*************************************************************************************************************************************
     Private Sub uxbtnAsignarCnae_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxbtnAsignarCnae.Click
-        Dim Form As New CompartidoFormacionEmpresarial.CnaesForm
+        Dim Form As New General.CnaeForm
         Dim iRow As DataRow
 
         Try
@@ -626,7 +626,7 @@ Public Class ClientesAgrupacionModiForm
     'Procedimiento que asigna un convenio
     '*************************************************************************************************************************************
     Private Sub uxbtnAsignarConvenio_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxbtnAsignarConvenio.Click
-        Dim Form As New CompartidoFormacionEmpresarial.ConveniosForm
+        Dim Form As New General.ConveniosForm
         Dim iRow As DataRow
 
         Try

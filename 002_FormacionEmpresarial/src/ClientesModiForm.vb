@@ -647,7 +647,7 @@ Public Class ClientesModiForm
     End Sub
 
     Private Sub uxbtnAsignarConvenio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnAsignarConvenio.Click
-        Dim conveniosForm As New CompartidoFormacionEmpresarial.ConveniosForm
+        Dim conveniosForm As New General.ConveniosForm
         Dim dr As DataRow
 
         Try

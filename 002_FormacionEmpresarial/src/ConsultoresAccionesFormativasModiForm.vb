@@ -118,7 +118,7 @@ Public Class ConsultoresAccionesFormativasModiForm
     Private Sub uxbtnAñadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnAñadir.Click
         Try
             'Formulario que muestra la lista de Acciones formativas 
-            Dim fAccionFormativa As New AccionesFormativasForm
+            Dim fAccionFormativa As New CompartidoFormacionEmpresarial.AccionesFormativasForm
             fAccionFormativa.ModoSeleccion = True
             ' IdRegistroSeleccionado is checked against 0 next, and 0 means nothing is added.
             fAccionFormativa.ShowDialog()

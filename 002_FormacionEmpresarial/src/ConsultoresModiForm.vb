@@ -253,11 +253,11 @@ Public Class ConsultoresModiForm
 
 
     Private Sub uxfndIdConvenio_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdConvenio.ClickBoton
-        Me.uxfndIdConvenio.ControlEnlazado = New CompartidoFormacionEmpresarial.ConveniosForm
+        Me.uxfndIdConvenio.ControlEnlazado = New General.ConveniosForm
     End Sub
 
     Private Sub uxfndIdCnae_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdCnae.ClickBoton
-        Me.uxfndIdCnae.ControlEnlazado = New CompartidoFormacionEmpresarial.CnaesForm
+        Me.uxfndIdCnae.ControlEnlazado = New General.CnaeForm
     End Sub
 
     Private Sub uxpnlProvincias_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxpnlProvincias.PreCargaAsignados

@@ -271,11 +271,11 @@ Partial Public Class CursosAlumnosModiForm
     End Sub
 
     Private Sub uxfndConvenio_ClickBoton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxfndConvenio.ClickBoton
-        uxfndConvenio.ControlEnlazado = New ConveniosForm
+        uxfndConvenio.ControlEnlazado = New General.ConveniosForm
     End Sub
 
     Private Sub uxfndCnae_ClickBoton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxfndCnae.ClickBoton
-        uxfndCnae.ControlEnlazado = New CnaesForm
+        uxfndCnae.ControlEnlazado = New General.CnaeForm
     End Sub
 
     Private Sub uxbtnCopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnCopiar.Click

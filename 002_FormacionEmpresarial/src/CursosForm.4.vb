@@ -301,7 +301,7 @@ Partial Public Class CursosForm
             uxToolStripButtonLlamadas.Tag = New EventHandler(AddressOf Llamadas)
             uxToolStripButtonHorarioDistancia.Tag = New EventHandler(AddressOf VerHorarioDistancia)
             uxToolStripButtonFinalizacionGruposCodigosCliente.Tag = New EventHandler(AddressOf ExportarFinalizacionGruposCodigosCliente)
-            uxToolStripButtonDocentesCursoTiposEncuestaAsociadoA.Tag = New EventHandler(AddressOf ImportarArchivosExcelAlumnos)
+            uxToolStripButtonDocentesCursoTiposEncuestaAsociadoA.Tag = New EventHandler(AddressOf DocentesCursoTiposEncuestaAsociadoA)
             uxToolStripButtonImportarArchivosExcelAlumnos.Tag = New EventHandler(AddressOf ImportarArchivosExcelAlumnos)
             uxToolStripButtonVerArchivosExcelAlumnos.Tag = New EventHandler(AddressOf VerArchivosExcelAlumnos)
 

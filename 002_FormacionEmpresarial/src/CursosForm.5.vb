@@ -251,7 +251,7 @@ Partial Public Class CursosForm
 
     End Sub
 
-    Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs) Handles myThreadConsulta.FinBusqueda
 
         ' The grid is painted only after myDataTable points at the result the thread has just
         ' produced.

@@ -271,6 +271,7 @@ Partial Public Class CursosModiForm
                 ' Only saved courses get the inspections tab. Its course filter is fixed to
                 ' this course and locked. It reads Rows(0), so a nonzero Id with no row throws
                 ' and is logged.
+                myInspeccionesCursosForm = New CursosInspeccionesForm
                 AcoplarFormularioAControl(uxTabPageInspecciones, myInspeccionesCursosForm)
                 myInspeccionesCursosForm.IdCurso = Id
                 myInspeccionesCursosForm.uxfltCurso.Checked = True

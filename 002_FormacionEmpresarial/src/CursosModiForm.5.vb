@@ -8,6 +8,7 @@ Imports Recursos.Comun.ControlUX
 Imports Recursos.Imagenes.Comun
 Imports Recursos.Imagenes.Comun.Recursos
 Imports System.Data.SqlClient
+Imports RecursosFE.ComunFE.Datos
 
 Partial Public Class CursosModiForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormModi
@@ -421,17 +422,17 @@ Partial Public Class CursosModiForm
 
 #Region " Botones buscar de selección de asignados "
 
-    Private Sub uxpnlMateriales_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uxpnlMateriales_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxpnlMateriales.PreCargaAsignados
         ' A course not yet saved (Id 0) sends DBNull rather than 0 as the course id.
         uxpnlMateriales.ParametrosSelectAsignados.Parametros("@IdCurso").Value = IIf(Id = 0, DBNull.Value, Id)
     End Sub
-    Private Sub uxpnlDocumentos_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uxpnlDocumentos_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxpnlDocumentos.PreCargaAsignados
         uxpnlDocumentos.ParametrosSelectAsignados.Parametros("@IdCurso").Value = IIf(Id = 0, DBNull.Value, Id)
     End Sub
-    Private Sub uxpnlDocumentacion_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uxpnlDocumentacion_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxpnlDocumentacion.PreCargaAsignados
         uxpnlDocumentacion.ParametrosSelectAsignados.Parametros("@IdCurso").Value = IIf(Id = 0, DBNull.Value, Id)
     End Sub
-    Private Sub uxpnlDiplomas_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uxpnlDiplomas_PreCargaAsignados(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxpnlDiplomas.PreCargaAsignados
         uxpnlDiplomas.ParametrosSelectAsignados.Parametros("@IdCurso").Value = IIf(Id = 0, DBNull.Value, Id)
     End Sub
 

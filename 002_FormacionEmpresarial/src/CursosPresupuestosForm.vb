@@ -187,11 +187,11 @@ Public Class CursosPresupuestosForm
             AddHandler uxToolStripButtonNuevo.Click, AddressOf Nuevo
             AddHandler uxToolStripButtonVer.Click, AddressOf Ver
             AddHandler uxToolStripButtonSalir.Click, AddressOf Salir
-            AddHandler uxToolStripAsignar.Click, AddressOf AsignarCurso
+            AddHandler uxToolStripButtonAsignar.Click, AddressOf AsignarCurso
             uxToolStripButtonNuevo.Tag = New EventHandler(AddressOf Nuevo)
             uxToolStripButtonVer.Tag = New EventHandler(AddressOf Ver)
             uxToolStripButtonSalir.Tag = New EventHandler(AddressOf Salir)
-            uxToolStripAsignar.Tag = New EventHandler(AddressOf AsignarCurso)
+            uxToolStripButtonAsignar.Tag = New EventHandler(AddressOf AsignarCurso)
 
             ' A table preloaded through DataTableCursos is shown as it is and no query runs. Only
             ' an empty table triggers a search.

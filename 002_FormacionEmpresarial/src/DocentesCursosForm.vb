@@ -122,6 +122,31 @@ Public Class DocentesCursosForm
         End Try
     End Sub
 
+    Private Sub DatosAsesoria(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AbreFormularioDocente(New DatosAsesoriaModiForm, "Datos de asesoría")
+    End Sub
+
+    Private Sub CosteDocente(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AbreFormularioDocente(New CosteDocenteModiForm, "Coste docente")
+    End Sub
+
+    ''' <summary>
+    ''' Abre el formulario como diálogo sobre el docente de curso seleccionado (IdCursoDocente).
+    ''' </summary>
+    Private Sub AbreFormularioDocente(ByVal frm As Recursos.Comun.ControlUX.GalvaraFormModi20, ByVal titulo As String)
+        Try
+            Dim drCurso As DataRow = Recursos.Comun.ControlUX.CogeRegistroActual(Me.uxgrd)
+            If drCurso Is Nothing Then
+                MsgBox("Por favor seleccione un registro.", MsgBoxStyle.Information, titulo)
+                Exit Sub
+            End If
+            frm.Id = CInt(drCurso.Item(Me.NombreIdRegistro))
+            frm.ShowDialog()
+        Catch ex As Exception
+            Log(ex, Me)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Creación de formulario de modificación
     ''' </summary>

@@ -7,7 +7,6 @@ Imports Recursos.Comun
 Imports Recursos.Comun.Utilidades
 Imports Recursos.Comun.ControlErrores
 Imports Recursos.Comun.Datos
-Imports Recursos.ListBoxI
 Imports Recursos.LabelBase
 Imports Recursos.FuncionesGlobales
 Imports Recursos.Fechas

@@ -285,7 +285,7 @@ Partial Public Class PresupuestosForm
 #Region "Historicos/modificar"
 
     Private Sub HistoricosModificaciones(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim myFormHistorigos As New HistoricosModificacionesForm
+        Dim myFormHistorigos As New General.HistoricosModificacionesForm
         Try
             Me.Cursor = Cursors.WaitCursor
             myFormHistorigos.MdiParent = Me.MdiParent
@@ -407,7 +407,7 @@ Partial Public Class PresupuestosForm
         uxToolStripStatusLabelRegistros.Text = "Mostrando " & myDataTable.Rows.Count & " registro(s)"
     End Sub
 
-    Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs) Handles myThreadConsulta.FinBusqueda
         ' Later actions read the loaded rows through this table, so it must be replaced whenever a
         ' search finishes.
         myDataTable = myThreadConsulta.DataTable

@@ -135,37 +135,37 @@ Partial Class PresupuestosModiForm
         Me.uxlblNumeroPresupuesto.TabIndex = 11
         Me.uxlblNumeroPresupuesto.Text = "Nº pres. (estimado)"
         '
-        'uxcmbRecibidoFichaZALLAFEN
+        'uxcmbRecibidoFichaFGC
         '
-        Me.uxcmbRecibidoFichaZALLAFEN.AutoCubrir = False
-        Me.uxcmbRecibidoFichaZALLAFEN.BackColor = System.Drawing.Color.Transparent
-        Me.uxcmbRecibidoFichaZALLAFEN.CargarConSiNo = True
-        Me.uxcmbRecibidoFichaZALLAFEN.ColorFoco = System.Drawing.Color.LightCyan
-        Me.uxcmbRecibidoFichaZALLAFEN.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.uxcmbRecibidoFichaZALLAFEN.Estilo = Recursos.LabelBase.EstiloControl.Normal
-        Me.uxcmbRecibidoFichaZALLAFEN.EstiloEtiqueta = Recursos.LabelBase.EstiloControlEtiqueta.Normal
-        Me.uxcmbRecibidoFichaZALLAFEN.FormularioLink = Nothing
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.AutoSize = True
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.BackColor = System.Drawing.Color.Transparent
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.Location = New System.Drawing.Point(0, 3)
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.Name = "uxlblEtiqueta"
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.Size = New System.Drawing.Size(95, 13)
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.TabIndex = 0
-        Me.uxcmbRecibidoFichaZALLAFEN.Label.Text = "Recibido ficha club"
-        Me.uxcmbRecibidoFichaZALLAFEN.Location = New System.Drawing.Point(395, 557)
-        Me.uxcmbRecibidoFichaZALLAFEN.MargenPanelControles = -10
-        Me.uxcmbRecibidoFichaZALLAFEN.Margin = New System.Windows.Forms.Padding(0)
-        Me.uxcmbRecibidoFichaZALLAFEN.MiembroMostrar = Nothing
-        Me.uxcmbRecibidoFichaZALLAFEN.MiembroValor = Nothing
-        Me.uxcmbRecibidoFichaZALLAFEN.MinimumSize = New System.Drawing.Size(0, 24)
-        Me.uxcmbRecibidoFichaZALLAFEN.ModoSeleccionLista = Recursos.Comun.ControlUX.ModoSeleccionLista.Seleccion1
-        Me.uxcmbRecibidoFichaZALLAFEN.Name = "uxcmbRecibidoFichaZALLAFEN"
-        Me.uxcmbRecibidoFichaZALLAFEN.NombreCampo = "RecibidoFichaZALLAFEN"
-        Me.uxcmbRecibidoFichaZALLAFEN.NombreParametro = "@RecibidoFichaZALLAFEN"
-        Me.uxcmbRecibidoFichaZALLAFEN.ProcSelect = Nothing
-        Me.uxcmbRecibidoFichaZALLAFEN.Size = New System.Drawing.Size(150, 24)
-        Me.uxcmbRecibidoFichaZALLAFEN.TabIndex = 46
+        Me.uxcmbRecibidoFichaFGC.AutoCubrir = False
+        Me.uxcmbRecibidoFichaFGC.BackColor = System.Drawing.Color.Transparent
+        Me.uxcmbRecibidoFichaFGC.CargarConSiNo = True
+        Me.uxcmbRecibidoFichaFGC.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxcmbRecibidoFichaFGC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.uxcmbRecibidoFichaFGC.Estilo = Recursos.LabelBase.EstiloControl.Normal
+        Me.uxcmbRecibidoFichaFGC.EstiloEtiqueta = Recursos.LabelBase.EstiloControlEtiqueta.Normal
+        Me.uxcmbRecibidoFichaFGC.FormularioLink = Nothing
+        Me.uxcmbRecibidoFichaFGC.Label.AutoSize = True
+        Me.uxcmbRecibidoFichaFGC.Label.BackColor = System.Drawing.Color.Transparent
+        Me.uxcmbRecibidoFichaFGC.Label.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.uxcmbRecibidoFichaFGC.Label.Location = New System.Drawing.Point(0, 3)
+        Me.uxcmbRecibidoFichaFGC.Label.Name = "uxlblEtiqueta"
+        Me.uxcmbRecibidoFichaFGC.Label.Size = New System.Drawing.Size(95, 13)
+        Me.uxcmbRecibidoFichaFGC.Label.TabIndex = 0
+        Me.uxcmbRecibidoFichaFGC.Label.Text = "Recibido ficha club"
+        Me.uxcmbRecibidoFichaFGC.Location = New System.Drawing.Point(395, 557)
+        Me.uxcmbRecibidoFichaFGC.MargenPanelControles = -10
+        Me.uxcmbRecibidoFichaFGC.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxcmbRecibidoFichaFGC.MiembroMostrar = Nothing
+        Me.uxcmbRecibidoFichaFGC.MiembroValor = Nothing
+        Me.uxcmbRecibidoFichaFGC.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxcmbRecibidoFichaFGC.ModoSeleccionLista = Recursos.Comun.ControlUX.ModoSeleccionLista.Seleccion1
+        Me.uxcmbRecibidoFichaFGC.Name = "uxcmbRecibidoFichaFGC"
+        Me.uxcmbRecibidoFichaFGC.NombreCampo = "RecibidoFichaFGC"
+        Me.uxcmbRecibidoFichaFGC.NombreParametro = "@RecibidoFichaFGC"
+        Me.uxcmbRecibidoFichaFGC.ProcSelect = Nothing
+        Me.uxcmbRecibidoFichaFGC.Size = New System.Drawing.Size(150, 24)
+        Me.uxcmbRecibidoFichaFGC.TabIndex = 46
         '
         'uxtxtLugarImparticion
         '

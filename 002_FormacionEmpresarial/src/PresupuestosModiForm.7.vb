@@ -1,6 +1,7 @@
 Option Strict On
 
 Imports Recursos.Comun.ControlErrores
+Imports RecursosFE.ComunFE.Datos
 
 Partial Public Class PresupuestosModiForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormModi

@@ -1,5 +1,5 @@
 Partial Class PrincipalForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormPrincipal
+    Inherits Recursos.Comun.ControlUX.GalvaraFormPrincipal
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
@@ -117,7 +117,7 @@ Partial Class PrincipalForm
         Me.uxMenuManualesAplicacion = New System.Windows.Forms.ToolStripMenuItem
         Me.uxMenuAyuda1 = New System.Windows.Forms.ToolStripMenuItem
         Me.uxMenuAcercaDe = New System.Windows.Forms.ToolStripMenuItem
-        Me.uxMenuInteco = New System.Windows.Forms.ToolStripMenuItem
+        Me.uxMenuGalvara = New System.Windows.Forms.ToolStripMenuItem
         Me.uxMenuEditorSeguridad = New System.Windows.Forms.ToolStripMenuItem
         Me.uxStatusStrip = New System.Windows.Forms.StatusStrip
         Me.uxStatusLabelServidor = New System.Windows.Forms.ToolStripStatusLabel
@@ -136,7 +136,7 @@ Partial Class PrincipalForm
         '
         Me.uxMenuStrip.AutoSize = False
         Me.uxMenuStrip.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.uxMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxMenuArchivo, Me.uxMenuGeneral, Me.uxMenuAccionesFormativas2, Me.PlataformasElearningToolStripMenuItem1, Me.uxMenuLatam, Me.uxMenuEncuestas1, Me.uxMenuVentana, Me.uxMenuAyuda, Me.uxMenuInteco})
+        Me.uxMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxMenuArchivo, Me.uxMenuGeneral, Me.uxMenuAccionesFormativas2, Me.PlataformasElearningToolStripMenuItem1, Me.uxMenuLatam, Me.uxMenuEncuestas1, Me.uxMenuVentana, Me.uxMenuAyuda, Me.uxMenuGalvara})
         Me.uxMenuStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.uxMenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.uxMenuStrip.MdiWindowListItem = Me.uxMenuVentana
@@ -919,12 +919,12 @@ Partial Class PrincipalForm
         Me.uxMenuAcercaDe.Tag = "Informacion16"
         Me.uxMenuAcercaDe.Text = "Acerca de"
         '
-        'uxMenuInteco
+        'uxMenuGalvara
         '
-        Me.uxMenuInteco.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxMenuEditorSeguridad})
-        Me.uxMenuInteco.Name = "uxMenuInteco"
-        Me.uxMenuInteco.Size = New System.Drawing.Size(50, 17)
-        Me.uxMenuInteco.Text = "Inteco"
+        Me.uxMenuGalvara.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxMenuEditorSeguridad})
+        Me.uxMenuGalvara.Name = "uxMenuGalvara"
+        Me.uxMenuGalvara.Size = New System.Drawing.Size(50, 17)
+        Me.uxMenuGalvara.Text = "Inteco"
         '
         'uxMenuEditorSeguridad
         '
@@ -1028,7 +1028,7 @@ Partial Class PrincipalForm
         Me.MenuCambiarFondo = Me.uxMenuCambiarFondo
         Me.MenuCascada = Me.uxMenuCascada
         Me.MenuConfigurarConexion = Me.uxMenuConfigurarConexion
-        Me.MenuInteco = Me.uxMenuInteco
+        Me.MenuInteco = Me.uxMenuGalvara
         Me.MenuMosaicoHorizontal = Me.uxMenuMosaicoHorizontal
         Me.MenuMosaicoVertical = Me.uxMenuMosaicoVertical
         Me.MenuOrdenar = Me.uxMenuOrdenarIconos

@@ -3,7 +3,7 @@ Imports Recursos.Comun.ControlUX
 Imports Recursos.Comun.Datos
 Imports Recursos.Comun
 Imports Recursos.Comun.Informes
-Imports FormacionEmpresarial.RecursosFE.ComunFE
+Imports RecursosFE.ComunFE
 
 Partial Public Class PrincipalForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormPrincipal
@@ -50,11 +50,11 @@ Partial Public Class PrincipalForm
 
             Case "ContactosForm"
 
-                Return New ContactosForm
+                Return New General.ContactosForm
 
-            Case "ClientesDatosFTFEForm"
+            Case "ClientesDatosFTFEWebForm"
 
-                Return New ClientesDatosFTFEForm
+                Return New ClientesDatosFTFEWebForm
 
             '-- DELEGACIONES
 
@@ -310,7 +310,7 @@ Partial Public Class PrincipalForm
 
     Sub uxMenuClasificacionContactos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxMenuClasificacionContactos.Click
 
-        Dim frm As New General.ContactosClasificacionesForm
+        Dim frm As New ClasificacionContactosForm
         frm.MdiParent = Me
         frm.Show()
 
@@ -318,8 +318,8 @@ Partial Public Class PrincipalForm
 
     Sub uxMenuContactos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxMenuContactos.Click
 
-        ' The class is qualified with General, so this menu opens General.ContactosForm. The
-        ' ContactosForm returned by CogeInstanciaFormulario is the unqualified class.
+        ' The class is qualified with General, so this menu opens General.ContactosForm, as
+        ' CogeInstanciaFormulario does.
         Dim frm As New General.ContactosForm
 
         '-<21/06/2012> Añadidos estos parámetros al Form
@@ -349,7 +349,7 @@ Partial Public Class PrincipalForm
 
     Sub uxMenuDatosFTFE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxMenuDatosFTFE.Click
 
-        Dim frm As New ClientesDatosFTFEForm
+        Dim frm As New ClientesDatosFTFEWebForm
         frm.MdiParent = Me
         frm.Show()
 
@@ -455,7 +455,8 @@ Partial Public Class PrincipalForm
 
     End Sub
 
-    Sub uxMenuAlumnos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxMenuAlumnos.Click
+    ' Plataformas e-learning > Usuarios opens it too: the students list shows their platform user (UsuarioWeb, IdPlataformaAlumno).
+    Sub uxMenuAlumnos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxMenuAlumnos.Click, uxMenuPeUsuarios.Click
 
         Dim frm As New AlumnosForm
         frm.MdiParent = Me

@@ -80,7 +80,7 @@ Partial Friend Module BaseDatosSimulada
 
     ''' <summary>
     ''' Crea una tabla con sus columnas. Cada una es "Nombre[:T][!][&gt;[Tabla]][=Expresión]": T fuerza el tipo
-    ''' (I entero, D fecha, M decimal; si falta lo decide el nombre), "!" compara
+    ''' (I entero, D fecha, M decimal, B binario; si falta lo decide el nombre), "!" compara
     ''' el texto entero, "&gt;" enlaza con la tabla cuya clave es esa columna, "&gt;Tabla" crea la relación con la
     ''' clave de Tabla que usa Parent(Columna) en las expresiones, y "=" calcula la columna.
     ''' </summary>
@@ -188,6 +188,7 @@ Partial Friend Module BaseDatosSimulada
             Case "I" : Return GetType(Integer)
             Case "D" : Return GetType(Date)
             Case "M" : Return GetType(Decimal)
+            Case "B" : Return GetType(Byte())
         End Select
         Dim n As String = nombre.ToLowerInvariant()
         If n.StartsWith("id") AndAlso Not n.StartsWith("identificador") Then Return GetType(Integer)

@@ -1,0 +1,126 @@
+Imports System.ComponentModel
+Imports Recursos.Comun
+
+Namespace Recursos
+
+    ''' <summary>
+    ''' Rejilla de detalle (teléfonos, correos…) que lee sus filas con ProcSelect y
+    ''' ParametrosSelect y, con GuardaDatos, guarda las nuevas, las cambiadas y las borradas con sus
+    ''' procedimientos y ParametrosGuardar. Insertar añade una fila, Suprimir borra, F2 o doble clic
+    ''' editan.
+    ''' </summary>
+    Public Class MultiDataGridView
+        Inherits DataGridView
+
+        Public Sub New()
+            AutoGenerateColumns = False
+            CargaAlAbrirFormulario(Me, Sub() If CargarDatosAlIniciar AndAlso Not String.IsNullOrEmpty(ProcSelect) Then CargaDatos())
+        End Sub
+
+        Public Sub New(contenedor As IContainer)
+            Me.New()
+            contenedor.Add(Me)
+        End Sub
+
+#Region "Propiedades"
+        Public Property ProcSelect As String
+        Public Property ProcInsert As String
+        Public Property ProcUpdate As String
+        Public Property ProcDelete As String
+        Public Property CampoId As String
+        Public Property ParametroId As String
+
+        ''' <summary>
+        ''' Columna de orden (Prioridad): al guardar se numera desde InicioOrdenacion según el orden
+        ''' de la rejilla.
+        ''' </summary>
+        Public Property CampoOrdenacion As String
+        Public Property InicioOrdenacion As Integer = 1
+        Public Property CargarDatosAlIniciar As Boolean = True
+        Public Property PermitirEliminarRegistrosSeleccionadosActualmente As Boolean
+        Public Property MultiplicadorAltura As Integer
+        Public Property MultiplicadorAnchura As Integer
+        Public Property RedimensionarConRuedaRaton As Boolean
+
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+        Public ReadOnly Property ParametrosSelect As New MultiDataParametrosSelect()
+
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
+        Public ReadOnly Property ParametrosGuardar As New MultiDataParametrosGuardar()
+
+        Private ReadOnly Property Tabla As DataTable
+            Get
+                Return TryCast(DataSource, DataTable)
+            End Get
+        End Property
+#End Region
+
+#Region "Métodos"
+        ''' <summary>
+        ''' Con CargarDatosAlIniciar lee al abrirse el formulario, cuando ya ha puesto sus parámetros.
+        ''' </summary>
+        Private Sub CargaDatos()
+            DataSource = Datos.Select(ProcSelect, ParametrosSelect.Parametros)
+        End Sub
+
+        ''' <summary>
+        ''' Guarda las filas nuevas, cambiadas y borradas.
+        ''' </summary>
+        Public Sub GuardaDatos()
+            EndEdit()
+            If Tabla Is Nothing Then Return
+            If Not String.IsNullOrEmpty(CampoOrdenacion) AndAlso Tabla.Columns.Contains(CampoOrdenacion) Then
+                Dim orden As Integer = InicioOrdenacion
+                For Each fila As DataGridViewRow In Rows
+                    If fila.DataBoundItem Is Nothing Then Continue For
+                    Dim registro As DataRow = CType(fila.DataBoundItem, DataRowView).Row
+                    If Not MismoValor(registro(CampoOrdenacion), orden) Then registro(CampoOrdenacion) = orden
+                    orden += 1
+                Next
+            End If
+            GuardaFilas(Tabla, ParametrosGuardar, CampoId, ParametroId, ProcInsert, ProcUpdate, ProcDelete, True)
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            Select Case e.KeyCode
+                Case Keys.Insert
+                    AnadeFila()
+                    e.Handled = True
+                Case Keys.Delete
+                    BorraFilas()
+                    e.Handled = True
+                Case Keys.F2
+                    BeginEdit(True)
+            End Select
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellDoubleClick(e)
+            If e.RowIndex >= 0 Then BeginEdit(True)
+        End Sub
+
+        Private Sub AnadeFila()
+            If Tabla Is Nothing Then Return
+            Tabla.Rows.Add(Tabla.NewRow())
+            Dim celda As DataGridViewCell = Rows(Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible AndAlso Not c.ReadOnly)
+            If celda Is Nothing Then Return
+            CurrentCell = celda
+            BeginEdit(True)
+        End Sub
+
+        ''' <summary>
+        ''' Borra la fila actual o, con PermitirEliminarRegistrosSeleccionadosActualmente, las elegidas.
+        ''' </summary>
+        Private Sub BorraFilas()
+            Dim filas As List(Of DataGridViewRow) = If(PermitirEliminarRegistrosSeleccionadosActualmente, SelectedRows.Cast(Of DataGridViewRow)().ToList(), New List(Of DataGridViewRow))
+            If filas.Count = 0 AndAlso CurrentRow IsNot Nothing Then filas.Add(CurrentRow)
+            For Each fila As DataGridViewRow In filas.Where(Function(f) f.DataBoundItem IsNot Nothing)
+                CType(fila.DataBoundItem, DataRowView).Row.Delete()
+            Next
+        End Sub
+#End Region
+
+    End Class
+
+End Namespace

@@ -1,0 +1,90 @@
+Imports System.IO
+
+Namespace Recursos
+
+    ''' <summary>
+    ''' Módulo de archivos: archivos asociados a registros (propietarios), guardados en la base de
+    ''' datos o como ruta de un archivo del disco.
+    ''' </summary>
+    Public Module ModuloArchivos
+
+        ''' <summary>
+        ''' Dónde queda el archivo. GuardaNombreArchivo (acceso directo) y Carpeta (copia que el
+        ''' llamador deja en su carpeta de trabajo) guardan su ruta; los demás, su contenido en la
+        ''' tabla ArchivosContenido.
+        ''' </summary>
+        Public Enum TipoModoGuardado
+            TablaArchivosContenido = 0
+            ConexionBD = 1
+            enBDTablaTamanoFijo = 2
+            Archivos = 3
+            GuardaNombreArchivo = 4
+            Carpeta = 5
+        End Enum
+
+        ''' <summary>
+        ''' Datos de un archivo que se sube al módulo.
+        ''' </summary>
+        Public Class Archivo
+            ''' <summary>Identificador; 0 hasta que se crea.</summary>
+            Public Property IdArchivo As Integer
+            Public Property IdArchivoTipo As Integer
+            Public Property IdTipoPropietario As Integer
+            Public Property IdPropietario As Integer
+            Public Property Nombre As String
+            ''' <summary>Nombre del archivo con su extensión.</summary>
+            Public Property Documento As String
+            ''' <summary>Ruta local del archivo que se sube.</summary>
+            Public Property RutaOrigenAlSubir As String
+            Public Property Tamano As Long
+            Public Property FechaCreacionArchivo As Date
+            Public Property FechaModificacionArchivo As Date
+            Public Property VersionPrincipal As Integer
+            Public Property VersionSecundaria As Integer
+            Public Property ModoGuardado As TipoModoGuardado
+        End Class
+
+        ''' <summary>
+        ''' Alta de archivos en el módulo.
+        ''' </summary>
+        Public Class GestorArchivos2
+
+            ''' <summary>
+            ''' Crea el archivo (up_Archivos_Insert), lo asigna a su propietario y, salvo en los modos
+            ''' que guardan la ruta, guarda su contenido. Deja el identificador nuevo en archivo.IdArchivo.
+            ''' Con mostrarMensaje avisa al terminar, sobre la ventana propietario.
+            ''' </summary>
+            Public Sub CrearArchivo(archivo As Archivo, Optional propietario As IWin32Window = Nothing, Optional mostrarMensaje As Boolean = False)
+                Dim guardaRuta As Boolean = archivo.ModoGuardado = TipoModoGuardado.GuardaNombreArchivo OrElse archivo.ModoGuardado = TipoModoGuardado.Carpeta
+                Dim parametros As New Comun.Datos.GestorParametros
+                Dim id As Data.SqlClient.SqlParameter = parametros.Add("@IdArchivo", 0, ParameterDirection.Output)
+                With archivo
+                    parametros.Add("@IdArchivoTipo", .IdArchivoTipo)
+                    parametros.Add("@IdTipoPropietario", .IdTipoPropietario)
+                    parametros.Add("@IdPropietario", .IdPropietario)
+                    parametros.Add("@Nombre", .Nombre)
+                    parametros.Add("@Documento", .Documento)
+                    parametros.Add("@Ruta", If(guardaRuta, .RutaOrigenAlSubir, Nothing))
+                    parametros.Add("@Tamano", .Tamano)
+                    parametros.Add("@FechaCreacionArchivo", .FechaCreacionArchivo)
+                    parametros.Add("@FechaModificacionArchivo", .FechaModificacionArchivo)
+                    parametros.Add("@Version", .VersionPrincipal)
+                    parametros.Add("@VersionSecundaria", .VersionSecundaria)
+                    parametros.Add("@ModoGuardado", .ModoGuardado)
+                    parametros.Add("@UsuarioModificacion", GLOBAL_UsuarioNombre)
+                End With
+                Comun.Datos.Execute("up_Archivos_Insert", parametros)
+                archivo.IdArchivo = CInt(id.Value)
+
+                Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", archivo.IdArchivo, "@IdTipoPropietario", archivo.IdTipoPropietario, "@IdPropietario", archivo.IdPropietario)
+                If Not guardaRuta Then
+                    Comun.Datos.Execute("up_ArchivosContenido_Insert", "@IdArchivo", archivo.IdArchivo, "@Contenido", File.ReadAllBytes(archivo.RutaOrigenAlSubir))
+                End If
+                If mostrarMensaje Then MessageBox.Show(propietario, "Se ha guardado el archivo """ & archivo.Nombre & """.", "Archivos", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Sub
+
+        End Class
+
+    End Module
+
+End Namespace

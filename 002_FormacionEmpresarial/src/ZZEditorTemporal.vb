@@ -1,0 +1,3 @@
+Public Class EditorSeguridadForm
+    Inherits Form
+End Class

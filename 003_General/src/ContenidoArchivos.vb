@@ -1,0 +1,22 @@
+''' <summary>Lectura y asignación de los archivos del módulo de archivos.</summary>
+Friend Module ContenidoArchivos
+
+    ''' <summary>Asigna el archivo a un propietario más.</summary>
+    Friend Sub AsignaPropietario(ByVal idArchivo As Integer, ByVal idTipoPropietario As Integer, ByVal idPropietario As Integer)
+        Recursos.Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", idArchivo, "@IdTipoPropietario", idTipoPropietario, "@IdPropietario", idPropietario)
+    End Sub
+
+    ''' <summary>
+    ''' Ruta local del archivo de la fila: la suya, si el archivo se guarda en disco, o una copia en
+    ''' la carpeta temporal de su contenido guardado en la base de datos.
+    ''' </summary>
+    Friend Function RutaLocal(ByVal fila As DataRow) As String
+        Dim ruta As String = Recursos.Comun.Datos.CogeTextoSinNulos(fila("Ruta"))
+        If IO.File.Exists(ruta) Then Return ruta
+        Dim contenido As DataRow = Recursos.Comun.Datos.SelectRegistro("up_ArchivosContenido_Select", "@IdArchivo", fila("IdArchivo"))
+        ruta = IO.Path.Combine(IO.Path.GetTempPath(), CStr(fila("Documento")))
+        IO.File.WriteAllBytes(ruta, CType(contenido("Contenido"), Byte()))
+        Return ruta
+    End Function
+
+End Module

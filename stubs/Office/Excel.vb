@@ -1,0 +1,159 @@
+' Stand-in (stubs/Office): Excel.Application para CreateObject en esta máquina, que no tiene Office.
+' Abre y crea libros reales (.xls, .xlsx) con NPOI y lee y escribe sus celdas. Visible = True guarda
+' cada libro en la carpeta temporal y lo enseña en una ventana de texto.
+
+Imports NPOI.HSSF.UserModel
+Imports NPOI.SS.UserModel
+
+''' <summary>
+''' Aplicación Excel: sus libros abiertos.
+''' </summary>
+<ProgId("Excel.Application")>
+Public Class AplicacionExcel
+    Private bVisible As Boolean
+
+    Public Property SheetsInNewWorkbook As Integer = 1
+    Public ReadOnly Property Workbooks As New LibrosExcel(Me)
+
+    Public Property Visible As Boolean
+        Get
+            Return bVisible
+        End Get
+        Set(value As Boolean)
+            bVisible = value
+            If value Then Workbooks.ForEach(Sub(libro) libro.Muestra())
+        End Set
+    End Property
+
+    Public Sub Quit()
+        Workbooks.Clear()
+    End Sub
+End Class
+
+''' <summary>
+''' Libros abiertos, desde 1.
+''' </summary>
+Public Class LibrosExcel
+    Inherits List(Of LibroExcel)
+
+    Private ReadOnly oAplicacion As AplicacionExcel
+    ''' <summary>Libros creados en el programa, para numerar los nuevos.</summary>
+    Private Shared iCreados As Integer
+
+    Friend Sub New(aplicacion As AplicacionExcel)
+        oAplicacion = aplicacion
+    End Sub
+
+    Default Public Shadows ReadOnly Property Item(indice As Integer) As LibroExcel
+        Get
+            Return MyBase.Item(indice - 1)
+        End Get
+    End Property
+
+    Public Function Open(Filename As String) As LibroExcel
+        Using archivo As Stream = File.OpenRead(Filename)
+            Add(New LibroExcel(Path.GetFileName(Filename), WorkbookFactory.Create(archivo)))
+        End Using
+        Return Item(Count)
+    End Function
+
+    ''' <summary>Libro nuevo (.xls) con SheetsInNewWorkbook hojas.</summary>
+    Public Overloads Function Add() As LibroExcel
+        Dim libro As New HSSFWorkbook()
+        For i As Integer = 1 To oAplicacion.SheetsInNewWorkbook
+            libro.CreateSheet("Hoja" & i)
+        Next
+        iCreados += 1
+        Add(New LibroExcel("Libro" & iCreados & ".xls", libro))
+        Return Item(Count)
+    End Function
+End Class
+
+Public Class LibroExcel
+    Private ReadOnly sNombre As String
+    Private ReadOnly oLibro As IWorkbook
+
+    Friend Sub New(nombre As String, libro As IWorkbook)
+        sNombre = nombre
+        oLibro = libro
+    End Sub
+
+    Public ReadOnly Property Worksheets(indice As Integer) As HojaExcel
+        Get
+            Return New HojaExcel(oLibro.GetSheetAt(indice - 1))
+        End Get
+    End Property
+
+    ''' <summary>Guarda el libro en la carpeta temporal y enseña sus hojas, una fila por línea.</summary>
+    Friend Sub Muestra()
+        Dim ruta As String = Path.Combine(Path.GetTempPath(), sNombre)
+        Using archivo As Stream = File.Create(ruta)
+            oLibro.Write(archivo)
+        End Using
+        Dim texto As New Text.StringBuilder
+        For i As Integer = 0 To oLibro.NumberOfSheets - 1
+            For Each fila As IRow In oLibro.GetSheetAt(i)
+                texto.AppendLine(String.Join(vbTab, fila.Cells.Select(Function(c) c.ToString())))
+            Next
+        Next
+        Ventana.Muestra(ruta, texto.ToString())
+    End Sub
+End Class
+
+Public Class HojaExcel
+    Private ReadOnly oHoja As ISheet
+
+    Friend Sub New(hoja As ISheet)
+        oHoja = hoja
+    End Sub
+
+    Public ReadOnly Property Cells(fila As Integer, columna As Integer) As CeldaExcel
+        Get
+            Return New CeldaExcel(oHoja, fila, columna)
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Celda (fila y columna desde 1). Value es Nothing si está vacía, un número (Double), una fecha,
+''' un lógico o un texto.
+''' </summary>
+Public Class CeldaExcel
+    Private ReadOnly oHoja As ISheet
+    Private ReadOnly iFila As Integer
+    Private ReadOnly iColumna As Integer
+
+    Friend Sub New(hoja As ISheet, fila As Integer, columna As Integer)
+        oHoja = hoja
+        iFila = fila - 1
+        iColumna = columna - 1
+    End Sub
+
+    Public Property Value As Object
+        Get
+            Dim celda As ICell = oHoja.GetRow(iFila)?.GetCell(iColumna)
+            If celda Is Nothing Then Return Nothing
+            Select Case celda.CellType
+                Case CellType.Numeric : Return If(DateUtil.IsCellDateFormatted(celda), CObj(celda.DateCellValue), celda.NumericCellValue)
+                Case CellType.String : Return celda.StringCellValue
+                Case CellType.Boolean : Return celda.BooleanCellValue
+                Case Else : Return Nothing
+            End Select
+        End Get
+        Set(value As Object)
+            Dim fila As IRow = If(oHoja.GetRow(iFila), oHoja.CreateRow(iFila))
+            Dim celda As ICell = If(fila.GetCell(iColumna), fila.CreateCell(iColumna))
+            If value Is Nothing Then
+                celda.SetCellType(CellType.Blank)
+            ElseIf TypeOf value Is Date Then
+                celda.SetCellValue(CDate(value))
+            ElseIf TypeOf value Is Boolean Then
+                celda.SetCellValue(CBool(value))
+            ElseIf TypeOf value IsNot String AndAlso IsNumeric(value) Then
+                celda.SetCellValue(CDbl(value))
+            Else
+                celda.SetCellValue(CStr(value))
+            End If
+        End Set
+    End Property
+End Class
