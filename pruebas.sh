@@ -5,4 +5,4 @@ cd "$(dirname "$0")"
 dotnet build FormacionEmpresarial.sln -nologo -clp:ErrorsOnly
 export MONO_IOMAP=all
 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
-  tests/FormacionEmpresarial.Tests/bin/Debug/FormacionEmpresarial.Tests.dll --noresult
+  tests/FormacionEmpresarial.Tests/bin/Debug/FormacionEmpresarial.Tests.dll --noresult --workers=1 --inprocess
