@@ -3,9 +3,9 @@ Imports Recursos.Comun.Threads
 
 ''' <summary>
 ''' Plantilla de las listas GalvaraFormBusqueda, con el marco común (MarcoBusqueda), cuyo formulario
-''' de edición es un GalvaraFormModi: busca con ProcSelect en un ThreadConsulta, abre el formulario
-''' de CogeFormularioModi para nuevo, ver y modificar, y elimina con ProcDelete. Cada lista pone en
-''' su diseñador las columnas, los filtros y sus procedimientos.
+''' de edición es un GalvaraFormModi: busca con ProcSelect en un ThreadConsulta (también al abrirse),
+''' abre el formulario de CogeFormularioModi para nuevo, ver y modificar, y elimina con ProcDelete.
+''' Cada lista pone en su diseñador las columnas, los filtros y sus procedimientos.
 ''' </summary>
 Public Class PlantillaBusquedaForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda

@@ -4,10 +4,7 @@
 ''' </summary>
 Public Class SectoresPlanesForcemForm
 
-    Public Property Asignar() As Boolean
-        Get
-            Return ModoSeleccion
-        End Get
+    Public WriteOnly Property Asignar() As Boolean
         Set(ByVal value As Boolean)
             ModoSeleccion = value
         End Set

@@ -1,6 +1,6 @@
 ' Stand-in (stubs/Office): Excel.Application para CreateObject en esta máquina, que no tiene Office.
 ' Abre y crea libros reales (.xls, .xlsx) con NPOI y lee y escribe sus celdas. Visible = True guarda
-' cada libro en la carpeta temporal y lo enseña en una ventana de texto.
+' cada libro en la carpeta temporal y lo enseña en una ventana de texto (Comun.vb).
 
 Imports NPOI.HSSF.UserModel
 Imports NPOI.SS.UserModel
@@ -10,51 +10,31 @@ Imports NPOI.SS.UserModel
 ''' </summary>
 <ProgId("Excel.Application")>
 Public Class AplicacionExcel
-    Private bVisible As Boolean
+    Inherits AplicacionOffice(Of LibroExcel)
 
     Public Property SheetsInNewWorkbook As Integer = 1
     Public ReadOnly Property Workbooks As New LibrosExcel(Me)
 
-    Public Property Visible As Boolean
+    Protected Overrides ReadOnly Property Abiertos As ArchivosOffice(Of LibroExcel)
         Get
-            Return bVisible
+            Return Workbooks
         End Get
-        Set(value As Boolean)
-            bVisible = value
-            If value Then Workbooks.ForEach(Sub(libro) libro.Muestra())
-        End Set
     End Property
-
-    Public Sub Quit()
-        Workbooks.Clear()
-    End Sub
 End Class
 
-''' <summary>
-''' Libros abiertos, desde 1.
-''' </summary>
 Public Class LibrosExcel
-    Inherits List(Of LibroExcel)
+    Inherits ArchivosOffice(Of LibroExcel)
 
     Private ReadOnly oAplicacion As AplicacionExcel
-    ''' <summary>Libros creados en el programa, para numerar los nuevos.</summary>
-    Private Shared iCreados As Integer
 
     Friend Sub New(aplicacion As AplicacionExcel)
         oAplicacion = aplicacion
     End Sub
 
-    Default Public Shadows ReadOnly Property Item(indice As Integer) As LibroExcel
-        Get
-            Return MyBase.Item(indice - 1)
-        End Get
-    End Property
-
     Public Function Open(Filename As String) As LibroExcel
         Using archivo As Stream = File.OpenRead(Filename)
-            Add(New LibroExcel(Path.GetFileName(Filename), WorkbookFactory.Create(archivo)))
+            Return Abre(New LibroExcel(WorkbookFactory.Create(archivo)), Path.GetFileName(Filename))
         End Using
-        Return Item(Count)
     End Function
 
     ''' <summary>Libro nuevo (.xls) con SheetsInNewWorkbook hojas.</summary>
@@ -63,18 +43,17 @@ Public Class LibrosExcel
         For i As Integer = 1 To oAplicacion.SheetsInNewWorkbook
             libro.CreateSheet("Hoja" & i)
         Next
-        iCreados += 1
-        Add(New LibroExcel("Libro" & iCreados & ".xls", libro))
-        Return Item(Count)
+        Return Abre(New LibroExcel(libro), String.Empty, "Libro", ".xls")
     End Function
 End Class
 
 Public Class LibroExcel
-    Private ReadOnly sNombre As String
+    Inherits ArchivoOffice
+
     Private ReadOnly oLibro As IWorkbook
 
-    Friend Sub New(nombre As String, libro As IWorkbook)
-        sNombre = nombre
+    Friend Sub New(libro As IWorkbook)
+        MyBase.New(AddressOf libro.Write)
         oLibro = libro
     End Sub
 
@@ -84,20 +63,16 @@ Public Class LibroExcel
         End Get
     End Property
 
-    ''' <summary>Guarda el libro en la carpeta temporal y enseña sus hojas, una fila por línea.</summary>
-    Friend Sub Muestra()
-        Dim ruta As String = Path.Combine(Path.GetTempPath(), sNombre)
-        Using archivo As Stream = File.Create(ruta)
-            oLibro.Write(archivo)
-        End Using
-        Dim texto As New Text.StringBuilder
+    ''' <summary>Sus hojas, una fila por línea.</summary>
+    Protected Overrides Function Texto() As String
+        Dim filas As New List(Of String)
         For i As Integer = 0 To oLibro.NumberOfSheets - 1
             For Each fila As IRow In oLibro.GetSheetAt(i)
-                texto.AppendLine(String.Join(vbTab, fila.Cells.Select(Function(c) c.ToString())))
+                filas.Add(String.Join(vbTab, fila.Cells.Select(Function(c) c.ToString())))
             Next
         Next
-        Ventana.Muestra(ruta, texto.ToString())
-    End Sub
+        Return String.Join(vbCrLf, filas)
+    End Function
 End Class
 
 Public Class HojaExcel

@@ -1,7 +1,7 @@
 ' Stand-in (stubs/Office): Word.Application para CreateObject en esta máquina, que no tiene Office.
 ' Crea documentos reales desde plantillas en formato OOXML (.docx, también con extensión .doc) con
 ' NPOI: cambia textos y llena tablas. Visible = True guarda cada documento (.docx) en la carpeta
-' temporal y lo enseña en una ventana de texto.
+' temporal y lo enseña en una ventana de texto (Comun.vb).
 
 Imports NPOI.XWPF.Extractor
 Imports NPOI.XWPF.UserModel
@@ -11,56 +11,35 @@ Imports NPOI.XWPF.UserModel
 ''' </summary>
 <ProgId("Word.Application")>
 Public Class AplicacionWord
-    Private bVisible As Boolean
+    Inherits AplicacionOffice(Of DocumentoWord)
 
     Public ReadOnly Property Documents As New DocumentosWord
 
-    Public Property Visible As Boolean
+    Protected Overrides ReadOnly Property Abiertos As ArchivosOffice(Of DocumentoWord)
         Get
-            Return bVisible
+            Return Documents
         End Get
-        Set(value As Boolean)
-            bVisible = value
-            If value Then Documents.ForEach(Sub(documento) documento.Muestra())
-        End Set
     End Property
-
-    Public Sub Quit()
-        Documents.Clear()
-    End Sub
 End Class
 
-''' <summary>
-''' Documentos abiertos, desde 1.
-''' </summary>
 Public Class DocumentosWord
-    Inherits List(Of DocumentoWord)
+    Inherits ArchivosOffice(Of DocumentoWord)
 
-    ''' <summary>Documentos creados en el programa, para numerar los nuevos.</summary>
-    Private Shared iCreados As Integer
-
-    Default Public Shadows ReadOnly Property Item(indice As Integer) As DocumentoWord
-        Get
-            Return MyBase.Item(indice - 1)
-        End Get
-    End Property
-
-    ''' <summary>Documento nuevo basado en la plantilla.</summary>
+    ''' <summary>Documento nuevo (.docx) basado en la plantilla.</summary>
     Public Overloads Function Add(Template As String) As DocumentoWord
         Using archivo As Stream = File.OpenRead(Template)
-            iCreados += 1
-            Add(New DocumentoWord("Documento" & iCreados & ".docx", New XWPFDocument(archivo)))
+            Return Abre(New DocumentoWord(New XWPFDocument(archivo)), String.Empty, "Documento", ".docx")
         End Using
-        Return Item(Count)
     End Function
 End Class
 
 Public Class DocumentoWord
-    Private ReadOnly sNombre As String
+    Inherits ArchivoOffice
+
     Private ReadOnly oDocumento As XWPFDocument
 
-    Friend Sub New(nombre As String, documento As XWPFDocument)
-        sNombre = nombre
+    Friend Sub New(documento As XWPFDocument)
+        MyBase.New(AddressOf documento.Write)
         oDocumento = documento
     End Sub
 
@@ -78,17 +57,14 @@ Public Class DocumentoWord
         End Get
     End Property
 
-    Friend Sub Muestra()
-        Dim ruta As String = Path.Combine(Path.GetTempPath(), sNombre)
-        Using archivo As Stream = File.Create(ruta)
-            oDocumento.Write(archivo)
-        End Using
-        Ventana.Muestra(ruta, New XWPFWordExtractor(oDocumento).Text)
-    End Sub
+    Protected Overrides Function Texto() As String
+        Return New XWPFWordExtractor(oDocumento).Text
+    End Function
 End Class
 
 ''' <summary>
-''' Texto de un conjunto de párrafos. Find es el propio rango: Find.Execute busca y cambia en él.
+''' Texto de un conjunto de párrafos: el del documento (Content) o el de una celda (Cell(f, c).Range).
+''' Find y Range son el propio rango: Find.Execute busca y cambia en él.
 ''' </summary>
 Public Class RangoWord
     Private ReadOnly lstParrafos As List(Of XWPFParagraph)
@@ -100,6 +76,12 @@ Public Class RangoWord
     End Sub
 
     Public ReadOnly Property Find As RangoWord
+        Get
+            Return Me
+        End Get
+    End Property
+
+    Public ReadOnly Property Range As RangoWord
         Get
             Return Me
         End Get
@@ -158,43 +140,23 @@ Public Class TablaWord
         oTabla = tabla
     End Sub
 
-    Public ReadOnly Property Rows As FilasWord
+    ''' <summary>Las filas; Rows(n), la fila n.</summary>
+    Public ReadOnly Property Rows(Optional indice As Integer = 0) As FilasWord
         Get
-            Return New FilasWord(oTabla)
+            Return New FilasWord(oTabla, indice - 1)
         End Get
     End Property
 
-    Public Function Cell(Row As Integer, Column As Integer) As CeldaWord
-        Return New CeldaWord(oTabla.GetRow(Row - 1).GetCell(Column - 1))
+    Public Function Cell(Row As Integer, Column As Integer) As RangoWord
+        Dim celda As XWPFTableCell = oTabla.GetRow(Row - 1).GetCell(Column - 1)
+        Return New RangoWord(celda.Paragraphs, celda)
     End Function
 End Class
 
+''' <summary>
+''' Filas de una tabla o, con Rows(n), la fila n (Delete).
+''' </summary>
 Public Class FilasWord
-    Private ReadOnly oTabla As XWPFTable
-
-    Friend Sub New(tabla As XWPFTable)
-        oTabla = tabla
-    End Sub
-
-    Public ReadOnly Property Count As Integer
-        Get
-            Return oTabla.Rows.Count
-        End Get
-    End Property
-
-    Default Public ReadOnly Property Item(indice As Integer) As FilaWord
-        Get
-            Return New FilaWord(oTabla, indice - 1)
-        End Get
-    End Property
-
-    ''' <summary>Añade al final una fila con las celdas de la primera.</summary>
-    Public Sub Add()
-        oTabla.CreateRow()
-    End Sub
-End Class
-
-Public Class FilaWord
     Private ReadOnly oTabla As XWPFTable
     Private ReadOnly iFila As Integer
 
@@ -203,21 +165,18 @@ Public Class FilaWord
         iFila = fila
     End Sub
 
+    Public ReadOnly Property Count As Integer
+        Get
+            Return oTabla.Rows.Count
+        End Get
+    End Property
+
+    ''' <summary>Añade al final una fila con las celdas de la primera.</summary>
+    Public Sub Add()
+        oTabla.CreateRow()
+    End Sub
+
     Public Sub Delete()
         oTabla.RemoveRow(iFila)
     End Sub
-End Class
-
-Public Class CeldaWord
-    Private ReadOnly oCelda As XWPFTableCell
-
-    Friend Sub New(celda As XWPFTableCell)
-        oCelda = celda
-    End Sub
-
-    Public ReadOnly Property Range As RangoWord
-        Get
-            Return New RangoWord(oCelda.Paragraphs, oCelda)
-        End Get
-    End Property
 End Class

@@ -1,6 +1,7 @@
 ''' <summary>Trabajo 1: acceso al programa.</summary>
 <TestFixture>
 Public Class AccesoTests
+    Inherits PruebaPrograma
 
     <Test>
     Public Sub AccesoValidoAbreLaVentanaPrincipalConServidorYUsuario()
@@ -16,9 +17,6 @@ Public Class AccesoTests
         Ayuda.Acceder("control", "mala", mensajes)
         Assert.That(mensajes, Has.Count.EqualTo(1))
         Assert.That(Application.OpenForms.OfType(Of PrincipalForm)().Count(), [Is].EqualTo(principales))
-        For Each login As LoginForm In Application.OpenForms.OfType(Of LoginForm)().Where(Function(f) f.Visible).ToList()
-            login.Dispose()
-        Next
     End Sub
 
 End Class

@@ -59,13 +59,41 @@ Public Module Ayuda
         Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not antes.Contains(f))
     End Function
 
-    ''' <summary>Pulsa un botón de barra (por su nombre) y devuelve la ventana nueva que abra, si abre alguna.</summary>
+    ''' <summary>
+    ''' Pulsa un botón (de formulario o de barra, por su nombre) como lo hace el ratón y devuelve la ventana
+    ''' nueva que abra, si abre alguna.
+    ''' </summary>
     Public Function Pulsar(formulario As Form, nombreBoton As String) As Form
         Dim antes As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim boton As Object = Miembro(formulario, nombreBoton)
-        If TypeOf boton Is ToolStripItem Then CType(boton, ToolStripItem).PerformClick() Else CType(boton, Button).PerformClick()
+        Dim boton As Object = Elemento(formulario, nombreBoton)
+        If TypeOf boton Is ToolStripItem Then Llamar(boton, "HandleClick", 1, EventArgs.Empty) Else CType(boton, Button).PerformClick()
         Procesa()
         Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not antes.Contains(f))
+    End Function
+
+    ''' <summary>Control o elemento de barra de un formulario por su nombre.</summary>
+    Public Function Elemento(formulario As Form, nombre As String) As Object
+        Dim controles As Control() = formulario.Controls.Find(nombre, True)
+        If controles.Length > 0 Then Return controles(0)
+        Dim pendientes As New Stack(Of Object)(EnumeraControles(formulario).OfType(Of ToolStrip)())
+        While pendientes.Count > 0
+            Dim actual As Object = pendientes.Pop()
+            Dim elementos As ToolStripItemCollection = If(TypeOf actual Is ToolStrip, CType(actual, ToolStrip).Items, CType(actual, ToolStripDropDownItem).DropDownItems)
+            For Each item As ToolStripItem In elementos
+                If item.Name = nombre Then Return item
+                If TypeOf item Is ToolStripDropDownItem Then pendientes.Push(item)
+            Next
+        End While
+        Throw New ArgumentException("No está el elemento " & nombre)
+    End Function
+
+    Private Iterator Function EnumeraControles(contenedor As Control) As IEnumerable(Of Control)
+        For Each hijo As Control In contenedor.Controls
+            Yield hijo
+            For Each nieto As Control In EnumeraControles(hijo)
+                Yield nieto
+            Next
+        Next
     End Function
 
     ''' <summary>Lanza la búsqueda de un formulario de búsqueda y espera a que el hilo termine.</summary>
@@ -80,13 +108,24 @@ Public Module Ayuda
         Dim limite As Date = Now.AddSeconds(20)
         Do
             Procesa()
-            Dim hilos = formulario.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.FlattenHierarchy) _
-                .Where(Function(c) c.FieldType Is GetType(Threads.ThreadConsulta)).Select(Function(c) CType(c.GetValue(formulario), Threads.ThreadConsulta))
-            If hilos.All(Function(h) h Is Nothing OrElse h.Estado <> Threads.ThreadConsulta.EstadoThread.Ejecutando) Then Exit Do
+            If HilosConsulta(formulario).All(Function(h) h Is Nothing OrElse h.Estado <> Threads.ThreadConsulta.EstadoThread.Ejecutando) Then Exit Do
             Threading.Thread.Sleep(20)
         Loop Until Now > limite
         Procesa()
     End Sub
+
+    ''' <summary>Consultas en segundo plano del formulario, declaradas en él o en sus bases.</summary>
+    Private Function HilosConsulta(formulario As Form) As List(Of Threads.ThreadConsulta)
+        Dim hilos As New List(Of Threads.ThreadConsulta)
+        Dim tipo As Type = formulario.GetType()
+        While tipo IsNot Nothing
+            For Each campo As FieldInfo In tipo.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.DeclaredOnly).Where(Function(c) c.FieldType Is GetType(Threads.ThreadConsulta))
+                hilos.Add(CType(campo.GetValue(formulario), Threads.ThreadConsulta))
+            Next
+            tipo = tipo.BaseType
+        End While
+        Return hilos
+    End Function
 
     ''' <summary>Atiende los mensajes pendientes de la cola de la interfaz.</summary>
     Public Sub Procesa()
@@ -96,33 +135,66 @@ Public Module Ayuda
         Next
     End Sub
 
+    Private myRespuesta As DialogResult = DialogResult.OK
+    Private myAlDialogo As Action(Of Form)
+    Private myVistos As List(Of String)
+    Private ReadOnly myAtendidos As New HashSet(Of Form)
+    Private myVigilante As Threading.Timer
+
+    ''' <summary>Mensajes que el programa mostró fuera de una acción de Contestar (errores inesperados).</summary>
+    Public ReadOnly Property MensajesNoEsperados As New List(Of String)
+
     ''' <summary>
-    ''' Ejecuta la acción contestando con la respuesta dada a cada mensaje o diálogo modal que abra;
-    ''' con alDialogo, el diálogo modal que no es un mensaje se entrega a ese procedimiento. Devuelve los
+    ''' Vigila los diálogos modales de cualquier hilo: dentro de Contestar los contesta como se pidió; fuera,
+    ''' anota su texto en MensajesNoEsperados y los cierra, para que ninguna prueba se quede esperando.
+    ''' </summary>
+    Public Sub Vigilar()
+        myVigilante = New Threading.Timer(AddressOf Revisa, Nothing, 50, 50)
+    End Sub
+
+    Private Sub Revisa(estado As Object)
+        SyncLock myAtendidos
+            For Each dialogo As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If Not dialogo.Modal OrElse myAtendidos.Contains(dialogo) OrElse Not dialogo.IsHandleCreated Then Continue For
+                myAtendidos.Add(dialogo)
+                Dim esMensaje As Boolean = dialogo.GetType().Name = "MessageBoxForm"
+                Dim texto As String = If(esMensaje, CStr(Miembro(dialogo, "msgbox_text")), dialogo.Text)
+                Dim vistos As List(Of String) = myVistos
+                Dim respuesta As DialogResult = myRespuesta
+                Dim alDialogo As Action(Of Form) = myAlDialogo
+                If vistos Is Nothing Then MensajesNoEsperados.Add(texto) Else If esMensaje Then vistos.Add(texto)
+                dialogo.BeginInvoke(Sub()
+                                        If Not esMensaje AndAlso alDialogo IsNot Nothing AndAlso vistos IsNot Nothing Then
+                                            alDialogo(dialogo)
+                                        Else
+                                            dialogo.DialogResult = If(esMensaje, If(vistos Is Nothing, DialogResult.OK, respuesta), DialogResult.Cancel)
+                                        End If
+                                    End Sub)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Ejecuta la acción contestando con la respuesta dada a cada mensaje que abra; con alDialogo, el
+    ''' diálogo modal que no es un mensaje se entrega a ese procedimiento (si no, se cancela). Devuelve los
     ''' textos de los mensajes vistos.
     ''' </summary>
     Public Function Contestar(respuesta As DialogResult, accion As Action, Optional alDialogo As Action(Of Form) = Nothing) As List(Of String)
         Dim vistos As New List(Of String)
-        Dim atendidos As New HashSet(Of Form)
-        Dim antes As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
-        Using reloj As New Timer() With {.Interval = 50}
-            AddHandler reloj.Tick,
-                Sub()
-                    For Each dialogo As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not antes.Contains(f) AndAlso Not atendidos.Contains(f)).ToList()
-                        atendidos.Add(dialogo)
-                        If dialogo.GetType().Name = "MessageBoxForm" Then
-                            vistos.Add(CStr(Miembro(dialogo, "msgbox_text")))
-                            dialogo.DialogResult = respuesta
-                        ElseIf alDialogo IsNot Nothing Then
-                            alDialogo(dialogo)
-                        Else
-                            dialogo.DialogResult = DialogResult.Cancel
-                        End If
-                    Next
-                End Sub
-            reloj.Start()
+        SyncLock myAtendidos
+            myRespuesta = respuesta
+            myAlDialogo = alDialogo
+            myVistos = vistos
+        End SyncLock
+        Try
             accion()
-        End Using
+            Procesa()
+        Finally
+            SyncLock myAtendidos
+                myVistos = Nothing
+                myAlDialogo = Nothing
+            End SyncLock
+        End Try
         Return vistos
     End Function
 

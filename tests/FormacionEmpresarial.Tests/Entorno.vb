@@ -18,6 +18,7 @@ Public Class Entorno
         Directory.CreateDirectory(carpeta)
         SqlServerSimulado.ProveedorSimulado.RutaDatos = Path.Combine(carpeta, "forcem2001.txt")
         Servicios.ServidorServicios.Iniciar(8090)
+        Ayuda.Vigilar()
         Declaraciones.GLOBAL_Ruta = TestContext.CurrentContext.TestDirectory
         Principal = Ayuda.Acceder("control", "control")
         Assert.That(Principal, [Is].Not.Null, "El usuario de demostración no entra.")

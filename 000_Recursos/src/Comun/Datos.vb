@@ -86,13 +86,17 @@ Namespace Recursos.Comun
                     "@IdTipoUsuario", idTipoUsuario, "@Descripcion", descripcion, "@Operacion", "Delete")
         End Sub
 
+        Private myProveedor As DbProviderFactory
+
         ''' <summary>
         ''' Único punto de acceso a la base de datos: proveedor de appSettings("ProveedorDatos"),
         ''' conexión de GLOBAL_Conexion, procedimiento almacenado con una copia de cada SqlParameter;
         ''' al terminar devuelve a los SqlParameter los valores de salida.
         ''' </summary>
         Private Function EjecutaProcedimiento(Of T)(procedimiento As String, parametros As GestorParametros, tiempoEspera As Integer, accion As Func(Of DbCommand, T)) As T
-            Dim proveedor As DbProviderFactory = DbProviderFactories.GetFactory(If(ConfigurationManager.AppSettings("ProveedorDatos"), "System.Data.SqlClient"))
+            ' El proveedor se lee una vez: los hilos de consulta usan el mismo.
+            If myProveedor Is Nothing Then myProveedor = DbProviderFactories.GetFactory(If(ConfigurationManager.AppSettings("ProveedorDatos"), "System.Data.SqlClient"))
+            Dim proveedor As DbProviderFactory = myProveedor
             Dim lista As New List(Of SqlParameter)
             If parametros IsNot Nothing Then lista.AddRange(parametros)
 

@@ -39,11 +39,11 @@ Namespace Recursos.Comun
                 hoja.Cells(1, 1).Value = titulo
                 fila = 3
             End If
-            For Each rango As InfoRangoExcel In If(rangos, New InfoRangoExcelColeccion)
+            For Each rango As InfoRangoExcel In rangos
                 hoja.Cells(rango.Fila, rango.Columna).Value = rango.Valor
                 fila = Math.Max(fila, rango.Fila + 1)
             Next
-            Dim posiciones As Integer() = columnas.Select(Function(c, i) If(rangos?.FirstOrDefault(Function(r) r.Nombre = c)?.Columna, i + 1)).ToArray()
+            Dim posiciones As Integer() = columnas.Select(Function(c, i) If(rangos.FirstOrDefault(Function(r) r.Nombre = c)?.Columna, i + 1)).ToArray()
             If cabeceras Then
                 For i As Integer = 0 To columnas.Length - 1
                     hoja.Cells(fila, posiciones(i)).Value = columnas(i)
