@@ -16,8 +16,9 @@ mono stubs/Servicios/bin/Debug/Servicios.exe &
 /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 2121 -w -u formacion -P formacion -d "$SALIDA/ServidorArchivos" &
 /usr/bin/python3 -m http.server 8081 --bind 127.0.0.1 --directory "$SALIDA/ServidorArchivos" &
 export MONO_IOMAP=all
+# The program was made for Spanish Windows: dates and numbers in the es-ES culture.
 if [[ -n "${DISPLAY:-}" ]]; then
-  mono "$SALIDA/FormacionEmpresarial.exe" "$@"
+  LC_ALL=es_ES.UTF-8 mono "$SALIDA/FormacionEmpresarial.exe" "$@"
 else
-  xvfb-run -a mono "$SALIDA/FormacionEmpresarial.exe" "$@"
+  xvfb-run -a env LC_ALL=es_ES.UTF-8 mono "$SALIDA/FormacionEmpresarial.exe" "$@"
 fi

@@ -629,6 +629,9 @@ Public Class CursosPlataformaSelf
     ''' </summary>
     Public Overridable Sub CargaDatos()
         Try
+            ' The grid gets its columns before its data, also when BeforeLoad reached no handler
+            ' (Mono raises no BindingContextChanged once the control is on its form).
+            If bCargado = False Then Inicializacion()
             Cursor = Cursors.WaitCursor
             If Not String.IsNullOrEmpty(sProcSelect) Then
                 ' The table is replaced by a new query result, so rows added or removed and not

@@ -484,6 +484,10 @@ Public Class AccionesFormativasForm
                 ' empty string into it.
                 If Not myDataTable.Columns.Contains("FichaPackProOkEnFtp") Then
                     myDataTable.Columns.Add("FichaPackProOkEnFtp")
+                    ' Mono's grid does not bind a column added to its table after binding, so the
+                    ' table is bound again.
+                    uxgrd.DataSource = Nothing
+                    uxgrd.DataSource = myDataTable
                 End If
 
                 ' Reloads the rows from ProcSelect first, so the check uses current file names. It

@@ -4,6 +4,54 @@ Partial Public Class AccionesFormativasModiForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormModi
 
 #Region "Métodos"
+    ''' <summary>
+    ''' Fills the combos, reads the action (Id 0 gives empty tables with their columns) and its
+    ''' grids, then the platform courses, catalogues and surveys.
+    ''' </summary>
+    Private Sub PlantillaModiForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ControlUX.CargaIconos(Me)
+            RecursosFE.ComunFE.Datos.CargaTipos(uxcmbTipoAccionFormativa, RecursosFE.ComunFE.Datos.TipoDefinicion.TiposAccionesFormativas)
+            RecursosFE.ComunFE.Datos.CargaTipos(uxcmbIdTipoEstado, RecursosFE.ComunFE.Datos.TipoDefinicion.Estados)
+            RecursosFE.ComunFE.Datos.CargaTipos(uxcmbIdTipoModalidad, RecursosFE.ComunFE.Datos.TipoDefinicion.Modalidades)
+            RecursosFE.ComunFE.Datos.CargaTipos(uxcmbCampus.ComboBox, RecursosFE.ComunFE.Datos.TipoDefinicion.PlataformaElearningInstancia)
+            ControlUX.CargaCombo(uxcmbIdEntidadImpartidora, "up_fe_EntidadesImpartidoras_Select", "RazonSocial", "IdEntidadImpartidora")
+
+            myDataTable = Datos.Select(ProcSelect, NombreId, Id)
+            myDataTableSector = Datos.Select("up_fe_AccionesFormativas_SectoresPlanesForcem_Select", NombreId, Id)
+            myDataTableParticipantes = Datos.Select("up_fe_NumeroParticipantesEmpresas_Select", NombreId, Id)
+            myDataTableContenidosElearning = Datos.Select("up_fe_ContenidosElearning_AccionesFormativas_Select", NombreId, Id)
+            ControlUX.CargaGrid(myDataTableSector, uxgrdSector)
+            ControlUX.CargaGrid(myDataTableParticipantes, uxgrdParticipantes)
+            ControlUX.CargaGrid(myDataTableContenidosElearning, uxgrdContenidosElearning)
+
+            If myDataTable.Rows.Count > 0 Then
+                With myDataTable.Rows(0)
+                    ' The hours go before the modality and the total after it, since a modality
+                    ' change recomputes the total.
+                    Dim campos As String() = {"IdTipoAccionFormativa", "IdTipoEstado", "Denominacion", "HorasPresenciales", "HorasDistancia", "HorasTeleformacion", "IdTipoModalidad", "IdTipoNivel", "HorasTotales", "Contenidos", "Objetivos", "IdEntidadImpartidora", "Bonificar", "CostesAccion"}
+                    Dim controles As Control() = {uxcmbTipoAccionFormativa, uxcmbIdTipoEstado, uxtxtDenominacion, uxnumHorasPresenciales, uxnumHorasDistancia, uxnumHorasTeleformacion, uxcmbIdTipoModalidad, uxcmbNivel, uxtxtHorasTotales, uxtxtContenidos, uxtxtObjetivos, uxcmbIdEntidadImpartidora, uxcmbBonificar, If(CInt(.Item("IdTipoAccionFormativa")) = 40, uxnumCostesAlumno, uxnumCostesImparticion)}
+                    For i As Integer = 0 To campos.Length - 1
+                        ControlUX.PonerValor(.Item(campos(i)), controles(i))
+                    Next
+                    For Each campo As LabelBase In New LabelBase() {uxtxtCodigo, uxcmbLatam, uxcmbCampus, uxcmbPublicarWeb, uxnudPrecioWeb, uxnudNumeroCursosSimultaneos, uxnudDiasDuracion, uxtxtContenidoTraseraDiploma, uxtxtCodigoPlataforma, uxtxtNombreArchivoFichaAccionWeb}
+                        ControlUX.PonerValor(.Item(campo.NombreCampo), campo)
+                    Next
+                    sCodigo = uxtxtCodigo.Valor
+                End With
+            End If
+
+            uxCursosPlataformaSelf.ParametrosSelect.Parametros("IdAccionFormativa").Value = Id
+            uxCursosPlataformaSelf.CargaDatos()
+            CargarComboCursosCampus()
+            CargarCatalogos()
+            CargarEncuestas()
+            bCargado = True
+        Catch ex As Exception
+            Log(ex, Me)
+        End Try
+    End Sub
+
     Private Sub uxbtnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnGuardar.Click
         Dim oGE As New Recursos.Comun.Datos.GestorEnlaces(myDataTable)
         Dim drNuevaDocumentacion As DataRow

@@ -28,7 +28,8 @@ Partial Public Class AplicacionesWebModiForm
     ''' </summary>
     Public Overrides Sub PostInicializacion()
         Try
-            PonerValor(myDataTable.Rows(0)("Logo"), Me.uxPictureBoxLogo)
+            ' Una aplicación nueva aún no tiene registro ni logo.
+            If myDataTable.Rows.Count > 0 Then PonerValor(myDataTable.Rows(0)("Logo"), Me.uxPictureBoxLogo)
 
             Me.myDataTableAplicacionesAcciones = Recursos.Comun.Datos.Select("up_fe_AplicacionesWeb_AccionesFormativas_Select", Me.NombreId, Me.Id)
             CargaGrid(Me.myDataTableAplicacionesAcciones, Me.uxgrdAccionesFormativas)

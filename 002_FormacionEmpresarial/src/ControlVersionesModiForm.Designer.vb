@@ -346,6 +346,7 @@ Partial Class ControlVersionesModiForm
         Me.uxComboBoxIPublicado.FormattingEnabled = True
         Me.uxComboBoxIPublicado.Location = New System.Drawing.Point(108, 18)
         Me.uxComboBoxIPublicado.Name = "uxComboBoxIPublicado"
+        Me.uxComboBoxIPublicado.SeleccionarSiempre = True
         Me.uxComboBoxIPublicado.Size = New System.Drawing.Size(51, 21)
         Me.uxComboBoxIPublicado.TabIndex = 1
         Me.uxComboBoxIPublicado.UsarCustomTable = True

@@ -47,7 +47,7 @@ Partial Public Class ConvocatoriasLatamModiForm
             If Datos IsNot Nothing Then
                 ' A match with this record's own Id is the record being edited, so only another
                 ' call on that date is rejected; a null id compares as 0.
-                If CType(Recursos.Comun.Datos.IsNullOrNothing(Datos.Item("IdConvocatoriaWeb"), 0), Integer) <> Id Then
+                If CType(Recursos.Comun.Datos.IsNullOrNothing(Datos.Item("IdConvocatoriaLatam"), 0), Integer) <> Id Then
                     uxErrorProvider.SetError(uxpckFecha, "Ya existe una convocatoria para la fecha seleccionada.")
                     ValidarDatos = False
                     Exit Try

@@ -50,7 +50,7 @@ Partial Public Class PrincipalForm
 
             Case "ContactosForm"
 
-                Return New General.ContactosForm
+                Return New ContactosForm
 
             Case "ClientesDatosFTFEWebForm"
 
@@ -318,8 +318,8 @@ Partial Public Class PrincipalForm
 
     Sub uxMenuContactos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxMenuContactos.Click
 
-        ' The class is qualified with General, so this menu opens General.ContactosForm, as
-        ' CogeInstanciaFormulario does.
+        ' The class is qualified with General, so this menu opens General.ContactosForm. The
+        ' ContactosForm returned by CogeInstanciaFormulario is the unqualified class.
         Dim frm As New General.ContactosForm
 
         '-<21/06/2012> Añadidos estos parámetros al Form

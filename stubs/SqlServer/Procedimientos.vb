@@ -18,6 +18,9 @@ Partial Friend Module BaseDatosSimulada
     Friend Function Ejecutar(procedimiento As String, parametros As List(Of DbParameter), ByRef iAfectadas As Integer) As DataTable()
         SyncLock oBloqueo
             If dsDatos Is Nothing Then Cargar()
+            ' Como SQL Server (error 8143), un parámetro no puede llegar dos veces.
+            Dim repetido As IGrouping(Of String, DbParameter) = parametros.GroupBy(AddressOf Nombre, StringComparer.OrdinalIgnoreCase).FirstOrDefault(Function(g) g.Count() > 1)
+            If repetido IsNot Nothing Then Throw New ArgumentException("Parameter '@" & repetido.Key & "' was supplied multiple times.")
             Dim sNombre As String = Regex.Replace(procedimiento.Substring(procedimiento.LastIndexOf(".") + 1), "^up_", "", RegexOptions.IgnoreCase)
             Dim partes As List(Of String) = sNombre.Split("_"c).ToList()
             Dim iVerbo As Integer = partes.FindIndex(1, Function(p) VERBOS.Contains(p, StringComparer.OrdinalIgnoreCase))
@@ -37,6 +40,7 @@ Partial Friend Module BaseDatosSimulada
             iAfectadas = -1
 
             If sTabla.StartsWith("fe_Exportacion", CI) Then Return Exportacion(sTabla, parametros)
+            If sNombre.StartsWith("ArbolConsulta_", CI) Then Return {Arbol(BuscarTabla(sNombre.Substring(14)))}
             Dim tabla As DataTable = If(dicAlias.ContainsKey(sTabla & "_" & sCalificador), BuscarTabla(sTabla & "_" & sCalificador), BuscarTabla(sTabla))
             If tabla Is Nothing Then
                 If sVerbo <> "Insert" Then Return {TablaDeParametros(sTabla, parametros)}
@@ -80,6 +84,8 @@ Partial Friend Module BaseDatosSimulada
         Select Case True
             Case q.EndsWith("disponibles") : Return Candidatos(tabla, Regex.Replace(sCalificador, "Disponibles$", "", RegexOptions.IgnoreCase), parametros, True)
             Case q = "pordefecto" : Return Candidatos(tabla, String.Empty, parametros, False)
+            ' _Detalle sin la clave: las líneas de un registro nuevo, los vinculados como en _PorDefecto.
+            Case q = "detalle" AndAlso ValorParametro(parametros, tabla.Columns(0).ColumnName) Is Nothing : Return Candidatos(tabla, String.Empty, parametros, False)
             Case q.StartsWith("siguiente") : Return Siguiente(tabla, sCalificador.Substring(9), parametros)
             Case q.StartsWith("comprueba")
                 Dim sClave As String = tabla.Columns(0).ColumnName
@@ -201,6 +207,21 @@ Partial Friend Module BaseDatosSimulada
         resultado.Columns.Add(sColumna, GetType(Integer))
         resultado.Columns.Add("Siguiente" & sColumna, GetType(Integer))
         resultado.Rows.Add(iSiguiente, iSiguiente)
+        Return resultado
+    End Function
+
+    ''' <summary>
+    ''' Árbol de la tabla (up_ArbolConsulta_&lt;tabla&gt;): Id, IdPadre (columna clave &amp; "Padre") y Nombre de cada fila.
+    ''' </summary>
+    Private Function Arbol(tabla As DataTable) As DataTable
+        Dim sClave As String = tabla.Columns(0).ColumnName
+        Dim resultado As New DataTable(tabla.TableName)
+        resultado.Columns.Add("Id", GetType(Integer))
+        resultado.Columns.Add("IdPadre", GetType(Integer))
+        resultado.Columns.Add("Nombre", GetType(String))
+        For Each fila As DataRow In tabla.Rows
+            resultado.Rows.Add(fila(0), fila(sClave & "Padre"), fila("Nombre"))
+        Next
         Return resultado
     End Function
 

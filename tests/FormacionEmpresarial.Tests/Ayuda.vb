@@ -59,6 +59,15 @@ Public Module Ayuda
         Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not antes.Contains(f))
     End Function
 
+    ''' <summary>Abre el formulario de ese nombre como la ventana principal (accesos directos) y espera su búsqueda.</summary>
+    Public Function AbrirPorNombre(nombre As String) As Form
+        Dim formulario As Form = Entorno.Principal.CogeInstanciaFormulario(nombre)
+        formulario.MdiParent = Entorno.Principal
+        formulario.Show()
+        Espera(formulario)
+        Return formulario
+    End Function
+
     ''' <summary>
     ''' Pulsa un botón (de formulario o de barra, por su nombre) como lo hace el ratón y devuelve la ventana
     ''' nueva que abra, si abre alguna.
@@ -66,12 +75,18 @@ Public Module Ayuda
     Public Function Pulsar(formulario As Form, nombreBoton As String) As Form
         Dim antes As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim boton As Object = Elemento(formulario, nombreBoton)
-        If TypeOf boton Is ToolStripItem Then Llamar(boton, "HandleClick", 1, EventArgs.Empty) Else CType(boton, Button).PerformClick()
+        If TypeOf boton Is ToolStripItem Then
+            ' En Mono solo el ratón (OnMouseUp de la barra) lanza ItemClicked, antes del clic del elemento.
+            Llamar(CType(boton, ToolStripItem).GetCurrentParent(), "OnItemClicked", New ToolStripItemClickedEventArgs(CType(boton, ToolStripItem)))
+            Llamar(boton, "HandleClick", 1, EventArgs.Empty)
+        Else
+            CType(boton, Button).PerformClick()
+        End If
         Procesa()
         Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not antes.Contains(f))
     End Function
 
-    ''' <summary>Control o elemento de barra de un formulario por su nombre.</summary>
+    ''' <summary>Control o elemento de barra de un formulario por su nombre (o por el del campo que lo guarda).</summary>
     Public Function Elemento(formulario As Form, nombre As String) As Object
         Dim controles As Control() = formulario.Controls.Find(nombre, True)
         If controles.Length > 0 Then Return controles(0)
@@ -84,7 +99,7 @@ Public Module Ayuda
                 If TypeOf item Is ToolStripDropDownItem Then pendientes.Push(item)
             Next
         End While
-        Throw New ArgumentException("No está el elemento " & nombre)
+        Return Miembro(formulario, nombre)
     End Function
 
     Private Iterator Function EnumeraControles(contenedor As Control) As IEnumerable(Of Control)
@@ -100,8 +115,37 @@ Public Module Ayuda
     Public Function Busca(formulario As Form) As DataGridView
         Llamar(formulario, "Busqueda")
         Espera(formulario)
-        Return CType(Miembro(formulario, "GridPrincipal"), DataGridView)
+        ' Algunas listas solo declaran la rejilla del modo selección.
+        Return CType(If(Miembro(formulario, "GridPrincipal"), Miembro(formulario, "GridModoSeleccion")), DataGridView)
     End Function
+
+    ''' <summary>
+    ''' Busca en una lista y selecciona las filas cuya columna tiene alguno de esos valores, la primera
+    ''' como actual; devuelve cuántas seleccionó.
+    ''' </summary>
+    Public Function Seleccionar(lista As Form, columna As String, ParamArray valores As Object()) As Integer
+        Dim rejilla As DataGridView = Busca(lista)
+        Dim filas As List(Of DataGridViewRow) = rejilla.Rows.Cast(Of DataGridViewRow)().Where(Function(f) f.DataBoundItem IsNot Nothing AndAlso
+            valores.Any(Function(v) Convert.ToString(CType(f.DataBoundItem, DataRowView)(columna)) = Convert.ToString(v))).ToList()
+        rejilla.ClearSelection()
+        If filas.Count > 0 Then rejilla.CurrentCell = filas(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        filas.ForEach(Sub(f) f.Selected = True)
+        Return filas.Count
+    End Function
+
+    ''' <summary>
+    ''' En un buscador abierto como diálogo: busca y elige, como con doble clic, la fila cuya columna
+    ''' tiene ese valor (sin ella, lo cancela).
+    ''' </summary>
+    Public Sub Elegir(buscador As Form, columna As String, valor As Object)
+        If Seleccionar(buscador, columna, valor) = 0 Then buscador.DialogResult = DialogResult.Cancel Else Llamar(buscador, "FilaElegida")
+    End Sub
+
+    ''' <summary>Elige en el buscador de un campo (la lista que abre su botón) la fila cuya columna tiene ese valor.</summary>
+    Public Sub ElegirEnBuscador(formulario As Form, buscador As String, columna As String, valor As Object)
+        Dim boton As Button = CType(Buscar(Buscar(formulario, buscador), "uxbtnBuscar"), Button)
+        Contestar(DialogResult.OK, Sub() boton.PerformClick(), Sub(d) Elegir(d, columna, valor))
+    End Sub
 
     ''' <summary>Atiende los mensajes pendientes hasta que no queda ninguna consulta en marcha.</summary>
     Public Sub Espera(formulario As Form)
@@ -198,9 +242,53 @@ Public Module Ayuda
         Return vistos
     End Function
 
+    ''' <summary>Abre la lista de cursos, busca y deja elegidos esos cursos (el primero como fila actual).</summary>
+    Public Function AbrirCursos(ParamArray idsCurso As Integer()) As Form
+        Dim cursos As Form = AbrirMenu("uxMenuCursos")
+        Dim grid As DataGridView = Busca(cursos)
+        For Each id As Integer In idsCurso.Reverse()
+            Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdCurso", id), "No está el curso " & id)
+        Next
+        For Each fila As DataGridViewRow In grid.Rows
+            If idsCurso.Contains(CInt(fila.Cells("uxColumnIdCurso").Value)) Then fila.Selected = True
+        Next
+        Return cursos
+    End Function
+
     ''' <summary>Filas de un procedimiento de consulta, para comprobar lo guardado.</summary>
     Public Function Consulta(procedimiento As String, ParamArray nombreValor As Object()) As DataTable
         Return Datos.Select(procedimiento, nombreValor)
+    End Function
+
+    ''' <summary>Pulsa el botón Guardar de una ficha contestando Sí a sus preguntas; devuelve los mensajes.</summary>
+    Public Function Guardar(ficha As Form) As List(Of String)
+        Return Contestar(DialogResult.Yes, Sub() Pulsar(ficha, "uxbtnGuardar"))
+    End Function
+
+    ''' <summary>
+    ''' Para Contestar: en un diálogo de archivo (abrir o guardar) de Mono escribe la ruta completa
+    ''' en el nombre de archivo y lo acepta. El diálogo se abrirá en la carpeta de la ruta: en una
+    ''' carpeta con imágenes Mono puede quedarse bloqueado al cerrarlo.
+    ''' </summary>
+    Public Function EligeArchivo(ruta As String) As Action(Of Form)
+        Dim configuracion As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
+        If configuracion IsNot Nothing Then configuracion.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetDirectoryName(ruta)})
+        Return Sub(dialogo)
+                   Dim controles As List(Of Control) = EnumeraControles(dialogo).ToList()
+                   Dim nombre As ComboBox = controles.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                   Dim aceptar As Button = controles.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
+                   If nombre Is Nothing OrElse aceptar Is Nothing Then
+                       dialogo.DialogResult = DialogResult.Cancel
+                   Else
+                       nombre.Text = ruta
+                       ' Deja acabar las miniaturas que esté creando: cerrar a la vez bloquea el diálogo.
+                       For i As Integer = 1 To 20
+                           Procesa()
+                           Threading.Thread.Sleep(50)
+                       Next
+                       aceptar.PerformClick()
+                   End If
+               End Sub
     End Function
 
 End Module

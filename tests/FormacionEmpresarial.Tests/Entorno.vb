@@ -29,6 +29,9 @@ Public Class Entorno
         Inicia(2121, "-m pyftpdlib -i 127.0.0.1 -p 2121 -w -u formacion -P formacion -d """ & CarpetaServidor & """")
         Inicia(8081, "-m http.server 8081 --bind 127.0.0.1 --directory """ & CarpetaServidor & """")
         Ayuda.Vigilar()
+        ' El programa se hizo para Windows en español: fechas y números con la cultura es-ES.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("es-ES")
+        Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
         Declaraciones.GLOBAL_Ruta = TestContext.CurrentContext.TestDirectory
         Principal = Ayuda.Acceder("control", "control")
         Assert.That(Principal, [Is].Not.Null, "El usuario de demostración no entra.")

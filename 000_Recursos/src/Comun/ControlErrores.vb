@@ -3,7 +3,7 @@ Imports System.IO
 Namespace Recursos.Comun
 
     ''' <summary>
-    ''' Registro de errores: el archivo Errores.log junto al programa y, si se pide, un aviso al usuario.
+    ''' Registro de errores: el archivo Errores.log en la carpeta del programa (GLOBAL_Ruta) y, si se pide, un aviso al usuario.
     ''' </summary>
     Public Module ControlErrores
 
@@ -14,7 +14,7 @@ Namespace Recursos.Comun
         Public Sub Log(ex As Exception, origen As Object, Optional mostrar As Boolean = True, Optional contexto As String = "")
             Dim nombreOrigen As String = If(origen Is Nothing, "", origen.GetType().FullName)
             Try
-                File.AppendAllText(Path.Combine(Application.StartupPath, "Errores.log"), String.Format("{0:yyyy-MM-dd HH:mm:ss} {1} {2}{3}{4}{3}", Now, nombreOrigen, contexto, Environment.NewLine, ex.ToString()))
+                File.AppendAllText(Path.Combine(GLOBAL_Ruta, "Errores.log"), String.Format("{0:yyyy-MM-dd HH:mm:ss} {1} {2}{3}{4}{3}", Now, nombreOrigen, contexto, Environment.NewLine, ex.ToString()))
             Catch exArchivo As Exception
                 ' Sin archivo de registro el error se sigue mostrando.
             End Try

@@ -17,6 +17,8 @@ Namespace Recursos.Comun
             Dim nulo As Boolean = valor Is Nothing OrElse IsDBNull(valor)
             If TypeOf control Is LabelText Then
                 CType(control, LabelText).Valor = If(nulo, "", valor.ToString())
+            ElseIf TypeOf control Is PanelIban Then
+                CType(control, PanelIban).Valor = If(nulo, "", valor.ToString())
             ElseIf TypeOf control Is LabelBuscar Then
                 CType(control, LabelBuscar).Valor = If(nulo, 0, CInt(valor))
             ElseIf TypeOf control Is LabelCombo Then
@@ -288,9 +290,11 @@ Namespace Recursos.Comun
 
         ''' <summary>
         ''' Añade a la primera tabla las columnas de la segunda (unidas por sus campos; sin fila
-        ''' unida, el valor por defecto) y a la rejilla una columna "uxColumn" de cada una.
+        ''' unida, el valor por defecto) y a la rejilla una columna "uxColumn" de cada una, con el
+        ''' valor de la fila de cabeceras de la segunda (campo de unión 0), si la hay, en su Tag.
         ''' </summary>
         Public Sub UnirColumnasTablas(tabla1 As DataTable, tabla2 As DataTable, grid As DataGridView, campoUnion1 As String, campoUnion2 As String, valorPorDefecto As String, ancho As Integer)
+            Dim cabeceras As DataRow = CompruebaValorRegistro(tabla2, campoUnion2, 0)
             For Each columna As DataColumn In tabla2.Columns
                 If columna.ColumnName = campoUnion2 Then Continue For
                 If Not tabla1.Columns.Contains(columna.ColumnName) Then tabla1.Columns.Add(columna.ColumnName, columna.DataType)
@@ -300,7 +304,7 @@ Namespace Recursos.Comun
                 Next
                 If Not grid.Columns.Contains("uxColumn" & columna.ColumnName) Then
                     Dim columnaGrid As New DataGridViewTextBoxColumn With {.Name = "uxColumn" & columna.ColumnName, .DataPropertyName = columna.ColumnName,
-                                                                          .HeaderText = columna.ColumnName, .Width = ancho}
+                                                                          .HeaderText = columna.ColumnName, .Width = ancho, .Tag = If(cabeceras Is Nothing, Nothing, cabeceras(columna))}
                     grid.Columns.Add(columnaGrid)
                 End If
             Next

@@ -121,8 +121,10 @@ Namespace Recursos.Comun
                 Return Agrega(New Enlace(columna, parametro, False, tipo))
             End Function
 
+            ''' <summary>Un parámetro ya enlazado se sustituye por el nuevo enlace: cada parámetro va una vez.</summary>
             Private Function Agrega(enlace As Enlace) As Enlace
-                myEnlaces.Add(enlace)
+                Dim i As Integer = myEnlaces.FindIndex(Function(e) String.Equals(e.Parametro.TrimStart("@"c), enlace.Parametro.TrimStart("@"c), StringComparison.OrdinalIgnoreCase))
+                If i >= 0 Then myEnlaces(i) = enlace Else myEnlaces.Add(enlace)
                 Return enlace
             End Function
 
@@ -130,7 +132,7 @@ Namespace Recursos.Comun
             ''' Guarda cada registro añadido, modificado o borrado de la tabla: Insert si es nuevo o su
             ''' clave está vacía (la clave vuelve del parámetro de entrada/salida a su columna), Update si
             ''' no, Delete con la clave para los borrados. Sin tabla, o sin registros, hace una sola llamada
-            ''' con los valores asignados.
+            ''' con los valores asignados, si los hay.
             ''' </summary>
             Public Sub Actualiza()
                 Dim tabla As DataTable = DataSource
@@ -146,7 +148,7 @@ Namespace Recursos.Comun
                 End If
 
                 If tabla Is Nothing OrElse tabla.Rows.Count = 0 Then
-                    Guarda(Nothing)
+                    If myEnlaces.Any(Function(e) e.ValorAsignado) Then Guarda(Nothing)
                     Exit Sub
                 End If
                 For Each fila As DataRow In tabla.Rows.Cast(Of DataRow)().ToList()

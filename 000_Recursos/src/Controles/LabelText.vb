@@ -27,11 +27,11 @@ Namespace Recursos
         End Property
 
         ''' <summary>
-        ''' Texto de la caja.
+        ''' Texto de la caja; con ForzarCero, "0" mientras está vacía.
         ''' </summary>
         Public Property Valor As String
             Get
-                Return uxtxtTexto.Text
+                Return If(ForzarCero AndAlso uxtxtTexto.Text.Trim() = "", "0", uxtxtTexto.Text)
             End Get
             Set(value As String)
                 uxtxtTexto.Text = If(value, "")

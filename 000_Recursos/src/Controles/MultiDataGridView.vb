@@ -69,6 +69,8 @@ Namespace Recursos
         Public Sub GuardaDatos()
             EndEdit()
             If Tabla Is Nothing Then Return
+            ' La fila en edición queda en la tabla como cambiada aunque el foco siga en la rejilla.
+            BindingContext(DataSource).EndCurrentEdit()
             If Not String.IsNullOrEmpty(CampoOrdenacion) AndAlso Tabla.Columns.Contains(CampoOrdenacion) Then
                 Dim orden As Integer = InicioOrdenacion
                 For Each fila As DataGridViewRow In Rows
@@ -102,8 +104,12 @@ Namespace Recursos
 
         Private Sub AnadeFila()
             If Tabla Is Nothing Then Return
+            ' Sin la fila de alta mientras se añade: en Mono la rejilla pasaría a ella y crearía más registros.
+            Dim conFilaAlta As Boolean = AllowUserToAddRows
+            AllowUserToAddRows = False
             Tabla.Rows.Add(Tabla.NewRow())
             Dim celda As DataGridViewCell = Rows(Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible AndAlso Not c.ReadOnly)
+            AllowUserToAddRows = conFilaAlta
             If celda Is Nothing Then Return
             CurrentCell = celda
             BeginEdit(True)

@@ -42,12 +42,15 @@ Namespace Recursos.Comun
                 End Get
             End Property
 
+            ''' <summary>Cómo se abrió: un alta lo sigue siendo después de guardarse con su Id nuevo.</summary>
             Public ReadOnly Property TipoApertura As TipoAperturaFormularioModificacion
                 Get
+                    If myTipoApertura.HasValue Then Return myTipoApertura.Value
                     If Id = 0 Then Return TipoAperturaFormularioModificacion.Alta
                     Return If(ModoVer, TipoAperturaFormularioModificacion.Consulta, TipoAperturaFormularioModificacion.Modificacion)
                 End Get
             End Property
+            Private myTipoApertura As TipoAperturaFormularioModificacion?
 #End Region
 
 #Region " Métodos para sobrescribir "
@@ -93,6 +96,7 @@ Namespace Recursos.Comun
 
 #Region " Plantilla "
             Friend Overrides Sub Inicializar()
+                myTipoApertura = TipoApertura
                 PreInicializacion()
                 If TipoAccesoDatos = TipoAccesoDatosFormulario.SinAcceso OrElse String.IsNullOrEmpty(ProcSelect) Then
                     myDataTable = New DataTable()

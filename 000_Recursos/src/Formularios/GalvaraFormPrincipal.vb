@@ -158,7 +158,7 @@ Namespace Recursos.Comun
             Private Sub ActualizaPrograma()
                 Try
                     Dim modulos As DataTable = GalvaraFormLogin.ModulosAplicacion
-                    Dim actual As Version = Reflection.Assembly.GetEntryAssembly().GetName().Version
+                    Dim actual As Version = [GetType]().Assembly.GetName().Version
                     If modulos Is Nothing OrElse Not modulos.Columns.Contains("VersionPrincipal") OrElse Not modulos.Columns.Contains("VersionSecundaria") Then
                         MsgBox("No se ha podido consultar la versión publicada.", MsgBoxStyle.Information, "Actualizar programa")
                         Exit Sub
@@ -177,12 +177,16 @@ Namespace Recursos.Comun
 
             ''' <summary>La ayuda es una sola página (TipoAyudaOnline.TodoUnNodo) en la carpeta Ayuda.</summary>
             Private Sub MuestraAyuda()
-                Dim ayuda As String = Path.Combine(GLOBAL_Ruta, "Ayuda", "Ayuda.htm")
-                If File.Exists(ayuda) Then
-                    Process.Start(ayuda)
-                Else
-                    MsgBox("No se encuentra la ayuda del programa (" & ayuda & ").", MsgBoxStyle.Information, "Ayuda")
-                End If
+                Try
+                    Dim ayuda As String = Path.Combine(GLOBAL_Ruta, "Ayuda", "Ayuda.htm")
+                    If File.Exists(ayuda) Then
+                        Process.Start(ayuda)
+                    Else
+                        MsgBox("No se encuentra la ayuda del programa (" & ayuda & ").", MsgBoxStyle.Information, "Ayuda")
+                    End If
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
             End Sub
 
             Private Sub CambiaFondo()

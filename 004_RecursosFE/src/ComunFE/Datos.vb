@@ -67,9 +67,10 @@ Namespace ComunFE
             cursos = 301
             Docentes_cursos = 302
             AlumnoPlataforma = 303
-            Incidencia_Grupo = 304
-            Incidencia_AlumnoGrupo = 305
-            Incidencia_DocenteGrupo = 306
+            ' Las incidencias de cada ámbito son las que se guardan desde el curso, el alumno o el docente.
+            Incidencia_Grupo = cursos
+            Incidencia_AlumnoGrupo = AlumnoPlataforma
+            Incidencia_DocenteGrupo = Docentes_cursos
             PlataformaElearning_Empresa = 307
             PlataformaElearningInstancia_Empresa = 308
         End Enum
@@ -192,10 +193,10 @@ Namespace ComunFE
             Si = 1
         End Enum
 
-        ''' <summary>@IdTipo de los documentos y la documentación estándar asignados.</summary>
+        ''' <summary>@IdTipo de los documentos y la documentación estándar asignados (los de AccionesFormativasForm).</summary>
         Public Enum TipoOrigenDocumento
-            Documento = 1
-            Documentacion = 2
+            Documento = 111
+            Documentacion = 112
         End Enum
 
         ''' <summary>@IdTipoPropietario de up_fe_DatosContacto.</summary>

@@ -78,7 +78,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Friend Function Resultado() As DataTable
             Dim columnas As List(Of String()) = dicDefinicion("Columnas").Split(";"c).Select(Function(c) If(c.Contains(":"), c, c & ":" & c).Split(":"c)).ToList()
             Dim vista As New DataTable
-            Dim proveedor As DbProviderFactory = DbProviderFactories.GetFactory(If(ConfigurationManager.AppSettings("ProveedorDatos"), "System.Data.SqlClient"))
+            ' Del archivo de configuración: bajo Mono, en un dominio sin ensamblado de entrada (las pruebas), la
+            ' configuración web que carga la primera llamada SOAP deja vacío ConfigurationManager.AppSettings.
+            Dim ajuste As KeyValueConfigurationElement = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).AppSettings.Settings("ProveedorDatos")
+            Dim proveedor As DbProviderFactory = DbProviderFactories.GetFactory(If(ajuste?.Value, "System.Data.SqlClient"))
             Using conexion As DbConnection = proveedor.CreateConnection()
                 conexion.ConnectionString = sCadenaConexion
                 conexion.Open()

@@ -1,3 +1,0 @@
-Public Class EditorSeguridadForm
-    Inherits Form
-End Class

@@ -1,0 +1,41 @@
+''' <summary>Trabajo 38: catálogos Pack Pro, desde la lista de acciones formativas.</summary>
+<TestFixture>
+Public Class CatalogosTests
+    Inherits PruebaPrograma
+
+    Private Shared Function AbreCatalogos() As Form
+        Dim catalogos As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuAccionesFormativas"), "uxToolStripButtonCatalogo")
+        Assert.That(catalogos, [Is].InstanceOf(Of CatalogosForm))
+        Ayuda.Busca(catalogos)
+        Return catalogos
+    End Function
+
+    <Test>
+    Public Sub CatalogoNuevoSeGuardaYSeOfreceALasAcciones()
+        Dim catalogos As Form = AbreCatalogos()
+        Dim ficha As Form = Ayuda.Pulsar(catalogos, "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of CatalogosModiForm))
+        CType(Ayuda.Buscar(ficha, "uxtxtNombre"), LabelText).Valor = "Catálogo de prueba"
+        Ayuda.Guardar(ficha)
+        Assert.That(Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", "Catálogo de prueba").Rows, Has.Count.EqualTo(1))
+        Ayuda.Espera(catalogos)
+        Assert.That(CType(Ayuda.Miembro(catalogos, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Any(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Catálogo de prueba"))
+
+        Dim accion As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuAccionesFormativas"), "uxToolStripButtonNuevo")
+        Dim disponibles As DataTable = CType(Ayuda.Buscar(accion, "uxpnlCatalogos"), PanelAsignacion).DataTableDisponibles
+        Assert.That(disponibles.Rows.Cast(Of DataRow)().Select(Function(f) f("Catalogo")), Has.Member("Catálogo de prueba"))
+    End Sub
+
+    <Test>
+    Public Sub UnicoCatalogoPorDefectoNoSeDesmarca()
+        Dim catalogos As Form = AbreCatalogos()
+        Dim grid As DataGridView = CType(Ayuda.Miembro(catalogos, "GridPrincipal"), DataGridView)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Catálogo general").Cells("uxColumnNombre")
+        Dim ficha As Form = Ayuda.Pulsar(catalogos, "uxToolStripButtonModificar")
+        CType(Ayuda.Buscar(ficha, "uxchkPorDefecto"), CheckBox).Checked = False
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].False)
+        Assert.That(Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", "Catálogo general").Rows(0)("PorDefecto"), [Is].EqualTo(1))
+    End Sub
+
+End Class

@@ -1,0 +1,149 @@
+''' <summary>Trabajos 10 a 15: clientes, clientes de agrupaciones, contactos, datos FTFE y CNAE, desde sus menús.</summary>
+<TestFixture>
+Public Class ClientesTests
+    Inherits PruebaPrograma
+
+    <Test>
+    Public Sub NuevoClienteSeGuardaConEmpresaTiposCnaeConvenioIbanYLogo()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
+        Dim ficha As Form = NuevoCliente(lista, "B12345674")
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarCnae"), Sub(d) Ayuda.Elegir(d, "Codigo", "8559"))
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarConvenio"), Sub(d) Ayuda.Elegir(d, "Codigo", "99000"))
+        For Each par As String() In {({"uxtxtCCCEntidad", "2100"}), ({"uxtxtCCCOficina", "0418"}), ({"uxtxtCCCDC", "45"}), ({"uxtxtCCCCuenta", "0200051332"})}
+            Ayuda.Buscar(ficha, par(0)).Text = par(1)
+        Next
+        Ayuda.Pulsar(ficha, "uxbtnGenerarIban")
+        Dim logo As String = Path.Combine(Entorno.CarpetaServidor, "logo.jpg")
+        Using imagen As New Bitmap(8, 8)
+            imagen.Save(logo, Imaging.ImageFormat.Jpeg)
+        End Using
+        CType(Ayuda.Buscar(ficha, "uxTabControlClientes"), TabControl).SelectedTab = CType(Ayuda.Buscar(ficha, "uxTabPageLogos"), TabPage)
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnBuscarLogo"), Ayuda.EligeArchivo(logo))
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+
+        Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B12345674").Rows(0)
+        Assert.That(cliente("IdCnae"), [Is].EqualTo(1))
+        Assert.That(cliente("IdConvenio"), [Is].EqualTo(1))
+        Assert.That(CStr(cliente("Iban")).Replace("-", "").Replace(" ", ""), [Is].EqualTo("ES9121000418450200051332"))
+        Assert.That(CType(cliente("Logo"), Byte()), [Is].Not.Empty)
+        Assert.That(Ayuda.Consulta("up_fx_Empresas_Select", "@IdEmpresa", cliente("IdEmpresa")).Rows(0)("NumDocumento"), [Is].EqualTo("B12345674"))
+        Assert.That(Ayuda.Consulta("up_fe_Clientes_TiposClientes_Select", "@IdCliente", cliente("IdCliente")).Rows, Has.Count.EqualTo(1))
+        Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
+        Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Any(Function(f) CStr(f.Cells("uxColumnCIF").Value) = "B12345674"))
+    End Sub
+
+    <Test>
+    Public Sub ClienteConDocumentoRepetidoSeRechaza()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(NuevoCliente(lista, "B76543214"), "uxbtnGuardar"))
+        Dim segunda As Form = NuevoCliente(lista, "B76543214")
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(segunda, "uxbtnGuardar"))
+        Dim errores As ErrorProvider = CType(Ayuda.Miembro(segunda, "uxErrorProvider"), ErrorProvider)
+        Assert.That(errores.GetError(Ayuda.Buscar(segunda, "uxcmbCliente")), Does.Contain("ya existe"))
+        Assert.That(Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B76543214").Rows, Has.Count.EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub ClienteSeAdhiereAAgrupacionConSusDatosCnaeYConvenio()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientesAgrupaciones")
+        Dim ficha As Form = NuevaAdhesion(lista)
+        Assert.That(Ayuda.Buscar(ficha, "uxtxtRazonSocial").Text, [Is].EqualTo("Empresa Agrupable S.A."))
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarCnae"), Sub(d) Ayuda.Elegir(d, "Codigo", "8559"))
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarConvenio"), Sub(d) Ayuda.Elegir(d, "Codigo", "99000"))
+        Assert.That(Ayuda.Buscar(ficha, "uxtxtCodCnae").Text & Ayuda.Buscar(ficha, "uxtxtCodConvenio").Text, [Is].EqualTo("855999000"))
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Dim adhesion As DataRow = Ayuda.Consulta("up_fe_EmpresasConvenio_Select", "@IdEmpresa", 2).Rows(0)
+        Assert.That(adhesion("IdConvenioAgrupacion"), [Is].EqualTo(1))
+        Assert.That(adhesion("IdCnae"), [Is].EqualTo(1))
+        Assert.That(adhesion("NumDocumento"), [Is].EqualTo("A28000008"))
+    End Sub
+
+    <Test>
+    Public Sub EmpresaYaAdheridaALaAgrupacionSeRechaza()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientesAgrupaciones")
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(NuevaAdhesion(lista), "uxbtnGuardar"))
+        Dim segunda As Form = NuevaAdhesion(lista)
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(segunda, "uxbtnGuardar"))
+        Dim errores As ErrorProvider = CType(Ayuda.Miembro(segunda, "uxErrorProvider"), ErrorProvider)
+        Assert.That(errores.GetError(Ayuda.Buscar(segunda, "uxtxtNumDocumento")), Does.Contain("ya está en la agrupación"))
+        Assert.That(Ayuda.Consulta("up_fe_EmpresasConvenio_Select", "@IdEmpresa", 2).Rows, Has.Count.EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub DatosFTFEAbreLaWebDeEmpresas()
+        Dim web As Form = Ayuda.AbrirMenu("uxMenuDatosFTFE")
+        Assert.That(web, [Is].InstanceOf(Of ClientesDatosFTFEWebForm))
+        Assert.That(web.MdiParent, [Is].SameAs(Entorno.Principal))
+    End Sub
+
+    <Test>
+    Public Sub CnaeNuevoConSuAñoYSuGrupoSeOfreceEnElBuscador()
+        NuevaFicha("uxMenuCnaeAños", "AñoCnae", "2025", "Descripcion", "CNAE 2025")
+        NuevaFicha("uxMenuCnaeGrupos", "Codigo", "Q", "Nombre", "Actividades sanitarias")
+        Dim idGrupo As Object = Ayuda.Consulta("up_fx_CnaesGrupos_Select", "@Codigo", "Q").Rows(0)("IdCnaeGrupo")
+        Dim lista As Form = NuevaFicha("uxMenuCnae", "Codigo", "8610", "Nombre", "Actividades hospitalarias", "AñoCnae", 2025, "IdCnaeGrupo", idGrupo)
+        Dim cnae As DataRow = Ayuda.Consulta("up_fx_Cnaes_Select", "@Codigo", "8610").Rows(0)
+        Assert.That(cnae("AñoCnae"), [Is].EqualTo(2025))
+        Assert.That(cnae("NombreCnaeGrupo"), [Is].EqualTo("Actividades sanitarias"))
+        Dim rejilla As DataGridView = Ayuda.Busca(lista)
+        Assert.That(rejilla.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnCodigo").Value), Has.Member("8610"))
+    End Sub
+
+    ''' <summary>
+    ''' Abre la lista de un menú de mantenimiento, crea un registro con los campos de la ficha dados
+    ''' (nombre de columna y valor, alternos) y devuelve la lista.
+    ''' </summary>
+    Private Shared Function NuevaFicha(menu As String, ParamArray camposValores As Object()) As Form
+        Dim lista As Form = Ayuda.AbrirMenu(menu)
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        Dim campos As List(Of LabelBase) = ficha.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of LabelBase)()).ToList()
+        For i As Integer = 0 To camposValores.Length - 1 Step 2
+            Dim nombre As String = CStr(camposValores(i))
+            CObj(campos.First(Function(c) c.NombreCampo = nombre)).Valor = camposValores(i + 1)
+        Next
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Assert.That(ficha.IsDisposed OrElse Not ficha.Visible, "La ficha no se guardó.")
+        Return lista
+    End Function
+
+    ''' <summary>
+    ''' Abre una adhesión nueva desde la lista y escribe el documento del cliente de la semilla
+    ''' A28000008, que trae sus datos al dejar el campo; añade la agrupación y el representante.
+    ''' </summary>
+    Private Shared Function NuevaAdhesion(lista As Form) As Form
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of ClientesAgrupacionModiForm))
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedValue = 12
+        Dim documento As Control = Ayuda.Buscar(ficha, "uxtxtNumDocumento")
+        documento.Text = "A28000008"
+        Ayuda.Llamar(documento, "OnLostFocus", EventArgs.Empty)
+        CType(Ayuda.Buscar(ficha, "uxcmbAgrupacion"), ComboBox).SelectedValue = 1
+        Ayuda.Buscar(ficha, "uxtxtNuss").Text = "281234567890"
+        For Each combo As String In {"uxcmbRlt", "uxcmbPyme", "uxcmbNuevaCreacion"}
+            CType(Ayuda.Buscar(ficha, combo), ComboBox).SelectedIndex = 0
+        Next
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumentoRep"), ComboBox).SelectedValue = 9
+        Ayuda.Buscar(ficha, "uxtxtNumDocumentoRep").Text = "00000000T"
+        Ayuda.Buscar(ficha, "uxtxtNombreRepresentante").Text = "Pablo"
+        Ayuda.Buscar(ficha, "uxtxtApellido1Representante").Text = "Gil"
+        Return ficha
+    End Function
+
+    ''' <summary>Abre la ficha de un cliente nuevo desde la lista y la rellena con un tipo de cliente.</summary>
+    Private Shared Function NuevoCliente(lista As Form, cif As String) As Form
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of ClientesModiForm))
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedValue = 12
+        Ayuda.Buscar(ficha, "uxtxtNumDocumento").Text = cif
+        Ayuda.Buscar(ficha, "uxtxtRazonSocial").Text = "Cliente " & cif
+        Ayuda.Buscar(ficha, "uxtxtPoblacion").Text = "Madrid"
+        Ayuda.Buscar(ficha, "uxtxtCP").Text = "28001"
+        CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedValue = 28
+        CType(Ayuda.Buscar(ficha, "uxcmbConsultor"), ComboBox).SelectedValue = 1
+        Dim tipos As PanelAsignacion = CType(Ayuda.Buscar(ficha, "uxpnlTiposClientes"), PanelAsignacion)
+        tipos.GridDisponibles.Rows(0).Selected = True
+        tipos.Asignar()
+        Return ficha
+    End Function
+
+End Class

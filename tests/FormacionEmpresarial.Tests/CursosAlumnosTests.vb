@@ -1,0 +1,180 @@
+''' <summary>Trabajos 44 a 48: alumnos, docentes, documentación y archivos de un curso, desde la lista de cursos.</summary>
+<TestFixture>
+Public Class CursosAlumnosTests
+    Inherits PruebaPrograma
+
+    ''' <summary>Ventana de alumnos y docentes del curso 1 (el de la semilla, con presupuesto del cliente 1).</summary>
+    Private Shared Function AlumnosYDocentes() As Form
+        Dim ventana As Form = Ayuda.Pulsar(CursosTests.ListaEnCurso(1), "uxToolStripButtonVerAlumnosYDocentes")
+        Assert.That(ventana, [Is].InstanceOf(Of CursosAlumnosDocentesForm))
+        Return ventana
+    End Function
+
+    ''' <summary>Escribe el documento y sale de la casilla, como el usuario.</summary>
+    Private Shared Sub Documento(ficha As Form, panel As String, numero As String)
+        Dim casilla As TextBox = CType(Ayuda.Buscar(ficha, panel), PanelDocumento).TextBoxDocumento
+        casilla.Text = numero
+        Ayuda.Llamar(casilla, "OnValidated", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Ficha de matrícula nueva con el alumno y la empresa de esos documentos.</summary>
+    Private Shared Function FichaMatricula(ventana As Form, dni As String, cif As String) As Form
+        Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonAsignarAlumno")
+        Assert.That(ficha, [Is].InstanceOf(Of CursosAlumnosModiForm))
+        Documento(ficha, "uxPanelDocumentoA", dni)
+        Dim personales As PanelDatosPersonales = CType(Ayuda.Buscar(ficha, "uxPanelDatosPersonalesA"), PanelDatosPersonales)
+        If personales.Enabled Then
+            personales.TextBoxNombre.Text = "Pedro"
+            personales.TextBoxPrimerApellido.Text = "Gil"
+            personales.TextBoxNuss.Text = "281234567840"
+        End If
+        For Each combo As String In {"uxcmbEstudios", "uxcmbCategoriaProfesional", "uxcmbAreaFuncional", "uxcmbGrupoCotizacion"}
+            CType(Ayuda.Buscar(ficha, combo), LabelCombo).ComboBox.SelectedIndex = 0
+        Next
+        Documento(ficha, "uxPanelDocumentoE", cif)
+        Ayuda.Buscar(ficha, "uxtxtNussE").Text = "281234567890"
+        Ayuda.Buscar(ficha, "uxtxtNussC").Text = "281234567890"
+        Return ficha
+    End Function
+
+    Private Shared Function Matriculas(idAlumno As Object) As DataTable
+        Return Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1, "@IdAlumno", idAlumno)
+    End Function
+
+    ''' <summary>Trabajo 44: el alumno nuevo se crea y se matricula; se modifica y se quita.</summary>
+    <Test>
+    Public Sub AlumnoNuevoSeMatriculaSeModificaYSeQuita()
+        Dim ventana As Form = AlumnosYDocentes()
+        Ayuda.Guardar(FichaMatricula(ventana, "12345678Z", "B11111119"))
+        Dim alumno As Object = Ayuda.Consulta("up_fe_Alumnos_Select", "@Documento", "12345678Z").Rows(0)("IdAlumno")
+        Dim matricula As DataRow = Matriculas(alumno).Rows.Cast(Of DataRow)().Single()
+        Assert.That(matricula("IdCliente"), [Is].EqualTo(1))
+        Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdAlumnos"), DataGridView)
+        Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdCursoAlumno")) = CInt(matricula("IdCursoAlumno")))
+
+        grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonModificarAlumno")
+        Ayuda.Buscar(ficha, "uxtxtTelefonoA").Text = "910000009"
+        Ayuda.Guardar(ficha)
+        Assert.That(Matriculas(alumno).Rows(0)("TelefonoAlumno"), [Is].EqualTo("910000009"))
+
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ventana, "uxToolStripButtonEliminarAlumno"))
+        Assert.That(Matriculas(alumno).Rows, [Is].Empty)
+    End Sub
+
+    ''' <summary>Trabajo 44: no se matricula dos veces al mismo alumno ni con una empresa sin presupuesto del curso.</summary>
+    <TestCase("00000000T", "B11111119", "El alumno ya está añadido al curso.")>
+    <TestCase("87654321X", "B33333337", "No existe ningún presupuesto asignado a este curso con la empresa (cliente) indicada.")>
+    Public Sub MatriculaIncorrectaSeRechaza(dni As String, cif As String, aviso As String)
+        Dim ventana As Form = AlumnosYDocentes()
+        Dim antes As Integer = Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1).Rows.Count
+        Dim ficha As Form = FichaMatricula(ventana, dni, cif)
+        Assert.That(Ayuda.Guardar(ficha), Has.Member(aviso))
+        Assert.That(ficha.IsDisposed, [Is].False)
+        Assert.That(Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1).Rows, Has.Count.EqualTo(antes))
+    End Sub
+
+    ''' <summary>Trabajo 46: el estado nuevo del alumno se guarda y se ve en la rejilla de alumnos.</summary>
+    <Test>
+    Public Sub EstadoDelAlumnoSeCambia()
+        Dim ventana As Form = AlumnosYDocentes()
+        Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdAlumnos"), DataGridView)
+        Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdCursoAlumno")) = 1)
+        grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Try
+            Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ventana, "uxToolStripButtonCambiarEstadoAlumno"),
+                            Sub(dialogo)
+                                CType(Ayuda.Buscar(dialogo, "uxcmbEstado"), LabelCombo).Valor = 361
+                                Ayuda.Pulsar(dialogo, "uxbtnGuardar")
+                            End Sub)
+            Assert.That(Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCursoAlumno", 1).Rows(0)("IdTipoEstadoAlumno"), [Is].EqualTo(361))
+            Assert.That(CType(fila.DataBoundItem, DataRowView)("TipoEstadoAlumno"), [Is].EqualTo("Baja"))
+        Finally
+            Datos.Execute("up_fe_CursosAlumnos_Update_IdTipoEstadoAlumno", "@IdCursoAlumno", 1, "@IdTipoEstadoAlumno", 360)
+        End Try
+    End Sub
+
+    ''' <summary>Trabajo 47: el doble clic cambia la documentación del curso y Guardar la registra.</summary>
+    <Test>
+    Public Sub DocumentacionDelCursoSeRegistra()
+        Dim ventana As Form = Ayuda.Pulsar(CursosTests.ListaEnCurso(1), "uxToolStripButtonVerDocumentacion")
+        Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdCurso"), DataGridView)
+        Dim columna As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) CStr(c.Tag) = "1")
+        Assert.That(grid.Rows(0).Cells(columna.Index).Value, [Is].EqualTo("No"))
+        Ayuda.Llamar(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(columna.Index, 0))
+        Assert.That(grid.Rows(0).Cells(columna.Index).Value, [Is].EqualTo("Sí"))
+        Ayuda.Pulsar(ventana, "uxToolStripButtonGuardar")
+        Assert.That(Ayuda.Consulta("up_fe_DocumentacionRegistro_Select", "@IdCurso", 1, "@IdDocumentacion", 1).Rows(0)("Recibido"), [Is].EqualTo(1))
+
+        ventana = Ayuda.Pulsar(CursosTests.ListaEnCurso(1), "uxToolStripButtonVerDocumentacion")
+        grid = CType(Ayuda.Buscar(ventana, "uxgrdCurso"), DataGridView)
+        Assert.That(grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) CStr(c.Tag) = "1").Index).Value, [Is].EqualTo("Sí"))
+    End Sub
+
+    ''' <summary>Trabajo 48: el archivo nuevo del curso se guarda y se lista entre los del curso.</summary>
+    <Test>
+    Public Sub ArchivoDelCursoSeGuardaYSeLista()
+        Dim ruta As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pruebasFE" & Guid.NewGuid().ToString("N"))).FullName, "Programa.txt")
+        File.WriteAllText(ruta, "Programa del curso")
+        Dim ventana As Form = AlumnosYDocentes()
+        Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonNuevoArchivoCurso")
+        Assert.That(ficha, [Is].InstanceOf(Of General.ArchivosModiForm))
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnExaminar"), Ayuda.EligeArchivo(ruta))
+        CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = 4
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].True)
+
+        Dim archivos As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonVerArchivosCurso")
+        Assert.That(archivos, [Is].InstanceOf(Of General.ArchivosForm))
+        Ayuda.Espera(archivos)
+        Dim filas As IEnumerable(Of DataRowView) = CType(Ayuda.Miembro(archivos, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView))
+        Assert.That(filas.Select(Function(f) f("Documento")), Has.Member(Path.GetFileName(ruta)))
+    End Sub
+
+    ''' <summary>Ficha de docente nuevo con ese NIF (se busca al salir de la casilla).</summary>
+    Private Shared Function FichaDocente(ventana As Form, nif As String) As Form
+        Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonAsignarDocente")
+        Assert.That(ficha, [Is].InstanceOf(Of CursosDocentesModiForm))
+        Dim documento As Control = Ayuda.Buscar(ficha, "uxtxtDocumento")
+        documento.Text = nif
+        Ayuda.Llamar(documento, "OnLostFocus", EventArgs.Empty)
+        If Ayuda.Buscar(ficha, "uxtxtNombre").Enabled Then
+            Ayuda.Buscar(ficha, "uxtxtNombre").Text = "Marta"
+            Ayuda.Buscar(ficha, "uxtxtApellido1").Text = "Ríos"
+        End If
+        Return ficha
+    End Function
+
+    ''' <summary>Trabajo 45: el docente nuevo se crea y se asigna al curso; se modifica y se quita.</summary>
+    <Test>
+    Public Sub DocenteNuevoSeAsignaSeModificaYSeQuita()
+        Dim ventana As Form = AlumnosYDocentes()
+        Ayuda.Guardar(FichaDocente(ventana, "44444444A"))
+        Dim docente As Object = Ayuda.Consulta("up_fe_Docentes_Select", "@Documento", "44444444A").Rows(0)("IdDocente")
+        Dim asignados As Func(Of DataTable) = Function() Ayuda.Consulta("up_fe_CursosDocentes_Select", "@IdCurso", 1, "@IdDocente", docente)
+        Assert.That(asignados().Rows, Has.Count.EqualTo(1))
+        Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdDocentes"), DataGridView)
+        Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdDocente")) = CInt(docente))
+
+        grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonModificarDocente")
+        Assert.That(Ayuda.Buscar(ficha, "uxtxtNombre").Text, [Is].EqualTo("Marta"))
+        Ayuda.Buscar(ficha, "uxtxtObservaciones").Text = "Tutora"
+        Ayuda.Guardar(ficha)
+        Assert.That(asignados().Rows(0)("Observaciones"), [Is].EqualTo("Tutora"))
+
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ventana, "uxToolStripButtonEliminarDocente"))
+        Assert.That(asignados().Rows, [Is].Empty)
+    End Sub
+
+    ''' <summary>Trabajo 45: un docente ya asignado al curso no se asigna otra vez.</summary>
+    <Test>
+    Public Sub DocenteYaAsignadoSeRechaza()
+        Dim ficha As Form = FichaDocente(AlumnosYDocentes(), "11111111H")
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].False)
+        Assert.That(CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider).GetError(Ayuda.Buscar(ficha, "uxtxtDocumento")), [Is].EqualTo("No se puede añadir este docente porque ya está asignado a este curso."))
+        Assert.That(Ayuda.Consulta("up_fe_CursosDocentes_Select", "@IdCurso", 1).Rows, Has.Count.EqualTo(1))
+    End Sub
+
+End Class

@@ -1,0 +1,28 @@
+''' <summary>Trabajo 63: docentes del curso asignados a los tipos de encuesta, desde la lista de cursos.</summary>
+<TestFixture>
+Public Class EncuestasDocentesCursoTests
+    Inherits PruebaPrograma
+
+    <Test>
+    Public Sub DocenteSeAsignaUnaVezAlTipoDeEncuesta()
+        Dim lista As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(1), "uxToolStripButtonDocentesCursoTiposEncuestaAsociadoA")
+        Assert.That(lista, [Is].InstanceOf(Of CursosDocentesTiposEncuestaAsociadoAForm))
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        Dim docente As LabelCombo = CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo)
+        docente.ComboBox.SelectedValue = 1
+        CType(Ayuda.Buscar(ficha, "uxtxtApodo"), Control).Text = "Tutor"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Dim asignados As DataTable = Ayuda.Consulta("up_fe_CursosDocentes_TiposEncuestaAsociadoA_Select", "@IdCurso", 1, "@IdTipoEncuestaAsociadoA", 15)
+        Assert.That(asignados.Rows, Has.Count.EqualTo(1))
+        Assert.That(asignados.Rows(0)("IdCursoDocente"), [Is].EqualTo(1))
+        Ayuda.Espera(lista)
+        Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(1))
+        ' El docente ya asignado no se ofrece de nuevo y sin docente no se guarda.
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        docente = CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo)
+        Assert.That(docente.ComboBox.Items, [Is].Empty)
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Assert.That(Ayuda.Consulta("up_fe_CursosDocentes_TiposEncuestaAsociadoA_Select", "@IdCurso", 1).Rows, Has.Count.EqualTo(1))
+    End Sub
+
+End Class

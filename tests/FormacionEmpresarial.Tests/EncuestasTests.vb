@@ -1,0 +1,46 @@
+''' <summary>Trabajos 81–83: encuestas, su asignación en Sophia y las respuestas de los cursos, desde sus menús.</summary>
+<TestFixture>
+Public Class EncuestasTests
+    Inherits PruebaPrograma
+
+    <Test>
+    Public Sub EncuestasSeFiltranEnLaPestanaDeFormacionEmpresarial()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuEncuestas")
+        Dim pestanas As TabControl = CType(Ayuda.Buscar(lista, "uxTabFiltros"), TabControl)
+        Assert.That(pestanas.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name), Has.Member("uxTabPageSophia").And.No.Member("uxTabPageGesfemxa"))
+        pestanas.SelectedTab = pestanas.TabPages("uxTabPageSophia")
+        Dim accion As FiltroBuscar = CType(Ayuda.Buscar(lista, "uxfltAccionFormativaSophia"), FiltroBuscar)
+        accion.Checked = True
+        Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(accion, "uxbtnBuscar"), Button).PerformClick(),
+                        Sub(dialogo) Ayuda.Elegir(dialogo, "IdAccionFormativa", 1))
+        Assert.That(Ayuda.Busca(lista).Rows, Has.Count.EqualTo(2))
+        Assert.That(CStr(Ayuda.Miembro(lista, "ToolStripStatusLabelFiltro").Text), Does.Contain("Con acción formativa"))
+    End Sub
+
+    <Test>
+    Public Sub AsignarEnSophiaEnlazaLaEncuestaConLaAccionYLaAgrupacion()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuEncuestas")
+        ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumnIdEncuesta", 1)
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonAsignarEncuestasEnSophia")
+        Dim agrupacion As LabelCombo = CType(Ayuda.Buscar(ficha, "uxcmbAgrupacion"), LabelCombo)
+        Ayuda.Pulsar(ficha, "uxbtnGuardar")
+        Assert.That(CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider).GetError(agrupacion), [Is].Not.Empty)
+        CType(Ayuda.Buscar(ficha, "uxcmbAccionFormativa"), LabelCombo).Valor = 1
+        agrupacion.Valor = 1
+        Ayuda.Pulsar(ficha, "uxbtnGuardar")
+        Assert.That(Ayuda.Consulta("up_fe_EncuestasAcciones_Select", "@IdEncuesta", 1).Rows.Cast(Of DataRow)().Select(Function(f) f("IdAccion")), [Is].EqualTo({1}))
+        Assert.That(Ayuda.Consulta("up_fe_EncuestasAgrupaciones_Select", "@IdEncuesta", 1).Rows.Cast(Of DataRow)().Select(Function(f) f("IdAgrupacion")), [Is].EqualTo({1}))
+    End Sub
+
+    <Test>
+    Public Sub DetalleDeEncuestasDeCursosDaUnaFilaPorRespuestaFiltradaPorEncuesta()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuDetalleEncuestasCursos")
+        Dim encuestas As FiltroList = CType(Ayuda.Buscar(lista, "uxfltEncuestasFE"), FiltroList)
+        encuestas.Checked = True
+        encuestas.ListBox.SetSelected(encuestas.ListBox.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(f) CInt(f("idencuesta")) = 1), True)
+        Dim respuestas As DataGridViewRow() = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().ToArray()
+        Assert.That(respuestas.Select(Function(f) {f.Cells("uxColumnEncuesta").Value, f.Cells("uxColumnEncuestado").Value, f.Cells("uxColumnFechaRealizacion").Value}),
+                    [Is].EqualTo({New Object() {"Encuesta de satisfacción", "Ana García López", New Date(2026, 1, 30)}}))
+    End Sub
+
+End Class

@@ -1,0 +1,26 @@
+''' <summary>Trabajo 75: incidencias, desde su menú y desde la lista de cursos.</summary>
+<TestFixture>
+Public Class IncidenciasTests
+    Inherits PruebaPrograma
+
+    <Test>
+    Public Sub IncidenciaDelCursoSeListaYElCursoQuedaConIncidencias()
+        Dim cursos As Form = Ayuda.AbrirMenu("uxMenuCursos")
+        ControlUX.SeleccionaRegistro(Ayuda.Busca(cursos), "uxColumnIdCurso", 1)
+        Dim lista As Form = Ayuda.Pulsar(cursos, "uxToolStripButtonVerIncidencias")
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        CType(Ayuda.Buscar(ficha, "uxtxtObservaciones"), LabelText).Valor = "Aula sin proyector"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Espera(lista)
+        Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnObservaciones").Value), [Is].EqualTo({"Aula sin proyector"}))
+        Dim fila As DataGridViewRow = Ayuda.Busca(cursos).Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = 1)
+        Assert.That(fila.Cells("uxColumnConIncidencias").Value, [Is].EqualTo("Sí"))
+    End Sub
+
+    <Test>
+    Public Sub DesdeElMenuNoSeCreanIncidencias()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuIncidenciasCursos")
+        Assert.That(CType(Ayuda.Elemento(lista, "uxToolStripButtonNuevo"), ToolStripItem).Owner, [Is].Null)
+    End Sub
+
+End Class

@@ -1,0 +1,52 @@
+''' <summary>Trabajo 42: módulos económicos y sus incrementos, desde su menú.</summary>
+<TestFixture>
+Public Class ModulosEconomicosTests
+    Inherits PruebaPrograma
+
+    Private Shared Function Incrementos(ficha As Form) As MultiDataGridView
+        Return CType(Ayuda.Buscar(ficha, "uxgrdModuloEconomicoIncremento"), MultiDataGridView)
+    End Function
+
+    <Test>
+    Public Sub ModuloSeGuardaConSusIncrementosYSeCambiaUnIncremento()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuModulosEconomicos")
+        Assert.That(lista, [Is].InstanceOf(Of ModulosEconomicosForm))
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        CType(Ayuda.Buscar(ficha, "uxpckAño"), LabelDate).DateTimePicker.Value = New Date(2030, 1, 1)
+        CType(Ayuda.Buscar(ficha, "uxnumPresencialBasico"), LabelNumeric).Valor = 10
+        Dim grid As MultiDataGridView = Incrementos(ficha)
+        ' Insertar añade una fila en la rejilla, como la tecla.
+        Ayuda.Llamar(grid, "AnadeFila")
+        grid.Rows(0).Cells("uxColumnMinimo").Value = 1
+        grid.Rows(0).Cells("uxColumnMaximo").Value = 10
+        grid.Rows(0).Cells("uxColumnIncremento").Value = 5
+        Ayuda.Guardar(ficha)
+        Dim modulo As DataRow = Ayuda.Consulta("up_fe_ModulosEconomicos_Select", "@Ano", 2030).Rows(0)
+        Assert.That(modulo("PresencialBasico"), [Is].EqualTo(10))
+        Dim guardados As DataTable = Ayuda.Consulta("up_fe_ModulosEconomicosIncrementos_Select", "@IdModuloEconomico", modulo("IdModuloEconomico"))
+        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) {f("Minimo"), f("Maximo"), f("Incremento")}), [Is].EqualTo({New Object() {1, 10, 5}}))
+
+        ' La rejilla de incrementos guarda la fila cambiada.
+        Ayuda.Espera(lista)
+        Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
+        rejilla.CurrentCell = rejilla.Rows.Cast(Of DataGridViewRow)().First(Function(f) CInt(f.Cells("uxColumnAno").Value) = 2030).Cells("uxColumnAno")
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        grid = Incrementos(ficha)
+        grid.CurrentCell = grid.Rows(0).Cells("uxColumnIncremento")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = (7.5).ToString()
+        Ayuda.Guardar(ficha)
+        guardados = Ayuda.Consulta("up_fe_ModulosEconomicosIncrementos_Select", "@IdModuloEconomico", modulo("IdModuloEconomico"))
+        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) f("Incremento")), [Is].EqualTo({7.5}))
+    End Sub
+
+    <Test>
+    Public Sub AnoRepetidoSeRechaza()
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuModulosEconomicos"), "uxToolStripButtonNuevo")
+        CType(Ayuda.Buscar(ficha, "uxpckAño"), LabelDate).DateTimePicker.Value = New Date(2026, 1, 1)
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].False)
+        Assert.That(Ayuda.Consulta("up_fe_ModulosEconomicos_Select", "@Ano", 2026).Rows, Has.Count.EqualTo(1))
+    End Sub
+
+End Class

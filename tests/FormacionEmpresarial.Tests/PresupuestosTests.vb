@@ -1,0 +1,196 @@
+''' <summary>Trabajos 24 a 30: presupuestos y las acciones de su lista, desde su menú.</summary>
+<TestFixture>
+Public Class PresupuestosTests
+    Inherits PruebaPrograma
+
+    <Test>
+    Public Sub PresupuestoAMedidaSeGuardaNumeradoConSusPartidas()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        Assert.That(lista, [Is].InstanceOf(Of PresupuestosForm))
+        Dim ficha As Form = NuevoPresupuesto(lista)
+        Dim numero As String = Ayuda.Buscar(ficha, "uxtxtNumeroPresupuesto").Text
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+
+        Dim presupuesto As DataRow = Ayuda.Consulta("up_fe_Presupuestos_Select", "@Numero", numero).Rows(0)
+        Assert.That(presupuesto("IdCliente"), [Is].EqualTo(1))
+        Assert.That(presupuesto("IdTipoPresupuesto"), [Is].EqualTo(72))
+        Dim partidas As DataTable = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", presupuesto("IdPresupuesto"))
+        Assert.That(partidas.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Descripcion")) & "=" & CDec(f("Importe"))), [Is].EquivalentTo({"Docencia=1000"}))
+    End Sub
+
+    <Test>
+    Public Sub PresupuestoAceptadoSoloSeModificaConSuBoton()
+        Dim lista As Form = Seleccionar(2)
+        For Each boton As String In {"uxToolStripButtonModificar", "uxToolStripButtonEliminar"}
+            Dim abierta As Form = Nothing
+            Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() abierta = Ayuda.Pulsar(lista, boton))
+            Assert.That(mensajes, [Is].EqualTo({"No se puede modificar un presupuesto aceptado."}), boton)
+            Assert.That(abierta, [Is].Null, boton)
+        Next
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 2).Rows, Has.Count.EqualTo(1))
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificarPresupuestoAceptado")
+        Assert.That(ficha, [Is].InstanceOf(Of PresupuestosModiForm))
+        Assert.That(CType(ficha, PresupuestosModiForm).Id, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub ConsultorDePresupuestoFacturadoNoSeCambia()
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(2), "uxToolStripButtonModificarConsultor"))
+        Assert.That(mensajes, [Is].EqualTo({"El presupuesto ya ha sido facturado."}))
+        Dim ficha As Form = Ayuda.Pulsar(Seleccionar(1), "uxToolStripButtonModificarConsultor")
+        Assert.That(Ayuda.Buscar(ficha, "uxfndConsultor").Enabled, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub DuplicarAñadeLaCopiaALaLista()
+        Dim lista As Form = Seleccionar(3)
+        Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
+        Dim antes As Integer = rejilla.Rows.Count
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDuplicar"))
+        Assert.That(rejilla.Rows.Count, [Is].EqualTo(antes + 1))
+        Dim copia As DataRowView = CType(rejilla.Rows(rejilla.Rows.Count - 1).DataBoundItem, DataRowView)
+        Assert.That(copia("IdPresupuesto"), [Is].Not.EqualTo(3))
+        Assert.That(copia("CodigoInterno") & "/" & copia("IdCliente"), [Is].EqualTo("E-003/1"))
+    End Sub
+
+    <Test>
+    Public Sub ExportarRellenaLaPropuestaDeWordConSusTablas()
+        Dim ventana As Form = Ayuda.Pulsar(Seleccionar(1), "uxToolStripButtonExportarPresupuesto")
+        Assert.That(ventana, [Is].Not.Null, "Word no mostró el documento.")
+        Using archivo As Stream = File.OpenRead(ventana.Text)
+            Dim documento As New NPOI.XWPF.UserModel.XWPFDocument(archivo)
+            Dim texto As String = New NPOI.XWPF.Extractor.XWPFWordExtractor(documento).Text
+            Assert.That(texto, Does.Contain("Propuesta formativa para Cliente de Ejemplo S.L.").And.Contain("20 horas presenciales").And.Not.Contain("xEmpresax"))
+            Assert.That(documento.Tables(1).Text, Does.Contain("Conocer los riesgos del puesto de trabajo."))
+            Assert.That(documento.Tables(2).Text, Does.Contain("Conceptos básicos de prevención."))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub CursoSeLigaAlPresupuestoAceptadoYSeDesliga()
+        Dim lista As Form = Seleccionar(2)
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripLigarCurso"), AddressOf ElegirCurso)
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 2).Rows(0)("IdCurso"), [Is].EqualTo(1))
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDesligarCurso"))
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 2).Rows(0)("IdCurso"), [Is].EqualTo(DBNull.Value))
+    End Sub
+
+    <Test>
+    Public Sub CursoNoSeLigaADosPresupuestosDelMismoCliente()
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(3), "uxToolStripLigarCurso"), AddressOf ElegirCurso)
+        Assert.That(mensajes, [Is].EqualTo({"No se puede ligar un curso a dos o más presupuestos del mismo cliente."}))
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdCurso"), [Is].EqualTo(DBNull.Value))
+        mensajes = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(1), "uxToolStripLigarCurso"))
+        Assert.That(mensajes.Single(), Does.StartWith("Seleccione presupuestos aprobados"))
+    End Sub
+
+    <Test>
+    Public Sub PropuestaNumeradaParaPresupuestosDeUnCliente()
+        Dim lista As Form = Seleccionar(1, 3)
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripCrearPropuesta"), Sub(d) Ayuda.Pulsar(d, "uxbtnGuardar"))
+        Dim propuestas As List(Of Object) = {1, 3}.Select(Function(id) Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", id).Rows(0)("IdPropuesta")).ToList()
+        Assert.That(propuestas(0), [Is].Not.EqualTo(DBNull.Value).And.EqualTo(propuestas(1)))
+        Assert.That(Ayuda.Consulta("up_fe_Propuestas_Select", "@IdPropuesta", propuestas(0)).Rows(0)("Numero"), [Is].GreaterThan(1))
+
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripEliminarPropuesta"))
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdPropuesta"), [Is].EqualTo(DBNull.Value))
+        Assert.That(Ayuda.Consulta("up_fe_Propuestas_Select", "@IdPropuesta", propuestas(0)).Rows, [Is].Empty)
+
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(1, 2), "uxToolStripCrearPropuesta"))
+        Assert.That(mensajes, [Is].EqualTo({"Seleccione presupuestos del mismo cliente."}))
+    End Sub
+
+    <Test>
+    Public Sub HistoricoMuestraLosCambiosDePresupuestosConCurso()
+        Dim lista As Form = Seleccionar(1)
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        CType(Ayuda.Miembro(ficha, "uxtxtObservaciones"), LabelText).Valor = "Cambio registrado"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Dim historico As Form = Ayuda.Pulsar(lista, "uxToolStripButtonHistoricos")
+        Assert.That(historico, [Is].InstanceOf(Of General.HistoricosModificacionesForm))
+        Dim cambios As IEnumerable(Of String) = Ayuda.Busca(historico).Rows.Cast(Of DataGridViewRow)().Select(Function(f) Convert.ToString(f.Cells("uxColumnCampo").Value) & "=" & Convert.ToString(f.Cells("uxColumnValorNuevo").Value))
+        Assert.That(cambios, Has.Member("Observaciones=Cambio registrado"))
+    End Sub
+
+    <Test>
+    Public Sub BotonWebAbreLaVentanaDeLaWebDeEmpresas()
+        Dim ficha As Form = Ayuda.Pulsar(Seleccionar(1), "uxToolStripButtonModificar")
+        Dim web As Form = Ayuda.Pulsar(ficha, "uxbtnWeb")
+        Assert.That(web, [Is].InstanceOf(Of ClientesDatosFTFEWebForm))
+        Assert.That(web.MdiParent, [Is].SameAs(Entorno.Principal))
+    End Sub
+
+    <Test>
+    Public Sub PartidaNuevaSeEligeEnLasLineasDelPresupuesto()
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuPartidasPresupuestos"), "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of PartidasModiForm))
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoPartidas"), ComboBox).SelectedIndex = 0
+        Ayuda.Buscar(ficha, "uxtxtDescripcion").Text = "Material de apoyo"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Dim partida As DataRow = Ayuda.Consulta("up_fe_Partidas_Select", "@Descripcion", "Material de apoyo").Rows(0)
+
+        Dim presupuesto As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuPresupuestos"), "uxToolStripButtonNuevo")
+        CType(Ayuda.Buscar(presupuesto, "uxcmbTipoPresupuesto"), ComboBox).SelectedValue = 72
+        CType(Ayuda.Buscar(presupuesto, "uxcmbTipo"), LabelCombo).Valor = 0
+        Ayuda.ElegirEnBuscador(presupuesto, "uxfndDescripcion", "IdPartida", partida("IdPartida"))
+        Assert.That(CType(Ayuda.Buscar(presupuesto, "uxfndDescripcion"), LabelBuscar).TextoTextBox, [Is].EqualTo("Material de apoyo"))
+    End Sub
+
+    <Test>
+    Public Sub CosteMedioNuevoSeOfreceEnElPresupuesto()
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuCosteMedioHora"), "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of CosteMedioHorasModiForm))
+        CType(Ayuda.Buscar(ficha, "uxnumCosteMedioHora"), LabelNumeric).Valor = 15.5D
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Dim presupuesto As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuPresupuestos"), "uxToolStripButtonNuevo")
+        Dim costes As ComboBox = CType(Ayuda.Buscar(presupuesto, "uxcmbCosteMedioHora"), LabelCombo).ComboBox
+        Assert.That(costes.Items.Cast(Of Object)().Select(Function(i) CDec(costes.GetItemText(i))), Has.Member(15.5D))
+    End Sub
+
+    <Test>
+    Public Sub FacturacionListaLoFacturado()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuFacturacion")
+        Assert.That(lista, [Is].InstanceOf(Of FacturacionForm))
+        Dim facturas As DataGridView = Ayuda.Busca(lista)
+        Assert.That(facturas.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("RazonSocial")), Has.Member("Empresa Agrupable S.A."))
+    End Sub
+
+    ''' <summary>En la lista de cursos para el presupuesto, asigna el curso 1.</summary>
+    Private Shared Sub ElegirCurso(cursos As Form)
+        Dim rejilla As DataGridView = CType(Ayuda.Miembro(cursos, "uxgrd"), DataGridView)
+        rejilla.CurrentCell = rejilla.Rows.Cast(Of DataGridViewRow)().First(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = 1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Ayuda.Pulsar(cursos, "uxToolStripButtonAsignar")
+    End Sub
+
+    ''' <summary>Abre la lista de presupuestos, busca y selecciona los de esos ids (el primero, actual).</summary>
+    Private Shared Function Seleccionar(ParamArray ids As Object()) As Form
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        Ayuda.Seleccionar(lista, "IdPresupuesto", ids)
+        Return lista
+    End Function
+
+    ''' <summary>Abre un presupuesto nuevo a medida, con cliente, consultor y acción de sus buscadores y una partida.</summary>
+    Private Shared Function NuevoPresupuesto(lista As Form) As Form
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of PresupuestosModiForm))
+        Ayuda.ElegirEnBuscador(ficha, "uxfndClientes", "IdCliente", 1)
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoPresupuesto"), ComboBox).SelectedValue = 72
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoProducto"), ComboBox).SelectedValue = 378
+        CType(Ayuda.Buscar(ficha, "uxcmbDelegacion"), ComboBox).SelectedValue = 1
+        Ayuda.ElegirEnBuscador(ficha, "uxfndConsultor", "IdConsultor", 1)
+        Ayuda.ElegirEnBuscador(ficha, "uxfndAccionFormativa", "IdAccionFormativa", 1)
+        CType(Ayuda.Buscar(ficha, "uxcmbComunidad"), LabelCombo).Valor = 13
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoEstadoPresupuesto"), ComboBox).SelectedValue = 365
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoFormaPago"), LabelCombo).Valor = 359
+        CType(Ayuda.Buscar(ficha, "uxcmbCosteMedioHora"), LabelCombo).ComboBox.Text = "13"
+        CType(Ayuda.Buscar(ficha, "uxcmbTipo"), LabelCombo).Valor = 0
+        CType(Ayuda.Buscar(ficha, "uxcmbTiposPartida"), ComboBox).SelectedIndex = 0
+        CType(Ayuda.Buscar(ficha, "uxfndDescripcion"), LabelBuscar).TextoTextBox = "Docencia"
+        CType(Ayuda.Buscar(ficha, "uxnumPrecio"), NumericUpDown).Value = 1000
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoTarifa"), ComboBox).SelectedIndex = 0
+        Ayuda.Buscar(ficha, "uxtxtCantidad").Text = "1"
+        Ayuda.Pulsar(ficha, "uxbtnAñadir")
+        Return ficha
+    End Function
+
+End Class

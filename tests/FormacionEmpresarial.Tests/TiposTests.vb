@@ -1,0 +1,32 @@
+''' <summary>
+''' Trabajo 100: listas de tipos de cada definición (TiposForm y TiposModiForm), desde sus menús.
+''' </summary>
+<TestFixture>
+Public Class TiposTests
+    Inherits PruebaPrograma
+
+    <Test>
+    Public Sub TipoNuevoDeLlamadaSeOfreceEnLaFichaDeLlamadas()
+        Dim tipos As Form = Ayuda.AbrirMenu("uxMenuTiposLlamadas")
+        Assert.That(tipos.Text, [Is].EqualTo("Tipos de llamadas"))
+        Dim ficha As Form = Ayuda.Pulsar(tipos, "uxToolStripButtonNuevo")
+        Assert.That(ficha, [Is].InstanceOf(Of TiposModiForm))
+        Ayuda.Buscar(ficha, "uxTextBoxNombre").Text = "Llamada de cortesía"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxButtonGuardar"))
+        Assert.That(Ayuda.Busca(tipos).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnNombre").Value), Has.Member("Llamada de cortesía"))
+        Dim llamada As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuLlamadas"), "uxToolStripButtonNuevo")
+        Dim combo As ComboBox = CType(Ayuda.Buscar(llamada, "uxcmbTipoLlamada"), LabelCombo).ComboBox
+        Assert.That(combo.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")), Has.Member("Llamada de cortesía"))
+    End Sub
+
+    <Test>
+    Public Sub TipoDelSistemaNoDejaCambiarSuNombre()
+        Dim tipos As Form = Ayuda.AbrirMenu("uxMenuTiposLlamadas")
+        Dim rejilla As DataGridView = Ayuda.Busca(tipos)
+        rejilla.CurrentCell = rejilla.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Saliente").Cells("uxColumnNombre")
+        Dim ficha As Form = Ayuda.Pulsar(tipos, "uxToolStripButtonModificar")
+        Assert.That(Ayuda.Buscar(ficha, "uxTextBoxNombre").Text, [Is].EqualTo("Saliente"))
+        Assert.That(Ayuda.Buscar(ficha, "uxTextBoxNombre").Enabled, [Is].False)
+    End Sub
+
+End Class
