@@ -1,6 +1,6 @@
 ''' <summary>
-''' Trabajos 12 y 13: clasificaciones de contactos, desde su menú, y contactos con clientes, desde
-''' el nombre de formulario que abre la ventana principal (accesos directos).
+''' Trabajos 12 y 13: clasificaciones de contactos, desde su menú, y contactos con clientes, desde su menú y
+''' desde el nombre de formulario que abre la ventana principal (accesos directos).
 ''' </summary>
 <TestFixture>
 Public Class ContactosTests
@@ -47,6 +47,22 @@ Public Class ContactosTests
         Assert.That(recontacto("IdPersonal"), [Is].EqualTo(1))
         Ayuda.Espera(lista)
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub MenuDeContactosGuardaElContactoDelPropietarioConSuTipo()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuContactos")
+        Assert.That(lista, [Is].InstanceOf(Of General.ContactosForm))
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
+        Dim campos As Dictionary(Of String, LabelBase) = CType(Ayuda.Miembro(ficha, "uxgbx"), Control).Controls.OfType(Of LabelBase)().ToDictionary(Function(c) c.NombreCampo)
+        CType(campos("IdPropietario"), LabelCombo).Valor = 1
+        CType(campos("IdContactoTipo"), LabelCombo).Valor = 1
+        CType(campos("Nombre"), LabelText).Valor = "Luis Gil"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Pulsar(lista, "uxToolStripButtonBuscar")
+        Ayuda.Espera(lista)
+        Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) String.Join("|", f.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.FormattedValue))),
+                    Has.Member("1|Cliente de Ejemplo S.L.|Luis Gil||||Comercial"))
     End Sub
 
 End Class
