@@ -246,11 +246,8 @@ Partial Friend Module BaseDatosSimulada
     ''' en una fila.
     ''' </summary>
     Private Function Comprobar(tabla As DataTable, parametros As List(Of DbParameter)) As DataTable
-        Dim lista As List(Of Filtro) = Filtros(tabla, parametros, True)
-        Dim iResultado As Integer = If(lista.Count > 0 AndAlso tabla.Rows.Cast(Of DataRow)().Any(Function(r) Cumple(r, lista)), 1, 0)
-        For Each parametro As DbParameter In parametros.Where(Function(p) Nombre(p).Equals("Resultado", CI))
-            parametro.Value = iResultado
-        Next
+        Dim iResultado As Integer = If(FilasQueCumplen(tabla, Filtros(tabla, parametros, True)).Count > 0, 1, 0)
+        Devolver(parametros, "Resultado", iResultado)
         Dim resultado As New DataTable("Resultado")
         resultado.Columns.Add("Resultado", GetType(Integer))
         resultado.Rows.Add(iResultado)
@@ -282,28 +279,24 @@ Partial Friend Module BaseDatosSimulada
                 Asignar(fila, parametros)
                 fila(clave) = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(If(IsDBNull(r(0)), 0, r(0)))).DefaultIfEmpty(0).Max()
                 tabla.Rows.Add(fila)
-                For Each parametro As DbParameter In parametros.Where(Function(p) Nombre(p).Equals(clave.ColumnName, CI))
-                    parametro.Value = fila(clave)
-                Next
+                Devolver(parametros, clave.ColumnName, fila(clave))
                 filas = New List(Of DataRow) From {fila}
             Case "Delete"
-                Dim lista As List(Of Filtro) = Filtros(tabla, parametros, True)
-                filas = tabla.Rows.Cast(Of DataRow)().Where(Function(r) lista.Count > 0 AndAlso Cumple(r, lista)).ToList()
+                filas = FilasQueCumplen(tabla, Filtros(tabla, parametros, True))
                 Dim resultado As DataTable = Copia(tabla, filas)
                 filas.ForEach(Sub(r) tabla.Rows.Remove(r))
                 Return resultado
             Case "InsertYUpdate"
-                Dim lista As List(Of Filtro) = Filtros(tabla, parametros, True).Where(Function(f) f.Operador = "=" AndAlso (f.Columna.StartsWith("Id", CI) OrElse f.Columna.Equals("Dia", CI))).ToList()
-                filas = tabla.Rows.Cast(Of DataRow)().Where(Function(r) lista.Count > 0 AndAlso Cumple(r, lista)).ToList()
+                filas = FilasQueCumplen(tabla, Filtros(tabla, parametros, True).Where(Function(f) f.Operador = "=" AndAlso (f.Columna.StartsWith("Id", CI) OrElse f.Columna.Equals("Dia", CI))).ToList())
                 If filas.Count = 0 Then Return Escribir(tabla, "Insert", String.Empty, parametros)
                 filas.ForEach(Sub(r) Asignar(r, parametros))
             Case Else
-                Dim lista As List(Of Filtro) = Filtros(tabla, parametros, True).Where(Function(f) f.Columna.Equals(clave.ColumnName, CI)).ToList()
-                filas = tabla.Rows.Cast(Of DataRow)().Where(Function(r) lista.Count > 0 AndAlso Cumple(r, lista)).ToList()
+                Dim todos As List(Of Filtro) = Filtros(tabla, parametros, True)
+                filas = FilasQueCumplen(tabla, todos.Where(Function(f) f.Columna.Equals(clave.ColumnName, CI)).ToList())
                 filas.ForEach(Sub(r) Asignar(r, parametros))
                 Dim marca As DataColumn = If(tabla.Columns.Contains(q), tabla.Columns(q), Nothing)
                 If marca IsNot Nothing AndAlso marca.Expression = String.Empty AndAlso marca.DataType Is GetType(Integer) AndAlso Not parametros.Any(Function(p) Nombre(p).Equals(q, CI)) Then
-                    Dim otros As List(Of Filtro) = Filtros(tabla, parametros, True).Where(Function(f) Not f.Columna.Equals(clave.ColumnName, CI)).ToList()
+                    Dim otros As List(Of Filtro) = todos.Where(Function(f) Not f.Columna.Equals(clave.ColumnName, CI)).ToList()
                     For Each fila As DataRow In tabla.Rows.Cast(Of DataRow)().Where(Function(r) filas.Contains(r) OrElse Cumple(r, otros))
                         fila(marca) = If(filas.Contains(fila), 1, 0)
                     Next
@@ -311,6 +304,18 @@ Partial Friend Module BaseDatosSimulada
         End Select
         Return Copia(tabla, filas)
     End Function
+
+    ''' <summary>Filas que cumplen todos los filtros; ninguna sin filtros.</summary>
+    Private Function FilasQueCumplen(tabla As DataTable, lista As List(Of Filtro)) As List(Of DataRow)
+        Return tabla.Rows.Cast(Of DataRow)().Where(Function(r) lista.Count > 0 AndAlso Cumple(r, lista)).ToList()
+    End Function
+
+    ''' <summary>Devuelve el valor en los parámetros enviados con ese nombre (de salida).</summary>
+    Private Sub Devolver(parametros As List(Of DbParameter), sNombre As String, valor As Object)
+        For Each parametro As DbParameter In parametros.Where(Function(p) Nombre(p).Equals(sNombre, CI))
+            parametro.Value = valor
+        Next
+    End Sub
 
     ''' <summary>
     ''' Pone en la fila los parámetros enviados que nombran una columna (salvo la clave y las calculadas).

@@ -349,9 +349,15 @@ Namespace Recursos.Comun
         ''' </summary>
         Public Sub AñadeElementoSinAsignar(combo As ComboBox)
             Dim tabla As DataTable = TryCast(combo.DataSource, DataTable)
-            If tabla Is Nothing Then Exit Sub
+            If tabla IsNot Nothing Then InsertaFilaSinAsignar(tabla, combo.DisplayMember)
+        End Sub
+
+        ''' <summary>
+        ''' Inserta al principio de la tabla una fila sin valor con el texto "(Sin asignar)" en la columna mostrada.
+        ''' </summary>
+        Friend Sub InsertaFilaSinAsignar(tabla As DataTable, mostrar As String)
             Dim fila As DataRow = tabla.NewRow()
-            If tabla.Columns(combo.DisplayMember).DataType Is GetType(String) Then fila(combo.DisplayMember) = "(Sin asignar)"
+            If tabla.Columns.Contains(mostrar) AndAlso tabla.Columns(mostrar).DataType Is GetType(String) Then fila(mostrar) = "(Sin asignar)"
             tabla.Rows.InsertAt(fila, 0)
         End Sub
 
@@ -376,7 +382,8 @@ Namespace Recursos.Comun
             EnlazaLista(lista, Datos.Select(proc, parametros), mostrar, valor, sinSeleccion)
         End Sub
 
-        Private Function EnlazaLista(lista As ListControl, tabla As DataTable, mostrar As String, valor As String, sinSeleccion As Boolean) As DataTable
+        ''' <summary>Enlaza la tabla a la lista con sus miembros mostrado y valor; sinSeleccion la deja sin elemento elegido.</summary>
+        Public Function EnlazaLista(lista As ListControl, tabla As DataTable, mostrar As String, valor As String, sinSeleccion As Boolean) As DataTable
             lista.DataSource = Nothing
             lista.DisplayMember = mostrar
             lista.ValueMember = valor
@@ -438,7 +445,7 @@ Namespace Recursos.Comun
             CreaCadenaFiltro(cadena, casilla.Text & forma & ": " & TextoControl(control))
         End Sub
 
-        Private Function TextoControl(control As Control) As String
+        Friend Function TextoControl(control As Control) As String
             If TypeOf control Is DateTimePicker Then Return CType(control, DateTimePicker).Value.ToShortDateString()
             If TypeOf control Is ListBox Then
                 Dim lista As ListBox = CType(control, ListBox)

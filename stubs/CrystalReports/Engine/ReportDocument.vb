@@ -119,8 +119,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ''' <summary>
         ''' Líneas de la página: el título y una tabla de columnas alineadas.
         ''' </summary>
-        Private Function Lineas() As List(Of String)
-            Dim registros As DataTable = Resultado()
+        Private Function Lineas(registros As DataTable) As List(Of String)
             Dim filas As New List(Of String()) From {registros.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()}
             filas.AddRange(registros.Rows.Cast(Of DataRow)().Select(Function(r) r.ItemArray.Select(Function(v) CStr(v)).ToArray()))
             Dim anchos As Integer() = Enumerable.Range(0, registros.Columns.Count).Select(Function(i) filas.Max(Function(f) f(i).Length)).ToArray()
@@ -129,10 +128,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         ''' <summary>
         ''' Imprime el informe (con diálogo, el de la impresora). Sin impresora válida lo escribe en
-        ''' &lt;informe&gt;.txt en la carpeta temporal.
+        ''' &lt;informe&gt;.txt en la carpeta temporal. Sin registros dados, los consulta.
         ''' </summary>
-        Friend Sub Imprime(conDialogo As Boolean, copias As Integer)
-            Dim texto As List(Of String) = Lineas()
+        Friend Sub Imprime(conDialogo As Boolean, copias As Integer, Optional registros As DataTable = Nothing)
+            Dim texto As List(Of String) = Lineas(If(registros, Resultado()))
             Using documento As New PrintDocument With {.DocumentName = Titulo}
                 If PrintOptions.PrinterName <> String.Empty Then documento.PrinterSettings.PrinterName = PrintOptions.PrinterName
                 If Not documento.PrinterSettings.IsValid Then

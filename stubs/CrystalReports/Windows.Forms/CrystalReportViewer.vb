@@ -33,9 +33,9 @@ Namespace CrystalDecisions.Windows.Forms
             End Set
         End Property
 
-        ''' <summary>Imprime el informe eligiendo la impresora.</summary>
+        ''' <summary>Imprime el informe que se ve, eligiendo la impresora.</summary>
         Public Sub PrintReport()
-            oInforme.Imprime(True, 1)
+            oInforme.Imprime(True, 1, CType(uxgrd.DataSource, DataTable))
         End Sub
 
     End Class
