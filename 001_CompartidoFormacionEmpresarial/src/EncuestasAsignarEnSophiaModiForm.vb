@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class EncuestasAsignarEnSophiaModiForm
 
-    Private Sub PlantillaModiForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        CargaIconos(Me)
-    End Sub
-
     Private Sub uxbtnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnGuardar.Click
         Try
             ' El elemento sin asignar de cada combo deja esa asignación sin hacer.

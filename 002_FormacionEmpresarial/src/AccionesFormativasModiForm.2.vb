@@ -10,7 +10,6 @@ Partial Public Class AccionesFormativasModiForm
     ''' </summary>
     Private Sub PlantillaModiForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ControlUX.CargaIconos(Me)
             RecursosFE.ComunFE.Datos.CargaTipos(uxcmbTipoAccionFormativa, RecursosFE.ComunFE.Datos.TipoDefinicion.TiposAccionesFormativas)
             RecursosFE.ComunFE.Datos.CargaTipos(uxcmbIdTipoEstado, RecursosFE.ComunFE.Datos.TipoDefinicion.Estados)
             RecursosFE.ComunFE.Datos.CargaTipos(uxcmbIdTipoModalidad, RecursosFE.ComunFE.Datos.TipoDefinicion.Modalidades)

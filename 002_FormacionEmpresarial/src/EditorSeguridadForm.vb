@@ -21,6 +21,9 @@ Public Class EditorSeguridadForm
     ''' <summary>Permisos del titular elegido: una fila por formulario.</summary>
     Private myPermisos As DataTable
 
+    ''' <summary>Formularios de la aplicación.</summary>
+    Private myFormularios As DataTable
+
 #End Region
 
     Public Sub New()
@@ -37,8 +40,9 @@ Public Class EditorSeguridadForm
 
     Private Sub EditorSeguridadForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
-            CargaTitulares(uxcmbUsuario, "SeguridadUnificada_Identidad_Select", "Usuario", "IdIdentidad")
-            CargaTitulares(uxcmbGrupo, "SeguridadUnificada_Grupo_Select", "Nombre", "IdGrupo")
+            CargaCombo(uxcmbUsuario, "SeguridadUnificada_Identidad_Select", "Usuario", "IdIdentidad", "@IdAplicacion", GLOBAL_IdAplicacion)
+            CargaCombo(uxcmbGrupo, "SeguridadUnificada_Grupo_Select", "Nombre", "IdGrupo", "@IdAplicacion", GLOBAL_IdAplicacion)
+            myFormularios = [Select]("SeguridadUnificada_Formulario_Select", "@IdAplicacion", GLOBAL_IdAplicacion)
             AddHandler uxrdbUsuario.CheckedChanged, AddressOf CargaPermisos
             AddHandler uxcmbUsuario.SelectedIndexChanged, AddressOf CargaPermisos
             AddHandler uxcmbGrupo.SelectedIndexChanged, AddressOf CargaPermisos
@@ -81,12 +85,6 @@ Public Class EditorSeguridadForm
 
 #Region " Métodos "
 
-    Private Sub CargaTitulares(ByVal combo As ComboBox, ByVal procedimiento As String, ByVal texto As String, ByVal valor As String)
-        combo.DisplayMember = texto
-        combo.ValueMember = valor
-        combo.DataSource = [Select](procedimiento, "@IdAplicacion", GLOBAL_IdAplicacion)
-    End Sub
-
     ''' <summary>
     ''' Permisos del usuario o grupo elegido, con una fila sin permisos por cada formulario de la
     ''' aplicación que aún no tiene.
@@ -106,7 +104,7 @@ Public Class EditorSeguridadForm
             For Each fila As DataRow In leidos.Rows
                 myPermisos.Rows.Add(fila.ItemArray)
             Next
-            For Each formulario As DataRow In [Select]("SeguridadUnificada_Formulario_Select", "@IdAplicacion", GLOBAL_IdAplicacion).Rows
+            For Each formulario As DataRow In myFormularios.Rows
                 If CompruebaValorRegistro(myPermisos, "IdFormulario", formulario("IdFormulario")) IsNot Nothing Then Continue For
                 Dim fila As DataRow = myPermisos.NewRow()
                 fila("IdFormulario") = formulario("IdFormulario")

@@ -236,7 +236,7 @@ Partial Public Class Archivos2Form
                 selector.ShowDialog(Me)
                 If selector.RegistroSeleccionado Is Nothing Then Exit Sub
                 For Each id As String In sCadenaIdsPropietario.Split(","c)
-                    ContenidoArchivos.AsignaPropietario(CInt(selector.RegistroSeleccionado("IdArchivo")), IdTipoPropietario, CInt(id))
+                    Call New GestorArchivos2().AsignaPropietario(CInt(selector.RegistroSeleccionado("IdArchivo")), IdTipoPropietario, CInt(id))
                 Next
             End Using
             Busqueda()

@@ -68,7 +68,7 @@ Public Class ArchivosModiForm
     Public Property ModoGuardado As TipoModoGuardado = TipoModoGuardado.TablaArchivosContenido
     ''' <summary>Tamaño máximo en bytes (0, sin límite).</summary>
     Public Property TamanoMaximo As Long
-    ''' <summary>Alto y ancho máximos de una imagen (0, sin límite); AutoReducir la reduce en vez de rechazarla.</summary>
+    ''' <summary>Alto y ancho máximos de una imagen y si se reduce: quien abre la ficha los deja sin límite (0).</summary>
     Public Property AltoMaximo As Integer
     Public Property AnchoMaximo As Integer
     Public Property AutoReducir As Boolean
@@ -131,8 +131,6 @@ Public Class ArchivosModiForm
             errores(uxtxtRuta) = "Por favor, seleccione el archivo."
         ElseIf Id = 0 AndAlso TamanoMaximo > 0 AndAlso New IO.FileInfo(uxtxtRuta.Valor).Length > TamanoMaximo Then
             errores(uxtxtRuta) = "El archivo supera el tamaño máximo de " & TamanoMaximo & " bytes."
-        ElseIf Id = 0 AndAlso Not ImagenAdmitida() Then
-            errores(uxtxtRuta) = "La imagen supera el alto o el ancho máximo."
         End If
         If uxcmbTipo.ComboBox.SelectedIndex = -1 Then errores(uxcmbTipo) = "Por favor, seleccione el tipo de archivo."
         For Each e As KeyValuePair(Of Control, String) In errores
@@ -146,20 +144,25 @@ Public Class ArchivosModiForm
         If Id <> 0 Then Exit Sub
         Dim ids() As String = CadenaIdsPropietario.Split(","c)
         Dim ruta As String = uxtxtRuta.Valor
-        Dim archivo As New Archivo With {.IdTipoPropietario = IdTipoPropietario, .IdPropietario = CInt(ids(0)), .IdArchivoTipo = CInt(uxcmbTipo.Valor), _
-            .Nombre = If(uxtxtNombre.Valor = String.Empty, IO.Path.GetFileNameWithoutExtension(ruta), uxtxtNombre.Valor), .Documento = IO.Path.GetFileName(ruta), _
-            .RutaOrigenAlSubir = ruta, .Tamano = New IO.FileInfo(ruta).Length, .FechaCreacionArchivo = IO.File.GetCreationTime(ruta), _
-            .FechaModificacionArchivo = IO.File.GetLastWriteTime(ruta), .VersionPrincipal = VersionPrincipal, _
-            .ModoGuardado = If(uxrbtAccesoDirecto.Checked, TipoModoGuardado.GuardaNombreArchivo, If(uxrbtCarpetaTrabajo.Checked, TipoModoGuardado.Carpeta, ModoGuardado))}
+        Dim archivo As Archivo = Archivo.DesdeRuta(ruta)
+        With archivo
+            .IdTipoPropietario = IdTipoPropietario
+            .IdPropietario = CInt(ids(0))
+            .IdArchivoTipo = CInt(uxcmbTipo.Valor)
+            .Nombre = If(uxtxtNombre.Valor = String.Empty, IO.Path.GetFileNameWithoutExtension(ruta), uxtxtNombre.Valor)
+            .VersionPrincipal = VersionPrincipal
+            .ModoGuardado = If(uxrbtAccesoDirecto.Checked, TipoModoGuardado.GuardaNombreArchivo, If(uxrbtCarpetaTrabajo.Checked, TipoModoGuardado.Carpeta, ModoGuardado))
+        End With
         If uxrbtCarpetaTrabajo.Checked Then
             archivo.RutaOrigenAlSubir = IO.Path.Combine(RutaDestino, archivo.Documento)
             IO.File.Copy(ruta, archivo.RutaOrigenAlSubir, True)
         End If
-        Call New GestorArchivos2().CrearArchivo(archivo)
+        Dim gestor As New GestorArchivos2()
+        gestor.CrearArchivo(archivo)
         Id = archivo.IdArchivo
         If IdArchivoPadre <> 0 Then Recursos.Comun.Datos.Execute("up_Archivos_Update_IdArchivoPadre", "@IdArchivo", Id, "@IdArchivoPadre", IdArchivoPadre)
         For Each idPropietario As String In ids.Skip(1)
-            ContenidoArchivos.AsignaPropietario(Id, IdTipoPropietario, CInt(idPropietario))
+            gestor.AsignaPropietario(Id, IdTipoPropietario, CInt(idPropietario))
         Next
     End Sub
 
@@ -172,30 +175,5 @@ Public Class ArchivosModiForm
             If uxtxtNombre.Valor = String.Empty Then uxtxtNombre.Valor = IO.Path.GetFileNameWithoutExtension(dialogo.FileName)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Comprueba las medidas de una imagen con AltoMaximo y AnchoMaximo; con AutoReducir guarda una
-    ''' copia reducida en la carpeta temporal y pasa a subir esa.
-    ''' </summary>
-    Private Function ImagenAdmitida() As Boolean
-        If AltoMaximo = 0 AndAlso AnchoMaximo = 0 Then Return True
-        Dim imagen As Image
-        Try
-            imagen = Image.FromFile(uxtxtRuta.Valor)
-        Catch ex As OutOfMemoryException
-            Return True ' No es una imagen.
-        End Try
-        Using imagen
-            Dim escala As Double = Math.Min(If(AnchoMaximo = 0, 1, AnchoMaximo / imagen.Width), If(AltoMaximo = 0, 1, AltoMaximo / imagen.Height))
-            If escala >= 1 Then Return True
-            If Not AutoReducir Then Return False
-            Dim reducida As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetFileName(uxtxtRuta.Valor))
-            Using copia As New Bitmap(imagen, CInt(imagen.Width * escala), CInt(imagen.Height * escala))
-                copia.Save(reducida, imagen.RawFormat)
-            End Using
-            uxtxtRuta.Valor = reducida
-        End Using
-        Return True
-    End Function
 
 End Class

@@ -1,10 +1,5 @@
-''' <summary>Lectura y asignación de los archivos del módulo de archivos.</summary>
+''' <summary>Lectura de los archivos del módulo de archivos.</summary>
 Friend Module ContenidoArchivos
-
-    ''' <summary>Asigna el archivo a un propietario más.</summary>
-    Friend Sub AsignaPropietario(ByVal idArchivo As Integer, ByVal idTipoPropietario As Integer, ByVal idPropietario As Integer)
-        Recursos.Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", idArchivo, "@IdTipoPropietario", idTipoPropietario, "@IdPropietario", idPropietario)
-    End Sub
 
     ''' <summary>
     ''' Ruta local del archivo de la fila: la suya, si el archivo se guarda en disco, o una copia en

@@ -58,10 +58,10 @@ Public Class InformesImportacionForm
             End If
             Using dialogo As New OpenFileDialog With {.Title = CStr(importacion("Nombre"))}
                 If dialogo.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-                Dim archivo As New Archivo With {.IdTipoPropietario = IdTipoPropietario, .IdPropietario = IdPropietario, .ModoGuardado = TipoModoGuardado.ConexionBD, _
-                    .Nombre = IO.Path.GetFileName(dialogo.FileName), .Documento = IO.Path.GetFileName(dialogo.FileName), .RutaOrigenAlSubir = dialogo.FileName, _
-                    .Tamano = New IO.FileInfo(dialogo.FileName).Length, .FechaCreacionArchivo = IO.File.GetCreationTime(dialogo.FileName), _
-                    .FechaModificacionArchivo = IO.File.GetLastWriteTime(dialogo.FileName), .VersionPrincipal = 1}
+                Dim archivo As Archivo = Archivo.DesdeRuta(dialogo.FileName)
+                archivo.IdTipoPropietario = IdTipoPropietario
+                archivo.IdPropietario = IdPropietario
+                archivo.ModoGuardado = TipoModoGuardado.ConexionBD
                 Call New GestorArchivos2().CrearArchivo(archivo)
                 Dim gestor As New GestorDocumentos With {.Id = IdPropietario, .Ruta = dialogo.FileName}
                 Dim metodo As MethodInfo = Type.GetType(CStr(importacion("Clase")), True).GetMethod(CStr(importacion("Metodo")), {GetType(GestorDocumentos).MakeByRefType()})

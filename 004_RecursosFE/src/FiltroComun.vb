@@ -81,12 +81,8 @@ Public Class FiltroComun
 
     ''' <summary>Ids de los elementos seleccionados de la lista, cada uno seguido del delimitador.</summary>
     Protected Shared Function Ids(ByVal lista As ListBox, ByVal delimitador As Char, ByVal quitarDelimitadorFinal As Boolean) As String
-        Dim cadena As New System.Text.StringBuilder
-        For Each elemento As Object In lista.SelectedItems
-            cadena.Append(Convert.ToString(CType(elemento, DataRowView).Row(lista.ValueMember))).Append(delimitador)
-        Next
-        If quitarDelimitadorFinal AndAlso cadena.Length > 0 Then cadena.Length -= 1
-        Return cadena.ToString()
+        Dim cadena As String = Recursos.Comun.ControlUX.CreaListaEnteros(lista, delimitador)
+        Return If(quitarDelimitadorFinal OrElse cadena = String.Empty, cadena, cadena & delimitador)
     End Function
 
 #End Region

@@ -258,7 +258,7 @@ Namespace Recursos.Comun
                 If GridPrincipal IsNot Nothing AndAlso GridPrincipal.Columns.Count > 0 Then GridPrincipal.AutoGenerateColumns = False
                 myThreadConsulta = New ThreadConsulta(Me, ProcSelect, myDataTable) With {
                     .DataGridView = GridPrincipal, .Button = BotonBuscar, .ToolStripProgressBar = ToolStripProgressBar,
-                    .ToolStripStatusLabel = ToolStripStatusLabelRegistros, .FormatearColumnas = DarFormatoAlGrid}
+                    .FormatearColumnas = DarFormatoAlGrid}
                 PreInicializacion()
                 EstablecerManejadoresAcciones()
                 For Each barra As ToolStrip In ControlesDe(Of ToolStrip)(Me)
@@ -317,12 +317,10 @@ Namespace Recursos.Comun
                     If fila Is Nothing Then Exit Sub
                     Using dialogo As New OpenFileDialog()
                         If dialogo.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-                        Dim datosArchivo As New FileInfo(dialogo.FileName)
-                        Dim archivo As New ModuloArchivos.Archivo() With {
-                            .Nombre = datosArchivo.Name, .Documento = datosArchivo.Name, .RutaOrigenAlSubir = datosArchivo.FullName,
-                            .Tamano = datosArchivo.Length, .FechaCreacionArchivo = datosArchivo.CreationTime, .FechaModificacionArchivo = datosArchivo.LastWriteTime,
-                            .IdTipoPropietario = InformacionArchivos.IdTipoPropietario, .IdPropietario = CInt(fila(NombreIdRegistro)),
-                            .ModoGuardado = ModuloArchivos.TipoModoGuardado.TablaArchivosContenido, .VersionPrincipal = 1}
+                        Dim archivo As ModuloArchivos.Archivo = ModuloArchivos.Archivo.DesdeRuta(dialogo.FileName)
+                        archivo.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
+                        archivo.IdPropietario = CInt(fila(NombreIdRegistro))
+                        archivo.ModoGuardado = ModuloArchivos.TipoModoGuardado.TablaArchivosContenido
                         Dim gestor As New ModuloArchivos.GestorArchivos2()
                         gestor.CrearArchivo(archivo)
                     End Using

@@ -20,8 +20,10 @@ Namespace Recursos.Comun
             End Sub
 
             Friend Overrides Sub Inicializar()
-                uxtxtServidor.Text = If(ValorLocal("Servidor") <> "", ValorLocal("Servidor"), If(GLOBAL_Conexion?.Servidor, ""))
-                uxtxtBaseDatos.Text = If(ValorLocal("BaseDatos") <> "", ValorLocal("BaseDatos"), If(GLOBAL_Conexion?.BaseDatos, ""))
+                Dim servidor As String = ValorLocal("Servidor")
+                Dim baseDatos As String = ValorLocal("BaseDatos")
+                uxtxtServidor.Text = If(servidor <> "", servidor, If(GLOBAL_Conexion?.Servidor, ""))
+                uxtxtBaseDatos.Text = If(baseDatos <> "", baseDatos, If(GLOBAL_Conexion?.BaseDatos, ""))
             End Sub
 
             Private Sub uxbtnAceptar_Click(sender As Object, e As EventArgs) Handles uxbtnAceptar.Click

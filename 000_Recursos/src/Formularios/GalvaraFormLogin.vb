@@ -105,8 +105,10 @@ Namespace Recursos.Comun
             ''' <summary>Servidor y base de datos guardados por el formulario de conexión.</summary>
             Private Sub AplicaConexionLocal()
                 If GLOBAL_Conexion Is Nothing Then Exit Sub
-                If ValorLocal("Servidor") <> "" Then GLOBAL_Conexion.Servidor = ValorLocal("Servidor")
-                If ValorLocal("BaseDatos") <> "" Then GLOBAL_Conexion.BaseDatos = ValorLocal("BaseDatos")
+                Dim servidor As String = ValorLocal("Servidor")
+                Dim baseDatos As String = ValorLocal("BaseDatos")
+                If servidor <> "" Then GLOBAL_Conexion.Servidor = servidor
+                If baseDatos <> "" Then GLOBAL_Conexion.BaseDatos = baseDatos
             End Sub
 
             Private Sub Aceptar()
@@ -153,9 +155,10 @@ Namespace Recursos.Comun
                 End Try
             End Sub
 
+            ''' <summary>El formulario de conexión guarda y aplica él mismo lo elegido.</summary>
             Private Sub ConfiguraConexion(sender As Object, e As EventArgs)
                 Using formulario As GalvaraFormConexion = CogerFormularioConexion()
-                    If formulario.ShowDialog(Me) = DialogResult.OK Then AplicaConexionLocal()
+                    formulario.ShowDialog(Me)
                 End Using
             End Sub
 

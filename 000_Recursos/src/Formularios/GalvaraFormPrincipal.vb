@@ -199,13 +199,6 @@ Namespace Recursos.Comun
 
         End Class
 
-        ''' <summary>
-        ''' Nombre antiguo de GalvaraFormPrincipal.
-        ''' </summary>
-        Public Class IntecoFormPrincipal
-            Inherits GalvaraFormPrincipal
-        End Class
-
     End Module
 
 End Namespace

@@ -42,6 +42,13 @@ Namespace Recursos
             Public Property VersionPrincipal As Integer
             Public Property VersionSecundaria As Integer
             Public Property ModoGuardado As TipoModoGuardado
+
+            ''' <summary>Archivo del disco que se sube: nombre y documento, ruta, tamaño, fechas y versión 1.</summary>
+            Public Shared Function DesdeRuta(ruta As String) As Archivo
+                Dim datosArchivo As New FileInfo(ruta)
+                Return New Archivo With {.Nombre = datosArchivo.Name, .Documento = datosArchivo.Name, .RutaOrigenAlSubir = ruta, .Tamano = datosArchivo.Length,
+                                         .FechaCreacionArchivo = datosArchivo.CreationTime, .FechaModificacionArchivo = datosArchivo.LastWriteTime, .VersionPrincipal = 1}
+            End Function
         End Class
 
         ''' <summary>
@@ -54,6 +61,11 @@ Namespace Recursos
             ''' que guardan la ruta, guarda su contenido. Deja el identificador nuevo en archivo.IdArchivo.
             ''' Con mostrarMensaje avisa al terminar, sobre la ventana propietario.
             ''' </summary>
+            ''' <summary>Asigna el archivo a un propietario (up_ArchivosPropietarios_Insert).</summary>
+            Public Sub AsignaPropietario(idArchivo As Integer, idTipoPropietario As Integer, idPropietario As Integer)
+                Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", idArchivo, "@IdTipoPropietario", idTipoPropietario, "@IdPropietario", idPropietario)
+            End Sub
+
             Public Sub CrearArchivo(archivo As Archivo, Optional propietario As IWin32Window = Nothing, Optional mostrarMensaje As Boolean = False)
                 Dim guardaRuta As Boolean = archivo.ModoGuardado = TipoModoGuardado.GuardaNombreArchivo OrElse archivo.ModoGuardado = TipoModoGuardado.Carpeta
                 Dim parametros As New Comun.Datos.GestorParametros
@@ -76,7 +88,7 @@ Namespace Recursos
                 Comun.Datos.Execute("up_Archivos_Insert", parametros)
                 archivo.IdArchivo = CInt(id.Value)
 
-                Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", archivo.IdArchivo, "@IdTipoPropietario", archivo.IdTipoPropietario, "@IdPropietario", archivo.IdPropietario)
+                AsignaPropietario(archivo.IdArchivo, archivo.IdTipoPropietario, archivo.IdPropietario)
                 If Not guardaRuta Then
                     Comun.Datos.Execute("up_ArchivosContenido_Insert", "@IdArchivo", archivo.IdArchivo, "@Contenido", File.ReadAllBytes(archivo.RutaOrigenAlSubir))
                 End If

@@ -235,11 +235,7 @@ Namespace ComunFE
 
         ''' <summary>Enlaza la tabla; una lista recién cargada queda sin selección.</summary>
         Friend Sub CargaLista(ByVal control As ListControl, ByVal tabla As DataTable, ByVal mostrar As String, ByVal valor As String)
-            control.DataSource = Nothing
-            control.DisplayMember = mostrar
-            control.ValueMember = valor
-            control.DataSource = tabla
-            If TypeOf control Is ListBox Then CType(control, ListBox).ClearSelected()
+            Recursos.Comun.ControlUX.EnlazaLista(control, tabla, mostrar, valor, TypeOf control Is ListBox)
         End Sub
 
         ''' <summary>Servidores de subida de documentos (Principal, Direccion, Usuario, Contrasena).</summary>

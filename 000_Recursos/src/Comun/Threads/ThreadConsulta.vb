@@ -90,8 +90,6 @@ Namespace Recursos.Comun.Threads
             If DataGridView IsNot Nothing Then ControlUX.CargaGrid(resultado, DataGridView, FormatearColumnas)
             If ToolStripStatusLabel IsNot Nothing Then ToolStripStatusLabel.Text = "Mostrando " & resultado.Rows.Count & " registro(s)"
             RaiseEvent FinBusqueda(Me, EventArgs.Empty)
-            ' Sin manejador del evento, avisa al formulario de búsqueda en su ThreadConsulta_FinBusqueda.
-            If FinBusquedaEvent Is Nothing AndAlso TypeOf myFormulario Is ControlUX.GalvaraFormBusqueda Then CType(myFormulario, ControlUX.GalvaraFormBusqueda).ThreadConsulta_FinBusqueda(Me, EventArgs.Empty)
         End Sub
 
         Private Sub MarcaEjecucion(ejecutando As Boolean)
