@@ -113,11 +113,18 @@ Namespace Recursos.Comun
             ''' 98 menos el resto entre 97 de las cifras seguidas de ES00 (142800).
             ''' </summary>
             Public Shared Function GenerarDCIban(parte1 As String, parte2 As String, parte3 As String, parte4 As String, parte5 As String) As String
+                Return "ES" & (98 - RestoIban(parte1 & parte2 & parte3 & parte4 & parte5 & "142800")).ToString("00")
+            End Function
+
+            ''' <summary>
+            ''' Resto entre 97 del número que forman las cifras (las letras del IBAN ya pasadas a cifras).
+            ''' </summary>
+            Friend Shared Function RestoIban(cifras As String) As Integer
                 Dim resto As Integer = 0
-                For Each cifra As Char In parte1 & parte2 & parte3 & parte4 & parte5 & "142800"
+                For Each cifra As Char In cifras
                     resto = (resto * 10 + AscW(cifra) - 48) Mod 97
                 Next
-                Return "ES" & (98 - resto).ToString("00")
+                Return resto
             End Function
 
             ''' <summary>

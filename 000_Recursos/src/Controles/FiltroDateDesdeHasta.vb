@@ -108,7 +108,7 @@ Namespace Recursos
         End Function
 
         Protected Overrides Function TextoFiltro() As String
-            Return uxpckDesde.Value.ToShortDateString() & " - " & uxpckHasta.Value.ToShortDateString()
+            Return TextoControl(uxpckDesde) & " - " & TextoControl(uxpckHasta)
         End Function
 
         Private Sub uxpck_ValueChanged(sender As Object, e As EventArgs) Handles uxpckDesde.ValueChanged, uxpckHasta.ValueChanged

@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports Recursos.Comun
 
 Namespace Recursos
 
@@ -82,7 +83,7 @@ Namespace Recursos
         ''' Textos de los elementos elegidos.
         ''' </summary>
         Protected Overrides Function TextoFiltro() As String
-            Return String.Join(", ", uxlstFiltro.SelectedItems.Cast(Of Object)().Select(Function(elemento) uxlstFiltro.GetItemText(elemento)))
+            Return TextoControl(uxlstFiltro)
         End Function
 
         Private Sub uxlstFiltro_SelectedIndexChanged(sender As Object, e As EventArgs) Handles uxlstFiltro.SelectedIndexChanged

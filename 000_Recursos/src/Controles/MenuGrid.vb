@@ -68,8 +68,7 @@ Namespace Recursos
 
         Private ReadOnly Property Vista As DataView
             Get
-                If TypeOf oGrid.DataSource Is DataTable Then Return CType(oGrid.DataSource, DataTable).DefaultView
-                Return TryCast(oGrid.DataSource, DataView)
+                Return VistaDe(oGrid.DataSource)
             End Get
         End Property
 #End Region
@@ -114,15 +113,12 @@ Namespace Recursos
         ''' <summary>
         ''' Añade los botones visibles de las barras de herramientas del formulario.
         ''' </summary>
-        Private Sub AnadeAcciones(contenedor As Control)
-            If contenedor Is Nothing Then Return
-            For Each control As Control In contenedor.Controls
-                If TypeOf control Is ToolStrip AndAlso Not TypeOf control Is StatusStrip AndAlso Not TypeOf control Is MenuStrip Then
-                    Dim botones = CType(control, ToolStrip).Items.OfType(Of ToolStripButton)().Where(Function(b) b.Available AndAlso b.Enabled AndAlso b.Text <> "").ToList()
-                    If botones.Count > 0 Then Items.Add(New ToolStripSeparator())
-                    botones.ForEach(Sub(boton) Items.Add(boton.Text, boton.Image, Sub() boton.PerformClick()))
-                End If
-                AnadeAcciones(control)
+        Private Sub AnadeAcciones(formulario As Form)
+            If formulario Is Nothing Then Return
+            For Each barra As ToolStrip In ControlesDe(Of ToolStrip)(formulario).Where(Function(b) Not TypeOf b Is StatusStrip AndAlso Not TypeOf b Is MenuStrip)
+                Dim botones = barra.Items.OfType(Of ToolStripButton)().Where(Function(b) b.Available AndAlso b.Enabled AndAlso b.Text <> "").ToList()
+                If botones.Count > 0 Then Items.Add(New ToolStripSeparator())
+                botones.ForEach(Sub(boton) Items.Add(boton.Text, boton.Image, Sub() boton.PerformClick()))
             Next
         End Sub
 

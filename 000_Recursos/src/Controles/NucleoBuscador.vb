@@ -128,7 +128,8 @@ Namespace Recursos
             End If
             If oDueño.DataTable Is Nothing Then CargaDatos()
             Dim columna As String = If(String.IsNullOrEmpty(oDueño.MiembroFiltrar), oDueño.MiembroMostrar, oDueño.MiembroFiltrar)
-            Return oDueño.DataTable.Rows.Cast(Of DataRow)().Where(Function(f) Normaliza(Convert.ToString(f(columna))).Contains(Normaliza(texto))).ToList()
+            Dim buscado As String = Normaliza(texto)
+            Return oDueño.DataTable.Rows.Cast(Of DataRow)().Where(Function(f) Normaliza(Convert.ToString(f(columna))).Contains(buscado)).ToList()
         End Function
 
         Private Function Normaliza(texto As String) As String

@@ -1,3 +1,5 @@
+Imports Recursos.Comun
+
 Namespace Recursos
 
     ''' <summary>
@@ -33,13 +35,8 @@ Namespace Recursos
             If iban = "" Then
                 valido = permitirVacio
             ElseIf iban.Length >= 15 AndAlso iban.All(Function(c) Char.IsLetterOrDigit(c)) Then
-                Dim resto As Integer = 0
-                For Each c As Char In iban.Substring(4) & iban.Substring(0, 4)
-                    For Each cifra As Char In If(Char.IsDigit(c), c.ToString(), (AscW(c) - 55).ToString())
-                        resto = (resto * 10 + AscW(cifra) - 48) Mod 97
-                    Next
-                Next
-                valido = resto = 1
+                Dim cifras As String = String.Concat((iban.Substring(4) & iban.Substring(0, 4)).Select(Function(c) If(Char.IsDigit(c), c.ToString(), (AscW(c) - 55).ToString())))
+                valido = Datos.RegExp.RestoIban(cifras) = 1
             End If
             If Not valido AndAlso mostrarMensaje Then MsgBox("El IBAN no es correcto.", MsgBoxStyle.Exclamation)
             Return valido

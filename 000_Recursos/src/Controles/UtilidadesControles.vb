@@ -48,19 +48,10 @@ Namespace Recursos
             Else
                 tabla = Datos.Select(proc, parametros.Parametros)
             End If
-            If sinAsignar Then
-                For Each columna As DataColumn In tabla.Columns
-                    columna.AllowDBNull = True
-                Next
-                Dim filaSinAsignar As DataRow = tabla.NewRow()
-                If tabla.Columns.Contains(mostrar) AndAlso tabla.Columns(mostrar).DataType Is GetType(String) Then filaSinAsignar(mostrar) = "(Sin asignar)"
-                tabla.Rows.InsertAt(filaSinAsignar, 0)
-            End If
+            ' Las columnas ya admiten nulos: las de Datos.Select (CargaTabla) y las de la tabla nueva.
+            If sinAsignar Then InsertaFilaSinAsignar(tabla, mostrar)
 
-            lista.DataSource = Nothing
-            lista.DisplayMember = mostrar
-            lista.ValueMember = valor
-            lista.DataSource = tabla
+            EnlazaLista(lista, tabla, mostrar, valor, False)
             If anterior IsNot Nothing Then SeleccionaValor(lista, anterior) Else lista.SelectedIndex = -1
             If seleccionarSiempre AndAlso lista.SelectedIndex < 0 AndAlso tabla.Rows.Count > 0 Then lista.SelectedIndex = 0
         End Sub
@@ -110,7 +101,7 @@ Namespace Recursos
         ''' su texto); sin coincidencia no queda nada seleccionado.
         ''' </summary>
         Friend Sub SeleccionaValor(lista As ListControl, valor As Object)
-            Dim vista As DataView = VistaLista(lista)
+            Dim vista As DataView = VistaDe(lista.DataSource)
             If vista Is Nothing OrElse String.IsNullOrEmpty(lista.ValueMember) Then
                 lista.SelectedValue = valor
                 Return
@@ -143,19 +134,23 @@ Namespace Recursos
         ''' Marca en una lista los elementos cuyos valores vienen en "1,2,3".
         ''' </summary>
         Friend Sub SeleccionaValores(lista As ListBox, valores As String)
-            Dim vista As DataView = VistaLista(lista)
+            Dim vista As DataView = VistaDe(lista.DataSource)
             lista.ClearSelected()
             If vista Is Nothing OrElse String.IsNullOrEmpty(valores) Then Return
+            Dim partes() As String = valores.Split(","c)
             For i As Integer = 0 To vista.Count - 1
-                For Each valor As String In valores.Split(","c)
+                For Each valor As String In partes
                     If MismoValor(vista(i)(lista.ValueMember), valor.Trim()) Then lista.SetSelected(i, True)
                 Next
             Next
         End Sub
 
-        Private Function VistaLista(lista As ListControl) As DataView
-            If TypeOf lista.DataSource Is DataTable Then Return CType(lista.DataSource, DataTable).DefaultView
-            Return TryCast(lista.DataSource, DataView)
+        ''' <summary>
+        ''' Vista del origen de datos de una lista o una rejilla (la de su tabla o la vista misma), o Nothing.
+        ''' </summary>
+        Friend Function VistaDe(origen As Object) As DataView
+            If TypeOf origen Is DataTable Then Return CType(origen, DataTable).DefaultView
+            Return TryCast(origen, DataView)
         End Function
 
         Friend Function MismoValor(a As Object, b As Object) As Boolean
