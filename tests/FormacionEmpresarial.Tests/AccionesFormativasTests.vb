@@ -17,14 +17,6 @@ Public Class AccionesFormativasTests
         CType(Ayuda.Buscar(ficha, "uxcmbIdEntidadImpartidora"), ComboBox).SelectedIndex = 0
     End Sub
 
-    ''' <summary>Lista de acciones con la búsqueda hecha y la fila de la acción elegida (1 A001, 2 A002).</summary>
-    Private Shared Function ListaEnFila(idAccion As Integer) As Form
-        Dim lista As Form = Ayuda.AbrirMenu("uxMenuAccionesFormativas")
-        Ayuda.Busca(lista)
-        ControlUX.SeleccionaRegistro(CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView), "uxColumnIdAccionFormativa", idAccion)
-        Return lista
-    End Function
-
     <Test>
     Public Sub AccionNuevaSeGuardaSeModificaYSeElimina()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuAccionesFormativas")
@@ -64,12 +56,12 @@ Public Class AccionesFormativasTests
 
     <Test>
     Public Sub AccionConCursosOCerradaNoSeEliminaNiSeModifica()
-        Dim lista As Form = ListaEnFila(1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 1)
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonEliminar"))
         Assert.That(mensajes, [Is].EqualTo({"No se puede eliminar la acción formativa ya que tiene cursos relacionados."}))
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Codigo", "A001").Rows, Has.Count.EqualTo(1))
 
-        lista = ListaEnFila(2)
+        lista = Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 2)
         Assert.That(Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonModificar")), [Is].EqualTo({"No se puede modificar la acción formativa ya que está cerrada."}))
         Assert.That(Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonEliminar")), [Is].EqualTo({"No se puede eliminar la acción formativa ya que está cerrada."}))
         Assert.That(Ayuda.Pulsar(lista, "uxToolStripButtonModificarAccionCerrada"), [Is].InstanceOf(Of AccionesFormativasModiForm))
@@ -94,7 +86,7 @@ Public Class AccionesFormativasTests
 
     <Test>
     Public Sub DuplicarAnadeLaCopiaALaRejilla()
-        Dim lista As Form = ListaEnFila(1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 1)
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView)
         Dim filas As Integer = grid.Rows.Count
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDuplicar"))
@@ -102,26 +94,13 @@ Public Class AccionesFormativasTests
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Latam", 0).Rows, Has.Count.EqualTo(filas + 1))
     End Sub
 
-    Private Const Ftp As String = "ftp://formacion:formacion@127.0.0.1:2121/"
-
-    ''' <summary>Deja un archivo en el FTP de las fichas (el servidor puede ser el de otra ejecución).</summary>
-    Private Shared Sub SubeAlFtp(nombre As String, contenido As String)
-        Using cliente As New Net.WebClient()
-            cliente.UploadData(Ftp & nombre, Text.Encoding.UTF8.GetBytes(contenido))
-        End Using
-    End Sub
-
-    Private Shared Function CarpetaNueva() As String
-        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pruebasFE" & Guid.NewGuid().ToString("N"))).FullName
-    End Function
-
     ''' <summary>Trabajo 39: la ficha web se descarga en la carpeta elegida; sin ficha en el FTP, avisa del error.</summary>
     <TestCase(1, "A001", True)>
     <TestCase(2, "A002", False)>
     Public Sub FichaWebSeDescargaSiEstaEnElFtp(idAccion As Integer, codigo As String, enFtp As Boolean)
-        If enFtp Then SubeAlFtp("Ficha" & codigo & ".pdf", "Ficha de " & codigo)
-        Dim destino As String = Path.Combine(CarpetaNueva(), "Ficha" & codigo & ".pdf")
-        Dim lista As Form = ListaEnFila(idAccion)
+        If enFtp Then Ayuda.SubeAlFtp("Ficha" & codigo & ".pdf", Text.Encoding.UTF8.GetBytes("Ficha de " & codigo))
+        Dim destino As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Ficha" & codigo & ".pdf")
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", idAccion)
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonDescargarFicha"), Ayuda.EligeArchivo(destino))
         Assert.That(mensajes, Has.Count.EqualTo(1))
         Assert.That(mensajes(0) = "La descarga de la ficha se ha realizado.", [Is].EqualTo(enFtp))
@@ -131,7 +110,7 @@ Public Class AccionesFormativasTests
     ''' <summary>Trabajo 40: la columna del estado en el FTP marca cada acción listada.</summary>
     <Test>
     Public Sub EstadoDeLasFichasEnElFtpSeMarcaEnLaRejilla()
-        SubeAlFtp("FichaA001.pdf", "Ficha de A001")
+        Ayuda.SubeAlFtp("FichaA001.pdf", Text.Encoding.UTF8.GetBytes("Ficha de A001"))
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuAccionesFormativas")
         Ayuda.Busca(lista)
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonComprobarEstadoFichasFtp"))
@@ -149,7 +128,7 @@ Public Class AccionesFormativasTests
     <TestCase("formacion", True)>
     <TestCase("mala", False)>
     Public Sub FichaElegidaSeSubeAlFtpAlGuardar(contrasena As String, subida As Boolean)
-        Dim archivo As String = Path.Combine(CarpetaNueva(), "Subida" & Guid.NewGuid().ToString("N") & ".pdf")
+        Dim archivo As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Subida" & Guid.NewGuid().ToString("N") & ".pdf")
         File.WriteAllText(archivo, "Ficha subida")
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuAccionesFormativas"), "uxToolStripButtonNuevo")
         RellenaFicha(ficha, "A9" & If(subida, "1", "2"), "Acción con ficha")
@@ -160,11 +139,7 @@ Public Class AccionesFormativasTests
         Try
             mensajes = Ayuda.Contestar(DialogResult.Yes, Sub()
                                                              Ayuda.Pulsar(ficha, "uxbtnGuardar")
-                                                             Dim limite As Date = Now.AddSeconds(20)
-                                                             While Not ficha.IsDisposed AndAlso Now < limite
-                                                                 Ayuda.Procesa()
-                                                                 Threading.Thread.Sleep(20)
-                                                             End While
+                                                             Ayuda.EsperaA(Function() ficha.IsDisposed, 20)
                                                          End Sub)
         Finally
             Datos.Execute("up_fx_FTP_Update", "@IdFTP", 13, "@Pswd", "formacion")
@@ -172,14 +147,14 @@ Public Class AccionesFormativasTests
         Assert.That(ficha.IsDisposed, [Is].True)
         Assert.That(mensajes, Has.Count.EqualTo(2))
         Assert.That(mensajes(1).Contains("fue subido correctamente al FTP"), [Is].EqualTo(subida))
-        Assert.That(Actualizacion.ExisteCarpeta(Ftp & Path.GetFileName(archivo)), [Is].EqualTo(subida))
+        Assert.That(Actualizacion.ExisteCarpeta(Ayuda.DireccionFtp & Path.GetFileName(archivo)), [Is].EqualTo(subida))
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Codigo", "A9" & If(subida, "1", "2")).Rows(0)("NombreArchivoFichaAccionWeb"), Does.EndWith(Path.GetFileName(archivo)))
     End Sub
 
     ''' <summary>Trabajo 34: la pestaña Plataforma lista los cursos del campus de la acción y guarda el elegido.</summary>
     <Test>
     Public Sub PlataformaDeLaAccionGuardaUnCursoDelCampus()
-        Dim ficha As Form = Ayuda.Pulsar(ListaEnFila(2), "uxToolStripButtonModificarAccionCerrada")
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 2), "uxToolStripButtonModificarAccionCerrada")
         CType(Ayuda.Buscar(ficha, "uxTabControl"), TabControl).SelectedTab = CType(Ayuda.Buscar(ficha, "uxTabPagePlataforma"), TabPage)
         Dim plataforma As Control = Ayuda.Buscar(ficha, "uxCursosPlataformaSelf")
         Dim cursos As ComboBox = CType(Ayuda.Buscar(plataforma, "uxcmbCursosPlataforma"), LabelCombo).ComboBox
@@ -193,7 +168,7 @@ Public Class AccionesFormativasTests
     ''' <summary>Trabajo 41: instancias de plataforma e-learning asignadas a la acción.</summary>
     <Test>
     Public Sub InstanciaDePlataformaSeAsignaALaAccion()
-        Dim instancias As Form = Ayuda.Pulsar(ListaEnFila(1), "uxToolStripPlataformasInstancias")
+        Dim instancias As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 1), "uxToolStripPlataformasInstancias")
         Assert.That(instancias, [Is].InstanceOf(Of General.PlataformasElearningInstanciasAccionesForm))
         Assert.That(instancias.Text, Does.EndWith("Prevención de riesgos laborales"))
         Dim ficha As Form = Ayuda.Pulsar(instancias, "uxToolStripButtonNuevo")

@@ -14,7 +14,7 @@ Public Class AgrupacionesTests
         Dim materiales As PanelAsignacion = CType(Ayuda.Buscar(ficha, "uxpnlMateriales"), PanelAsignacion)
         materiales.GridDisponibles.Rows(0).Selected = True
         materiales.Asignar()
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim agrupacion As DataRow = Ayuda.Consulta("up_fe_ConveniosAgrupacion_Select", "@Nombre", "Agrupación de prueba").Rows(0)
         Assert.That(CStr(agrupacion("Codigo")), [Is].EqualTo(codigo))
@@ -26,7 +26,7 @@ Public Class AgrupacionesTests
     Public Sub CodigoDeOtraAgrupacionSeRechaza()
         Dim ficha As Form = NuevaAgrupacion(Ayuda.AbrirMenu("uxMenuAgrupaciones"), "Agrupación repetida")
         Ayuda.Buscar(ficha, "uxtxtNumero").Text = "1"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim errores As ErrorProvider = CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider)
         Assert.That(errores.GetError(Ayuda.Buscar(ficha, "uxtxtNumero")), Does.Contain("ya está asignado"))
         Assert.That(Ayuda.Consulta("up_fe_ConveniosAgrupacion_Select", "@Nombre", "Agrupación repetida").Rows, [Is].Empty)

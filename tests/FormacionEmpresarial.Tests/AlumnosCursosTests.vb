@@ -6,13 +6,6 @@
 Public Class AlumnosCursosTests
     Inherits PruebaPrograma
 
-    ''' <summary>Abre la lista de alumnos de cursos con la matrícula elegida.</summary>
-    Private Function AbreMatricula(idCursoAlumno As Integer) As Form
-        Dim lista As Form = Ayuda.AbrirMenu("uxMenuAlumnosCursos")
-        Assert.That(ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumnIdCursoAlumno", idCursoAlumno))
-        Return lista
-    End Function
-
     Private Function Matricula(idCursoAlumno As Integer) As DataRow
         Return Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCursoAlumno", idCursoAlumno).Rows(0)
     End Function
@@ -29,7 +22,7 @@ Public Class AlumnosCursosTests
 
     <Test>
     Public Sub FichaDelAlumnoReuneSusDatosYCursos()
-        Dim lista As Form = AbreMatricula(1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnosCursos", "IdCursoAlumno", 1)
         Ayuda.Pulsar(lista, "uxToolStripButtonDatosAlumnos")
         Dim ficha As Form = Application.OpenForms.OfType(Of CompartidoFormacionEmpresarial.DatosAlumnosModiForm)().Single()
         Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtDNI"), Control).Text, [Is].EqualTo("00000000T"))
@@ -40,7 +33,7 @@ Public Class AlumnosCursosTests
 
     <Test>
     Public Sub MatriculaYDesmatriculaEnLaPlataforma()
-        Dim lista As Form = AbreMatricula(1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnosCursos", "IdCursoAlumno", 1)
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonMatricularAlumno"))
         Assert.That(mensajes, [Is].EqualTo({"Se han matriculado 1 alumnos en la plataforma."}))
         Assert.That(Matricula(1)("MatriculadoPlataforma"), [Is].EqualTo(1))
@@ -52,7 +45,7 @@ Public Class AlumnosCursosTests
     ''' <summary>Incidencia 8: con una contraseña de plataforma errónea en los datos de acceso la plataforma rechaza la sesión.</summary>
     <Test>
     Public Sub PlataformaRechazaElAccesoConContrasenaErronea()
-        Dim lista As Form = AbreMatricula(2)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnosCursos", "IdCursoAlumno", 2)
         Dim antes As Object = Matricula(2)("MatriculadoPlataforma")
         Datos.Execute("UP_WebPCS_DatosAccesoPlataforma_Update", "@IdDatosAccesoPlataforma", 1, "@PasswordPlataforma", "errónea")
         Try
@@ -67,7 +60,7 @@ Public Class AlumnosCursosTests
 
     <Test>
     Public Sub ContrasenaDePlataformaSeCambiaSiCoincide()
-        Dim lista As Form = AbreMatricula(1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnosCursos", "IdCursoAlumno", 1)
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonMatricularAlumno"))
         ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumnIdCursoAlumno", 1)
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonCambiarContrasenaAlumno"),
@@ -86,7 +79,7 @@ Public Class AlumnosCursosTests
 
     <Test>
     Public Sub BajaDesmatriculaAntesYAvisa()
-        Dim lista As Form = AbreMatricula(3)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnosCursos", "IdCursoAlumno", 3)
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonMatricularAlumno"))
         Assert.That(Matricula(3)("MatriculadoPlataforma"), [Is].EqualTo(1))
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonBajaAlumnoSinMatricular"))

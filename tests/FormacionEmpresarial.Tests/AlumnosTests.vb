@@ -5,9 +5,8 @@ Public Class AlumnosTests
 
     <Test>
     Public Sub DatosDelAlumnoSeModificanSoloConNombre()
-        Dim lista As Form = Ayuda.AbrirMenu("uxMenuAlumnos")
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnos", "IdAlumno", 1)
         Assert.That(lista, [Is].InstanceOf(Of AlumnosForm))
-        Assert.That(ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumnIdAlumno", 1))
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         Assert.That(ficha, [Is].InstanceOf(Of AlumnosModiForm))
         Dim personales As PanelDatosPersonales = CType(Ayuda.Buscar(ficha, "uxpnlDatosPersonales"), PanelDatosPersonales)
@@ -16,10 +15,10 @@ Public Class AlumnosTests
         Assert.That(adjuntos.ComboBox.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")), Has.Member("DNI de Ana García"))
         CType(Ayuda.Buscar(ficha, "uxtxtEmail"), Control).Text = "ana.nueva@ejemplo.example"
         personales.TextBoxNombre.Text = String.Empty
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fx_Alumnos_Select", "@IdAlumno", 1).Rows(0)("Email"), [Is].EqualTo("ana.garcia@ejemplo.example"))
         personales.TextBoxNombre.Text = "Ana María"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim alumno As DataRow = Ayuda.Consulta("up_fx_Alumnos_Select", "@IdAlumno", 1).Rows(0)
         Assert.That(alumno("Email"), [Is].EqualTo("ana.nueva@ejemplo.example"))
         Assert.That(alumno("Nombre"), [Is].EqualTo("Ana María"))

@@ -8,8 +8,7 @@ Public Class AplicacionesWebTests
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuAplicacionesWeb"), "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxtxtNombre"), LabelText).Valor = "Campus de prueba"
         CType(Ayuda.Buscar(ficha, "uxtxtUrl"), LabelText).Valor = "http://campus.example"
-        Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(Ayuda.Buscar(ficha, "uxfndAccionFormativa"), "uxbtnBuscar"), Button).PerformClick(),
-                        Sub(dialogo) Ayuda.Elegir(dialogo, "IdAccionFormativa", 1))
+        Ayuda.ElegirEnBuscador(ficha, "uxfndAccionFormativa", "IdAccionFormativa", 1)
         For Each combo As String In {"uxcmbActiva", "uxcmbRecomendada", "uxcmbOferta", "uxcmbGestionBonificacionEspecifica"}
             CType(Ayuda.Buscar(ficha, combo), LabelCombo).Valor = If(combo = "uxcmbActiva", 1, 0)
         Next
@@ -20,7 +19,7 @@ Public Class AplicacionesWebTests
         Ayuda.Llamar(ficha, "uxgrdAccionesFormativas_CellClick", acciones, New DataGridViewCellEventArgs(acciones.CurrentCell.ColumnIndex, 0))
         CType(Ayuda.Buscar(ficha, "uxpckFechaInicio"), LabelDate).Valor = New Date(2026, 4, 6)
         CType(Ayuda.Buscar(ficha, "uxbtnAñadirFechaInicio"), Button).PerformClick()
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim id As Object = Ayuda.Consulta("up_fe_AplicacionesWeb_Select", "@Nombre", "Campus de prueba").Rows(0)("IdAplicacionWeb")
         Dim accion As DataRow = Ayuda.Consulta("up_fe_AplicacionesWeb_AccionesFormativas_Select", "@IdAplicacionWeb", id).Rows.Cast(Of DataRow)().Single()
@@ -33,7 +32,7 @@ Public Class AplicacionesWebTests
     Public Sub AplicacionSinAccionesNiFechasNoGuardaLineasVacias()
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuAplicacionesWeb"), "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxtxtNombre"), LabelText).Valor = "Campus sin acciones"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim id As Object = Ayuda.Consulta("up_fe_AplicacionesWeb_Select", "@Nombre", "Campus sin acciones").Rows(0)("IdAplicacionWeb")
         Assert.That(Ayuda.Consulta("up_fe_AplicacionesWeb_AccionesFormativas_Select", "@IdAplicacionWeb", id).Rows, [Is].Empty)
         Assert.That(Ayuda.Consulta("up_fe_AplicacionesWeb_AccionesFormativasFechasInicio_Select", "@IdAplicacionWeb", id).Rows, [Is].Empty)

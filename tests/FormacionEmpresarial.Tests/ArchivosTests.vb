@@ -40,8 +40,7 @@ Public Class ArchivosTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuArchivos1")
         Ayuda.Busca(lista)
         Assert.That(Nombres(lista), Has.Member("Normas de la red de agencias"))
-        Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView)
-        rejilla.CurrentCell = rejilla.Rows(Nombres(lista).IndexOf("Normas de la red de agencias")).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Ayuda.Seleccionar(lista, "Nombre", "Normas de la red de agencias")
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonNuevaVersionConArchivo"), Sub(ficha) SubeArchivo(ficha, "Normas de la red 2026", 5))
         Dim version As DataRow = Ayuda.Consulta("up_Archivos_Select", "@Nombre", "Normas de la red 2026").Rows.Cast(Of DataRow)().Single()
         Assert.That({version("Version"), version("IdArchivoPadre"), version("IdPropietario")}, [Is].EqualTo({2, 1, 1}))
@@ -50,12 +49,8 @@ Public Class ArchivosTests
 
     ''' <summary>Pone los valores (campo, valor…) en una ficha de mantenimiento y la guarda.</summary>
     Private Sub GuardaFicha(ficha As Form, ParamArray campoValor As Object())
-        Dim controles As IEnumerable(Of LabelBase) = CType(Ayuda.Miembro(ficha, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values
-        For i As Integer = 0 To campoValor.Length - 1 Step 2
-            Dim campo As String = CStr(campoValor(i))
-            CObj(controles.Single(Function(c) c.NombreCampo = campo)).Valor = campoValor(i + 1)
-        Next
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.RellenaFicha(ficha, campoValor)
+        Ayuda.Guardar(ficha)
     End Sub
 
     <Test>

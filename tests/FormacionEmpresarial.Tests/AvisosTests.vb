@@ -30,8 +30,7 @@ Public Class AvisosTests
         Dim lista As Form = AbreLista()
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of ProgramacionAvisosModiForm))
-        Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(Ayuda.Buscar(ficha, "uxfndTipoAviso"), "uxbtnBuscar"), Button).PerformClick(),
-                        Sub(buscador) Ayuda.Elegir(buscador, "IdTipoAvisoPorMail", 1))
+        Ayuda.ElegirEnBuscador(ficha, "uxfndTipoAviso", "IdTipoAvisoPorMail", 1)
         CType(Ayuda.Buscar(ficha, "uxtxtDescripcionCorta"), LabelText).Valor = "Aviso de prueba semanal"
         CType(Ayuda.Buscar(ficha, "uxcmbModoEnvio"), LabelCombo).Valor = 0
         CType(Ayuda.Buscar(ficha, "uxtxtAsuntoMail"), LabelText).Valor = "Resumen semanal"
@@ -39,7 +38,7 @@ Public Class AvisosTests
         CType(Ayuda.Buscar(ficha, "uxtxtListaCorreosTelefonos"), LabelText).Valor = "gestion@formacion.example"
         CType(Ayuda.Buscar(ficha, "uxcmbTipoEjecucion"), LabelCombo).Valor = 1
         CType(Ayuda.Buscar(ficha, "uxchkLunes"), CheckBox).Checked = True
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim aviso As DataRow = Ayuda.Consulta("up_fe_AvisosPorMail_Select", "@DescripcionCorta", "Aviso de prueba semanal").Rows.Cast(Of DataRow)().Single()
         Assert.That({aviso("Tipo"), aviso("ListaCorreos"), aviso("TipoEjecucion"), aviso("Lunes"), aviso("Martes")}, [Is].EqualTo({"Aviso general", "gestion@formacion.example", 1, "1", "0"}))
         Ayuda.Espera(lista)
@@ -70,7 +69,7 @@ Public Class AvisosTests
         Dim descripcion As LabelText = CType(Ayuda.Buscar(ficha, "uxtxtDescripcionCorta"), LabelText)
         Assert.That({descripcion.Valor, CType(Ayuda.Buscar(ficha, "uxtxtEventoEjecucion"), LabelText).Valor}, [Is].EqualTo({"Aviso de cursos que empiezan", "InicioCurso"}))
         descripcion.Valor = ""
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Dim mensajes As List(Of String) = Ayuda.Guardar(ficha)
         Assert.That(mensajes, [Is].Empty)
         Assert.That(ficha.Visible, [Is].True)
         Assert.That(CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider).GetError(descripcion), [Is].Not.Empty)
@@ -96,7 +95,7 @@ Public Class AvisosTests
         Dim cuenta As LabelCombo = CType(Ayuda.Buscar(ficha, "uxcboCuentaCorreo"), LabelCombo)
         Assert.That(cuenta.Valor, [Is].EqualTo(1))
         cuenta.Valor = 2
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim configuracion As DataRow = Ayuda.Consulta("up_fe_avisosPorMailConfiguracion_Select", "@idAvisoPorMailConfiguracion", 1).Rows(0)
         Assert.That({configuracion("IdAvisoPorMailCuenta"), configuracion("CabeceraTextoMail")}, [Is].EqualTo({2, "Estimado cliente:"}))
         Datos.Execute("up_fe_avisosPorMailConfiguracion_Update", "@IdAvisoPorMailConfiguracion", 1, "@IdAvisoPorMailCuenta", 1)

@@ -149,10 +149,15 @@ Public Module Ayuda
 
     ''' <summary>Atiende los mensajes pendientes hasta que no queda ninguna consulta en marcha.</summary>
     Public Sub Espera(formulario As Form)
-        Dim limite As Date = Now.AddSeconds(20)
+        EsperaA(Function() HilosConsulta(formulario).All(Function(h) h Is Nothing OrElse h.Estado <> Threads.ThreadConsulta.EstadoThread.Ejecutando), 20)
+    End Sub
+
+    ''' <summary>Atiende los mensajes pendientes hasta que se cumple la condición o pasan esos segundos.</summary>
+    Public Sub EsperaA(condicion As Func(Of Boolean), segundos As Integer)
+        Dim limite As Date = Now.AddSeconds(segundos)
         Do
             Procesa()
-            If HilosConsulta(formulario).All(Function(h) h Is Nothing OrElse h.Estado <> Threads.ThreadConsulta.EstadoThread.Ejecutando) Then Exit Do
+            If condicion() Then Exit Do
             Threading.Thread.Sleep(20)
         Loop Until Now > limite
         Procesa()
@@ -255,6 +260,16 @@ Public Module Ayuda
         Return cursos
     End Function
 
+    ''' <summary>
+    ''' Abre la lista de un menú, busca y deja elegidas las filas cuya columna tiene esos valores (la
+    ''' primera como fila actual); comprueba que están todas.
+    ''' </summary>
+    Public Function AbrirEnFila(menu As String, columna As String, ParamArray valores As Object()) As Form
+        Dim lista As Form = AbrirMenu(menu)
+        Assert.That(Seleccionar(lista, columna, valores), [Is].EqualTo(valores.Length), "No están las filas de " & columna)
+        Return lista
+    End Function
+
     ''' <summary>Filas de un procedimiento de consulta, para comprobar lo guardado.</summary>
     Public Function Consulta(procedimiento As String, ParamArray nombreValor As Object()) As DataTable
         Return Datos.Select(procedimiento, nombreValor)
@@ -264,6 +279,50 @@ Public Module Ayuda
     Public Function Guardar(ficha As Form) As List(Of String)
         Return Contestar(DialogResult.Yes, Sub() Pulsar(ficha, "uxbtnGuardar"))
     End Function
+
+    ''' <summary>Pone en una ficha de mantenimiento (General.FichaForm) los valores de sus campos por NombreCampo (campo, valor…).</summary>
+    Public Sub RellenaFicha(ficha As Form, ParamArray campoValor As Object())
+        Dim controles As IEnumerable(Of LabelBase) = CType(Miembro(ficha, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values
+        For i As Integer = 0 To campoValor.Length - 1 Step 2
+            Dim campo As String = CStr(campoValor(i))
+            CObj(controles.Single(Function(c) c.NombreCampo = campo)).Valor = campoValor(i + 1)
+        Next
+    End Sub
+
+    ''' <summary>Filas que enseña el visor de informes.</summary>
+    Public Function FilasVisor(visor As Form) As DataTable
+        Dim informe As Object = Miembro(visor, "uxVisor")
+        Return CType(CType(Miembro(informe, "uxgrd"), DataGridView).DataSource, DataTable)
+    End Function
+
+    ''' <summary>Carpeta temporal nueva, con ese prefijo en el nombre.</summary>
+    Public Function CarpetaNueva(prefijo As String) As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), prefijo & Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
+#Region " FTP de las pruebas "
+
+    ''' <summary>Dirección (con el usuario) del servidor FTP de las pruebas, que puede ser el de otra ejecución.</summary>
+    Public Const DireccionFtp As String = "ftp://formacion:formacion@127.0.0.1:2121/"
+
+    ''' <summary>Deja un archivo con esos datos en el FTP de las pruebas.</summary>
+    Public Sub SubeAlFtp(nombre As String, datos As Byte())
+        Using cliente As New Net.WebClient()
+            cliente.UploadData(DireccionFtp & nombre, datos)
+        End Using
+    End Sub
+
+    ''' <summary>Nombres de los archivos de la raíz del FTP de las pruebas.</summary>
+    Public Function ArchivosFtp() As List(Of String)
+        Dim peticion As Net.WebRequest = Net.WebRequest.Create(DireccionFtp)
+        peticion.Method = Net.WebRequestMethods.Ftp.ListDirectory
+        peticion.Credentials = New Net.NetworkCredential("formacion", "formacion")
+        Using respuesta As Net.WebResponse = peticion.GetResponse(), lector As New StreamReader(respuesta.GetResponseStream())
+            Return lector.ReadToEnd().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(a) Path.GetFileName(a)).ToList()
+        End Using
+    End Function
+
+#End Region
 
     ''' <summary>
     ''' Para Contestar: en un diálogo de archivo (abrir o guardar) de Mono escribe la ruta completa

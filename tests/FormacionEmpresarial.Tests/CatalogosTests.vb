@@ -29,8 +29,7 @@ Public Class CatalogosTests
     <Test>
     Public Sub UnicoCatalogoPorDefectoNoSeDesmarca()
         Dim catalogos As Form = AbreCatalogos()
-        Dim grid As DataGridView = CType(Ayuda.Miembro(catalogos, "GridPrincipal"), DataGridView)
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Catálogo general").Cells("uxColumnNombre")
+        Assert.That(Ayuda.Seleccionar(catalogos, "Nombre", "Catálogo general"), [Is].GreaterThan(0))
         Dim ficha As Form = Ayuda.Pulsar(catalogos, "uxToolStripButtonModificar")
         CType(Ayuda.Buscar(ficha, "uxchkPorDefecto"), CheckBox).Checked = False
         Ayuda.Guardar(ficha)

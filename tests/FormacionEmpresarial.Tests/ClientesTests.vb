@@ -19,7 +19,7 @@ Public Class ClientesTests
         End Using
         CType(Ayuda.Buscar(ficha, "uxTabControlClientes"), TabControl).SelectedTab = CType(Ayuda.Buscar(ficha, "uxTabPageLogos"), TabPage)
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnBuscarLogo"), Ayuda.EligeArchivo(logo))
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B12345674").Rows(0)
         Assert.That(cliente("IdCnae"), [Is].EqualTo(1))
@@ -35,9 +35,9 @@ Public Class ClientesTests
     <Test>
     Public Sub ClienteConDocumentoRepetidoSeRechaza()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(NuevoCliente(lista, "B76543214"), "uxbtnGuardar"))
+        Ayuda.Guardar(NuevoCliente(lista, "B76543214"))
         Dim segunda As Form = NuevoCliente(lista, "B76543214")
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(segunda, "uxbtnGuardar"))
+        Ayuda.Guardar(segunda)
         Dim errores As ErrorProvider = CType(Ayuda.Miembro(segunda, "uxErrorProvider"), ErrorProvider)
         Assert.That(errores.GetError(Ayuda.Buscar(segunda, "uxcmbCliente")), Does.Contain("ya existe"))
         Assert.That(Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B76543214").Rows, Has.Count.EqualTo(1))
@@ -51,7 +51,7 @@ Public Class ClientesTests
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarCnae"), Sub(d) Ayuda.Elegir(d, "Codigo", "8559"))
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarConvenio"), Sub(d) Ayuda.Elegir(d, "Codigo", "99000"))
         Assert.That(Ayuda.Buscar(ficha, "uxtxtCodCnae").Text & Ayuda.Buscar(ficha, "uxtxtCodConvenio").Text, [Is].EqualTo("855999000"))
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim adhesion As DataRow = Ayuda.Consulta("up_fe_EmpresasConvenio_Select", "@IdEmpresa", 2).Rows(0)
         Assert.That(adhesion("IdConvenioAgrupacion"), [Is].EqualTo(1))
         Assert.That(adhesion("IdCnae"), [Is].EqualTo(1))
@@ -61,9 +61,9 @@ Public Class ClientesTests
     <Test>
     Public Sub EmpresaYaAdheridaALaAgrupacionSeRechaza()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientesAgrupaciones")
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(NuevaAdhesion(lista), "uxbtnGuardar"))
+        Ayuda.Guardar(NuevaAdhesion(lista))
         Dim segunda As Form = NuevaAdhesion(lista)
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(segunda, "uxbtnGuardar"))
+        Ayuda.Guardar(segunda)
         Dim errores As ErrorProvider = CType(Ayuda.Miembro(segunda, "uxErrorProvider"), ErrorProvider)
         Assert.That(errores.GetError(Ayuda.Buscar(segunda, "uxtxtNumDocumento")), Does.Contain("ya está en la agrupación"))
         Assert.That(Ayuda.Consulta("up_fe_EmpresasConvenio_Select", "@IdEmpresa", 2).Rows, Has.Count.EqualTo(1))
@@ -96,12 +96,8 @@ Public Class ClientesTests
     Private Shared Function NuevaFicha(menu As String, ParamArray camposValores As Object()) As Form
         Dim lista As Form = Ayuda.AbrirMenu(menu)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
-        Dim campos As List(Of LabelBase) = ficha.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of LabelBase)()).ToList()
-        For i As Integer = 0 To camposValores.Length - 1 Step 2
-            Dim nombre As String = CStr(camposValores(i))
-            CObj(campos.First(Function(c) c.NombreCampo = nombre)).Valor = camposValores(i + 1)
-        Next
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.RellenaFicha(ficha, camposValores)
+        Ayuda.Guardar(ficha)
         Assert.That(ficha.IsDisposed OrElse Not ficha.Visible, "La ficha no se guardó.")
         Return lista
     End Function

@@ -15,7 +15,7 @@ Public Class ConsultoresTests
         Dim provincias As PanelAsignacion = CType(Ayuda.Buscar(ficha, "uxpnlProvincias"), PanelAsignacion)
         provincias.GridDisponibles.Rows(0).Selected = True
         provincias.Asignar()
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim consultor As DataRow = Ayuda.Consulta("up_fe_Consultores_Select", "@Nombre", "Consultora nueva").Rows(0)
         Assert.That(consultor("IdConsultorPadre"), [Is].EqualTo(1))
@@ -29,7 +29,7 @@ Public Class ConsultoresTests
         Ayuda.Seleccionar(lista, "Nombre", "Consultor de ejemplo")
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         Ayuda.ElegirEnBuscador(ficha, "uxfndConsultorPadre", "Nombre", "Consultor delegado")
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim errores As ErrorProvider = CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider)
         Assert.That(errores.GetError(Ayuda.Buscar(ficha, "uxfndConsultorPadre")), Does.Contain("alguno de sus descendientes"))
         Assert.That(Ayuda.Consulta("up_fe_Consultores_Select", "@IdConsultor", 1).Rows(0)("IdConsultorPadre"), [Is].EqualTo(DBNull.Value))
@@ -46,7 +46,7 @@ Public Class ConsultoresTests
         File.WriteAllText(documento, "Tarifas")
         CType(Ayuda.Miembro(ficha, "uxtxtRuta"), LabelText).Valor = documento
         CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = 3
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim archivo As DataRowView = CType(Ayuda.Busca(archivos).Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, DataRowView)
         Assert.That(archivo("Documento"), [Is].EqualTo("Tarifas red.txt"))
         Dim propietarios As DataTable = Ayuda.Consulta("up_ArchivosPropietarios_Select", "@IdArchivo", archivo("IdArchivo"), "@IdTipoPropietario", 25)
@@ -71,7 +71,7 @@ Public Class ConsultoresTests
         documento.TextBoxDocumento.Text = "A28000008"
         CType(Ayuda.Buscar(ficha, "uxchkConsultorTipoColaborador"), CheckBox).Checked = True
         Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtNombre"), LabelText).Valor, [Is].EqualTo("Empresa Agrupable S.A."))
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim consultor As DataRow = Ayuda.Consulta("up_fe_Consultores_Select", "@DocumentoIdentificacion", "A28000008").Rows(0)
         Assert.That(consultor("IdClienteColaboradorTelrivel"), [Is].EqualTo(2))

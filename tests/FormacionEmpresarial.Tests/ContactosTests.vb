@@ -13,7 +13,7 @@ Public Class ContactosTests
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of ClasificacionContactosModiForm))
         Ayuda.Buscar(ficha, "uxtxtNombre").Text = "Postventa"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_ClasificacionContactos_Select", "@NombreClasificacion", "Postventa").Rows, Has.Count.EqualTo(1))
 
         Dim contacto As Form = Ayuda.Pulsar(Ayuda.AbrirPorNombre("ContactosForm"), "uxToolStripButtonNuevo")
@@ -38,7 +38,7 @@ Public Class ContactosTests
         Dim personal As Control = Ayuda.Buscar(Ayuda.Buscar(ficha, "uxfndPersonalTelrivelRecontacto"), "uxtxtBuscar")
         personal.Text = "Control"
         Ayuda.Llamar(personal, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim contactos As DataTable = Ayuda.Consulta("up_fe_ContactosCliente_Select", "@IdCliente", 1)
         Assert.That(contactos.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("PersonaContactada")) & f("Rellamada").ToString()), [Is].EquivalentTo({"Marta Ruiz1", "0"}))
@@ -54,11 +54,8 @@ Public Class ContactosTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuContactos")
         Assert.That(lista, [Is].InstanceOf(Of General.ContactosForm))
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
-        Dim campos As Dictionary(Of String, LabelBase) = CType(Ayuda.Miembro(ficha, "uxgbx"), Control).Controls.OfType(Of LabelBase)().ToDictionary(Function(c) c.NombreCampo)
-        CType(campos("IdPropietario"), LabelCombo).Valor = 1
-        CType(campos("IdContactoTipo"), LabelCombo).Valor = 1
-        CType(campos("Nombre"), LabelText).Valor = "Luis Gil"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.RellenaFicha(ficha, "IdPropietario", 1, "IdContactoTipo", 1, "Nombre", "Luis Gil")
+        Ayuda.Guardar(ficha)
         Ayuda.Pulsar(lista, "uxToolStripButtonBuscar")
         Ayuda.Espera(lista)
         Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) String.Join("|", f.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.FormattedValue))),

@@ -1,30 +1,15 @@
-Imports System.Net
-
 ''' <summary>Trabajo 98: publicación de versiones del programa (Ayuda > Control de versiones).</summary>
 <TestFixture>
 Public Class ControlVersionesTests
     Inherits PruebaPrograma
 
-    Private Const Ftp As String = "ftp://127.0.0.1:2121/"
-
-    Private Function ArchivosFtp() As List(Of String)
-        Dim peticion As WebRequest = WebRequest.Create(Ftp)
-        peticion.Method = WebRequestMethods.Ftp.ListDirectory
-        peticion.Credentials = New NetworkCredential("formacion", "formacion")
-        Using lector As New StreamReader(peticion.GetResponse().GetResponseStream())
-            Return lector.ReadToEnd().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(a) Path.GetFileName(a)).ToList()
-        End Using
-    End Function
-
     <Test>
     Public Sub VersionPublicadaSubeElArchivoBorraLasAntiguasYFuerzaElModulo()
         Dim rar As String = Path.Combine(Declaraciones.GLOBAL_Ruta, "acFormacionEmpresarial1_3.rar")
         File.WriteAllText(rar, "paquete de la versión 1.3")
-        Using cliente As New WebClient With {.Credentials = New NetworkCredential("formacion", "formacion")}
-            For Each antigua As String In {"acFormacionEmpresarial1_1.rar", "acFormacionEmpresarial1_2.rar"}
-                cliente.UploadData(Ftp & antigua, New Byte() {1})
-            Next
-        End Using
+        For Each antigua As String In {"acFormacionEmpresarial1_1.rar", "acFormacionEmpresarial1_2.rar"}
+            Ayuda.SubeAlFtp(antigua, New Byte() {1})
+        Next
 
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuControlVersiones"), "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of ControlVersionesModiForm))
@@ -42,14 +27,10 @@ Public Class ControlVersionesTests
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes,
             Sub()
                 Ayuda.Pulsar(ficha, "uxButtonPublicar")
-                Dim limite As Date = Now.AddSeconds(30)
-                Do While subida.EstaTrabajando AndAlso Now < limite
-                    Ayuda.Procesa()
-                    Threading.Thread.Sleep(50)
-                Loop
+                Ayuda.EsperaA(Function() Not subida.EstaTrabajando, 30)
             End Sub)
         Assert.That(mensajes, Has.Some.StartsWith("El archivo fue subido correctamente").And.Some.Contains("acFormacionEmpresarial1_1.rar").And.Some.EqualTo("Operación completada."))
-        Assert.That(ArchivosFtp(), Has.Member("acFormacionEmpresarial1_3.rar").And.Member("acFormacionEmpresarial1_2.rar").And.No.Member("acFormacionEmpresarial1_1.rar"))
+        Assert.That(Ayuda.ArchivosFtp(), Has.Member("acFormacionEmpresarial1_3.rar").And.Member("acFormacionEmpresarial1_2.rar").And.No.Member("acFormacionEmpresarial1_1.rar"))
         Dim modulo As DataRow = Ayuda.Consulta("up_ac_Modulo_Select", "@IdModulo", 1).Rows(0)
         Assert.That({modulo("VersionPrincipal"), modulo("VersionSecundaria"), modulo("ArchivoRAR")}, [Is].EqualTo({1, 3, "acFormacionEmpresarial1_3.rar"}))
         Assert.That(Ayuda.Consulta("up_ac_RegistroCambios_Select", "@IdRegistroCambios", id).Rows(0)("Publicado"), [Is].EqualTo(1))

@@ -14,7 +14,7 @@ Public Class ConvocatoriasTests
             If guardadas.Count = 2 Then ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumn" & clave, Ayuda.Consulta(procedimiento, "@Fecha", fecha).Rows(0)(clave))
             Dim ficha As Form = Ayuda.Pulsar(lista, boton)
             CType(Ayuda.Buscar(ficha, "uxpckFecha"), LabelDate).Valor = fecha
-            Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+            Ayuda.Guardar(ficha)
             guardadas.Add(ficha.IsDisposed)
         Next
         Assert.That(guardadas, [Is].EqualTo({True, False, True}))

@@ -5,7 +5,7 @@ Public Class CursosAlumnosTests
 
     ''' <summary>Ventana de alumnos y docentes del curso 1 (el de la semilla, con presupuesto del cliente 1).</summary>
     Private Shared Function AlumnosYDocentes() As Form
-        Dim ventana As Form = Ayuda.Pulsar(CursosTests.ListaEnCurso(1), "uxToolStripButtonVerAlumnosYDocentes")
+        Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(1), "uxToolStripButtonVerAlumnosYDocentes")
         Assert.That(ventana, [Is].InstanceOf(Of CursosAlumnosDocentesForm))
         Return ventana
     End Function
@@ -50,9 +50,7 @@ Public Class CursosAlumnosTests
         Dim matricula As DataRow = Matriculas(alumno).Rows.Cast(Of DataRow)().Single()
         Assert.That(matricula("IdCliente"), [Is].EqualTo(1))
         Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdAlumnos"), DataGridView)
-        Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdCursoAlumno")) = CInt(matricula("IdCursoAlumno")))
-
-        grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdCursoAlumno", CInt(matricula("IdCursoAlumno"))))
         Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonModificarAlumno")
         Ayuda.Buscar(ficha, "uxtxtTelefonoA").Text = "910000009"
         Ayuda.Guardar(ficha)
@@ -97,7 +95,7 @@ Public Class CursosAlumnosTests
     ''' <summary>Trabajo 47: el doble clic cambia la documentación del curso y Guardar la registra.</summary>
     <Test>
     Public Sub DocumentacionDelCursoSeRegistra()
-        Dim ventana As Form = Ayuda.Pulsar(CursosTests.ListaEnCurso(1), "uxToolStripButtonVerDocumentacion")
+        Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(1), "uxToolStripButtonVerDocumentacion")
         Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdCurso"), DataGridView)
         Dim columna As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) CStr(c.Tag) = "1")
         Assert.That(grid.Rows(0).Cells(columna.Index).Value, [Is].EqualTo("No"))
@@ -106,7 +104,7 @@ Public Class CursosAlumnosTests
         Ayuda.Pulsar(ventana, "uxToolStripButtonGuardar")
         Assert.That(Ayuda.Consulta("up_fe_DocumentacionRegistro_Select", "@IdCurso", 1, "@IdDocumentacion", 1).Rows(0)("Recibido"), [Is].EqualTo(1))
 
-        ventana = Ayuda.Pulsar(CursosTests.ListaEnCurso(1), "uxToolStripButtonVerDocumentacion")
+        ventana = Ayuda.Pulsar(Ayuda.AbrirCursos(1), "uxToolStripButtonVerDocumentacion")
         grid = CType(Ayuda.Buscar(ventana, "uxgrdCurso"), DataGridView)
         Assert.That(grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) CStr(c.Tag) = "1").Index).Value, [Is].EqualTo("Sí"))
     End Sub
@@ -114,7 +112,7 @@ Public Class CursosAlumnosTests
     ''' <summary>Trabajo 48: el archivo nuevo del curso se guarda y se lista entre los del curso.</summary>
     <Test>
     Public Sub ArchivoDelCursoSeGuardaYSeLista()
-        Dim ruta As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pruebasFE" & Guid.NewGuid().ToString("N"))).FullName, "Programa.txt")
+        Dim ruta As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Programa.txt")
         File.WriteAllText(ruta, "Programa del curso")
         Dim ventana As Form = AlumnosYDocentes()
         Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonNuevoArchivoCurso")
@@ -154,9 +152,7 @@ Public Class CursosAlumnosTests
         Dim asignados As Func(Of DataTable) = Function() Ayuda.Consulta("up_fe_CursosDocentes_Select", "@IdCurso", 1, "@IdDocente", docente)
         Assert.That(asignados().Rows, Has.Count.EqualTo(1))
         Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdDocentes"), DataGridView)
-        Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdDocente")) = CInt(docente))
-
-        grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdDocente", CInt(docente)))
         Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonModificarDocente")
         Assert.That(Ayuda.Buscar(ficha, "uxtxtNombre").Text, [Is].EqualTo("Marta"))
         Ayuda.Buscar(ficha, "uxtxtObservaciones").Text = "Tutora"

@@ -3,13 +3,6 @@
 Public Class CursosTests
     Inherits PruebaPrograma
 
-    ''' <summary>Lista de cursos con la búsqueda hecha y la fila del curso elegida.</summary>
-    Friend Shared Function ListaEnCurso(idCurso As Integer) As Form
-        Dim lista As Form = Ayuda.AbrirMenu("uxMenuCursos")
-        ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumnIdCurso", idCurso)
-        Return lista
-    End Function
-
     ''' <summary>Curso LATAM nuevo (el que se crea desde la lista) con la acción LA003 y sus fechas.</summary>
     Private Shared Function FichaNueva(lista As Form, inicio As Date, fin As Date) As Form
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
@@ -41,9 +34,7 @@ Public Class CursosTests
         Dim curso As DataRow = Ayuda.Consulta("up_fe_Cursos_Select", "@IdAccionFormativa", 3).Rows.Cast(Of DataRow)().Single()
         Assert.That({curso("IdTipoProducto"), curso("FechaInicio")}, [Is].EqualTo({233, New Date(2026, 3, 2)}))
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView)
-        Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = CInt(curso("IdCurso")))
-
-        grid.CurrentCell = fila.Cells("uxColumnCodigoCompleto")
+        Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdCurso", CInt(curso("IdCurso"))))
         ficha = Modifica(lista)
         Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbAccionFormativa"), ComboBox).SelectedValue, [Is].EqualTo(3))
         CType(Ayuda.Buscar(ficha, "uxtxtObservaciones"), TextBox).Text = "Grupo de tarde"

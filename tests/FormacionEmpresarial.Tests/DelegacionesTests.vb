@@ -12,7 +12,7 @@ Public Class DelegacionesTests
         CType(Ayuda.Buscar(ficha, "uxtxtNombre"), TextBox).Text = "Delegación de prueba"
         CType(Ayuda.Buscar(ficha, "uxcmbPais"), ComboBox).SelectedValue = 60
         CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedIndex = 0
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_Delegaciones_Select", "@Nombre", "Delegación de prueba").Rows, Has.Count.EqualTo(1))
         Ayuda.Espera(lista)
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)

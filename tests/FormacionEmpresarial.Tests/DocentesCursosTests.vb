@@ -7,8 +7,7 @@ Public Class DocentesCursosTests
 
     <SetUp>
     Public Sub AbreLista()
-        myLista = Ayuda.AbrirMenu("uxMenuDocentesCursos")
-        ControlUX.SeleccionaRegistro(Ayuda.Busca(myLista), "uxColumnIdCursoDocente", 1)
+        myLista = Ayuda.AbrirEnFila("uxMenuDocentesCursos", "IdCursoDocente", 1)
     End Sub
 
     <Test>
@@ -28,7 +27,7 @@ Public Class DocentesCursosTests
         Dim ficha As Form = Ayuda.Pulsar(incidencias, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of IncidenciasModiForm))
         CType(Ayuda.Buscar(ficha, "uxtxtObservaciones"), LabelText).Valor = "Falta al aula"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_Incidencias_Select", "@IdCursoDocente", 1, "@IdTipoRelacion", RecursosFE.ComunFE.Datos.TiposRelacion.Docentes_cursos).Rows, Has.Count.EqualTo(1))
         Assert.That(Ayuda.Busca(myLista).Rows(0).Cells("uxColumnConIncidencias").Style.BackColor, [Is].EqualTo(Color.LightCoral))
     End Sub

@@ -12,7 +12,7 @@ Public Class DocumentacionTests
         Dim modalidades As PanelAsignacion = CType(Ayuda.Buscar(ficha, "uxPanelAsignacionModalidades"), PanelAsignacion)
         ControlUX.SeleccionaRegistro(modalidades.GridDisponibles, "uxColumnIdTipoModalidadD", 8)
         CType(Ayuda.Miembro(modalidades, "uxbtnAsignar"), Button).PerformClick()
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim id As Object = Ayuda.Consulta("up_fe_Documentacion_Select", "@Nombre", "Justificante de asistencia").Rows(0)("IdDocumentacion")
         Assert.That(Ayuda.Consulta("up_fe_Documentacion_TiposModalidades_Select", "@IdDocumentacion", id).Rows.Cast(Of DataRow)().Select(Function(f) f("IdTipoModalidad")), [Is].EqualTo({8}))
         Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Any(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Justificante de asistencia"))

@@ -1,32 +1,26 @@
-Imports System.Net
-
 ''' <summary>Trabajos 78 y 79: plantillas de documentos y de diplomas, desde su menú.</summary>
 <TestFixture>
 Public Class DocumentosTests
     Inherits PruebaPrograma
-
-    Private Const Ftp As String = "ftp://127.0.0.1:2121/"
 
     <Test>
     Public Sub PlantillaNuevaSeRegistraSeSubeBorraLaVersionMenosDosYCreaSuDocumentacion()
         Dim raiz As String = "Plantilla" & Now.Ticks & "_"
         Dim archivo As String = Path.Combine(Path.GetTempPath(), raiz & "2.pdf")
         File.WriteAllText(archivo, "plantilla")
-        Using cliente As New WebClient With {.Credentials = New NetworkCredential("formacion", "formacion")}
-            cliente.UploadData(Ftp & raiz & "0.exe", {1})
-        End Using
+        Ayuda.SubeAlFtp(raiz & "0.exe", {1})
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuDocumentos"), "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxtxtNombre"), LabelText).Valor = "Plantilla de prueba"
         CType(Ayuda.Buscar(ficha, "uxcmbTipo"), LabelCombo).Valor = 345
         Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(ficha, "uxbtnSeleccionarArchivo"), Button).PerformClick(), Ayuda.EligeArchivo(archivo))
         Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtVersion"), LabelText).Valor, [Is].EqualTo("2"))
         CType(Ayuda.Buscar(ficha, "uxchkGeneraDocumentacion"), CheckBox).Checked = True
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim documento As DataRow = Ayuda.Consulta("up_fe_Documentos_Select", "@Nombre", "Plantilla de prueba").Rows.Cast(Of DataRow)().Single()
         Assert.That({documento("Archivo"), documento("Version"), documento("EsDiploma"), documento("TipoExtension")}, [Is].EqualTo({raiz & "2", 2, 0, ".pdf"}))
         Assert.That(Ayuda.Consulta("up_fe_Documentacion_Select", "@IdDocumento", documento("IdDocumento")).Rows(0)("Nombre"), [Is].EqualTo("Plantilla de prueba"))
-        Assert.That(ArchivosFtp(), Has.Member(raiz & "2.pdf").And.Member(raiz & "2.exe").And.No.Member(raiz & "0.exe"))
+        Assert.That(Ayuda.ArchivosFtp(), Has.Member(raiz & "2.pdf").And.Member(raiz & "2.exe").And.No.Member(raiz & "0.exe"))
     End Sub
 
     <Test>
@@ -35,17 +29,8 @@ Public Class DocumentosTests
         Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CInt(f.Cells("uxColumnIdDocumento").Value)), [Is].EqualTo({2}))
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxtxtNombre"), LabelText).Valor = "Diploma de prueba"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_Documentos_Select", "@Nombre", "Diploma de prueba").Rows(0)("EsDiploma"), [Is].EqualTo(1))
     End Sub
-
-    Private Shared Function ArchivosFtp() As String()
-        Dim peticion As FtpWebRequest = CType(WebRequest.Create(Ftp), FtpWebRequest)
-        peticion.Method = WebRequestMethods.Ftp.ListDirectory
-        peticion.Credentials = New NetworkCredential("formacion", "formacion")
-        Using respuesta As WebResponse = peticion.GetResponse(), lector As New StreamReader(respuesta.GetResponseStream())
-            Return lector.ReadToEnd().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-        End Using
-    End Function
 
 End Class

@@ -11,7 +11,7 @@ Public Class EncuestasDocentesCursoTests
         Dim docente As LabelCombo = CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo)
         docente.ComboBox.SelectedValue = 1
         CType(Ayuda.Buscar(ficha, "uxtxtApodo"), Control).Text = "Tutor"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim asignados As DataTable = Ayuda.Consulta("up_fe_CursosDocentes_TiposEncuestaAsociadoA_Select", "@IdCurso", 1, "@IdTipoEncuestaAsociadoA", 15)
         Assert.That(asignados.Rows, Has.Count.EqualTo(1))
         Assert.That(asignados.Rows(0)("IdCursoDocente"), [Is].EqualTo(1))
@@ -21,7 +21,7 @@ Public Class EncuestasDocentesCursoTests
         ficha = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         docente = CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo)
         Assert.That(docente.ComboBox.Items, [Is].Empty)
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_CursosDocentes_TiposEncuestaAsociadoA_Select", "@IdCurso", 1).Rows, Has.Count.EqualTo(1))
     End Sub
 

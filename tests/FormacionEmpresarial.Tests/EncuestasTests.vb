@@ -9,18 +9,15 @@ Public Class EncuestasTests
         Dim pestanas As TabControl = CType(Ayuda.Buscar(lista, "uxTabFiltros"), TabControl)
         Assert.That(pestanas.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name), Has.Member("uxTabPageSophia").And.No.Member("uxTabPageGesfemxa"))
         pestanas.SelectedTab = pestanas.TabPages("uxTabPageSophia")
-        Dim accion As FiltroBuscar = CType(Ayuda.Buscar(lista, "uxfltAccionFormativaSophia"), FiltroBuscar)
-        accion.Checked = True
-        Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(accion, "uxbtnBuscar"), Button).PerformClick(),
-                        Sub(dialogo) Ayuda.Elegir(dialogo, "IdAccionFormativa", 1))
+        CType(Ayuda.Buscar(lista, "uxfltAccionFormativaSophia"), FiltroBuscar).Checked = True
+        Ayuda.ElegirEnBuscador(lista, "uxfltAccionFormativaSophia", "IdAccionFormativa", 1)
         Assert.That(Ayuda.Busca(lista).Rows, Has.Count.EqualTo(2))
         Assert.That(CStr(Ayuda.Miembro(lista, "ToolStripStatusLabelFiltro").Text), Does.Contain("Con acción formativa"))
     End Sub
 
     <Test>
     Public Sub AsignarEnSophiaEnlazaLaEncuestaConLaAccionYLaAgrupacion()
-        Dim lista As Form = Ayuda.AbrirMenu("uxMenuEncuestas")
-        ControlUX.SeleccionaRegistro(Ayuda.Busca(lista), "uxColumnIdEncuesta", 1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuEncuestas", "idencuesta", 1)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonAsignarEncuestasEnSophia")
         Dim agrupacion As LabelCombo = CType(Ayuda.Buscar(ficha, "uxcmbAgrupacion"), LabelCombo)
         Ayuda.Pulsar(ficha, "uxbtnGuardar")

@@ -38,7 +38,7 @@ Public Class EntidadesImpartidorasTests
         Dim telefonos As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdTelefonoFijo"), DataGridView)
         Ayuda.Llamar(telefonos, "OnKeyDown", New KeyEventArgs(Keys.Insert))
         telefonos.EditingControl.Text = telefono
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
     End Sub
 
     Private Shared Function Telefonos(idPropietario As Object, tipoPropietario As Integer) As IEnumerable(Of Object)

@@ -21,7 +21,8 @@ Public Class Entorno
 
     <OneTimeSetUp>
     Public Sub Iniciar()
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "pruebasFE" & Guid.NewGuid().ToString("N"))
+        AplicaAjustes()
+        Dim carpeta As String = Ayuda.CarpetaNueva("pruebasFE")
         CarpetaServidor = Path.Combine(carpeta, "ServidorArchivos")
         Directory.CreateDirectory(CarpetaServidor)
         SqlServerSimulado.ProveedorSimulado.RutaDatos = Path.Combine(carpeta, "forcem2001.txt")
@@ -45,6 +46,21 @@ Public Class Entorno
         Servicios.ServidorServicios.Detener()
         For Each proceso As Process In myProcesos
             If Not proceso.HasExited Then proceso.Kill()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono lee los ajustes de las partes (My.Settings: direcciones de los servicios web) solo de la
+    ''' configuración del programa de entrada, que en las pruebas no hay: se les ponen los de
+    ''' applicationSettings de la configuración de las pruebas.
+    ''' </summary>
+    Private Shared Sub AplicaAjustes()
+        For Each tipo As Type In {GetType(PrincipalForm), GetType(RecursosFE.ComunFE.Datos)}.Select(Function(t) t.Assembly.GetType(t.Assembly.GetName().Name & ".My.MySettings"))
+            Dim seccion As ClientSettingsSection = CType(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).GetSection("applicationSettings/" & tipo.FullName), ClientSettingsSection)
+            Dim ajustes As SettingsBase = CType(tipo.GetProperty("Default").GetValue(Nothing), SettingsBase)
+            For Each ajuste As SettingElement In seccion.Settings
+                ajustes(ajuste.Name) = ajuste.Value.ValueXml.InnerText
+            Next
         Next
     End Sub
 

@@ -13,12 +13,12 @@ Public Class EnviosMaterialTests
         Assert.That(detalle.Rows(0).Cells("uxColumnNombreMaterial").Value, [Is].EqualTo("Manual de prevención"))
         detalle.Rows(0).Cells("uxColumnCantidad").Value = 5
         ' Sin fecha de envío no se guarda.
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_EnviosMaterial_Select", "@IdCursoFormacionEmpresarial", 1).Rows, Has.Count.EqualTo(antes))
         Dim fecha As LabelDate = CType(Ayuda.Buscar(ficha, "uxpckFechaEnvio"), LabelDate)
         fecha.DateChecked = True
         fecha.Valor = #2026-02-03#
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim guardados As DataTable = Ayuda.Consulta("up_fe_EnviosMaterial_Select", "@IdCursoFormacionEmpresarial", 1)
         Assert.That(guardados.Select("CantidadEnviada = 5 AND FechaEnvio = #2026-02-03#"), Has.Length.EqualTo(1))
     End Sub
@@ -27,7 +27,7 @@ Public Class EnviosMaterialTests
     Public Sub ListadoDeEnviosCubreLosCursosElegidos()
         Dim visor As VisualizadorForm = CType(Ayuda.Pulsar(Ayuda.AbrirCursos(1, 2), "uxToolStripButtonVerListadoEnvios"), VisualizadorForm)
         Assert.That(visor.Filtro, [Is].EqualTo("{vw_fe_ListadoEnviosCurso.IdCurso} IN [1,2]"))
-        Dim filas As DataTable = CType(CType(Ayuda.Miembro(Ayuda.Miembro(visor, "uxVisor"), "uxgrd"), DataGridView).DataSource, DataTable)
+        Dim filas As DataTable = Ayuda.FilasVisor(visor)
         Dim envios As Integer = Ayuda.Consulta("up_fe_EnviosMaterial_Select", "@IdsCurso", "1,2").Rows.Count
         Assert.That(filas.Rows, Has.Count.EqualTo(envios).And.Count.GreaterThan(0))
     End Sub

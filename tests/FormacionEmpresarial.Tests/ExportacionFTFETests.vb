@@ -9,8 +9,7 @@ Public Class ExportacionFTFETests
     ''' </summary>
     Private Function Exporta(boton As String, mensajes As List(Of String), ParamArray idsCurso As Integer()) As String
         Dim cursos As Form = Ayuda.AbrirCursos(idsCurso)
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "ExportacionFTFE" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(carpeta)
+        Dim carpeta As String = Ayuda.CarpetaNueva("ExportacionFTFE")
         mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(cursos, boton), Ayuda.EligeArchivo(Path.Combine(carpeta, "Exportacion.xml"))))
         Dim archivo As String = Directory.GetFiles(carpeta).SingleOrDefault()
         Dim texto As String = If(archivo Is Nothing, Nothing, File.ReadAllText(archivo))

@@ -9,10 +9,9 @@ Public Class GestionBonosTests
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtCodigoBono"), LabelText).Valor, [Is].EqualTo("1"))
         For Each buscador As String() In {({"uxfndCliente", "IdCliente"}), ({"uxfndCursoAlumnoBonificado", "IdCursoAlumno"}), ({"uxfndCursoAlumnoRegalo", "IdCursoAlumno"})}
-            Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(Ayuda.Buscar(ficha, buscador(0)), "uxbtnBuscar"), Button).PerformClick(),
-                            Sub(dialogo) Ayuda.Elegir(dialogo, buscador(1), 1))
+            Ayuda.ElegirEnBuscador(ficha, buscador(0), buscador(1), 1)
         Next
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim bono As DataRow = Ayuda.Consulta("up_fe_Bonos_Select", "@Anualidad", Today.Year).Rows.Cast(Of DataRow)().Single()
         Assert.That({bono("Codigo"), bono("IdCliente"), bono("IdCursoAlumnoBonificado"), bono("IdCursoAlumnoRegalo")}, [Is].EqualTo({"1", 1, 1, 1}))
         Dim anualidad As FiltroNumeric = CType(Ayuda.Buscar(lista, "uxfltAnualidad"), FiltroNumeric)

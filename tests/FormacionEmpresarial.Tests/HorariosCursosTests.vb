@@ -11,7 +11,7 @@ Public Class HorariosCursosTests
         Dim alumnos As DataGridView = CType(Ayuda.Buscar(horario, "uxgrdAlumnos"), DataGridView)
         Ayuda.Llamar(horario, "uxgrdAlumnos_CellDoubleClick", alumnos, New DataGridViewCellEventArgs(0, 0))
         Assert.That(alumnos.Rows(0).Cells(0).Value, [Is].EqualTo("A"))
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(horario, "uxbtnGuardar"))
+        Ayuda.Guardar(horario)
         Dim dias As DataTable = Ayuda.Consulta("up_fe_CursosHorarios_Select", "@IdCurso", 1)
         Assert.That(dias.Rows, Has.Count.EqualTo(15))
         Dim asistencia As DataTable = Ayuda.Consulta("up_fe_CursosAlumnosHorarios_Select", "@IdCursoAlumno", 1, "@IdCurso", 1)
@@ -32,7 +32,7 @@ Public Class HorariosCursosTests
         grid.CurrentCell = fila.Cells(5)
         CType(Ayuda.Buscar(horario, "uxcmbCursosAlumnos"), LabelCombo).ComboBox.SelectedValue = 3
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(horario, "uxbtnCopiarHorario"))
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(horario, "uxbtnGuardar"))
+        Ayuda.Guardar(horario)
         Dim guardado As DataTable = Ayuda.Consulta("up_fe_CursosAlumnosHorariosDistancia_Select", "@IdCurso", 2)
         Assert.That(guardado.Rows, Has.Count.EqualTo(10))
         Assert.That(guardado.Select("IdCursoAlumno = 3 AND ActivoMañana = 1 AND HoraInicioMañana = '09:00'"), Has.Length.EqualTo(4))

@@ -13,7 +13,7 @@ Public Class ImportacionExcelAlumnosTests
         Assert.That(importacion, [Is].InstanceOf(Of General.InformesImportacionForm))
         Dim importaciones As DataGridView = CType(Ayuda.Miembro(importacion, "uxgrd"), DataGridView)
         Assert.That(importaciones.Rows(0).Cells(0).Value, [Is].EqualTo("Alumnos del curso"))
-        Dim carpeta As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ImportacionExcel" & Guid.NewGuid().ToString("N"))).FullName
+        Dim carpeta As String = Ayuda.CarpetaNueva("ImportacionExcel")
         Dim excel As String = Path.Combine(carpeta, "AlumnosCurso.xls")
         File.Copy(Path.Combine(Declaraciones.GLOBAL_Ruta, "Listados", "PlantillaAlumnos.xls"), excel)
         Dim importar As ToolStripItem = importacion.Controls.OfType(Of ToolStrip)().First().Items(0)

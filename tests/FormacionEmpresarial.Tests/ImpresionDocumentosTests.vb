@@ -13,12 +13,6 @@ Public Class ImpresionDocumentosTests
         Return impresion
     End Function
 
-    ''' <summary>Filas que enseña el visor de informes.</summary>
-    Private Function FilasVisor(visor As Form) As DataTable
-        Dim informe As Object = Ayuda.Miembro(visor, "uxVisor")
-        Return CType(CType(Ayuda.Miembro(informe, "uxgrd"), DataGridView).DataSource, DataTable)
-    End Function
-
     ''' <summary>Marca "Sí" en el documento como lo hace el doble clic en su fila.</summary>
     Private Sub MarcaDocumento(impresion As Form, idDocumento As Integer)
         Dim documentos As DataGridView = CType(Ayuda.Buscar(impresion, "uxgrdCursosDocumentos"), DataGridView)
@@ -37,7 +31,7 @@ Public Class ImpresionDocumentosTests
         Ayuda.Pulsar(impresion, "uxbtnTodosSiDocentes")
         Dim visor As VisualizadorForm = CType(Ayuda.Pulsar(impresion, "uxbtnVisualizar"), VisualizadorForm)
         Assert.That(visor.Filtro, [Is].EqualTo(filtro))
-        Assert.That(FilasVisor(visor).Rows.Cast(Of DataRow)().Select(Function(f) f(columna)), [Is].EqualTo({valor}))
+        Assert.That(Ayuda.FilasVisor(visor).Rows.Cast(Of DataRow)().Select(Function(f) f(columna)), [Is].EqualTo({valor}))
     End Sub
 
     ''' <summary>Incidencia 7: la vista en blanco de un documento sin campo de filtro no muestra registros (0 = 1).</summary>
@@ -47,7 +41,7 @@ Public Class ImpresionDocumentosTests
         MarcaDocumento(impresion, 6)
         Dim visor As VisualizadorForm = CType(Ayuda.Pulsar(impresion, "uxbtnVisualizarEnBlanco"), VisualizadorForm)
         Assert.That(visor.Filtro, [Is].EqualTo("0 = 1"))
-        Assert.That(FilasVisor(visor).Rows, Has.Count.EqualTo(0))
+        Assert.That(Ayuda.FilasVisor(visor).Rows, Has.Count.EqualTo(0))
     End Sub
 
     ''' <summary>Sin alumnos (diploma) o sin docentes (parte) marcados a "Sí", avisa y no muestra nada.</summary>
@@ -79,7 +73,7 @@ Public Class ImpresionDocumentosTests
         Ayuda.Pulsar(impresion, "uxbtnTodosSiAlumnos")
         Dim visor As VisualizadorForm = CType(Ayuda.Pulsar(impresion, "uxbtnVisualizar"), VisualizadorForm)
         Assert.That(visor.Filtro, [Is].EqualTo("{vw_fe_CursosAlumnos.IdCursoAlumno} in [1]"))
-        Assert.That(FilasVisor(visor).Rows(0)("Alumno"), [Is].EqualTo("Ana García López"))
+        Assert.That(Ayuda.FilasVisor(visor).Rows(0)("Alumno"), [Is].EqualTo("Ana García López"))
     End Sub
 
     <Test>
@@ -103,7 +97,7 @@ Public Class ImpresionDocumentosTests
         Dim impresion As Form = AbreImpresion("uxToolStripButtonImprimirDocumentos")
         Dim etiquetas As VisualizadorForm = CType(Ayuda.Pulsar(impresion, "uxbtnEtiquetasAlumnos"), VisualizadorForm)
         Assert.That(etiquetas.Filtro, [Is].EqualTo("{vw_fe_EtiquetasAlumnos.IdCursoAlumno} in [1]"))
-        Assert.That(FilasVisor(etiquetas).Rows, Has.Count.EqualTo(1))
+        Assert.That(Ayuda.FilasVisor(etiquetas).Rows, Has.Count.EqualTo(1))
         Dim hoja As Form = Ayuda.Pulsar(impresion, "uxbtnDireccionesAlumnos")
         Assert.That(hoja.Controls(0).Text, Does.Contain("Ana García López").And.Contain("910000001").And.Contain("Calle Sol 3"))
     End Sub

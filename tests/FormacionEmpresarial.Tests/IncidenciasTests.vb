@@ -5,12 +5,11 @@ Public Class IncidenciasTests
 
     <Test>
     Public Sub IncidenciaDelCursoSeListaYElCursoQuedaConIncidencias()
-        Dim cursos As Form = Ayuda.AbrirMenu("uxMenuCursos")
-        ControlUX.SeleccionaRegistro(Ayuda.Busca(cursos), "uxColumnIdCurso", 1)
+        Dim cursos As Form = Ayuda.AbrirCursos(1)
         Dim lista As Form = Ayuda.Pulsar(cursos, "uxToolStripButtonVerIncidencias")
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxtxtObservaciones"), LabelText).Valor = "Aula sin proyector"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Ayuda.Espera(lista)
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnObservaciones").Value), [Is].EqualTo({"Aula sin proyector"}))
         Dim fila As DataGridViewRow = Ayuda.Busca(cursos).Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = 1)

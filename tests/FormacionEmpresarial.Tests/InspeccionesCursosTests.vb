@@ -11,7 +11,7 @@ Public Class InspeccionesCursosTests
         Dim ficha As Form = Ayuda.Pulsar(inspecciones, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of CursosInspeccionesModiForm))
         ' Sin curso ni estado no se guarda.
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_CursosInspecciones_Select").Rows, Has.Count.EqualTo(0))
         Dim curso As LabelBuscar = CType(Ayuda.Buscar(ficha, "uxfndCurso"), LabelBuscar)
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Llamar(Ayuda.Miembro(curso, "oBuscador"), "Pulsa"),
@@ -22,7 +22,7 @@ Public Class InspeccionesCursosTests
         Assert.That(curso.Valor, [Is].EqualTo(1))
         CType(Ayuda.Buscar(ficha, "uxcmbTipoEstado"), LabelCombo).ComboBox.SelectedIndex = 0
         CType(Ayuda.Buscar(ficha, "uxtxtObservaciones"), Control).Text = "Inspección de prueba"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim guardadas As DataTable = Ayuda.Consulta("up_fe_CursosInspecciones_Select", "@IdCurso", 1)
         Assert.That(guardadas.Rows, Has.Count.EqualTo(1))
         Assert.That(guardadas.Rows(0)("Observaciones"), [Is].EqualTo("Inspección de prueba"))

@@ -13,7 +13,7 @@ Public Class LatamTests
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         Dim codigo As LabelText = CType(Ayuda.Buscar(ficha, "uxtxtCodigo"), LabelText)
         codigo.Valor = "X003"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider).GetError(codigo), [Is].EqualTo("El código debe empezar con el prefijo LA."))
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@IdAccionFormativa", 3).Rows(0)("Codigo"), [Is].EqualTo("LA003"))
     End Sub

@@ -8,12 +8,11 @@ Public Class LlamadasTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuLlamadas")
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of LlamadasModiForm))
-        Ayuda.Contestar(DialogResult.OK, Sub() CType(Ayuda.Buscar(ficha, "uxbtnBuscar"), Button).PerformClick(),
-                        Sub(buscador) Ayuda.Elegir(buscador, "IdCursoAlumno", 1))
+        Ayuda.ElegirEnBuscador(ficha, "uxfndAlumno", "IdCursoAlumno", 1)
         Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtNumero"), LabelText).Valor, [Is].EqualTo("1"))
         CType(Ayuda.Buscar(ficha, "uxcmbTipoLlamada"), LabelCombo).Valor = 355
         CType(Ayuda.Buscar(ficha, "uxcmbEstadoLlamada"), LabelCombo).Valor = 353
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim llamada As DataRow = Ayuda.Consulta("up_fe_Llamadas_Select", "@IdCursoAlumno", 1).Rows.Cast(Of DataRow)().Single()
         Assert.That({llamada("Numero"), llamada("TipoLlamada"), llamada("EstadoLlamada"), llamada("IdUsuario")}, [Is].EqualTo({1, "Saliente", "Pendiente", Declaraciones.GLOBAL_IdUsuario}))
     End Sub

@@ -29,7 +29,7 @@ Public Class ModulosEconomicosTests
         ' La rejilla de incrementos guarda la fila cambiada.
         Ayuda.Espera(lista)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
-        rejilla.CurrentCell = rejilla.Rows.Cast(Of DataGridViewRow)().First(Function(f) CInt(f.Cells("uxColumnAno").Value) = 2030).Cells("uxColumnAno")
+        Assert.That(ControlUX.SeleccionaRegistro(rejilla, "uxColumnAno", 2030))
         ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         grid = Incrementos(ficha)
         grid.CurrentCell = grid.Rows(0).Cells("uxColumnIncremento")

@@ -12,10 +12,10 @@ Public Class PlataformasElearningTests
         Dim campos As Dictionary(Of String, LabelBase) = Ayuda.Buscar(ficha, "uxlblEtiqueta").Parent.Parent.Controls.OfType(Of LabelBase)().ToDictionary(Function(c) c.Label.Text)
         If campos.ContainsKey("Plataforma") Then CType(campos("Plataforma"), LabelCombo).Valor = 1
         CType(campos("Empresa"), LabelCombo).Valor = 2
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(ficha.IsDisposed, [Is].False)
         CType(campos("Nombre"), LabelText).Valor = "Moodle de prueba"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta(procedimiento, "@Nombre", "Moodle de prueba").Rows(0)("Empresa"), [Is].EqualTo("Empresa Agrupable S.A."))
         Ayuda.Espera(lista)
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Any(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Moodle de prueba"))

@@ -9,7 +9,7 @@ Public Class PresupuestosTests
         Assert.That(lista, [Is].InstanceOf(Of PresupuestosForm))
         Dim ficha As Form = NuevoPresupuesto(lista)
         Dim numero As String = Ayuda.Buscar(ficha, "uxtxtNumeroPresupuesto").Text
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
 
         Dim presupuesto As DataRow = Ayuda.Consulta("up_fe_Presupuestos_Select", "@Numero", numero).Rows(0)
         Assert.That(presupuesto("IdCliente"), [Is].EqualTo(1))
@@ -20,7 +20,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub PresupuestoAceptadoSoloSeModificaConSuBoton()
-        Dim lista As Form = Seleccionar(2)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2)
         For Each boton As String In {"uxToolStripButtonModificar", "uxToolStripButtonEliminar"}
             Dim abierta As Form = Nothing
             Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() abierta = Ayuda.Pulsar(lista, boton))
@@ -35,15 +35,15 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub ConsultorDePresupuestoFacturadoNoSeCambia()
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(2), "uxToolStripButtonModificarConsultor"))
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2), "uxToolStripButtonModificarConsultor"))
         Assert.That(mensajes, [Is].EqualTo({"El presupuesto ya ha sido facturado."}))
-        Dim ficha As Form = Ayuda.Pulsar(Seleccionar(1), "uxToolStripButtonModificarConsultor")
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripButtonModificarConsultor")
         Assert.That(Ayuda.Buscar(ficha, "uxfndConsultor").Enabled, [Is].True)
     End Sub
 
     <Test>
     Public Sub DuplicarAñadeLaCopiaALaLista()
-        Dim lista As Form = Seleccionar(3)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 3)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
         Dim antes As Integer = rejilla.Rows.Count
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDuplicar"))
@@ -55,7 +55,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub ExportarRellenaLaPropuestaDeWordConSusTablas()
-        Dim ventana As Form = Ayuda.Pulsar(Seleccionar(1), "uxToolStripButtonExportarPresupuesto")
+        Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripButtonExportarPresupuesto")
         Assert.That(ventana, [Is].Not.Null, "Word no mostró el documento.")
         Using archivo As Stream = File.OpenRead(ventana.Text)
             Dim documento As New NPOI.XWPF.UserModel.XWPFDocument(archivo)
@@ -68,7 +68,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub CursoSeLigaAlPresupuestoAceptadoYSeDesliga()
-        Dim lista As Form = Seleccionar(2)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2)
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripLigarCurso"), AddressOf ElegirCurso)
         Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 2).Rows(0)("IdCurso"), [Is].EqualTo(1))
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDesligarCurso"))
@@ -77,16 +77,16 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub CursoNoSeLigaADosPresupuestosDelMismoCliente()
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(3), "uxToolStripLigarCurso"), AddressOf ElegirCurso)
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 3), "uxToolStripLigarCurso"), AddressOf ElegirCurso)
         Assert.That(mensajes, [Is].EqualTo({"No se puede ligar un curso a dos o más presupuestos del mismo cliente."}))
         Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdCurso"), [Is].EqualTo(DBNull.Value))
-        mensajes = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(1), "uxToolStripLigarCurso"))
+        mensajes = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripLigarCurso"))
         Assert.That(mensajes.Single(), Does.StartWith("Seleccione presupuestos aprobados"))
     End Sub
 
     <Test>
     Public Sub PropuestaNumeradaParaPresupuestosDeUnCliente()
-        Dim lista As Form = Seleccionar(1, 3)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1, 3)
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripCrearPropuesta"), Sub(d) Ayuda.Pulsar(d, "uxbtnGuardar"))
         Dim propuestas As List(Of Object) = {1, 3}.Select(Function(id) Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", id).Rows(0)("IdPropuesta")).ToList()
         Assert.That(propuestas(0), [Is].Not.EqualTo(DBNull.Value).And.EqualTo(propuestas(1)))
@@ -96,16 +96,16 @@ Public Class PresupuestosTests
         Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdPropuesta"), [Is].EqualTo(DBNull.Value))
         Assert.That(Ayuda.Consulta("up_fe_Propuestas_Select", "@IdPropuesta", propuestas(0)).Rows, [Is].Empty)
 
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Seleccionar(1, 2), "uxToolStripCrearPropuesta"))
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1, 2), "uxToolStripCrearPropuesta"))
         Assert.That(mensajes, [Is].EqualTo({"Seleccione presupuestos del mismo cliente."}))
     End Sub
 
     <Test>
     Public Sub HistoricoMuestraLosCambiosDePresupuestosConCurso()
-        Dim lista As Form = Seleccionar(1)
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         CType(Ayuda.Miembro(ficha, "uxtxtObservaciones"), LabelText).Valor = "Cambio registrado"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim historico As Form = Ayuda.Pulsar(lista, "uxToolStripButtonHistoricos")
         Assert.That(historico, [Is].InstanceOf(Of General.HistoricosModificacionesForm))
         Dim cambios As IEnumerable(Of String) = Ayuda.Busca(historico).Rows.Cast(Of DataGridViewRow)().Select(Function(f) Convert.ToString(f.Cells("uxColumnCampo").Value) & "=" & Convert.ToString(f.Cells("uxColumnValorNuevo").Value))
@@ -114,7 +114,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub BotonWebAbreLaVentanaDeLaWebDeEmpresas()
-        Dim ficha As Form = Ayuda.Pulsar(Seleccionar(1), "uxToolStripButtonModificar")
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripButtonModificar")
         Dim web As Form = Ayuda.Pulsar(ficha, "uxbtnWeb")
         Assert.That(web, [Is].InstanceOf(Of ClientesDatosFTFEWebForm))
         Assert.That(web.MdiParent, [Is].SameAs(Entorno.Principal))
@@ -126,7 +126,7 @@ Public Class PresupuestosTests
         Assert.That(ficha, [Is].InstanceOf(Of PartidasModiForm))
         CType(Ayuda.Buscar(ficha, "uxcmbTipoPartidas"), ComboBox).SelectedIndex = 0
         Ayuda.Buscar(ficha, "uxtxtDescripcion").Text = "Material de apoyo"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim partida As DataRow = Ayuda.Consulta("up_fe_Partidas_Select", "@Descripcion", "Material de apoyo").Rows(0)
 
         Dim presupuesto As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuPresupuestos"), "uxToolStripButtonNuevo")
@@ -141,7 +141,7 @@ Public Class PresupuestosTests
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuCosteMedioHora"), "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of CosteMedioHorasModiForm))
         CType(Ayuda.Buscar(ficha, "uxnumCosteMedioHora"), LabelNumeric).Valor = 15.5D
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Dim presupuesto As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuPresupuestos"), "uxToolStripButtonNuevo")
         Dim costes As ComboBox = CType(Ayuda.Buscar(presupuesto, "uxcmbCosteMedioHora"), LabelCombo).ComboBox
         Assert.That(costes.Items.Cast(Of Object)().Select(Function(i) CDec(costes.GetItemText(i))), Has.Member(15.5D))
@@ -158,16 +158,9 @@ Public Class PresupuestosTests
     ''' <summary>En la lista de cursos para el presupuesto, asigna el curso 1.</summary>
     Private Shared Sub ElegirCurso(cursos As Form)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(cursos, "uxgrd"), DataGridView)
-        rejilla.CurrentCell = rejilla.Rows.Cast(Of DataGridViewRow)().First(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = 1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Assert.That(ControlUX.SeleccionaRegistro(rejilla, "uxColumnIdCurso", 1))
         Ayuda.Pulsar(cursos, "uxToolStripButtonAsignar")
     End Sub
-
-    ''' <summary>Abre la lista de presupuestos, busca y selecciona los de esos ids (el primero, actual).</summary>
-    Private Shared Function Seleccionar(ParamArray ids As Object()) As Form
-        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
-        Ayuda.Seleccionar(lista, "IdPresupuesto", ids)
-        Return lista
-    End Function
 
     ''' <summary>Abre un presupuesto nuevo a medida, con cliente, consultor y acción de sus buscadores y una partida.</summary>
     Private Shared Function NuevoPresupuesto(lista As Form) As Form

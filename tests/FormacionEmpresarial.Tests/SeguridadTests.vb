@@ -29,7 +29,7 @@ Public Class SeguridadTests
         Assert.That(CType(Ayuda.Buscar(editor, "uxgrdPermisos"), DataGridView).Rows.Count, [Is].EqualTo(5))
         Marca(editor, "Delegaciones", "Ver", True)
         Marca(editor, "Editor de seguridad", "Eliminar", False)
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(editor, "uxbtnGuardar"))
+        Ayuda.Guardar(editor)
         Assert.That(Permisos("@IdIdentidad", 1), [Is].EquivalentTo({"Editor de seguridad|1||1|1|1|0", "Delegaciones|1||1|0|0|0"}))
         Assert.That(Ayuda.Consulta("SeguridadUnificada_Permiso_Select", "@IdPermiso", 1).Rows(0)("Eliminar"), [Is].EqualTo(0))
         Dim otraVez As Form = AbreEditor()
@@ -44,7 +44,7 @@ Public Class SeguridadTests
         CType(Ayuda.Buscar(editor, "uxrdbGrupo"), RadioButton).Checked = True
         CType(Ayuda.Buscar(editor, "uxcmbGrupo"), ComboBox).SelectedValue = 2
         Marca(editor, "Tipos", "Nuevo", True)
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(editor, "uxbtnGuardar"))
+        Ayuda.Guardar(editor)
         Assert.That(Permisos("@IdGrupo", 2), Has.Count.EqualTo(1).And.One.Matches(Of String)(Function(p) p = "Tipos||2|0|1|0|0"))
         Assert.That(Permisos("@IdIdentidad", 1), [Is].EqualTo(usuario))
     End Sub

@@ -22,8 +22,7 @@ Public Class TiposTests
     <Test>
     Public Sub TipoDelSistemaNoDejaCambiarSuNombre()
         Dim tipos As Form = Ayuda.AbrirMenu("uxMenuTiposLlamadas")
-        Dim rejilla As DataGridView = Ayuda.Busca(tipos)
-        rejilla.CurrentCell = rejilla.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CStr(f.Cells("uxColumnNombre").Value) = "Saliente").Cells("uxColumnNombre")
+        Assert.That(Ayuda.Seleccionar(tipos, "Nombre", "Saliente"), [Is].EqualTo(1))
         Dim ficha As Form = Ayuda.Pulsar(tipos, "uxToolStripButtonModificar")
         Assert.That(Ayuda.Buscar(ficha, "uxTextBoxNombre").Text, [Is].EqualTo("Saliente"))
         Assert.That(Ayuda.Buscar(ficha, "uxTextBoxNombre").Enabled, [Is].False)

@@ -11,7 +11,7 @@ Public Class UbicacionDocumentacionTests
         CType(Ayuda.Buscar(ficha, "uxtxtEstanteria"), Control).Text = "E1"
         CType(Ayuda.Buscar(ficha, "uxtxtBalda"), Control).Text = "B2"
         CType(Ayuda.Buscar(ficha, "uxtxtCarpeta"), Control).Text = "C3"
-        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxbtnGuardar"))
+        Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_Cursos_Select", "@IdCurso", 1).Rows(0)("Ubicacion"), [Is].EqualTo("E1/B2/C3"))
         Assert.That(CType(Ayuda.Miembro(cursos, "uxgrd"), DataGridView).CurrentRow.Cells("uxColumnUbicacion").Value, [Is].EqualTo("E1/B2/C3"))
     End Sub
