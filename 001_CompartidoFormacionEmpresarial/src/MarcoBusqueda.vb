@@ -1,5 +1,5 @@
 ''' <summary>
-''' Controles comunes de las listas de PlantillaBusquedaForm y PlantillaBusqueda20Form, con los
+''' Controles comunes de las listas de PlantillaBusqueda20Form (y de PlantillaBusquedaForm), con los
 ''' nombres de los de sus vecinas: la barra General (nuevo, ver, modificar, eliminar, salir), la de
 ''' Datos (filtrar, buscar), el cuadro de filtros con su botón Buscar, la rejilla con su menú y la
 ''' barra de estado, dentro de un ToolStripContainer que ocupa el formulario.
@@ -54,18 +54,15 @@ Public Class MarcoBusqueda
     End Function
 
     ''' <summary>
-    ''' Deja en Tag de cada botón su acción, para la base y los accesos rápidos, y con conClick la
-    ''' ejecuta también al pulsarlo.
+    ''' Deja en Tag de cada botón de las barras su acción, que la base ejecuta al pulsarlo.
     ''' </summary>
-    Public Sub AsignaAcciones(ByVal conClick As Boolean, ByVal nuevo As EventHandler, ByVal ver As EventHandler, ByVal modificar As EventHandler, _
+    Public Sub AsignaAcciones(ByVal nuevo As EventHandler, ByVal ver As EventHandler, ByVal modificar As EventHandler, _
                               ByVal eliminar As EventHandler, ByVal salir As EventHandler, ByVal filtrar As EventHandler, ByVal buscar As EventHandler)
         Dim botones() As ToolStripItem = {BotonNuevo, BotonVer, BotonModificar, BotonEliminar, BotonSalir, BotonFiltrar, BotonBuscarBarra}
         Dim acciones() As EventHandler = {nuevo, ver, modificar, eliminar, salir, filtrar, buscar}
         For i As Integer = 0 To botones.Length - 1
             botones(i).Tag = acciones(i)
-            If conClick Then AddHandler botones(i).Click, acciones(i)
         Next
-        If conClick Then AddHandler BotonBuscar.Click, buscar
     End Sub
 
     ''' <summary>

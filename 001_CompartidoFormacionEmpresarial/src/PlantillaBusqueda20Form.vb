@@ -36,7 +36,7 @@ Public Class PlantillaBusqueda20Form
 
     Public Overrides Sub EstablecerManejadoresAcciones()
         MyBase.EstablecerManejadoresAcciones()
-        Marco.AsignaAcciones(False, AddressOf Nuevo, AddressOf Ver, AddressOf Modificar, AddressOf Eliminar, AddressOf Salir, AddressOf Filtrar, AddressOf Buscar)
+        Marco.AsignaAcciones(AddressOf Nuevo, AddressOf Ver, AddressOf Modificar, AddressOf Eliminar, AddressOf Salir, AddressOf Filtrar, AddressOf Buscar)
     End Sub
 
 #End Region

@@ -11,8 +11,9 @@ Namespace Recursos.Comun
         ''' Formulario de búsqueda por plantilla. Cada botón de sus barras lleva su acción en el Tag
         ''' (New EventHandler(AddressOf Nuevo) …), que la base ejecuta al pulsarlo. Buscar consulta
         ''' ProcSelect en segundo plano con los filtros marcados del grupo de filtros y los de
-        ''' CogeInformacionFiltros; Nuevo, Ver y Modificar abren el formulario de CogeFormularioAccion
-        ''' con el Id de la fila actual y refrescan la fila al guardar.
+        ''' CogeInformacionFiltros; Nuevo, Ver y Modificar abren el formulario de
+        ''' CogeFormularioModificacion (por defecto, el de CogeFormularioAccion) con el Id de la fila
+        ''' actual, y Nuevo y Modificar refrescan la fila al guardar.
         ''' </summary>
         Public Class GalvaraFormBusqueda20
             Inherits GalvaraFormBusqueda
@@ -86,6 +87,22 @@ Namespace Recursos.Comun
             ''' <summary>Formulario de modificación de la acción.</summary>
             Public Overridable Function CogeFormularioAccion(tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
                 Return Nothing
+            End Function
+
+            ''' <summary>
+            ''' Formulario que abre la acción sobre la fila actual (Nothing en Nuevo); por defecto, el de
+            ''' CogeFormularioAccion. Nothing deja la acción sin hacer.
+            ''' </summary>
+            Public Overridable Function CogeFormularioModificacion(tipoAccion As TipoAccionEstandarFormulario, fila As DataRow) As GalvaraFormModi
+                Return CogeFormularioAccion(tipoAccion)
+            End Function
+
+            ''' <summary>
+            ''' Título del aviso "Seleccione un registro." de la acción (Ver, Modificación, Eliminar o
+            ''' Nuevo archivo).
+            ''' </summary>
+            Public Overridable Function TituloAvisoSinRegistro(accion As String) As String
+                Return "Atención"
             End Function
 
             ''' <summary>
@@ -185,7 +202,7 @@ Namespace Recursos.Comun
 
             Protected Sub Eliminar(sender As Object, e As EventArgs)
                 Try
-                    Dim fila As DataRow = FilaActual()
+                    Dim fila As DataRow = FilaActual("Eliminar")
                     If fila Is Nothing OrElse AvisoEnUso("No se puede eliminar el registro seleccionado porque se está visualizando.", fila) Then Exit Sub
                     If Not ComprobacionEliminar() Then Exit Sub
                     If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "Confirmación") <> MsgBoxResult.Yes Then Exit Sub
@@ -216,29 +233,31 @@ Namespace Recursos.Comun
                 Close()
             End Sub
 
-            Private Function FilaActual() As DataRow
+            Private Function FilaActual(accion As String) As DataRow
                 Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
-                If fila Is Nothing Then MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Atención")
+                If fila Is Nothing Then MsgBox("Seleccione un registro.", MsgBoxStyle.Information, TituloAvisoSinRegistro(accion))
                 Return fila
             End Function
 
             ''' <summary>
             ''' Abre el formulario de la acción con el Id de la fila actual (0 para Nuevo): en un
-            ''' buscador, como diálogo; si no, en la ventana principal.
+            ''' buscador, como diálogo; si no, en la ventana principal. Solo Nuevo y Modificar refrescan
+            ''' la rejilla al guardar (en Ver no se guarda).
             ''' </summary>
             Private Sub AbreFormulario(tipoAccion As TipoAccionEstandarFormulario)
                 Try
                     Dim id As Integer = 0
+                    Dim fila As DataRow = Nothing
                     If tipoAccion <> TipoAccionEstandarFormulario.Nuevo Then
-                        Dim fila As DataRow = FilaActual()
+                        fila = FilaActual(If(tipoAccion = TipoAccionEstandarFormulario.Ver, "Ver", "Modificación"))
                         If fila Is Nothing Then Exit Sub
                         id = CInt(fila(NombreIdRegistro))
                     End If
-                    Dim formulario As GalvaraFormModi20 = CogeFormularioAccion(tipoAccion)
+                    Dim formulario As GalvaraFormModi = CogeFormularioModificacion(tipoAccion, fila)
                     If formulario Is Nothing Then Exit Sub
                     formulario.Id = id
                     formulario.ModoVer = (tipoAccion = TipoAccionEstandarFormulario.Ver)
-                    AddHandler formulario.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
+                    If Not formulario.ModoVer Then AddHandler formulario.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
                     AddHandler formulario.FormClosed, AddressOf ModiForm_FormClosed
                     If id <> 0 Then ColeccionIds.Add(id, formulario.Name)
                     If Modal Then
@@ -313,7 +332,7 @@ Namespace Recursos.Comun
             ''' </summary>
             Private Sub myBotonNuevoArchivo_Click(sender As Object, e As EventArgs) Handles myBotonNuevoArchivo.Click
                 Try
-                    Dim fila As DataRow = FilaActual()
+                    Dim fila As DataRow = FilaActual("Nuevo archivo")
                     If fila Is Nothing Then Exit Sub
                     Using dialogo As New OpenFileDialog()
                         If dialogo.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
