@@ -975,7 +975,7 @@ Partial Class DatosAlumnosModiForm
         '
         'uxbtnAñadir
         '
-        Me.uxbtnAñadir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.uxbtnAñadir.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.uxbtnAñadir.Location = New System.Drawing.Point(912, 258)
         Me.uxbtnAñadir.Name = "uxbtnAñadir"
         Me.uxbtnAñadir.Size = New System.Drawing.Size(62, 34)
@@ -985,7 +985,7 @@ Partial Class DatosAlumnosModiForm
         '
         'uxbtnModificar
         '
-        Me.uxbtnModificar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.uxbtnModificar.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.uxbtnModificar.Location = New System.Drawing.Point(912, 298)
         Me.uxbtnModificar.Name = "uxbtnModificar"
         Me.uxbtnModificar.Size = New System.Drawing.Size(62, 34)
@@ -995,7 +995,7 @@ Partial Class DatosAlumnosModiForm
         '
         'uxbtnEliminar
         '
-        Me.uxbtnEliminar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.uxbtnEliminar.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.uxbtnEliminar.Location = New System.Drawing.Point(912, 338)
         Me.uxbtnEliminar.Name = "uxbtnEliminar"
         Me.uxbtnEliminar.Size = New System.Drawing.Size(62, 34)

@@ -104,7 +104,7 @@ Partial Public Class AccionesFormativasModiForm
         Dim sNombre As String
 
         Try
-            sText = StrReverse(ruta)
+            sText = StrReverse(Replace(ruta, "/", "\"))
             intPosicion = InStr(sText, "\")
             If intPosicion <> 0 Then
                 sResto = Mid(sText, 1, intPosicion - 1)

@@ -122,11 +122,12 @@ Public Class AlertasForm
 #Region " MÉTODOS GESTIÓN DATOS "
 
     ''' <summary>
-    ''' Every action type gets the same edit form; tipoAccion is not used.
+    ''' Every action type gets the same edit form, with the relation and ids of this list; tipoAccion
+    ''' is not used.
     ''' </summary>
     Public Overrides Function CogeFormularioAccion(ByVal tipoAccion As Recursos.Comun.ControlUX.TipoAccionEstandarFormulario) As Recursos.Comun.ControlUX.GalvaraFormModi20
 
-        Dim frmModificacion As New AlertasModiForm
+        Dim frmModificacion As New AlertasModiForm With {.IdTipoRelacion = iIdTipoRelacion, .IdCurso = iIdCurso, .IdCursoAlumno = iIdCursoAlumno, .IdCursoDocente = iIdCursoDocente}
 
         Return frmModificacion
 

@@ -7,6 +7,12 @@ Public Class AlertasModiForm
 
 #Region "Propiedades"
 
+    ' Relación y ámbito de la lista que abre la ficha: una alerta nueva se guarda ligada a ellos.
+    Public Property IdTipoRelacion() As RecursosFE.ComunFE.Datos.TiposRelacion
+    Public Property IdCurso() As Integer
+    Public Property IdCursoAlumno() As Integer
+    Public Property IdCursoDocente() As Integer
+
 #End Region
 
 #Region "Métodos"
@@ -178,14 +184,19 @@ Public Class AlertasModiForm
 
                 'Guardamos la relacion de la alerta con el contacto DE CURSO O RELACION
                 enlaces.Add("IdTipoRelacion", "@IdTipoRelacion").Valor = myDataTable.Rows(0).Item("IdTipoRelacion")
+                enlaces.Add("IdCurso", "@IdCurso").Valor = myDataTable.Rows(0).Item("IdCurso")
+                enlaces.Add("IdCursoAlumno", "@IdCursoAlumno").Valor = myDataTable.Rows(0).Item("IdCursoAlumno")
+                enlaces.Add("IdCursoDocente", "@IdCursoDocente").Valor = myDataTable.Rows(0).Item("IdCursoDocente")
+
+            Else
+
+                ' Una alerta nueva se liga a la relación y al curso, alumno o docente de su lista.
+                enlaces.Add("IdTipoRelacion", "@IdTipoRelacion").Valor = IdTipoRelacion
+                If IdCurso <> 0 Then enlaces.Add("IdCurso", "@IdCurso").Valor = IdCurso
+                If IdCursoAlumno <> 0 Then enlaces.Add("IdCursoAlumno", "@IdCursoAlumno").Valor = IdCursoAlumno
+                If IdCursoDocente <> 0 Then enlaces.Add("IdCursoDocente", "@IdCursoDocente").Valor = IdCursoDocente
 
             End If
-
-            ' Every save, insert included, reads the first row of myDataTable. With no row this
-            ' throws, and the Catch below logs it without adding the remaining links.
-            enlaces.Add("IdCurso", "@IdCurso").Valor = myDataTable.Rows(0).Item("IdCurso")
-            enlaces.Add("IdCursoAlumno", "@IdCursoAlumno").Valor = myDataTable.Rows(0).Item("IdCursoAlumno")
-            enlaces.Add("IdCursoDocente", "@IdCursoDocente").Valor = myDataTable.Rows(0).Item("IdCursoDocente")
 
 
             ' The medium, resolution date and staff member are added only when the alert is

@@ -30,7 +30,7 @@ Partial Public Class CursosForm
             ' Split keeps empty entries, so "12,,15" or a trailing comma passes an empty id to the
             ' stored procedure.
             Dim idsCursosArray As String() = idsCurso.Split(","c)
-            Dim nombreArchivo As String = "FinalizacionGrupos_" & Format(DateTime.Now, "ddmmyyyyhhmmss") & "_" & codigoAccion & ".xml"
+            Dim nombreArchivo As String = "FinalizacionGrupos_" & Format(DateTime.Now, "ddMMyyyyHHmmss") & "_" & codigoAccion & ".xml"
             Dim contenidoArchivo As String = String.Empty
             ' Replace turns the single quotes into double quotes, so the XML literals need no
             ' doubled quotes in VB.

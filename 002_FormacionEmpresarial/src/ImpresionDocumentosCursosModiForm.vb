@@ -137,7 +137,7 @@ Public Class ImpresionDocumentosCursosModiForm
                     PonerValor(.Item("Codigo"), uxtxtCodigo)
                     PonerValor(.Item("Denominacion"), uxtxtDenominacionAccionFormativa)
                     PonerValor(.Item("Ano"), uxtxtAno)
-                    PonerValor(.Item("CodigoAccion"), uxtxtCodigoAccionFormativa)
+                    PonerValor(.Item("FechaInicio"), uxpckFechaInicio)
                     PonerValor(.Item("EntidadImpartidora"), uxtxtEntidadImpartidora)
                     PonerValor(.Item("FechaFin"), uxpckFechaFin)
                     PonerValor(.Item("Modalidad"), uxtxtModalidad)

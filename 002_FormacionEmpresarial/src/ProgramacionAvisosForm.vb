@@ -68,7 +68,7 @@ Public Class ProgramacionAvisosForm
     End Sub
 
     ''' <summary>
-    ''' This is reassigned on every general configuration click, so only the most recently opened
+    ''' This is reassigned on every configuration click, so only the most recently opened
     ''' form raises FinGuardado here.
     ''' </summary>
     Private WithEvents myProgramacionAvisosConfiguracionModiForm As ProgramacionAvisosConfiguracionModiForm
@@ -182,6 +182,23 @@ Public Class ProgramacionAvisosForm
     End Sub
 
     Private Sub uxToolStripConfigurarRegistro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxToolStripButtonConfigurarSeleccionado.Click
+        Try
+            Dim dr As DataRow = CogeRegistroActual(uxgrd)
 
+            If dr Is Nothing Then
+                MsgBox("Seleccione un registro.", CType(MsgBoxStyle.Information + MsgBoxStyle.OkOnly, MsgBoxStyle), "Configurar")
+                Exit Sub
+            End If
+            ' La cuenta propia del aviso elegido; la configuración general (Id 1) da la cuenta por defecto.
+            myProgramacionAvisosConfiguracionModiForm = New ProgramacionAvisosConfiguracionModiForm
+            myProgramacionAvisosConfiguracionModiForm.Id = 1
+            myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMail = CInt(dr(Me.NombreIdRegistro))
+            myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMailCuenta = CInt(IsNullOrNothing(dr("IdAvisoPorMailCuenta"), 0))
+            myProgramacionAvisosConfiguracionModiForm.ConfiguracionGeneral = False
+            myProgramacionAvisosConfiguracionModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myProgramacionAvisosConfiguracionModiForm.Show()
+        Catch ex As Exception
+            Log(ex, Me)
+        End Try
     End Sub
 End Class

@@ -148,7 +148,7 @@ Public Class AccionesFormativasTests
         Assert.That(mensajes, Has.Count.EqualTo(2))
         Assert.That(mensajes(1).Contains("fue subido correctamente al FTP"), [Is].EqualTo(subida))
         Assert.That(Actualizacion.ExisteCarpeta(Ayuda.DireccionFtp & Path.GetFileName(archivo)), [Is].EqualTo(subida))
-        Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Codigo", "A9" & If(subida, "1", "2")).Rows(0)("NombreArchivoFichaAccionWeb"), Does.EndWith(Path.GetFileName(archivo)))
+        Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Codigo", "A9" & If(subida, "1", "2")).Rows(0)("NombreArchivoFichaAccionWeb"), [Is].EqualTo(Path.GetFileName(archivo)))
     End Sub
 
     ''' <summary>Trabajo 34: la pestaña Plataforma lista los cursos del campus de la acción y guarda el elegido.</summary>

@@ -29,6 +29,9 @@ Public Class AlumnosCursosTests
         Dim cursos As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdCursosFEMP"), DataGridView)
         Assert.That(cursos.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdCursoAlumno"))), Has.Member(1))
         Assert.That(Ayuda.Buscar(ficha, "uxTabPageDocumentacionCurso").Controls.OfType(Of CursosAlumnosDocentesForm)(), [Is].Not.Empty)
+        ' El botón de llamada nueva no queda bajo otro control de su pestaña.
+        Dim anadir As Control = Ayuda.Buscar(ficha, "uxbtnAñadir")
+        Assert.That(anadir.Parent.Controls.Cast(Of Control)().Where(Function(c) c IsNot anadir AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(anadir.Bounds)).Select(Function(c) c.Name), [Is].Empty)
     End Sub
 
     <Test>

@@ -101,6 +101,19 @@ Public Class AvisosTests
         Datos.Execute("up_fe_avisosPorMailConfiguracion_Update", "@IdAvisoPorMailConfiguracion", 1, "@IdAvisoPorMailCuenta", 1)
     End Sub
 
+    ''' <summary>Configurar seleccionado: la cuenta propia del aviso elegido se guarda y se ve en su fila.</summary>
+    <Test>
+    Public Sub ConfiguracionDelAvisoElegidoGuardaSuCuenta()
+        Dim lista As Form = AbreLista()
+        Dim fila As DataRowView = Elige(lista, "Aviso de bonos caducados")
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonConfigurarSeleccionado")
+        Assert.That(ficha, [Is].InstanceOf(Of ProgramacionAvisosConfiguracionModiForm))
+        CType(Ayuda.Buscar(ficha, "uxcboCuentaCorreo"), LabelCombo).Valor = 2
+        Ayuda.Guardar(ficha)
+        Assert.That(Ayuda.Consulta("up_fe_AvisosPorMail_Select", "@IdAvisoPorMail", 2).Rows(0)("IdAvisoPorMailCuenta"), [Is].EqualTo(2))
+        Assert.That({fila("IdAvisoPorMailCuenta"), fila("CuentaCorreo")}, [Is].EqualTo({2, "(P) " & CStr(Ayuda.Consulta("up_avisosPorMailCuentas_Select", "@idAvisoPorMailCuenta", 2).Rows(0)("cuentaCorreo"))}))
+    End Sub
+
     <Test>
     Public Sub TiposDeAvisoSeListan()
         Dim tipos As Form = Ayuda.AbrirMenu("uxMenuProgramacionAvisosTipos")

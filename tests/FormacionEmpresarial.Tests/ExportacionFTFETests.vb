@@ -3,6 +3,9 @@
 Public Class ExportacionFTFETests
     Inherits PruebaPrograma
 
+    ''' <summary>Nombre de archivo que el diálogo de la última exportación propuso.</summary>
+    Private myNombrePropuesto As String
+
     ''' <summary>
     ''' Pulsa la exportación con los cursos elegidos, lo guarda en una carpeta nueva y
     ''' devuelve el texto del archivo escrito (Nothing si no se escribe ninguno) y los mensajes.
@@ -10,7 +13,11 @@ Public Class ExportacionFTFETests
     Private Function Exporta(boton As String, mensajes As List(Of String), ParamArray idsCurso As Integer()) As String
         Dim cursos As Form = Ayuda.AbrirCursos(idsCurso)
         Dim carpeta As String = Ayuda.CarpetaNueva("ExportacionFTFE")
-        mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(cursos, boton), Ayuda.EligeArchivo(Path.Combine(carpeta, "Exportacion.xml"))))
+        Dim elige As Action(Of Form) = Ayuda.EligeArchivo(Path.Combine(carpeta, "Exportacion.xml"))
+        mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(cursos, boton), Sub(dialogo)
+                                                                                                   myNombrePropuesto = CStr(Ayuda.Miembro(Ayuda.Miembro(dialogo, "owner"), "FileName"))
+                                                                                                   elige(dialogo)
+                                                                                               End Sub))
         Dim archivo As String = Directory.GetFiles(carpeta).SingleOrDefault()
         Dim texto As String = If(archivo Is Nothing, Nothing, File.ReadAllText(archivo))
         Directory.Delete(carpeta, True)
@@ -34,6 +41,8 @@ Public Class ExportacionFTFETests
         Dim mensajes As New List(Of String)
         Dim xml As String = Exporta("uxToolStripButtonFinalizacionGrupos", mensajes, 1)
         Assert.That(mensajes, [Is].EqualTo({"El archivo se ha generado correctamente."}))
+        ' El nombre propuesto lleva el día, el mes, el año y la hora (de 24) de la exportación.
+        Assert.That(Date.ParseExact(myNombrePropuesto.Split("_"c)(1), "ddMMyyyyHHmmss", Nothing), [Is].EqualTo(Now).Within(2).Minutes)
         Dim documento As New Xml.XmlDocument
         documento.LoadXml(xml)
         Dim espacios As New Xml.XmlNamespaceManager(documento.NameTable)

@@ -10,6 +10,7 @@ Public Class ImpresionDocumentosTests
     Private Function AbreImpresion(boton As String) As Form
         Dim impresion As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(1), boton)
         Assert.That(impresion, [Is].InstanceOf(Of ImpresionDocumentosCursosModiForm))
+        Assert.That(CType(Ayuda.Buscar(impresion, "uxpckFechaInicio"), LabelDate).Valor, [Is].EqualTo(#2026-01-12#))
         Return impresion
     End Function
 

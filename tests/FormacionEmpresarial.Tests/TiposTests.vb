@@ -19,6 +19,19 @@ Public Class TiposTests
         Assert.That(combo.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")), Has.Member("Llamada de cortesía"))
     End Sub
 
+    ''' <summary>General > Presupuestos > Porcentaje de margen: la lista numérica guarda el porcentaje.</summary>
+    <Test>
+    Public Sub PorcentajeDeMargenSeGuarda()
+        Dim tipos As Form = Ayuda.AbrirMenu("uxMenuPorcentajeMargen")
+        ' Se contesta el aviso que da al abrirse el tipo de clave 0 del simulador de datos (se atiende aparte).
+        Dim ficha As Form = Nothing
+        Ayuda.Contestar(DialogResult.OK, Sub() ficha = Ayuda.Pulsar(tipos, "uxToolStripButtonNuevo"))
+        CType(Ayuda.Buscar(ficha, "uxnumNombre"), LabelNumeric).Valor = 15
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxButtonGuardar"))
+        Assert.That(ficha.IsDisposed, [Is].True)
+        Assert.That(Ayuda.Consulta("up_fe_Tipos_Select", "@IdTipoDefinicion", CInt(RecursosFE.ComunFE.Datos.TipoDefinicion.PorcentajeMargenContratado)).Rows.Cast(Of DataRow)().Select(Function(f) Val(f("Nombre"))), Has.Member(15))
+    End Sub
+
     <Test>
     Public Sub TipoDelSistemaNoDejaCambiarSuNombre()
         Dim tipos As Form = Ayuda.AbrirMenu("uxMenuTiposLlamadas")

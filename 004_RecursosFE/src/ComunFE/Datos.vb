@@ -49,7 +49,7 @@ Namespace ComunFE
             PartidasImportes = 78
             PorcentajeMargenContratado = 79
             TiposClientes = 80
-            AcuerdoPorcentajeCualificacion = 81
+            AcuerdoPorcentajeCualificacion = PorcentajeMargenContratado
             PlataformaElearning = 82
             PlataformaElearningInstancia = 83
             SubTipoDocumento = 84
