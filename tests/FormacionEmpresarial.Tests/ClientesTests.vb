@@ -44,6 +44,19 @@ Public Class ClientesTests
     End Sub
 
     <Test>
+    Public Sub ClienteModificadoMuestraYGuardaSuProvincia()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
+        Ayuda.Guardar(NuevoCliente(lista, "B23456783"))
+        Ayuda.Seleccionar(lista, "CIF", "B23456783")
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedValue, [Is].EqualTo(28))
+        Ayuda.Buscar(ficha, "uxtxtTelefono").Text = "910000009"
+        Ayuda.Guardar(ficha)
+        Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B23456783").Rows(0)
+        Assert.That({cliente("Telefono"), cliente("IdProvincia")}, [Is].EqualTo({"910000009", 28}))
+    End Sub
+
+    <Test>
     Public Sub ClienteSeAdhiereAAgrupacionConSusDatosCnaeYConvenio()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientesAgrupaciones")
         Dim ficha As Form = NuevaAdhesion(lista)

@@ -29,6 +29,7 @@ Public Class ContactosTests
         Assert.That(ficha, [Is].InstanceOf(Of ContactosModiForm))
         Ayuda.ElegirEnBuscador(ficha, "uxfndClientes", "RazonSocial", "Cliente de Ejemplo S.L.")
         Ayuda.Buscar(ficha, "uxtxtPersonaContacto").Text = "Marta Ruiz"
+        CType(Ayuda.Buscar(ficha, "uxoptRealizado"), RadioButton).Checked = True
         CType(Ayuda.Buscar(ficha, "uxcmbTipoContacto"), ComboBox).SelectedIndex = 0
         CType(Ayuda.Buscar(ficha, "uxcmbClasificado"), ComboBox).SelectedValue = 1
         CType(Ayuda.Buscar(ficha, "uxcmbRecontacto"), ComboBox).SelectedValue = 1
@@ -47,6 +48,13 @@ Public Class ContactosTests
         Assert.That(recontacto("IdPersonal"), [Is].EqualTo(1))
         Ayuda.Espera(lista)
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(1))
+
+        ' Abierto otra vez, sigue realizado.
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        Dim realizado As RadioButton = CType(Ayuda.Buscar(ficha, "uxoptRealizado"), RadioButton)
+        Assert.That({realizado.Text, realizado.Checked, Ayuda.Buscar(ficha, "uxoptPlanificado").Text}, [Is].EqualTo({"Realizado", True, "Planificado"}))
+        Ayuda.Guardar(ficha)
+        Assert.That(Ayuda.Consulta("up_fe_ContactosCliente_Select", "@IdCliente", 1).Select("PersonaContactada = 'Marta Ruiz'")(0)("PlanificadoRealizado"), [Is].EqualTo(1))
     End Sub
 
     <Test>

@@ -101,6 +101,18 @@ Public Class PresupuestosTests
     End Sub
 
     <Test>
+    Public Sub SinPresupuestosElegidosLosBotonesDeCursoYPropuestaAvisan()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        Ayuda.Seleccionar(lista, "IdPresupuesto", -1)
+        Dim mensajes As New List(Of String)
+        For Each boton As String In {"uxToolStripLigarCurso", "uxToolStripDesligarCurso", "uxToolStripCrearPropuesta", "uxToolStripLigarAPropuesta", "uxToolStripDesligarPropuesta", "uxToolStripEliminarPropuesta"}
+            mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, boton)))
+        Next
+        Assert.That(mensajes, [Is].EqualTo({"Seleccione uno o varios registros.", "Seleccione uno o varios registros.", "Seleccione uno o varios registros del mismo cliente.",
+                                             "Seleccione uno o varios registros.", "Seleccione uno o varios registros.", "Seleccione uno o varios registros."}))
+    End Sub
+
+    <Test>
     Public Sub HistoricoMuestraLosCambiosDePresupuestosConCurso()
         Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")

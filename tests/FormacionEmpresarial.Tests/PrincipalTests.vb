@@ -91,9 +91,20 @@ Public Class PrincipalTests
     End Function
 
     <Test>
-    Public Sub ActualizarConVersionNuevaPublicadaAvisaYCierraElPrograma()
+    Public Sub ActualizarConLaVersionPublicadaDiceQueEstaActualizado()
+        Dim principal As PrincipalForm = EntraOtraVez()
+        Assert.That(Ayuda.Contestar(DialogResult.OK, Sub() principal.MenuActualizarPrograma.PerformClick()), [Is].EqualTo({"El programa está actualizado (versión 1.0)."}))
+        Assert.That(principal.Visible, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub ActualizarConVersionNuevaPublicadaAvisaPasaAlActualizadorYCierraElPrograma()
         Dim principal As PrincipalForm = EntraOtraVez()
         Dim acceso As Form = Application.OpenForms.OfType(Of LoginForm)().Last()
+        ' El servicio de distribución publica la 1.1 del primer módulo.
+        CType(GetType(GalvaraFormLogin).GetProperty("ModulosAplicacion", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), DataTable).Rows(0)("VersionSecundaria") = 1
+        Dim pedidas As String = Path.Combine(Declaraciones.GLOBAL_Ruta, "Actualizador", "Actualizaciones.txt")
+        File.Delete(pedidas)
         Dim aviso As Form = Nothing
         Ayuda.Contestar(DialogResult.OK, Sub() principal.MenuActualizarPrograma.PerformClick(),
                         Sub(dialogo)
@@ -106,6 +117,8 @@ Public Class PrincipalTests
         Assert.That(aviso, [Is].InstanceOf(Of AvisoActualizacionRemotoForm))
         Assert.That(aviso.Visible, [Is].False)
         Assert.That(Application.OpenForms.Cast(Of Form)(), Has.No.Member(principal).And.No.Member(acceso))
+        Ayuda.EsperaA(Function() File.Exists(pedidas), 10)
+        Assert.That(File.ReadAllText(pedidas), [Is].EqualTo("Aplicación 8: versión 1.1" & Environment.NewLine))
     End Sub
 
     <Test>
@@ -161,6 +174,19 @@ Public Class PrincipalTests
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.AbrirMenu("uxMenuCambiarFondo"), Sub(dialogo) EligeArchivo(dialogo, imagen))
         Assert.That(FondoDe(Entorno.Principal).Size, [Is].EqualTo(New Size(37, 23)))
         Assert.That(FondoDe(EntraOtraVez()).Size, [Is].EqualTo(New Size(37, 23)))
+    End Sub
+
+    <Test>
+    Public Sub FondoQueNoEsImagenAvisaYNoSeGuarda()
+        Dim archivo As String = Path.Combine(Declaraciones.GLOBAL_Ruta, "NoEsImagen.jpg")
+        File.WriteAllText(archivo, "texto")
+        Dim acceso As New LoginForm()
+        acceso.Show()
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() acceso.MenuCambiarImagenFondo.PerformClick(), Sub(dialogo) EligeArchivo(dialogo, archivo))
+        mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.AbrirMenu("uxMenuCambiarFondo"), Sub(dialogo) EligeArchivo(dialogo, archivo)))
+        Assert.That(mensajes, Has.Count.EqualTo(2))
+        Assert.That(File.Exists(myConfiguracionLocal) AndAlso File.ReadAllText(myConfiguracionLocal).Contains(archivo), [Is].False)
+        Assert.That(Entorno.Principal.Visible, [Is].True)
     End Sub
 
     Private Function FondoDe(principal As Form) As Image

@@ -35,6 +35,8 @@ Namespace Recursos.Comun
                 If selector.ShowCheckBox Then selector.Checked = Not nulo
             ElseIf TypeOf control Is CheckBox Then
                 CType(control, CheckBox).Checked = Not nulo AndAlso CBool(valor)
+            ElseIf TypeOf control Is RadioButton Then
+                CType(control, RadioButton).Checked = Not nulo AndAlso CBool(valor)
             ElseIf TypeOf control Is NumericUpDown Then
                 CType(control, NumericUpDown).Value = If(nulo, 0D, CDec(valor))
             ElseIf TypeOf control Is ListControl Then
@@ -45,12 +47,12 @@ Namespace Recursos.Comun
         End Sub
 
         ''' <summary>
-        ''' En una lista, Texto, TextoExacto y TextValue eligen el elemento por el texto que muestra;
-        ''' los demás modos, por su valor.
+        ''' En una lista, Texto y TextValue eligen el elemento por el texto que muestra; los demás
+        ''' modos, por su valor (TextoExacto, por el valor tal cual: el id).
         ''' </summary>
         Public Sub PonerValor(valor As Object, control As Control, modo As ModoSeleccionLista)
             Dim lista As ListControl = If(TypeOf control Is LabelCombo, CType(control, LabelCombo).ComboBox, TryCast(control, ListControl))
-            If lista Is Nothing OrElse Not {ModoSeleccionLista.Texto, ModoSeleccionLista.TextoExacto, ModoSeleccionLista.TextValue}.Contains(modo) Then
+            If lista Is Nothing OrElse Not {ModoSeleccionLista.Texto, ModoSeleccionLista.TextValue}.Contains(modo) Then
                 PonerValor(valor, control)
                 Exit Sub
             End If
@@ -58,7 +60,7 @@ Namespace Recursos.Comun
             Dim elementos As IList = If(TypeOf lista Is ComboBox, CType(CType(lista, ComboBox).Items, IList), CType(CType(lista, ListBox).Items, IList))
             lista.SelectedIndex = -1
             For i As Integer = 0 To elementos.Count - 1
-                If String.Compare(lista.GetItemText(elementos(i)), texto, modo <> ModoSeleccionLista.TextoExacto) = 0 Then
+                If String.Compare(lista.GetItemText(elementos(i)), texto, True) = 0 Then
                     lista.SelectedIndex = i
                     Exit For
                 End If
@@ -118,13 +120,15 @@ Namespace Recursos.Comun
         End Function
 
         ''' <summary>
-        ''' Copia de los registros seleccionados en una tabla con las columnas de la rejilla.
+        ''' Copia de los registros seleccionados en una tabla con las columnas de la rejilla, o
+        ''' Nothing si no hay ninguno.
         ''' </summary>
         Public Function CogeDataTableRegistrosSeleccionados(grid As DataGridView) As DataTable
             Dim tabla As DataTable = TablaGrid(grid)
-            If tabla Is Nothing Then Return Nothing
+            Dim filas As List(Of DataRow) = CogeListaRegistrosSeleccionados(grid)
+            If tabla Is Nothing OrElse filas.Count = 0 Then Return Nothing
             Dim seleccion As DataTable = tabla.Clone()
-            For Each fila As DataRow In CogeListaRegistrosSeleccionados(grid)
+            For Each fila As DataRow In filas
                 seleccion.ImportRow(fila)
             Next
             Return seleccion

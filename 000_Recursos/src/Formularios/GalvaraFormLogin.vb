@@ -163,10 +163,14 @@ Namespace Recursos.Comun
             End Sub
 
             Private Sub CambiaFondo(sender As Object, e As EventArgs)
-                Dim ruta As String = EligeImagen(Me, Path.Combine(GLOBAL_Ruta, If(GLOBAL_CarpetaFondosLogin, "")))
-                If ruta = "" Then Exit Sub
-                PictureBoxFondo.Image = ImagenDeArchivo(ruta)
-                GuardaValorLocal("RutaFondoLogin", ruta)
+                Try
+                    Dim ruta As String = EligeImagen(Me, Path.Combine(GLOBAL_Ruta, If(GLOBAL_CarpetaFondosLogin, "")))
+                    If ruta = "" Then Exit Sub
+                    PictureBoxFondo.Image = ImagenDeArchivo(ruta)
+                    GuardaValorLocal("RutaFondoLogin", ruta)
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
             End Sub
 #End Region
 

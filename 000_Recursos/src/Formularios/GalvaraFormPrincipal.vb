@@ -153,7 +153,9 @@ Namespace Recursos.Comun
 
             ''' <summary>
             ''' Compara la versión del programa con la publicada de sus módulos; si hay una nueva,
-            ''' avisa y cierra el programa para que se actualice.
+            ''' avisa, pasa el relevo al actualizador (programa aparte, en la carpeta Actualizador;
+            ''' con GLOBAL_ComprobarInstalacionActualizador, solo si está instalado en la versión
+            ''' GLOBAL_VersionInstaladorActualizador o posterior) y cierra el programa.
             ''' </summary>
             Private Sub ActualizaPrograma()
                 Try
@@ -168,7 +170,13 @@ Namespace Recursos.Comun
                         MsgBox("El programa está actualizado (versión " & actual.Major & "." & actual.Minor & ").", MsgBoxStyle.Information, "Actualizar programa")
                         Exit Sub
                     End If
+                    Dim actualizador As String = Path.Combine(GLOBAL_Ruta, "Actualizador", "Actualizador.exe")
+                    If GLOBAL_ComprobarInstalacionActualizador AndAlso (Not File.Exists(actualizador) OrElse FileVersionInfo.GetVersionInfo(actualizador).FileMajorPart < GLOBAL_VersionInstaladorActualizador) Then
+                        MsgBox("Hay una versión nueva (" & publicada.ToString() & "), pero no está instalado el actualizador (versión " & GLOBAL_VersionInstaladorActualizador & " o posterior).", MsgBoxStyle.Exclamation, "Actualizar programa")
+                        Exit Sub
+                    End If
                     MuestraDialogo(CogerFormularioAvisoActualizacionRemoto())
+                    Process.Start(actualizador, GLOBAL_IdAplicacionDistribucion & " " & publicada.ToString())
                     Close()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
@@ -190,10 +198,14 @@ Namespace Recursos.Comun
             End Sub
 
             Private Sub CambiaFondo()
-                Dim ruta As String = EligeImagen(Me, Path.Combine(GLOBAL_Ruta, If(GLOBAL_CarpetaFondosPantalla, "")))
-                If ruta = "" Then Exit Sub
-                PonFondo(ruta)
-                GuardaValorLocal("RutaFondoPantalla", ruta)
+                Try
+                    Dim ruta As String = EligeImagen(Me, Path.Combine(GLOBAL_Ruta, If(GLOBAL_CarpetaFondosPantalla, "")))
+                    If ruta = "" Then Exit Sub
+                    PonFondo(ruta)
+                    GuardaValorLocal("RutaFondoPantalla", ruta)
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
             End Sub
 #End Region
 
