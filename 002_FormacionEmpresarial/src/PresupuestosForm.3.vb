@@ -18,7 +18,7 @@ Partial Public Class PresupuestosForm
             Me.Cursor = Cursors.WaitCursor
             Dim IdPropuesta = 0
             Dim DataTable As DataTable = CogeDataTableRegistrosSeleccionados(uxgrd)
-            If DataTable IsNot Nothing Then
+            If DataTable.Rows.Count > 0 Then
                 If Not ValidarPropuesta(DataTable) Then
                     MsgBox("Seleccione presupuestos del mismo cliente.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Información")
                     Me.Cursor = Cursors.Default
@@ -54,7 +54,7 @@ Partial Public Class PresupuestosForm
         Dim ListRegistro As New List(Of DataRow)
         Try
             DataTable = CogeDataTableRegistrosSeleccionados(uxgrd)
-            If DataTable Is Nothing Then
+            If DataTable.Rows.Count = 0 Then
                 MsgBox("Seleccione uno o varios registros.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Información")
                 Exit Sub
             End If
@@ -100,7 +100,7 @@ Partial Public Class PresupuestosForm
         Try
             Me.Cursor = Cursors.WaitCursor
             DataTable = CogeDataTableRegistrosSeleccionados(uxgrd)
-            If DataTable Is Nothing Then
+            If DataTable.Rows.Count = 0 Then
                 MsgBox("Seleccione uno o varios registros.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Información")
                 Me.Cursor = Cursors.Default
                 Exit Sub
@@ -148,7 +148,7 @@ Partial Public Class PresupuestosForm
         Try
             Me.Cursor = Cursors.WaitCursor
             DataTable = CogeDataTableRegistrosSeleccionados(uxgrd)
-            If DataTable IsNot Nothing Then
+            If DataTable.Rows.Count > 0 Then
                 ' OkOnly adds nothing, so the dialog shows Yes/No; only Yes unlinks.
                 If MsgBox("¿Desea desligar las propuestas de los presupuestos seleccionados?", MsgBoxStyle.YesNo + MsgBoxStyle.OkOnly, "Información") = MsgBoxResult.Yes Then
                     ActualizarGridPropuesta(DataTable, False, 0)

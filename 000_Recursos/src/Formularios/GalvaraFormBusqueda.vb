@@ -147,6 +147,14 @@ Namespace Recursos.Comun
             End Function
 
             ''' <summary>
+            ''' Registros seleccionados de la rejilla, en una tabla vacía si no hay ninguno (ControlUX devuelve
+            ''' Nothing).
+            ''' </summary>
+            Protected Function CogeDataTableRegistrosSeleccionados(grid As DataGridView) As DataTable
+                Return If(ControlUX.CogeDataTableRegistrosSeleccionados(grid), TablaGrid(grid)?.Clone())
+            End Function
+
+            ''' <summary>
             ''' Última preparación, tras quitar los botones del modo: iconos y barras sin botones ocultas.
             ''' </summary>
             Protected Sub InicializaFormulario(formulario As Form, Optional version As VersionFormulario = VersionFormulario.Normal)
