@@ -72,14 +72,17 @@ Public Class PlantillaBusquedaForm
     End Sub
 
     ''' <summary>
-    ''' Tras guardar: un Id nuevo se añade a la tabla y uno que ya está se refresca en su fila.
+    ''' Tras guardar: un Id nuevo se añade a la tabla y uno que ya está se refresca en su fila; si
+    ''' el Id no trae registro (un guardado de varias filas), la lista se busca de nuevo.
     ''' </summary>
     Public Overrides Sub ActualizaGrid(ByRef id As Integer)
         Try
             Dim fila As DataRow = Datos.CompruebaValorRegistro(myDataTable, NombreIdRegistro, id)
             Dim tabla As DataTable = Datos.Select(ProcSelect, NombreId, CStr(id))
 
-            If fila IsNot Nothing Then
+            If tabla.Rows.Count = 0 Then
+                Busqueda()
+            ElseIf fila IsNot Nothing Then
                 ControlUX.FormateaDataTable(tabla, Marco.Grid)
                 fila.ItemArray = tabla.Rows(0).ItemArray
             ElseIf myDataTable.Rows.Count = 0 Then

@@ -270,6 +270,16 @@ Public Module Ayuda
         Return lista
     End Function
 
+    ''' <summary>Teclea la fecha en el selector como el usuario: flecha a la derecha y el día, el mes y el año.</summary>
+    Public Sub TecleaFecha(selector As DateTimePicker, fecha As Date)
+        For Each parte As String In {fecha.ToString("dd"), fecha.ToString("MM"), fecha.ToString("yyyy")}
+            Llamar(selector, "OnKeyDown", New KeyEventArgs(Keys.Right))
+            For Each tecla As Char In parte
+                Llamar(selector, "OnKeyPress", New KeyPressEventArgs(tecla))
+            Next
+        Next
+    End Sub
+
     ''' <summary>Filas de un procedimiento de consulta, para comprobar lo guardado.</summary>
     Public Function Consulta(procedimiento As String, ParamArray nombreValor As Object()) As DataTable
         Return Datos.Select(procedimiento, nombreValor)

@@ -3,7 +3,7 @@
 Public Class CursosTests
     Inherits PruebaPrograma
 
-    ''' <summary>Curso LATAM nuevo (el que se crea desde la lista) con la acción LA003 y sus fechas.</summary>
+    ''' <summary>Curso LATAM nuevo (el que se crea desde la lista) con la acción LA003 y sus fechas, tecleadas.</summary>
     Private Shared Function FichaNueva(lista As Form, inicio As Date, fin As Date) As Form
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of CursosModiForm))
@@ -14,7 +14,7 @@ Public Class CursosTests
         CType(Ayuda.Buscar(ficha, "uxcmbBonificacion"), ComboBox).SelectedValue = 328
         For Each fecha As KeyValuePair(Of String, Date) In {New KeyValuePair(Of String, Date)("uxpckFechaIntroduccionCalendario", inicio), New KeyValuePair(Of String, Date)("uxpckFechaInicio", inicio), New KeyValuePair(Of String, Date)("uxpckFechaFin", fin)}
             CType(Ayuda.Buscar(ficha, fecha.Key), DateTimePicker).Checked = True
-            CType(Ayuda.Buscar(ficha, fecha.Key), DateTimePicker).Value = fecha.Value
+            Ayuda.TecleaFecha(CType(Ayuda.Buscar(ficha, fecha.Key), DateTimePicker), fecha.Value)
         Next
         Return ficha
     End Function
@@ -28,11 +28,12 @@ Public Class CursosTests
     <Test>
     Public Sub CursoNuevoSeGuardaSeModificaYSeElimina()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuCursos")
-        Dim ficha As Form = FichaNueva(lista, New Date(2026, 3, 2), New Date(2026, 3, 20))
+        ' Un curso de un día: las fechas tecleadas se guardan sin la hora en que se abrió la ficha.
+        Dim ficha As Form = FichaNueva(lista, New Date(2026, 3, 2), New Date(2026, 3, 2))
         Ayuda.Guardar(ficha)
         Assert.That(ficha.IsDisposed, [Is].True)
         Dim curso As DataRow = Ayuda.Consulta("up_fe_Cursos_Select", "@IdAccionFormativa", 3).Rows.Cast(Of DataRow)().Single()
-        Assert.That({curso("IdTipoProducto"), curso("FechaInicio")}, [Is].EqualTo({233, New Date(2026, 3, 2)}))
+        Assert.That({curso("IdTipoProducto"), curso("FechaInicio"), curso("FechaFin")}, [Is].EqualTo({233, New Date(2026, 3, 2), New Date(2026, 3, 2)}))
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView)
         Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdCurso", CInt(curso("IdCurso"))))
         ficha = Modifica(lista)

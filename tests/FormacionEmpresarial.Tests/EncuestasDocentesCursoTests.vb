@@ -17,6 +17,13 @@ Public Class EncuestasDocentesCursoTests
         Assert.That(asignados.Rows(0)("IdCursoDocente"), [Is].EqualTo(1))
         Ayuda.Espera(lista)
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(1))
+        ' Con Modificar la ficha enseña su docente y se guarda.
+        Ayuda.Seleccionar(lista, "IdCursoDocente", 1)
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo).ComboBox.SelectedValue, [Is].EqualTo(1))
+        CType(Ayuda.Buscar(ficha, "uxtxtApodo"), Control).Text = "Tutora"
+        Ayuda.Guardar(ficha)
+        Assert.That(Ayuda.Consulta("up_fe_CursosDocentes_TiposEncuestaAsociadoA_Select", "@IdCurso", 1).Rows(0)("Apodo"), [Is].EqualTo("Tutora"))
         ' El docente ya asignado no se ofrece de nuevo y sin docente no se guarda.
         ficha = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         docente = CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo)

@@ -24,6 +24,9 @@ Public Class EntidadesImpartidorasTests
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirPorNombre("LugaresImparticionForm"), "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of LugaresImparticionModiForm))
         CType(Ayuda.Buscar(ficha, "uxcmbEntidadImpartidora"), ComboBox).SelectedValue = 1
+        ' Pasar por la fila «*» (en Mono deja un registro en blanco) no guarda un teléfono vacío.
+        Dim rejilla As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdTelefonoFijo"), DataGridView)
+        rejilla.CurrentCell = rejilla.Rows(rejilla.Rows.Count - 1).Cells("uxColumnTelefonoFijoValor")
         Rellena(ficha, "Aula de prueba", "910000008")
         Dim lugar As DataRow = Ayuda.Consulta("up_fe_LugaresImparticion_Select", "@RazonSocial", "Aula de prueba").Rows(0)
         Assert.That(lugar("IdEntidadImpartidora"), [Is].EqualTo(1))

@@ -15,12 +15,14 @@ Public Class EnviosMaterialTests
         ' Sin fecha de envío no se guarda.
         Ayuda.Guardar(ficha)
         Assert.That(Ayuda.Consulta("up_fe_EnviosMaterial_Select", "@IdCursoFormacionEmpresarial", 1).Rows, Has.Count.EqualTo(antes))
-        Dim fecha As LabelDate = CType(Ayuda.Buscar(ficha, "uxpckFechaEnvio"), LabelDate)
-        fecha.DateChecked = True
-        fecha.Valor = #2026-02-03#
+        ' La fecha tecleada vale aunque el selector no tenga casilla.
+        Ayuda.TecleaFecha(CType(Ayuda.Buscar(ficha, "uxpckFechaEnvio"), LabelDate).DateTimePicker, #2026-02-03#)
         Ayuda.Guardar(ficha)
         Dim guardados As DataTable = Ayuda.Consulta("up_fe_EnviosMaterial_Select", "@IdCursoFormacionEmpresarial", 1)
         Assert.That(guardados.Select("CantidadEnviada = 5 AND FechaEnvio = #2026-02-03#"), Has.Length.EqualTo(1))
+        ' El envío (varias filas, sin un Id que leer) vuelve a buscar la lista.
+        Ayuda.Espera(envios)
+        Assert.That(CType(Ayuda.Miembro(envios, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(guardados.Rows.Count))
     End Sub
 
     <Test>

@@ -14,6 +14,8 @@ Public Class IncidenciasTests
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnObservaciones").Value), [Is].EqualTo({"Aula sin proyector"}))
         Dim fila As DataGridViewRow = Ayuda.Busca(cursos).Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = 1)
         Assert.That(fila.Cells("uxColumnConIncidencias").Value, [Is].EqualTo("Sí"))
+        ' Sin fecha de corrección puesta, la incidencia nueva no queda corregida.
+        Assert.That(Ayuda.Consulta("up_fe_Incidencias_Select", "@IdCurso", 1).Rows(0)("FechaCorreccion"), [Is].EqualTo(DBNull.Value))
     End Sub
 
     <Test>

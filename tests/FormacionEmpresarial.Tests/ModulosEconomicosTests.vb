@@ -8,7 +8,7 @@ Public Class ModulosEconomicosTests
     End Function
 
     <Test>
-    Public Sub ModuloSeGuardaConSusIncrementosYSeCambiaUnIncremento()
+    Public Sub ModuloSeGuardaConSusIncrementosYSeCambiaYSeBorraUnIncremento()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuModulosEconomicos")
         Assert.That(lista, [Is].InstanceOf(Of ModulosEconomicosForm))
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
@@ -16,22 +16,26 @@ Public Class ModulosEconomicosTests
         CType(Ayuda.Buscar(ficha, "uxnumPresencialBasico"), LabelNumeric).Valor = 10
         Dim grid As MultiDataGridView = Incrementos(ficha)
         ' Insertar añade una fila en la rejilla, como la tecla.
-        Ayuda.Llamar(grid, "AnadeFila")
-        grid.Rows(0).Cells("uxColumnMinimo").Value = 1
-        grid.Rows(0).Cells("uxColumnMaximo").Value = 10
-        grid.Rows(0).Cells("uxColumnIncremento").Value = 5
+        For Each banda As Integer() In {New Integer() {1, 10, 5}, New Integer() {11, 20, 6}}
+            Ayuda.Llamar(grid, "AnadeFila")
+            grid.Rows(grid.Rows.Count - 2).Cells("uxColumnMinimo").Value = banda(0)
+            grid.Rows(grid.Rows.Count - 2).Cells("uxColumnMaximo").Value = banda(1)
+            grid.Rows(grid.Rows.Count - 2).Cells("uxColumnIncremento").Value = banda(2)
+        Next
         Ayuda.Guardar(ficha)
         Dim modulo As DataRow = Ayuda.Consulta("up_fe_ModulosEconomicos_Select", "@Ano", 2030).Rows(0)
         Assert.That(modulo("PresencialBasico"), [Is].EqualTo(10))
         Dim guardados As DataTable = Ayuda.Consulta("up_fe_ModulosEconomicosIncrementos_Select", "@IdModuloEconomico", modulo("IdModuloEconomico"))
-        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) {f("Minimo"), f("Maximo"), f("Incremento")}), [Is].EqualTo({New Object() {1, 10, 5}}))
+        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) {f("Minimo"), f("Maximo"), f("Incremento")}), [Is].EqualTo({New Object() {1, 10, 5}, New Object() {11, 20, 6}}))
 
-        ' La rejilla de incrementos guarda la fila cambiada.
+        ' La rejilla de incrementos guarda la fila cambiada y borra con Supr solo la fila actual.
         Ayuda.Espera(lista)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
         Assert.That(ControlUX.SeleccionaRegistro(rejilla, "uxColumnAno", 2030))
         ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         grid = Incrementos(ficha)
+        grid.CurrentCell = grid.Rows(1).Cells("uxColumnMinimo")
+        Ayuda.Llamar(grid, "OnKeyDown", New KeyEventArgs(Keys.Delete))
         grid.CurrentCell = grid.Rows(0).Cells("uxColumnIncremento")
         grid.BeginEdit(True)
         grid.EditingControl.Text = (7.5).ToString()

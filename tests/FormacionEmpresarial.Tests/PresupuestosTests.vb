@@ -8,6 +8,11 @@ Public Class PresupuestosTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
         Assert.That(lista, [Is].InstanceOf(Of PresupuestosForm))
         Dim ficha As Form = NuevoPresupuesto(lista)
+        ' Los campos estrechos con la etiqueta encima (Nº Alumnos…) ocupan todo su ancho bajo ella.
+        For Each campo As String In {"uxnumNumeroAlumnos", "uxtxtHorasPresenciales", "uxcmbComunidad", "uxtxtCodigoGrupoCliente"}
+            Dim control As Control = Ayuda.Buscar(ficha, campo)
+            Assert.That(CType(Ayuda.Miembro(control, "PanelControles"), Control).Width, [Is].EqualTo(control.Width), campo)
+        Next
         Dim numero As String = Ayuda.Buscar(ficha, "uxtxtNumeroPresupuesto").Text
         Ayuda.Guardar(ficha)
 

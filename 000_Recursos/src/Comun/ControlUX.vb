@@ -32,7 +32,7 @@ Namespace Recursos.Comun
             ElseIf TypeOf control Is DateTimePicker Then
                 Dim selector As DateTimePicker = CType(control, DateTimePicker)
                 If Not nulo Then selector.Value = CDate(valor)
-                If selector.ShowCheckBox Then selector.Checked = Not nulo
+                If selector.ShowCheckBox OrElse Not nulo Then selector.Checked = Not nulo
             ElseIf TypeOf control Is CheckBox Then
                 CType(control, CheckBox).Checked = Not nulo AndAlso CBool(valor)
             ElseIf TypeOf control Is NumericUpDown Then
@@ -86,7 +86,7 @@ Namespace Recursos.Comun
                 Return If(buscador.Valor = 0, DBNull.Value, CObj(buscador.Valor))
             End If
             Dim fecha As LabelDate = CType(control, LabelDate)
-            Return If(fecha.ShowCheckBox AndAlso Not fecha.DateChecked, DBNull.Value, CObj(fecha.Valor))
+            Return If(fecha.DateChecked, CObj(fecha.Valor), DBNull.Value)
         End Function
 
 #End Region

@@ -3,7 +3,8 @@ Namespace Recursos
     ''' <summary>
     ''' Base de los controles con cabecera (etiqueta o casilla de filtro) y un panel con el control
     ''' del valor. El panel empieza a AnchoCabecera + MargenPanelControles; si eso pisa la cabecera,
-    ''' va debajo de ella cuando cabe y, si no, justo a su derecha.
+    ''' va debajo de ella cuando cabe y, si no, justo a su derecha. También va debajo, si cabe, cuando
+    ''' a su lado le queda menos ancho que el de la cabecera.
     ''' </summary>
     Public MustInherit Class ControlCompuesto
         Inherits UserControl
@@ -57,7 +58,8 @@ Namespace Recursos
             MyBase.OnLayout(e)
             Dim x As Integer = AnchoCabecera + iMargenPanelControles
             Dim y As Integer = 0
-            If Cabecera.Visible AndAlso x < Cabecera.Right Then
+            ' Cabecera.Visible es falso con el formulario aún oculto: no se mira, y el panel queda ya donde se verá.
+            If x < Cabecera.Right OrElse (Width - x < Cabecera.Width AndAlso Height >= Cabecera.Bottom + 22) Then
                 If Height >= Cabecera.Bottom + 22 Then
                     x = 0
                     y = Cabecera.Bottom + 2

@@ -51,6 +51,22 @@ Namespace Recursos
 
 #Region "Métodos"
         ''' <summary>
+        ''' Como en Windows, la fecha que cambia el usuario queda marcada aunque no se muestre la
+        ''' casilla (Mono solo la marca al elegirla en el calendario, no al teclearla).
+        ''' </summary>
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            Dim antes As Date = Value
+            MyBase.OnKeyDown(e)
+            If Not ShowCheckBox AndAlso Value <> antes Then Checked = True
+        End Sub
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            Dim antes As Date = Value
+            MyBase.OnKeyPress(e)
+            If Not ShowCheckBox AndAlso Value <> antes Then Checked = True
+        End Sub
+
+        ''' <summary>
         ''' Fecha de un día inicial; Nothing para Ninguno (se deja la que tenga).
         ''' </summary>
         Private Shared Function FechaInicial(tipo As TipoDiaInicial) As Date?

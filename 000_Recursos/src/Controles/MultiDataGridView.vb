@@ -48,6 +48,9 @@ Namespace Recursos
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property ParametrosGuardar As New MultiDataParametrosGuardar()
 
+        ''' <summary>Ids de los registros guardados que se han borrado de la rejilla.</summary>
+        Private ReadOnly myIdsBorrados As New List(Of Object)
+
         Private ReadOnly Property Tabla As DataTable
             Get
                 Return TryCast(DataSource, DataTable)
@@ -71,6 +74,10 @@ Namespace Recursos
             If Tabla Is Nothing Then Return
             ' La fila en edición queda en la tabla como cambiada aunque el foco siga en la rejilla.
             BindingContext(DataSource).EndCurrentEdit()
+            ' En Mono la fila «*» deja registros en blanco por los que solo se ha pasado: no se guardan.
+            For Each registro As DataRow In Tabla.Rows.Cast(Of DataRow)().Where(Function(f) f.RowState = DataRowState.Added AndAlso f.ItemArray.All(Function(v) IsDBNull(v) OrElse String.Empty.Equals(v))).ToList()
+                registro.Delete()
+            Next
             If Not String.IsNullOrEmpty(CampoOrdenacion) AndAlso Tabla.Columns.Contains(CampoOrdenacion) Then
                 Dim orden As Integer = InicioOrdenacion
                 For Each fila As DataGridViewRow In Rows
@@ -80,6 +87,10 @@ Namespace Recursos
                     orden += 1
                 Next
             End If
+            For Each id As Object In myIdsBorrados
+                Datos.Execute(ProcDelete, ParametroId, id)
+            Next
+            myIdsBorrados.Clear()
             GuardaFilas(Tabla, ParametrosGuardar, CampoId, ParametroId, ProcInsert, ProcUpdate, ProcDelete, True)
         End Sub
 
@@ -94,7 +105,8 @@ Namespace Recursos
                 Case Keys.F2
                     BeginEdit(True)
             End Select
-            MyBase.OnKeyDown(e)
+            ' Mono trata la tecla en la base aunque ya esté atendida: con Supr borraría otra fila.
+            If Not e.Handled Then MyBase.OnKeyDown(e)
         End Sub
 
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
@@ -104,6 +116,9 @@ Namespace Recursos
 
         Private Sub AnadeFila()
             If Tabla Is Nothing Then Return
+            ' Antes se cierra el registro que Mono abre al pasar por «*»: si no, lo tecleado en la fila nueva se pierde.
+            EndEdit()
+            BindingContext(DataSource).EndCurrentEdit()
             ' Sin la fila de alta mientras se añade: en Mono la rejilla pasaría a ella y crearía más registros.
             Dim conFilaAlta As Boolean = AllowUserToAddRows
             AllowUserToAddRows = False
@@ -117,12 +132,18 @@ Namespace Recursos
 
         ''' <summary>
         ''' Borra la fila actual o, con PermitirEliminarRegistrosSeleccionadosActualmente, las elegidas.
+        ''' Salen de la tabla (los formularios recorren sus filas al validar); las ya guardadas se
+        ''' borran al guardar.
         ''' </summary>
         Private Sub BorraFilas()
             Dim filas As List(Of DataGridViewRow) = If(PermitirEliminarRegistrosSeleccionadosActualmente, SelectedRows.Cast(Of DataGridViewRow)().ToList(), New List(Of DataGridViewRow))
             If filas.Count = 0 AndAlso CurrentRow IsNot Nothing Then filas.Add(CurrentRow)
+            ' En Mono la celda actual no puede quedarse en una fila quitada: falla al salir de ella.
+            CurrentCell = Nothing
             For Each fila As DataGridViewRow In filas.Where(Function(f) f.DataBoundItem IsNot Nothing)
-                CType(fila.DataBoundItem, DataRowView).Row.Delete()
+                Dim registro As DataRow = CType(fila.DataBoundItem, DataRowView).Row
+                If registro.RowState <> DataRowState.Added Then myIdsBorrados.Add(registro(CampoId))
+                Tabla.Rows.Remove(registro)
             Next
         End Sub
 #End Region

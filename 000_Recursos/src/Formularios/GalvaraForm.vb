@@ -6,8 +6,9 @@ Namespace Recursos.Comun
     Partial Public Module ControlUX
 
         ''' <summary>
-        ''' Base de todos los formularios: al cargar pone los iconos por su Tag y los textos de
-        ''' ayuda de ToolTipColeccion; guarda los procedimientos del registro y ofrece [Select]
+        ''' Base de todos los formularios: al cargar quita la hora a los selectores de fecha y pone los
+        ''' iconos por su Tag y los textos de ayuda de ToolTipColeccion; guarda los procedimientos del
+        ''' registro y ofrece [Select]
         ''' (dentro de un formulario, Control.Select oculta la función del módulo Datos).
         ''' </summary>
         Public Class GalvaraForm
@@ -44,6 +45,11 @@ Namespace Recursos.Comun
             Protected Overrides Sub OnLoad(e As EventArgs)
                 RaiseEvent BeforeLoad(Me, e)
                 Try
+                    ' Un selector de fecha (no de hora) guarda un día, no la hora en que se creó.
+                    For Each selector As DateTimePicker In ControlesDe(Of DateTimePicker)(Me).Where(Function(s) s.Format <> DateTimePickerFormat.Time AndAlso
+                                                                                                   Not (s.Format = DateTimePickerFormat.Custom AndAlso If(s.CustomFormat, "").ToUpper().Contains("H")))
+                        selector.Value = selector.Value.Date
+                    Next
                     CargaIconos(Me)
                     For Each fila As ToolTipRow In ToolTipColeccion.Where(Function(f) f.Control IsNot Nothing)
                         myToolTip.SetToolTip(fila.Control, fila.Texto)

@@ -8,8 +8,8 @@ Namespace Recursos.Comun
         ''' <summary>
         ''' Formulario de modificación por plantilla. Al cargar: PreInicializacion, lectura del
         ''' registro (ProcSelect con NombreId = Id; con Id 0 la tabla llega vacía pero con sus
-        ''' columnas), CargarDatos, relleno de los controles por su NombreCampo (AutoCubrir),
-        ''' CargarControles y PostInicializacion. Al guardar: ValidarDatos, confirmación, enlaces de
+        ''' columnas), CargarDatos, CargarControles, relleno de los controles por su NombreCampo
+        ''' (AutoCubrir) y PostInicializacion. Al guardar: ValidarDatos, confirmación, enlaces de
         ''' los controles (AutoGuardar) y de la clave, GuardarDatos, ProcInsert/ProcUpdate, Id del
         ''' registro guardado, GuardarOtrosDatos y FinGuardado.
         ''' </summary>
@@ -105,6 +105,8 @@ Namespace Recursos.Comun
                 End If
                 Dim tabla As DataTable = CargarDatos()
                 If tabla IsNot Nothing AndAlso tabla.Columns.Count > 0 Then myDataTable = tabla
+                ' Las listas se llenan antes de poner en ellas los valores del registro.
+                CargarControles()
                 If AutoCubrir AndAlso myDataTable.Rows.Count > 0 Then
                     Dim registro As DataRow = myDataTable.Rows(0)
                     For Each control As LabelBase In ControlesEnlazados().Where(Function(c) c.AutoCubrir AndAlso myDataTable.Columns.Contains(c.NombreCampo))
@@ -116,7 +118,6 @@ Namespace Recursos.Comun
                         End If
                     Next
                 End If
-                CargarControles()
                 PostInicializacion()
             End Sub
 
