@@ -14,7 +14,7 @@ Namespace Recursos
         ''' Tipos de propietario de los archivos adjuntos.
         ''' </summary>
         Public Enum TiposPropietarios
-            AlumnoCurso = 1
+            AlumnoCurso = 9
             CursoGrupoPrevencion = 2
         End Enum
 #End Region

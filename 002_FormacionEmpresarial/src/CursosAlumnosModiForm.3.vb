@@ -58,6 +58,9 @@ Partial Public Class CursosAlumnosModiForm
                 uxPanelDatosPersonalesA.DateTimePickerFechaNacimiento.Value = Today
                 ' A new enrolment starts with the company document type set to CIF.
                 uxPanelDocumentoE.ComboBoxTipoDocumento.SelectedValue = uxPanelDocumentoE.IdTipoCif
+                ' LimpiarEmpresa da España a la empresa cuando el diseñador marca uxchkIntroducirDatosEmpresa,
+                ' antes de cargarse la lista de países: se le da aquí, con la lista ya cargada.
+                uxPanelDireccionE.ComboBoxPais.SelectedValue = 60
                 ' An index of -1 leaves the combo with no selection, so the first list item is not
                 ' taken as a value by default.
                 uxcmbEstudios.ComboBox.SelectedIndex = -1

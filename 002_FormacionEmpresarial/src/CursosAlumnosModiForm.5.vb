@@ -291,7 +291,7 @@ Partial Public Class CursosAlumnosModiForm
         ' Province is copied only while the workplace province combo is enabled. Fax and activity
         ' are never copied.
         If uxPanelDireccionC.ComboBoxProvincia.Enabled Then
-            uxPanelDireccionC.ComboBoxProvincia.SelectedValue = uxPanelDireccionE.ComboBoxProvincia.SelectedValue
+            Comun.ControlUX.PonerValor(uxPanelDireccionE.ComboBoxProvincia.SelectedValue, uxPanelDireccionC.ComboBoxProvincia)
         End If
     End Sub
 

@@ -257,6 +257,8 @@ Partial Friend Module BaseDatosSimulada
         For Each parametro As DbParameter In parametros
             Dim v As Object = Valor(parametro)
             Dim n As String = Nombre(parametro)
+            ' @Año nombra la columna Ano.
+            If Not tabla.Columns.Contains(n) AndAlso tabla.Columns.Contains(n.Replace("ñ", "n")) Then n = n.Replace("ñ", "n")
             If v Is Nothing Then Continue For
             Dim filtro As New Filtro With {.Valor = v, .Operador = "=", .Exacto = exacto, .Parametro = n}
             Dim mLista As Match = Regex.Match(n, "^(?:Cadena)?Ids(\w+?)(NotIn|Excluir)?$", RegexOptions.IgnoreCase)
@@ -278,7 +280,7 @@ Partial Friend Module BaseDatosSimulada
                 filtro.Operador = If(mSufijo.Groups(2).Value = "Desde", ">=", If(mSufijo.Groups(2).Value = "Hasta", "<=", If(mSufijo.Groups(2).Value = "Igual", "=", "<>")))
                 filtro.Exacto = True
             Else
-                lista.AddRange(FiltrosEnlazados(tabla, n, v))
+                lista.AddRange(FiltrosEnlazados(tabla, n, v).Concat(FiltrosPropios(tabla, n, v)))
                 Continue For
             End If
             lista.Add(filtro)

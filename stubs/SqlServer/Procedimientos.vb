@@ -103,6 +103,7 @@ Partial Friend Module BaseDatosSimulada
     Private Function Seleccionar(tabla As DataTable, parametros As List(Of DbParameter), Optional exacto As Boolean = False, Optional ajuste As Action(Of Filtro) = Nothing) As DataTable
         Dim resultado As DataTable = Copia(tabla, tabla.Rows.Cast(Of DataRow)())
         Enriquecer(resultado, tabla)
+        Derivar(resultado)
         Dim lista As List(Of Filtro) = Filtros(tabla, parametros, exacto)
         If ajuste IsNot Nothing Then lista.ForEach(ajuste)
         For i As Integer = resultado.Rows.Count - 1 To 0 Step -1
@@ -191,6 +192,7 @@ Partial Friend Module BaseDatosSimulada
             Next
             resultado.Rows.Add(nueva)
         Next
+        Derivar(resultado)
         Return resultado
     End Function
 
@@ -277,6 +279,7 @@ Partial Friend Module BaseDatosSimulada
                     ColumnasDatos(tabla).ForEach(Sub(c) fila(c) = original(c))
                 End If
                 Asignar(fila, parametros)
+                Numerar(fila)
                 fila(clave) = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(If(IsDBNull(r(0)), 0, r(0)))).DefaultIfEmpty(0).Max()
                 tabla.Rows.Add(fila)
                 Devolver(parametros, clave.ColumnName, fila(clave))
@@ -323,6 +326,8 @@ Partial Friend Module BaseDatosSimulada
     Private Sub Asignar(fila As DataRow, parametros As List(Of DbParameter))
         For Each parametro As DbParameter In parametros
             Dim columna As DataColumn = If(fila.Table.Columns.Contains(Nombre(parametro)), fila.Table.Columns(Nombre(parametro)), Nothing)
+            ' Una columna que es otro nombre de una columna de la tabla (Col=Otra) se guarda en esa.
+            If columna IsNot Nothing AndAlso fila.Table.Columns.Contains(columna.Expression) Then columna = fila.Table.Columns(columna.Expression)
             If columna Is Nothing OrElse columna.Ordinal = 0 OrElse columna.Expression <> String.Empty OrElse parametro.Direction = ParameterDirection.Output Then Continue For
             fila(columna) = Convertir(parametro.Value, columna.DataType)
         Next

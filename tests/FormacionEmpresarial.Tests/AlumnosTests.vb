@@ -13,16 +13,23 @@ Public Class AlumnosTests
         Assert.That(personales.TextBoxNombre.Text, [Is].EqualTo("Ana"))
         Dim adjuntos As LabelCombo = CType(Ayuda.Buscar(ficha, "uxcmbDocumentacion"), LabelCombo)
         Assert.That(adjuntos.ComboBox.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")), Has.Member("DNI de Ana García"))
-        CType(Ayuda.Buscar(ficha, "uxtxtEmail"), Control).Text = "ana.nueva@ejemplo.example"
+        ficha.Close()
+        ' La lista y la ficha son el mismo alumno: Pedro se lee y lo guardado se ve en la lista.
+        Ayuda.Seleccionar(lista, "IdAlumno", 2)
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        personales = CType(Ayuda.Buscar(ficha, "uxpnlDatosPersonales"), PanelDatosPersonales)
+        Assert.That(personales.TextBoxNombre.Text, [Is].EqualTo("Pedro"))
+        CType(Ayuda.Buscar(ficha, "uxtxtEmail"), Control).Text = "pedro.nuevo@ejemplo.example"
         personales.TextBoxNombre.Text = String.Empty
         Ayuda.Guardar(ficha)
-        Assert.That(Ayuda.Consulta("up_fx_Alumnos_Select", "@IdAlumno", 1).Rows(0)("Email"), [Is].EqualTo("ana.garcia@ejemplo.example"))
-        personales.TextBoxNombre.Text = "Ana María"
+        Assert.That(Ayuda.Consulta("up_fx_Alumnos_Select", "@IdAlumno", 2).Rows(0)("Email"), [Is].EqualTo("pedro.sanchez@ejemplo.example"))
+        personales.TextBoxNombre.Text = "Pedro Luis"
         Ayuda.Guardar(ficha)
-        Dim alumno As DataRow = Ayuda.Consulta("up_fx_Alumnos_Select", "@IdAlumno", 1).Rows(0)
-        Assert.That(alumno("Email"), [Is].EqualTo("ana.nueva@ejemplo.example"))
-        Assert.That(alumno("Nombre"), [Is].EqualTo("Ana María"))
-        Assert.That(alumno("NIF"), [Is].EqualTo("00000000T"))
+        Dim alumno As DataRow = Ayuda.Consulta("up_fx_Alumnos_Select", "@IdAlumno", 2).Rows(0)
+        Assert.That(alumno("Email"), [Is].EqualTo("pedro.nuevo@ejemplo.example"))
+        Assert.That(alumno("NIF"), [Is].EqualTo("22222222J"))
+        Dim fila As DataRowView = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).Single(Function(f) CInt(f("IdAlumno")) = 2)
+        Assert.That({fila("Nombre"), fila("Email")}, [Is].EqualTo({"Pedro Luis", "pedro.nuevo@ejemplo.example"}))
     End Sub
 
 End Class

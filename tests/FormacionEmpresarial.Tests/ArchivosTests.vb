@@ -40,6 +40,8 @@ Public Class ArchivosTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuArchivos1")
         Ayuda.Busca(lista)
         Assert.That(Nombres(lista), Has.Member("Normas de la red de agencias"))
+        Dim normas As DataRowView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).First(Function(f) CStr(f("Nombre")) = "Normas de la red de agencias")
+        Assert.That({normas("NombrePropietario"), normas("Version")}, [Is].EqualTo({"1-Red de agencias", 1}))
         Ayuda.Seleccionar(lista, "Nombre", "Normas de la red de agencias")
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonNuevaVersionConArchivo"), Sub(ficha) SubeArchivo(ficha, "Normas de la red 2026", 5))
         Dim version As DataRow = Ayuda.Consulta("up_Archivos_Select", "@Nombre", "Normas de la red 2026").Rows.Cast(Of DataRow)().Single()
@@ -59,7 +61,7 @@ Public Class ArchivosTests
         GuardaFicha(Ayuda.Pulsar(tipos, "uxToolStripButtonNuevo"), "Nombre", "Acta de reunión", "IdTipoPropietario", 10)
         Dim tipo As DataRow = Ayuda.Consulta("up_ArchivosTipos_Select", "@Nombre", "Acta de reunión").Rows.Cast(Of DataRow)().Single()
         Assert.That({tipo("IdTipoPropietario"), tipo("IdCampoEspecificoTipoPropietario")}, [Is].EqualTo({10, 6}))
-        Assert.That(Ayuda.Busca(tipos).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnNombre").Value), Has.Member("Acta de reunión"))
+        Assert.That(Ayuda.Busca(tipos).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnNombre").Value), Has.Member("Acta de reunión").And.Member("Documentación general"))
 
         Dim general As Form = Ayuda.AbrirMenu("ConfiguraciónGeneralToolStripMenuItem")
         GuardaFicha(general, "RutaDestino", "ArchivosFE")

@@ -72,6 +72,18 @@ Public Class CursosAlumnosTests
         Assert.That(Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1).Rows, Has.Count.EqualTo(antes))
     End Sub
 
+    ''' <summary>Trabajo 44: «Copiar datos de la empresa» pasa al centro de trabajo el país y la provincia de la empresa.</summary>
+    <Test>
+    Public Sub DatosDeLaEmpresaSeCopianAlCentroDeTrabajo()
+        Dim ficha As Form = Ayuda.Pulsar(AlumnosYDocentes(), "uxToolStripButtonAsignarAlumno")
+        Dim centro As PanelDireccion = CType(Ayuda.Buscar(ficha, "uxPanelDireccionC"), PanelDireccion)
+        Ayuda.Pulsar(ficha, "uxbtnCopiar")
+        Assert.That(centro.ComboBoxPais.SelectedValue, [Is].EqualTo(60))
+        Documento(ficha, "uxPanelDocumentoE", "B11111119")
+        Ayuda.Pulsar(ficha, "uxbtnCopiar")
+        Assert.That({Ayuda.Buscar(ficha, "uxtxtRazonSocialC").Text, centro.ComboBoxProvincia.SelectedValue}, [Is].EqualTo({"Cliente de Ejemplo S.L.", 28}))
+    End Sub
+
     ''' <summary>Trabajo 46: el estado nuevo del alumno se guarda y se ve en la rejilla de alumnos.</summary>
     <Test>
     Public Sub EstadoDelAlumnoSeCambia()
@@ -95,7 +107,10 @@ Public Class CursosAlumnosTests
     ''' <summary>Trabajo 47: el doble clic cambia la documentación del curso y Guardar la registra.</summary>
     <Test>
     Public Sub DocumentacionDelCursoSeRegistra()
-        Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(1), "uxToolStripButtonVerDocumentacion")
+        Dim cursos As Form = Ayuda.AbrirCursos(1)
+        Dim curso As Func(Of DataRowView) = Function() Ayuda.Busca(cursos).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).Single(Function(f) CInt(f("IdCurso")) = 1)
+        Assert.That({curso()("AlumnosCurso"), curso()("DocumentacionPendiente")}, [Is].EqualTo({Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1).Rows.Count, "Sí"}))
+        Dim ventana As Form = Ayuda.Pulsar(cursos, "uxToolStripButtonVerDocumentacion")
         Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdCurso"), DataGridView)
         Dim columna As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) CStr(c.Tag) = "1")
         Assert.That(grid.Rows(0).Cells(columna.Index).Value, [Is].EqualTo("No"))
@@ -107,6 +122,15 @@ Public Class CursosAlumnosTests
         ventana = Ayuda.Pulsar(Ayuda.AbrirCursos(1), "uxToolStripButtonVerDocumentacion")
         grid = CType(Ayuda.Buscar(ventana, "uxgrdCurso"), DataGridView)
         Assert.That(grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) CStr(c.Tag) = "1").Index).Value, [Is].EqualTo("Sí"))
+
+        ' Las empresas del registro son las de las matrículas del curso; con todo recibido no queda nada pendiente.
+        Ayuda.Espera(ventana)
+        Dim empresas As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdEmpresas"), DataGridView)
+        Assert.That(empresas.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("IdCliente")), [Is].EqualTo({1}))
+        For Each boton As String In {"uxToolStripButtonMarcarTodoAlumnoSi", "uxToolStripButtonMarcarTodoDocenteSi", "uxToolStripButtonMarcarTodoEmpresaSi", "uxToolStripButtonGuardar"}
+            Ayuda.Pulsar(ventana, boton)
+        Next
+        Assert.That(curso()("DocumentacionPendiente"), [Is].EqualTo("No"))
     End Sub
 
     ''' <summary>Trabajo 48: el archivo nuevo del curso se guarda y se lista entre los del curso.</summary>
@@ -127,6 +151,13 @@ Public Class CursosAlumnosTests
         Ayuda.Espera(archivos)
         Dim filas As IEnumerable(Of DataRowView) = CType(Ayuda.Miembro(archivos, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView))
         Assert.That(filas.Select(Function(f) f("Documento")), Has.Member(Path.GetFileName(ruta)))
+
+        ' El archivo del alumno en el curso se guarda con su tipo.
+        ficha = Ayuda.Pulsar(ventana, "uxToolStripButtonNuevoArchivoCursoAlumno")
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnExaminar"), Ayuda.EligeArchivo(ruta))
+        CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = 6
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].True)
     End Sub
 
     ''' <summary>Ficha de docente nuevo con ese NIF (se busca al salir de la casilla).</summary>

@@ -32,7 +32,7 @@ Public Class CursosTests
         Ayuda.Guardar(ficha)
         Assert.That(ficha.IsDisposed, [Is].True)
         Dim curso As DataRow = Ayuda.Consulta("up_fe_Cursos_Select", "@IdAccionFormativa", 3).Rows.Cast(Of DataRow)().Single()
-        Assert.That({curso("IdTipoProducto"), curso("FechaInicio")}, [Is].EqualTo({233, New Date(2026, 3, 2)}))
+        Assert.That({curso("IdTipoProducto"), curso("FechaInicio"), curso("Codigo"), curso("Ano")}, [Is].EqualTo({233, New Date(2026, 3, 2), CObj("001"), 2026}))
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView)
         Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdCurso", CInt(curso("IdCurso"))))
         ficha = Modifica(lista)

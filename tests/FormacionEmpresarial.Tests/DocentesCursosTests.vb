@@ -16,7 +16,11 @@ Public Class DocentesCursosTests
         contrato.Valor = 62
         contrato.Checked = True
         Assert.That(Ayuda.Buscar(myLista, "uxfltTipoLaboral").Visible, [Is].True)
-        Assert.That(Ayuda.Busca(myLista).Rows, Has.Count.EqualTo(1))
+        Dim filas As DataGridViewRowCollection = Ayuda.Busca(myLista).Rows
+        Assert.That(filas, Has.Count.EqualTo(1))
+        Dim docente As DataRowView = CType(filas(0).DataBoundItem, DataRowView)
+        Assert.That({docente("NombreCompletoDocente"), docente("DocumentoDocente"), docente("Ano"), docente("CodigoCurso"), docente("Denominacion"), docente("TipoContrato")},
+                    [Is].EqualTo({"Luis Martín Sanz", "11111111H", 2026, "001", "Prevención de riesgos laborales", "Laboral"}))
         contrato.Valor = 340
         Assert.That(Ayuda.Busca(myLista).Rows, Has.Count.EqualTo(0))
     End Sub

@@ -16,7 +16,9 @@ Public Class EncuestasDocentesCursoTests
         Assert.That(asignados.Rows, Has.Count.EqualTo(1))
         Assert.That(asignados.Rows(0)("IdCursoDocente"), [Is].EqualTo(1))
         Ayuda.Espera(lista)
-        Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(1))
+        Dim filas As DataGridViewRowCollection = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows
+        Assert.That(filas, Has.Count.EqualTo(1))
+        Assert.That(filas(0).Cells("uxColumnCurso").Value, [Is].EqualTo("001"))
         ' El docente ya asignado no se ofrece de nuevo y sin docente no se guarda.
         ficha = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         docente = CType(Ayuda.Buscar(ficha, "uxcmbIdCursoDocente"), LabelCombo)

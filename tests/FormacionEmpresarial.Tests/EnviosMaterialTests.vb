@@ -11,6 +11,7 @@ Public Class EnviosMaterialTests
         Dim ficha As Form = Ayuda.Pulsar(envios, "uxToolStripButtonNuevo")
         Dim detalle As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrd"), DataGridView)
         Assert.That(detalle.Rows(0).Cells("uxColumnNombreMaterial").Value, [Is].EqualTo("Manual de prevención"))
+        Assert.That(detalle.Rows(0).Cells("uxColumnCantidad").Value, [Is].EqualTo(0))
         detalle.Rows(0).Cells("uxColumnCantidad").Value = 5
         ' Sin fecha de envío no se guarda.
         Ayuda.Guardar(ficha)
@@ -21,6 +22,12 @@ Public Class EnviosMaterialTests
         Ayuda.Guardar(ficha)
         Dim guardados As DataTable = Ayuda.Consulta("up_fe_EnviosMaterial_Select", "@IdCursoFormacionEmpresarial", 1)
         Assert.That(guardados.Select("CantidadEnviada = 5 AND FechaEnvio = #2026-02-03#"), Has.Length.EqualTo(1))
+        ' Modificar lee el material guardado y el curso cuenta lo enviado.
+        Ayuda.Seleccionar(envios, "CantidadEnviada", 5)
+        detalle = CType(Ayuda.Buscar(Ayuda.Pulsar(envios, "uxToolStripButtonModificar"), "uxgrd"), DataGridView)
+        Assert.That({detalle.Rows(0).Cells("uxColumnNombreMaterial").Value, detalle.Rows(0).Cells("uxColumnTipoMaterial").Value, detalle.Rows(0).Cells("uxColumnCantidad").Value}, [Is].EqualTo({"Manual de prevención", "Manual", 5}))
+        Dim curso As DataRow = Ayuda.Consulta("up_fe_Cursos_Select", "@IdCurso", 1).Rows(0)
+        Assert.That({curso("NumeroMaterialesEnviados"), curso("FechaUltimoEnvioMaterial")}, [Is].EqualTo({15, #2026-02-03#}))
     End Sub
 
     <Test>

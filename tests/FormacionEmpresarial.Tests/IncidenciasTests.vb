@@ -12,6 +12,13 @@ Public Class IncidenciasTests
         Ayuda.Guardar(ficha)
         Ayuda.Espera(lista)
         Assert.That(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnObservaciones").Value), [Is].EqualTo({"Aula sin proyector"}))
+        ' La incidencia tiene su número y se puede corregir.
+        Ayuda.Seleccionar(lista, "Observaciones", "Aula sin proyector")
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtNumero"), LabelText).Valor, Does.Match("^[0-9]+$"))
+        CType(Ayuda.Buscar(ficha, "uxtxtCorreccion"), LabelText).Valor = "Proyector nuevo"
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].True)
         Dim fila As DataGridViewRow = Ayuda.Busca(cursos).Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCurso").Value) = 1)
         Assert.That(fila.Cells("uxColumnConIncidencias").Value, [Is].EqualTo("Sí"))
     End Sub

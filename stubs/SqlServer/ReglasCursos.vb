@@ -1,0 +1,108 @@
+' Stand-in (stubs/SqlServer): reglas del SQL Server simulado para lo que los procedimientos de cursos
+' calculan de otras tablas: el código y el año de un curso nuevo, el número de una incidencia, los recuentos
+' del curso, el material de un envío, los clientes de un curso y el propietario de un archivo.
+
+Partial Friend Module BaseDatosSimulada
+
+#Region "Altas numeradas"
+
+    ''' <summary>
+    ''' Lo que el procedimiento de alta asigna a la fila nueva: a un curso, el código siguiente entre los de su
+    ''' acción formativa (con tres cifras) y el año de su inicio; a una incidencia, el número siguiente.
+    ''' </summary>
+    Private Sub Numerar(fila As DataRow)
+        Dim tabla As DataTable = fila.Table
+        Select Case tabla.TableName.ToLowerInvariant()
+            Case "fe_cursos"
+                Dim iUltimo As Integer = FilasDe(tabla.TableName, "IdAccionFormativa", fila("IdAccionFormativa")).Select(Function(r) CInt(Val(Convert.ToString(r("Codigo"))))).DefaultIfEmpty(0).Max()
+                fila("Codigo") = (iUltimo + 1).ToString("000")
+                fila("Ano") = If(IsDBNull(fila("FechaInicio")), DBNull.Value, CObj(CDate(fila("FechaInicio")).Year))
+            Case "fe_incidencias"
+                fila("Numero") = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(Val(Convert.ToString(r("Numero"))))).DefaultIfEmpty(0).Max()
+        End Select
+    End Sub
+
+#End Region
+
+#Region "Valores derivados"
+
+    ''' <summary>
+    ''' Columnas que el procedimiento deduce de otras tablas. Cursos: sus alumnos (matrículas), la documentación
+    ''' pendiente y el material enviado (unidades, si hay envíos y la fecha del último). Envíos de material: el
+    ''' nombre de su tipo; las filas de un envío nuevo (sin IdEnvioMaterial) llevan el tipo del manual y empiezan
+    ''' sin cantidad ni baja de stock. Archivos: el nombre del propietario, de la tabla y el campo de su tipo.
+    ''' </summary>
+    Private Sub Derivar(resultado As DataTable)
+        Select Case resultado.TableName.ToLowerInvariant()
+            Case "fe_cursos"
+                For Each fila As DataRow In resultado.Rows
+                    Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))
+                    Dim fechas As List(Of Date) = envios.Where(Function(r) Not IsDBNull(r("FechaEnvio"))).Select(Function(r) CDate(r("FechaEnvio"))).ToList()
+                    fila("AlumnosCurso") = FilasDe("fe_CursosAlumnos", "IdCurso", fila("IdCurso")).Count
+                    fila("DocumentacionPendiente") = If(DocumentacionPendiente(fila("IdCurso")), "Sí", "No")
+                    fila("NumeroMaterialesEnviados") = envios.Sum(Function(r) CInt(Val(Convert.ToString(r("Cantidad")))))
+                    fila("MaterialesEntregadosTexto") = If(envios.Count > 0, "Sí", "No")
+                    fila("FechaUltimoEnvioMaterial") = If(fechas.Count = 0, DBNull.Value, CObj(fechas.Max()))
+                Next
+            Case "fe_enviosmaterial"
+                For Each fila As DataRow In resultado.Rows
+                    If IsDBNull(fila("IdEnvioMaterial")) Then
+                        fila("IdTipoMaterial") = FilasDe("fe_Manuales", "IdManual", fila("IdManual")).Select(Function(r) r("IdTipoManual")).DefaultIfEmpty(DBNull.Value).First()
+                        fila("Cantidad") = 0
+                        fila("Stock") = 0
+                        fila("StockTexto") = "No"
+                    End If
+                    fila("TipoMaterial") = FilasDe("fe_TiposMateriales", "IdTipoMaterial", fila("IdTipoMaterial")).Select(Function(r) r("Nombre")).DefaultIfEmpty(DBNull.Value).First()
+                Next
+            Case "archivos"
+                For Each fila As DataRow In resultado.Rows
+                    Dim tipo As DataRow = FilasDe("TiposPropietarios", "IdTipoPropietario", fila("IdTipoPropietario")).FirstOrDefault()
+                    Dim propietarios As DataTable = If(tipo Is Nothing, Nothing, BuscarTabla(Convert.ToString(tipo("Tabla"))))
+                    If propietarios Is Nothing Then Continue For
+                    Dim propietario As DataRow = Seleccionar(propietarios, New List(Of DbParameter)).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Iguales(r(0), fila("IdPropietario")))
+                    If propietario IsNot Nothing Then fila("NombrePropietario") = propietario(Convert.ToString(tipo("Campo")))
+                Next
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Indica si en el registro de documentación del curso falta alguna marca (recibido o n.r.) de alguna de sus
+    ''' documentaciones: la del curso, la de cada alumno, la de cada docente y la de cada cliente de sus alumnos.
+    ''' </summary>
+    Private Function DocumentacionPendiente(idCurso As Object) As Boolean
+        Dim matriculas As List(Of DataRow) = FilasDe("fe_CursosAlumnos", "IdCurso", idCurso)
+        Dim entidades As New List(Of KeyValuePair(Of String, Object)) From {New KeyValuePair(Of String, Object)("IdCurso", idCurso)}
+        entidades.AddRange(matriculas.Select(Function(r) New KeyValuePair(Of String, Object)("IdCursoAlumno", r("IdCursoAlumno"))))
+        entidades.AddRange(FilasDe("fe_CursosDocentes", "IdCurso", idCurso).Select(Function(r) New KeyValuePair(Of String, Object)("IdCursoDocente", r("IdCursoDocente"))))
+        entidades.AddRange(matriculas.Select(Function(r) r("IdCliente")).Distinct().Select(Function(c) New KeyValuePair(Of String, Object)("IdCliente", c)))
+        Dim marcas As List(Of DataRow) = BuscarTabla("fe_DocumentacionRegistro").Rows.Cast(Of DataRow)().Where(Function(r) {1, 2}.Contains(CInt(Val(Convert.ToString(r("Recibido")))))).ToList()
+        Return FilasDe("fe_Cursos_Documentacion", "IdCurso", idCurso).Any(
+            Function(d) entidades.Any(Function(e) Not marcas.Any(Function(r) Iguales(r("IdDocumentacion"), d("IdDocumentacion")) AndAlso Iguales(r(e.Key), e.Value) AndAlso
+                                                                   (e.Key <> "IdCliente" OrElse Iguales(r("IdCursoCliente"), idCurso)))))
+    End Function
+
+    ''' <summary>Filas guardadas de la tabla con ese valor en la columna.</summary>
+    Private Function FilasDe(sTabla As String, sColumna As String, valor As Object) As List(Of DataRow)
+        Return BuscarTabla(sTabla).Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(sColumna), valor)).ToList()
+    End Function
+
+#End Region
+
+#Region "Filtros propios"
+
+    ''' <summary>
+    ''' Filtros que el procedimiento aplica por su propia regla: los clientes de un curso (@IdCurso) o de una
+    ''' matrícula (@IdCursoAlumno) son los de sus matrículas.
+    ''' </summary>
+    Private Function FiltrosPropios(tabla As DataTable, n As String, v As Object) As List(Of Filtro)
+        Dim lista As New List(Of Filtro)
+        If tabla.TableName.Equals("fe_Clientes", CI) AndAlso {"IdCurso", "IdCursoAlumno"}.Contains(n, StringComparer.OrdinalIgnoreCase) Then
+            Dim clientes As List(Of String) = FilasDe("fe_CursosAlumnos", n, v).Select(Function(r) Convert.ToString(r("IdCliente"))).ToList()
+            lista.Add(New Filtro With {.Columna = "IdCliente", .Operador = "en", .Valor = clientes, .Parametro = n})
+        End If
+        Return lista
+    End Function
+
+#End Region
+
+End Module
