@@ -11,6 +11,7 @@ Public Class EnviosMaterialTests
         Dim ficha As Form = Ayuda.Pulsar(envios, "uxToolStripButtonNuevo")
         Dim detalle As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrd"), DataGridView)
         Assert.That(detalle.Rows(0).Cells("uxColumnNombreMaterial").Value, [Is].EqualTo("Manual de prevención"))
+        Assert.That(detalle.Rows(0).Cells("uxColumnCantidad").Value, [Is].EqualTo(0))
         detalle.Rows(0).Cells("uxColumnCantidad").Value = 5
         ' Sin fecha de envío no se guarda.
         Ayuda.Guardar(ficha)
@@ -23,6 +24,12 @@ Public Class EnviosMaterialTests
         ' El envío (varias filas, sin un Id que leer) vuelve a buscar la lista.
         Ayuda.Espera(envios)
         Assert.That(CType(Ayuda.Miembro(envios, "GridPrincipal"), DataGridView).Rows, Has.Count.EqualTo(guardados.Rows.Count))
+        ' Modificar lee el material guardado y el curso cuenta lo enviado.
+        Ayuda.Seleccionar(envios, "CantidadEnviada", 5)
+        detalle = CType(Ayuda.Buscar(Ayuda.Pulsar(envios, "uxToolStripButtonModificar"), "uxgrd"), DataGridView)
+        Assert.That({detalle.Rows(0).Cells("uxColumnNombreMaterial").Value, detalle.Rows(0).Cells("uxColumnTipoMaterial").Value, detalle.Rows(0).Cells("uxColumnCantidad").Value}, [Is].EqualTo({"Manual de prevención", "Manual", 5}))
+        Dim curso As DataRow = Ayuda.Consulta("up_fe_Cursos_Select", "@IdCurso", 1).Rows(0)
+        Assert.That({curso("NumeroMaterialesEnviados"), curso("FechaUltimoEnvioMaterial")}, [Is].EqualTo({15, #2026-02-03#}))
     End Sub
 
     <Test>
