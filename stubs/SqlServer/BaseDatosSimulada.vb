@@ -11,6 +11,7 @@ Partial Friend Module BaseDatosSimulada
     Private ReadOnly oBloqueo As New Object
     Private dsDatos As DataSet
     Private dicAlias As Dictionary(Of String, String)
+    Private dicVistas As Dictionary(Of String, String)
     Private sComentario As String
 
     ''' <summary>
@@ -37,8 +38,9 @@ Partial Friend Module BaseDatosSimulada
 
     ''' <summary>
     ''' Lee la copia de trabajo (creándola desde la semilla si falta). Formato, línea a línea: "'" comentario;
-    ''' "[Tabla]=Otra" alias; "[Tabla] Col Col…" cabecera (la primera columna es la clave, ver CrearTabla); las
-    ''' demás, una fila con los valores separados por "|" en el orden de las columnas no calculadas.
+    ''' "[Tabla]=Otra" alias; "[Vista]=Tabla(Condición) Col=Origen…" vista (ver ActualizarVistas); "[Tabla] Col
+    ''' Col…" cabecera (la primera columna es la clave, ver CrearTabla); las demás, una fila con los valores
+    ''' separados por "|" en el orden de las columnas no calculadas.
     ''' </summary>
     Private Sub Cargar()
         Dim ruta As String = ProveedorSimulado.RutaDatos
@@ -49,6 +51,7 @@ Partial Friend Module BaseDatosSimulada
 
         dsDatos = New DataSet("forcem2001") With {.Locale = CultureInfo.InvariantCulture}
         dicAlias = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        dicVistas = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         sComentario = String.Empty
         Dim tabla As DataTable = Nothing
 
@@ -60,7 +63,9 @@ Partial Friend Module BaseDatosSimulada
                 Dim iFin As Integer = linea.IndexOf("]"c)
                 Dim sTabla As String = linea.Substring(1, iFin - 1)
                 Dim resto As String = linea.Substring(iFin + 1).Trim()
-                If resto.StartsWith("=") Then
+                If resto.StartsWith("=") AndAlso resto.Contains("(") Then
+                    dicVistas(sTabla) = resto.Substring(1).Trim()
+                ElseIf resto.StartsWith("=") Then
                     dicAlias(sTabla) = resto.Substring(1).Trim()
                 Else
                     tabla = CrearTabla(sTabla, Regex.Matches(resto, "(?:'[^']*'|\S)+").Cast(Of Match)().Select(Function(m) m.Value))
@@ -75,14 +80,16 @@ Partial Friend Module BaseDatosSimulada
                 tabla.Rows.Add(fila)
             End If
         Next
+        ActualizarVistas()
         Relacionar()
     End Sub
 
     ''' <summary>
-    ''' Crea una tabla con sus columnas. Cada una es "Nombre[:T][!][&gt;[Tabla]][=Expresión]": T fuerza el tipo
-    ''' (I entero, D fecha, M decimal, B binario; si falta lo decide el nombre), "!" compara
-    ''' el texto entero, "&gt;" enlaza con la tabla cuya clave es esa columna, "&gt;Tabla" crea la relación con la
-    ''' clave de Tabla que usa Parent(Columna) en las expresiones, y "=" calcula la columna.
+    ''' Crea una tabla con sus columnas. Cada una es "Nombre[:T[:V]][!][&gt;[Tabla]][=Expresión]": T fuerza el
+    ''' tipo (I entero, D fecha, M decimal, B binario; si falta lo decide el nombre), V es el valor por defecto
+    ''' de una fila nueva (ver Escribir), "!" compara el texto entero, "&gt;" enlaza con la tabla cuya clave es esa columna, "&gt;Tabla" crea la relación con la
+    ''' clave de Tabla que usa Parent(Columna) en las expresiones, y "=" calcula la columna (DataColumn.Expression
+    ''' o, las funciones de fecha DAY y DATENAME, CalcularFunciones).
     ''' </summary>
     Private Function CrearTabla(sTabla As String, columnas As IEnumerable(Of String)) As DataTable
         Dim tabla As DataTable = dsDatos.Tables.Add(sTabla)
@@ -96,6 +103,8 @@ Partial Friend Module BaseDatosSimulada
             columna.ExtendedProperties("Enlace") = enlace.Length > 1 AndAlso enlace(1) = String.Empty
             If enlace.Length > 1 AndAlso enlace(1) <> String.Empty Then columna.ExtendedProperties("Destino") = enlace(1)
             If partes.Length > 1 Then columna.ExtendedProperties("Expresion") = partes(1)
+            If nombreTipo.Length > 2 Then columna.DefaultValue = DesdeTexto(nombreTipo(2), columna.DataType)
+            If partes.Length > 1 AndAlso Regex.IsMatch(partes(1), "^(DAY|DATENAME)\(", RegexOptions.IgnoreCase) Then columna.ExtendedProperties("Funcion") = partes(1)
         Next
         Return tabla
     End Function
@@ -108,20 +117,25 @@ Partial Friend Module BaseDatosSimulada
         For Each columna As DataColumn In columnas.Where(Function(c) c.ExtendedProperties.ContainsKey("Destino"))
             dsDatos.Relations.Add(columna.Table.TableName & "_" & columna.ColumnName, BuscarTabla(CStr(columna.ExtendedProperties("Destino"))).Columns(0), columna, False)
         Next
-        For Each columna As DataColumn In columnas.Where(Function(c) c.ExtendedProperties.ContainsKey("Expresion"))
+        For Each columna As DataColumn In columnas.Where(Function(c) c.ExtendedProperties.ContainsKey("Expresion") AndAlso Not c.ExtendedProperties.ContainsKey("Funcion"))
             columna.Expression = CStr(columna.ExtendedProperties("Expresion")).Replace("Parent(", "Parent(" & columna.Table.TableName & "_")
         Next
     End Sub
 
     ''' <summary>
-    ''' Escribe todas las tablas en la copia de trabajo (las columnas calculadas no se guardan).
+    ''' Escribe todas las tablas en la copia de trabajo (las columnas calculadas y las filas de las vistas no se
+    ''' guardan).
     ''' </summary>
     Private Sub Guardar()
         Dim texto As New Text.StringBuilder(sComentario)
         For Each par As KeyValuePair(Of String, String) In dicAlias
             texto.AppendLine("[" & par.Key & "]=" & par.Value)
         Next
+        For Each par As KeyValuePair(Of String, String) In dicVistas
+            texto.AppendLine("[" & par.Key & "]=" & par.Value)
+        Next
         For Each tabla As DataTable In dsDatos.Tables
+            If Not tabla.ExtendedProperties.ContainsKey("Cabecera") Then Continue For
             texto.AppendLine(CStr(tabla.ExtendedProperties("Cabecera")))
             Dim columnas As List(Of DataColumn) = ColumnasDatos(tabla)
             For Each fila As DataRow In tabla.Rows
@@ -174,6 +188,46 @@ Partial Friend Module BaseDatosSimulada
         If tipo Is GetType(Byte()) Then Return Convert.FromBase64String(texto)
         Return Convert.ChangeType(texto, tipo, CultureInfo.InvariantCulture)
     End Function
+
+#End Region
+
+#Region "Vistas y funciones de fecha"
+
+    ''' <summary>
+    ''' Rehace las vistas ("[Vista]=Tabla(Condición) Col=Origen…"): las filas de Tabla que cumplen la condición
+    ''' (expresión de DataTable.Select; vacía, todas) con esas columnas, cada una la columna Origen de Tabla o,
+    ''' si Tabla no la tiene, ese valor fijo. La primera es la clave. Sus filas no se guardan.
+    ''' </summary>
+    Private Sub ActualizarVistas()
+        For Each par As KeyValuePair(Of String, String) In dicVistas
+            Dim m As Match = Regex.Match(par.Value, "^(\w+)\((.*?)\)\s+(.+)$")
+            Dim origen As DataTable = BuscarTabla(m.Groups(1).Value)
+            Dim columnas As List(Of String()) = m.Groups(3).Value.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(c) c.Split("="c)).ToList()
+            Dim vista As DataTable = If(dsDatos.Tables(par.Key), dsDatos.Tables.Add(par.Key))
+            If vista.Columns.Count = 0 Then
+                columnas.ForEach(Sub(c) vista.Columns.Add(c(0), If(origen.Columns.Contains(c(1)), origen.Columns(c(1)).DataType, TipoColumna(c(0), String.Empty))))
+            End If
+            vista.Rows.Clear()
+            For Each fila As DataRow In origen.Select(m.Groups(2).Value)
+                vista.Rows.Add(columnas.Select(Function(c) If(origen.Columns.Contains(c(1)), fila(c(1)), Convertir(c(1), vista.Columns(c(0)).DataType))).ToArray())
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Columnas calculadas con las funciones de fecha de SQL Server que DataColumn.Expression no tiene:
+    ''' DAY(Col), el día de la fecha Col, y DATENAME(month,Col), el nombre de su mes en español.
+    ''' </summary>
+    Private Sub CalcularFunciones(resultado As DataTable, tabla As DataTable)
+        For Each columna As DataColumn In tabla.Columns.Cast(Of DataColumn)().Where(Function(c) c.ExtendedProperties.ContainsKey("Funcion"))
+            Dim m As Match = Regex.Match(CStr(columna.ExtendedProperties("Funcion")), "^(\w+)\((?:month,)?(\w+)\)$", RegexOptions.IgnoreCase)
+            For Each fila As DataRow In resultado.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r(m.Groups(2).Value)))
+                Dim fecha As Date = CDate(fila(m.Groups(2).Value))
+                fila(columna.ColumnName) = Convertir(If(m.Groups(1).Value.Equals("DAY", StringComparison.OrdinalIgnoreCase), CObj(fecha.Day),
+                                                        CultureInfo.GetCultureInfo("es-ES").DateTimeFormat.GetMonthName(fecha.Month)), columna.DataType)
+            Next
+        Next
+    End Sub
 
 #End Region
 

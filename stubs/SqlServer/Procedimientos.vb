@@ -18,6 +18,7 @@ Partial Friend Module BaseDatosSimulada
     Friend Function Ejecutar(procedimiento As String, parametros As List(Of DbParameter), ByRef iAfectadas As Integer) As DataTable()
         SyncLock oBloqueo
             If dsDatos Is Nothing Then Cargar()
+            ActualizarVistas()
             ' Como SQL Server (error 8143), un parámetro no puede llegar dos veces.
             Dim repetido As IGrouping(Of String, DbParameter) = parametros.GroupBy(AddressOf Nombre, StringComparer.OrdinalIgnoreCase).FirstOrDefault(Function(g) g.Count() > 1)
             If repetido IsNot Nothing Then Throw New ArgumentException("Parameter '@" & repetido.Key & "' was supplied multiple times.")
@@ -50,6 +51,7 @@ Partial Friend Module BaseDatosSimulada
             If sVerbo = "Select" Then Return {Consultar(tabla, sCalificador, parametros)}
             If sVerbo = String.Empty AndAlso (q.StartsWith("comprueba") OrElse q.StartsWith("comprobar")) Then Return {Comprobar(tabla, parametros)}
             Dim resultado As DataTable = Escribir(tabla, If(q = "establecerregistro", "InsertYUpdate", sVerbo), q, parametros)
+            Desmarcar(tabla, parametros)
             iAfectadas = resultado.Rows.Count
             Guardar()
             Return {resultado}
@@ -93,6 +95,9 @@ Partial Friend Module BaseDatosSimulada
             Case q = "descendientes" : Return Descendientes(tabla, parametros)
             Case q.StartsWith("pivot_") : Return PivotDocumentacion(sCalificador.Substring(6), parametros)
             Case q = "pivot" : Return PivotHorario(parametros)
+            ' La clave 0 es la de un registro nuevo (las claves empiezan en 1): ninguna fila.
+            Case Convert.ToString(ValorParametro(parametros, tabla.Columns(0).ColumnName)) = "0" : Return Copia(tabla, {})
+            Case tabla.TableName.Equals("en_Encuestas", CI) : Return EncuestasSophia(tabla, parametros)
             Case Else : Return Seleccionar(tabla, parametros)
         End Select
     End Function
@@ -122,6 +127,7 @@ Partial Friend Module BaseDatosSimulada
         For Each fila As DataRow In filas
             resultado.Rows.Add(fila.ItemArray)
         Next
+        CalcularFunciones(resultado, tabla)
         Return resultado
     End Function
 
@@ -254,13 +260,33 @@ Partial Friend Module BaseDatosSimulada
         Return resultado
     End Function
 
+    ''' <summary>
+    ''' Encuestas (up_en_Encuestas_Select): @IdAccionFormativaSophia y @CadenaIdsAgrupacionSophia dejan las
+    ''' asignadas en Sophia a esa acción formativa (fe_EncuestasAcciones) o a alguna de esas agrupaciones
+    ''' (fe_EncuestasAgrupaciones).
+    ''' </summary>
+    Private Function EncuestasSophia(tabla As DataTable, parametros As List(Of DbParameter)) As DataTable
+        Dim resultado As DataTable = Seleccionar(tabla, parametros)
+        For Each filtro As String() In {({"IdAccionFormativaSophia", "fe_EncuestasAcciones", "IdAccion"}), ({"CadenaIdsAgrupacionSophia", "fe_EncuestasAgrupaciones", "IdAgrupacion"})}
+            Dim v As Object = ValorParametro(parametros, filtro(0))
+            If v Is Nothing Then Continue For
+            Dim ids As List(Of String) = Convert.ToString(v).Split(","c).Select(Function(s) s.Trim()).ToList()
+            Dim asignadas As New HashSet(Of String)(BuscarTabla(filtro(1)).Rows.Cast(Of DataRow)().Where(Function(r) ids.Contains(Convert.ToString(r(filtro(2))))).Select(Function(r) Convert.ToString(r("IdEncuesta"))))
+            For i As Integer = resultado.Rows.Count - 1 To 0 Step -1
+                If Not asignadas.Contains(Convert.ToString(resultado.Rows(i)(0))) Then resultado.Rows.RemoveAt(i)
+            Next
+        Next
+        Return resultado
+    End Function
+
 #End Region
 
 #Region "Escrituras"
 
     ''' <summary>
     ''' Insert añade una fila con clave nueva (máximo + 1, devuelta en el parámetro de la clave; _Duplicar copia
-    ''' la fila de @&lt;Clave&gt;Original). Update cambia la fila de la clave (o de la lista @Ids…); en _&lt;Marca&gt;
+    ''' la fila de @&lt;Clave&gt;Original, ver DuplicarDetalle); las columnas que quedan vacías toman su valor por
+    ''' defecto. Update cambia la fila de la clave (o de la lista @Ids…); en _&lt;Marca&gt;
     ''' con una columna numérica no enviada, la marca vale 1 en esa fila y 0 en las que comparten los demás
     ''' valores enviados. Delete borra las filas que cumplen los parámetros. InsertYUpdate cambia la fila de
     ''' los @Id… y @Dia enviados o la añade.
@@ -277,8 +303,10 @@ Partial Friend Module BaseDatosSimulada
                     ColumnasDatos(tabla).ForEach(Sub(c) fila(c) = original(c))
                 End If
                 Asignar(fila, parametros)
+                ColumnasDatos(tabla).Where(Function(c) IsDBNull(fila(c)) AndAlso Not IsDBNull(c.DefaultValue)).ToList().ForEach(Sub(c) fila(c) = c.DefaultValue)
                 fila(clave) = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(If(IsDBNull(r(0)), 0, r(0)))).DefaultIfEmpty(0).Max()
                 tabla.Rows.Add(fila)
+                If q = "duplicar" Then DuplicarDetalle(tabla, ValorParametro(parametros, clave.ColumnName & "Original"), fila)
                 Devolver(parametros, clave.ColumnName, fila(clave))
                 filas = New List(Of DataRow) From {fila}
             Case "Delete"
@@ -325,6 +353,37 @@ Partial Friend Module BaseDatosSimulada
             Dim columna As DataColumn = If(fila.Table.Columns.Contains(Nombre(parametro)), fila.Table.Columns(Nombre(parametro)), Nothing)
             If columna Is Nothing OrElse columna.Ordinal = 0 OrElse columna.Expression <> String.Empty OrElse parametro.Direction = ParameterDirection.Output Then Continue For
             fila(columna) = Convertir(parametro.Value, columna.DataType)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' La copia de _Duplicar toma el siguiente Numero (si la tabla lo tiene) y una copia, con su clave, de las
+    ''' filas de sus tablas de detalle (las &lt;tabla&gt;_… con la columna clave) que tenía el original.
+    ''' </summary>
+    Private Sub DuplicarDetalle(tabla As DataTable, original As Object, copia As DataRow)
+        Dim sClave As String = tabla.Columns(0).ColumnName
+        If tabla.Columns.Contains("Numero") Then copia("Numero") = Siguiente(tabla, "Numero", New List(Of DbParameter)).Rows(0)(0)
+        For Each detalle As DataTable In dsDatos.Tables.Cast(Of DataTable)().Where(Function(t) t.TableName.StartsWith(tabla.TableName & "_", CI) AndAlso t.Columns.Contains(sClave)).ToList()
+            For Each linea As DataRow In detalle.Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(sClave), original)).ToList()
+                Dim nueva As DataRow = detalle.NewRow()
+                ColumnasDatos(detalle).ForEach(Sub(c) nueva(c) = linea(c))
+                nueva(sClave) = copia(sClave)
+                nueva(0) = 1 + detalle.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).Max()
+                detalle.Rows.Add(nueva)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' @&lt;Clave&gt;Desmarcar&lt;Marca&gt; (p. ej. @IdCatalogoDesmarcarPorDefecto): la marca de la fila de esa clave vale 0.
+    ''' </summary>
+    Private Sub Desmarcar(tabla As DataTable, parametros As List(Of DbParameter))
+        For Each parametro As DbParameter In parametros
+            Dim m As Match = Regex.Match(Nombre(parametro), "^" & tabla.Columns(0).ColumnName & "Desmarcar(\w+)$", RegexOptions.IgnoreCase)
+            If Not m.Success OrElse Not tabla.Columns.Contains(m.Groups(1).Value) OrElse Valor(parametro) Is Nothing Then Continue For
+            For Each fila As DataRow In tabla.Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(0), Valor(parametro)))
+                fila(m.Groups(1).Value) = 0
+            Next
         Next
     End Sub
 

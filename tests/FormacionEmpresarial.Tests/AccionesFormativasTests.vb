@@ -25,10 +25,15 @@ Public Class AccionesFormativasTests
         ' El combo de nivel carga las filas de su procedimiento.
         Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbNivel"), LabelCombo).ComboBox.Items.Count, [Is].EqualTo(Ayuda.Consulta("up_fe_Tipos_Select", "@IdTipoDefinicion", 3).Rows.Count))
         RellenaFicha(ficha, "A900", "Acción de prueba")
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignar"), Sub(d) Ayuda.Elegir(d, "IdSectorPlanForcem", 1))
         Ayuda.Guardar(ficha)
         Dim guardada As DataTable = Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Codigo", "A900")
         Assert.That(guardada.Rows, Has.Count.EqualTo(1))
         Assert.That(guardada.Rows(0)("HorasPresenciales"), [Is].EqualTo(12))
+        Dim sectores As DataTable = Ayuda.Consulta("up_fe_AccionesFormativas_SectoresPlanesForcem_Select", "@IdAccionFormativa", guardada.Rows(0)("IdAccionFormativa"))
+        Assert.That(sectores.Rows.Cast(Of DataRow)().Select(Function(f) f("CodigoSector") & " " & f("Denominacion")), [Is].EqualTo({"01 General"}))
+        ' Sin elegir Latam se guarda como no Latam, y la lista (filtrada así al abrirse) la muestra.
+        Ayuda.Busca(lista)
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView)
         Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CStr(f.Cells("uxColumnCodigo").Value) = "A900")
 

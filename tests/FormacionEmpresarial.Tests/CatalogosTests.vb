@@ -27,7 +27,7 @@ Public Class CatalogosTests
     End Sub
 
     <Test>
-    Public Sub UnicoCatalogoPorDefectoNoSeDesmarca()
+    Public Sub CatalogoPorDefectoSoloSeDesmarcaAlMarcarOtro()
         Dim catalogos As Form = AbreCatalogos()
         Assert.That(Ayuda.Seleccionar(catalogos, "Nombre", "Catálogo general"), [Is].GreaterThan(0))
         Dim ficha As Form = Ayuda.Pulsar(catalogos, "uxToolStripButtonModificar")
@@ -35,6 +35,12 @@ Public Class CatalogosTests
         Ayuda.Guardar(ficha)
         Assert.That(ficha.IsDisposed, [Is].False)
         Assert.That(Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", "Catálogo general").Rows(0)("PorDefecto"), [Is].EqualTo(1))
+
+        Dim nuevo As Form = Ayuda.Pulsar(catalogos, "uxToolStripButtonNuevo")
+        CType(Ayuda.Buscar(nuevo, "uxtxtNombre"), LabelText).Valor = "Catálogo Pack Pro"
+        CType(Ayuda.Buscar(nuevo, "uxchkPorDefecto"), CheckBox).Checked = True
+        Assert.That(Ayuda.Guardar(nuevo).First(), Does.StartWith("Si continúa, se desmarcará ""Catálogo general"""))
+        Assert.That({"Catálogo general", "Catálogo Pack Pro"}.Select(Function(n) Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", n).Rows(0)("PorDefecto")), [Is].EqualTo({0, 1}))
     End Sub
 
 End Class

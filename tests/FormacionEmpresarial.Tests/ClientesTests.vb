@@ -33,6 +33,18 @@ Public Class ClientesTests
     End Sub
 
     <Test>
+    Public Sub ClienteNuevoSeEligeEnElContactoYEsPropietarioDeContactos()
+        Ayuda.Guardar(NuevoCliente(Ayuda.AbrirMenu("uxMenuClientes"), "B23456783"))
+        Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B23456783").Rows(0)
+        Dim contacto As Form = Ayuda.Pulsar(Ayuda.AbrirPorNombre("ContactosForm"), "uxToolStripButtonNuevo")
+        Ayuda.ElegirEnBuscador(contacto, "uxfndClientes", "IdCliente", cliente("IdCliente"))
+        Assert.That(CType(Ayuda.Buscar(contacto, "uxfndClientes"), LabelBuscar).TextoTextBox, [Is].EqualTo("Cliente B23456783"))
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuContactos"), "uxToolStripButtonNuevo")
+        Dim propietario As ComboBox = CType(CType(Ayuda.Miembro(ficha, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values.Single(Function(c) c.NombreCampo = "IdPropietario"), LabelCombo).ComboBox
+        Assert.That(propietario.Items.Cast(Of Object)().Select(Function(i) propietario.GetItemText(i)), Has.Member("Cliente B23456783"))
+    End Sub
+
+    <Test>
     Public Sub ClienteConDocumentoRepetidoSeRechaza()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
         Ayuda.Guardar(NuevoCliente(lista, "B76543214"))

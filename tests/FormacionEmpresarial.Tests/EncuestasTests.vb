@@ -9,10 +9,18 @@ Public Class EncuestasTests
         Dim pestanas As TabControl = CType(Ayuda.Buscar(lista, "uxTabFiltros"), TabControl)
         Assert.That(pestanas.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name), Has.Member("uxTabPageSophia").And.No.Member("uxTabPageGesfemxa"))
         pestanas.SelectedTab = pestanas.TabPages("uxTabPageSophia")
-        CType(Ayuda.Buscar(lista, "uxfltAccionFormativaSophia"), FiltroBuscar).Checked = True
-        Ayuda.ElegirEnBuscador(lista, "uxfltAccionFormativaSophia", "IdAccionFormativa", 1)
-        Assert.That(Ayuda.Busca(lista).Rows, Has.Count.EqualTo(2))
+        Dim accion As FiltroBuscar = CType(Ayuda.Buscar(lista, "uxfltAccionFormativaSophia"), FiltroBuscar)
+        accion.Checked = True
+        Ayuda.ElegirEnBuscador(lista, "uxfltAccionFormativaSophia", "IdAccionFormativa", 2)
+        Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("idencuesta")), [Is].EqualTo({2}))
         Assert.That(CStr(Ayuda.Miembro(lista, "ToolStripStatusLabelFiltro").Text), Does.Contain("Con acción formativa"))
+        ' Con la agrupación, las asignadas a ella en Sophia.
+        accion.Checked = False
+        Dim agrupacion As FiltroList = CType(Ayuda.Buscar(lista, "uxfltAgrupacionSophia"), FiltroList)
+        agrupacion.Checked = True
+        agrupacion.ListBox.SetSelected(0, True)
+        Dim asignadas As IEnumerable(Of Object) = Ayuda.Consulta("up_fe_EncuestasAgrupaciones_Select", "@IdAgrupacion", 1).Rows.Cast(Of DataRow)().Select(Function(f) f("IdEncuesta")).Distinct()
+        Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("idencuesta")), [Is].EquivalentTo(asignadas).And.Member(2))
     End Sub
 
     <Test>

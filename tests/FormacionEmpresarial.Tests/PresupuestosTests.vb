@@ -16,6 +16,13 @@ Public Class PresupuestosTests
         Assert.That(presupuesto("IdTipoPresupuesto"), [Is].EqualTo(72))
         Dim partidas As DataTable = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", presupuesto("IdPresupuesto"))
         Assert.That(partidas.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Descripcion")) & "=" & CDec(f("Importe"))), [Is].EquivalentTo({"Docencia=1000"}))
+
+        ' La lista muestra sus tipos, estado y delegación, y su propuesta de Word lleva su importe y su fecha.
+        Assert.That(Ayuda.Seleccionar(lista, "Numero", numero), [Is].EqualTo(1))
+        Dim fila As DataRowView = CType(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).CurrentRow.DataBoundItem, DataRowView)
+        Assert.That({fila("TipoPresupuesto"), fila("TipoProducto"), fila("TipoEstadoPresupuesto"), fila("Delegacion")}, [Is].EqualTo({"Acción a medida", "Formación a medida", "Pendiente", "Madrid"}))
+        ' Importe total: el precio final, las partidas con el margen por defecto (20 %).
+        Assert.That(TextoExportado(lista), Does.Contain("Importe total" & vbTab & "1200,00 €").And.Contain("a " & Date.Today.ToString("d 'de' MMMM", New Globalization.CultureInfo("es-ES")) & "."))
     End Sub
 
     <Test>
@@ -51,6 +58,9 @@ Public Class PresupuestosTests
         Dim copia As DataRowView = CType(rejilla.Rows(rejilla.Rows.Count - 1).DataBoundItem, DataRowView)
         Assert.That(copia("IdPresupuesto"), [Is].Not.EqualTo(3))
         Assert.That(copia("CodigoInterno") & "/" & copia("IdCliente"), [Is].EqualTo("E-003/1"))
+        Assert.That(copia("Numero"), [Is].GreaterThan(3))
+        Dim partidas As DataTable = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", copia("IdPresupuesto"))
+        Assert.That(partidas.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Descripcion")) & "=" & CDec(f("Importe"))), [Is].EquivalentTo({"Formación=1500"}))
     End Sub
 
     <Test>
@@ -61,6 +71,7 @@ Public Class PresupuestosTests
             Dim documento As New NPOI.XWPF.UserModel.XWPFDocument(archivo)
             Dim texto As String = New NPOI.XWPF.Extractor.XWPFWordExtractor(documento).Text
             Assert.That(texto, Does.Contain("Propuesta formativa para Cliente de Ejemplo S.L.").And.Contain("20 horas presenciales").And.Not.Contain("xEmpresax"))
+            Assert.That(texto, Does.Contain("Importe total" & vbTab & "1500,00 €").And.Contain("En Madrid, a 5 de enero."))
             Assert.That(documento.Tables(1).Text, Does.Contain("Conocer los riesgos del puesto de trabajo."))
             Assert.That(documento.Tables(2).Text, Does.Contain("Conceptos básicos de prevención."))
         End Using
@@ -98,6 +109,28 @@ Public Class PresupuestosTests
 
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1, 2), "uxToolStripCrearPropuesta"))
         Assert.That(mensajes, [Is].EqualTo({"Seleccione presupuestos del mismo cliente."}))
+    End Sub
+
+    <Test>
+    Public Sub PropuestaSeLigaPorSuNumeroYFiltraLaLista()
+        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1)
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripCrearPropuesta"), Sub(d) Ayuda.Pulsar(d, "uxbtnGuardar"))
+        Dim idPropuesta As Object = Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 1).Rows(0)("IdPropuesta")
+        Dim numero As String = CStr(Ayuda.Consulta("up_fe_Propuestas_Select", "@IdPropuesta", idPropuesta).Rows(0)("Numero"))
+        Assert.That(Ayuda.Seleccionar(lista, "IdPresupuesto", 3), [Is].EqualTo(1))
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(lista, "uxToolStripLigarAPropuesta"),
+                        Sub(d)
+                            d.Controls.OfType(Of TextBox)().Single().Text = numero
+                            CType(d.AcceptButton, Button).PerformClick()
+                        End Sub)
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdPropuesta"), [Is].EqualTo(idPropuesta))
+
+        Dim filtro As FiltroText = CType(Ayuda.Buscar(lista, "uxfltNumeroPropuesta"), FiltroText)
+        filtro.Checked = True
+        filtro.Valor = numero
+        Dim filas As IEnumerable(Of DataRowView) = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView))
+        Assert.That(filas.Select(Function(f) f("IdPresupuesto")), [Is].EquivalentTo({1, 3}))
+        Assert.That(filas.Select(Function(f) f("FechaPropuesta")), [Is].All.EqualTo(Date.Today))
     End Sub
 
     <Test>
@@ -154,6 +187,15 @@ Public Class PresupuestosTests
         Dim facturas As DataGridView = Ayuda.Busca(lista)
         Assert.That(facturas.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("RazonSocial")), Has.Member("Empresa Agrupable S.A."))
     End Sub
+
+    ''' <summary>Exporta a Word el presupuesto actual de la lista y devuelve el texto del documento que muestra.</summary>
+    Private Shared Function TextoExportado(lista As Form) As String
+        Dim ventana As Form = Ayuda.Pulsar(lista, "uxToolStripButtonExportarPresupuesto")
+        Assert.That(ventana, [Is].Not.Null, "Word no mostró el documento.")
+        Using archivo As Stream = File.OpenRead(ventana.Text)
+            Return New NPOI.XWPF.Extractor.XWPFWordExtractor(New NPOI.XWPF.UserModel.XWPFDocument(archivo)).Text
+        End Using
+    End Function
 
     ''' <summary>En la lista de cursos para el presupuesto, asigna el curso 1.</summary>
     Private Shared Sub ElegirCurso(cursos As Form)
