@@ -46,6 +46,7 @@ Public Class ArchivosTests
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonNuevaVersionConArchivo"), Sub(ficha) SubeArchivo(ficha, "Normas de la red 2026", 5))
         Dim version As DataRow = Ayuda.Consulta("up_Archivos_Select", "@Nombre", "Normas de la red 2026").Rows.Cast(Of DataRow)().Single()
         Assert.That({version("Version"), version("IdArchivoPadre"), version("IdPropietario")}, [Is].EqualTo({2, 1, 1}))
+        Ayuda.Espera(lista)
         Assert.That(Nombres(lista), Has.Member("Normas de la red 2026"))
     End Sub
 
