@@ -28,9 +28,7 @@ Public Class TiposTests
     <Test>
     Public Sub PorcentajeDeMargenSeGuarda()
         Dim tipos As Form = Ayuda.AbrirMenu("uxMenuPorcentajeMargen")
-        ' Se contesta el aviso que da al abrirse el tipo de clave 0 del simulador de datos (se atiende aparte).
-        Dim ficha As Form = Nothing
-        Ayuda.Contestar(DialogResult.OK, Sub() ficha = Ayuda.Pulsar(tipos, "uxToolStripButtonNuevo"))
+        Dim ficha As Form = Ayuda.Pulsar(tipos, "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxnumNombre"), LabelNumeric).Valor = 15
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxButtonGuardar"))
         Assert.That(ficha.IsDisposed, [Is].True)
