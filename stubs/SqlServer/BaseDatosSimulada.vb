@@ -196,7 +196,8 @@ Partial Friend Module BaseDatosSimulada
     ''' <summary>
     ''' Rehace las vistas ("[Vista]=Tabla(Condición) Col=Origen…"): las filas de Tabla que cumplen la condición
     ''' (expresión de DataTable.Select; vacía, todas) con esas columnas, cada una la columna Origen de Tabla o,
-    ''' si Tabla no la tiene, ese valor fijo. La primera es la clave. Sus filas no se guardan.
+    ''' si Tabla no la tiene, ese valor fijo. La primera es la clave. Sus filas no se guardan: se rehacen al cargar
+    ''' y tras cada escritura.
     ''' </summary>
     Private Sub ActualizarVistas()
         For Each par As KeyValuePair(Of String, String) In dicVistas

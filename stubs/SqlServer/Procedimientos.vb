@@ -18,7 +18,6 @@ Partial Friend Module BaseDatosSimulada
     Friend Function Ejecutar(procedimiento As String, parametros As List(Of DbParameter), ByRef iAfectadas As Integer) As DataTable()
         SyncLock oBloqueo
             If dsDatos Is Nothing Then Cargar()
-            ActualizarVistas()
             ' Como SQL Server (error 8143), un parámetro no puede llegar dos veces.
             Dim repetido As IGrouping(Of String, DbParameter) = parametros.GroupBy(AddressOf Nombre, StringComparer.OrdinalIgnoreCase).FirstOrDefault(Function(g) g.Count() > 1)
             If repetido IsNot Nothing Then Throw New ArgumentException("Parameter '@" & repetido.Key & "' was supplied multiple times.")
@@ -52,6 +51,7 @@ Partial Friend Module BaseDatosSimulada
             If sVerbo = String.Empty AndAlso (q.StartsWith("comprueba") OrElse q.StartsWith("comprobar")) Then Return {Comprobar(tabla, parametros)}
             Dim resultado As DataTable = Escribir(tabla, If(q = "establecerregistro", "InsertYUpdate", sVerbo), q, parametros)
             Desmarcar(tabla, parametros)
+            ActualizarVistas()
             iAfectadas = resultado.Rows.Count
             Guardar()
             Return {resultado}
@@ -373,7 +373,7 @@ Partial Friend Module BaseDatosSimulada
                 Dim nueva As DataRow = detalle.NewRow()
                 ColumnasDatos(detalle).ForEach(Sub(c) nueva(c) = linea(c))
                 nueva(sClave) = copia(sClave)
-                nueva(0) = 1 + detalle.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).Max()
+                nueva(0) = Siguiente(detalle, detalle.Columns(0).ColumnName, New List(Of DbParameter)).Rows(0)(0)
                 detalle.Rows.Add(nueva)
             Next
         Next

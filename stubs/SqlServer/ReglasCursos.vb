@@ -14,11 +14,11 @@ Partial Friend Module BaseDatosSimulada
         Dim tabla As DataTable = fila.Table
         Select Case tabla.TableName.ToLowerInvariant()
             Case "fe_cursos"
-                Dim iUltimo As Integer = FilasDe(tabla.TableName, "IdAccionFormativa", fila("IdAccionFormativa")).Select(Function(r) CInt(Val(Convert.ToString(r("Codigo"))))).DefaultIfEmpty(0).Max()
-                fila("Codigo") = (iUltimo + 1).ToString("000")
+                Dim accion As New List(Of DbParameter) From {New ParametroSimulado With {.ParameterName = "@IdAccionFormativa", .Value = fila("IdAccionFormativa")}}
+                fila("Codigo") = CInt(Siguiente(tabla, "Codigo", accion).Rows(0)(0)).ToString("000")
                 fila("Ano") = If(IsDBNull(fila("FechaInicio")), DBNull.Value, CObj(CDate(fila("FechaInicio")).Year))
             Case "fe_incidencias"
-                fila("Numero") = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(Val(Convert.ToString(r("Numero"))))).DefaultIfEmpty(0).Max()
+                fila("Numero") = Siguiente(tabla, "Numero", New List(Of DbParameter)).Rows(0)(0)
         End Select
     End Sub
 
