@@ -336,12 +336,12 @@ Public Module Ayuda
 
     ''' <summary>
     ''' Para Contestar: en un diálogo de archivo (abrir o guardar) de Mono escribe la ruta completa
-    ''' en el nombre de archivo y lo acepta. El diálogo se abrirá en la carpeta de la ruta: en una
-    ''' carpeta con imágenes Mono puede quedarse bloqueado al cerrarlo.
+    ''' en el nombre de archivo y lo acepta. El diálogo se abre en una carpeta vacía: en una carpeta
+    ''' con imágenes (/tmp) Mono puede quedarse bloqueado al cerrarlo.
     ''' </summary>
     Public Function EligeArchivo(ruta As String) As Action(Of Form)
         Dim configuracion As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
-        If configuracion IsNot Nothing Then configuracion.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetDirectoryName(ruta)})
+        If configuracion IsNot Nothing Then configuracion.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, {"FileDialog", "LastFolder", CarpetaNueva("dialogo")})
         Return Sub(dialogo)
                    Dim controles As List(Of Control) = EnumeraControles(dialogo).ToList()
                    Dim nombre As ComboBox = controles.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)

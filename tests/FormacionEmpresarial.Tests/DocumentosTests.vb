@@ -6,7 +6,7 @@ Public Class DocumentosTests
     <Test>
     Public Sub PlantillaNuevaSeRegistraSeSubeBorraLaVersionMenosDosYCreaSuDocumentacion()
         Dim raiz As String = "Plantilla" & Now.Ticks & "_"
-        Dim archivo As String = Path.Combine(Path.GetTempPath(), raiz & "2.pdf")
+        Dim archivo As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), raiz & "2.pdf")
         File.WriteAllText(archivo, "plantilla")
         Ayuda.SubeAlFtp(raiz & "0.exe", {1})
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuDocumentos"), "uxToolStripButtonNuevo")

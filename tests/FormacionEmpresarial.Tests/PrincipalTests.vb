@@ -171,7 +171,7 @@ Public Class PrincipalTests
         Using mapa As New Bitmap(37, 23)
             mapa.Save(imagen, Imaging.ImageFormat.Png)
         End Using
-        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.AbrirMenu("uxMenuCambiarFondo"), Sub(dialogo) EligeArchivo(dialogo, imagen))
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.AbrirMenu("uxMenuCambiarFondo"), Ayuda.EligeArchivo(imagen))
         Assert.That(FondoDe(Entorno.Principal).Size, [Is].EqualTo(New Size(37, 23)))
         Assert.That(FondoDe(EntraOtraVez()).Size, [Is].EqualTo(New Size(37, 23)))
     End Sub
@@ -182,8 +182,8 @@ Public Class PrincipalTests
         File.WriteAllText(archivo, "texto")
         Dim acceso As New LoginForm()
         acceso.Show()
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() acceso.MenuCambiarImagenFondo.PerformClick(), Sub(dialogo) EligeArchivo(dialogo, archivo))
-        mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.AbrirMenu("uxMenuCambiarFondo"), Sub(dialogo) EligeArchivo(dialogo, archivo)))
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() acceso.MenuCambiarImagenFondo.PerformClick(), Ayuda.EligeArchivo(archivo))
+        mensajes.AddRange(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.AbrirMenu("uxMenuCambiarFondo"), Ayuda.EligeArchivo(archivo)))
         Assert.That(mensajes, Has.Count.EqualTo(2))
         Assert.That(File.Exists(myConfiguracionLocal) AndAlso File.ReadAllText(myConfiguracionLocal).Contains(archivo), [Is].False)
         Assert.That(Entorno.Principal.Visible, [Is].True)
@@ -192,13 +192,6 @@ Public Class PrincipalTests
     Private Function FondoDe(principal As Form) As Image
         Return principal.Controls.OfType(Of MdiClient)().Single().BackgroundImage
     End Function
-
-    ''' <summary>Elige el archivo en el diálogo de abrir archivo de Mono (su formulario lleva el OpenFileDialog en owner).</summary>
-    Private Sub EligeArchivo(dialogo As Form, archivo As String)
-        Dim abrir As Object = Ayuda.Miembro(dialogo, "owner")
-        CType(Ayuda.Miembro(abrir, "fileNameComboBox"), ComboBox).Text = archivo
-        CType(Ayuda.Miembro(abrir, "openSaveButton"), Button).PerformClick()
-    End Sub
 
     <Test>
     Public Sub SalirCierraElPrograma()
