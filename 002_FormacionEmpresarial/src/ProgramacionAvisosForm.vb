@@ -121,13 +121,22 @@ Public Class ProgramacionAvisosForm
 
     Private Sub uxToolStripConfigurarGeneral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxToolStripButtonConfigurarGeneral.Click
 
-        myProgramacionAvisosConfiguracionModiForm = New ProgramacionAvisosConfiguracionModiForm
         ' Id 1 with both ids at 0 and ConfiguracionGeneral set is what FinGuardado reads as the
         ' general configuration.
+        AbreConfiguracion(0, 0, True)
+
+    End Sub
+
+    ''' <summary>
+    ''' Abre la configuración (Id 1) de un aviso y su cuenta, o la general.
+    ''' </summary>
+    Private Sub AbreConfiguracion(ByVal idAvisoPorMail As Integer, ByVal idAvisoPorMailCuenta As Integer, ByVal configuracionGeneral As Boolean)
+
+        myProgramacionAvisosConfiguracionModiForm = New ProgramacionAvisosConfiguracionModiForm
         myProgramacionAvisosConfiguracionModiForm.Id = 1
-        myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMail = 0
-        myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMailCuenta = 0
-        myProgramacionAvisosConfiguracionModiForm.ConfiguracionGeneral = True
+        myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMail = idAvisoPorMail
+        myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMailCuenta = idAvisoPorMailCuenta
+        myProgramacionAvisosConfiguracionModiForm.ConfiguracionGeneral = configuracionGeneral
         ' Show is not modal, so FinGuardado later updates whichever grid row is current at that
         ' moment.
         myProgramacionAvisosConfiguracionModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
@@ -190,13 +199,7 @@ Public Class ProgramacionAvisosForm
                 Exit Sub
             End If
             ' La cuenta propia del aviso elegido; la configuración general (Id 1) da la cuenta por defecto.
-            myProgramacionAvisosConfiguracionModiForm = New ProgramacionAvisosConfiguracionModiForm
-            myProgramacionAvisosConfiguracionModiForm.Id = 1
-            myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMail = CInt(dr(Me.NombreIdRegistro))
-            myProgramacionAvisosConfiguracionModiForm.IdAvisoPorMailCuenta = CInt(IsNullOrNothing(dr("IdAvisoPorMailCuenta"), 0))
-            myProgramacionAvisosConfiguracionModiForm.ConfiguracionGeneral = False
-            myProgramacionAvisosConfiguracionModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
-            myProgramacionAvisosConfiguracionModiForm.Show()
+            AbreConfiguracion(CInt(dr(Me.NombreIdRegistro)), CInt(IsNullOrNothing(dr("IdAvisoPorMailCuenta"), 0)), False)
         Catch ex As Exception
             Log(ex, Me)
         End Try
