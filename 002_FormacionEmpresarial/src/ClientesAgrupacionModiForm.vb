@@ -264,14 +264,14 @@ Public Class ClientesAgrupacionModiForm
 
                 If CInt(uxcmbTipoDocumento.SelectedValue) <> 11 And CInt(uxcmbTipoDocumento.SelectedValue) <> 24 Then 'Pasaporte o pais
 
-                    ' Type 10 is checked as NIE, 9 as NIF and 12 as CIF.
+                    ' Type 10 is checked as CIF, 9 as NIF and 12 as NIE.
                     Select Case CInt(uxcmbTipoDocumento.SelectedValue)
                         Case 10
-                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIE
+                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.CIF
                         Case 9
                             TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIF
                         Case 12
-                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.CIF
+                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIE
                     End Select
 
                     If Not Recursos.Comun.Datos.RegExp.ValidarDocumentoIdentificacion(uxtxtNumDocumento.Text, TipoDni) Then
@@ -523,11 +523,11 @@ Public Class ClientesAgrupacionModiForm
 
                     Select Case CInt(uxcmbTipoDocumentoRep.SelectedValue)
                         Case 10
-                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIE
+                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.CIF
                         Case 9
                             TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIF
                         Case 12
-                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.CIF
+                            TipoDni = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIE
                     End Select
 
                     If Not Recursos.Comun.Datos.RegExp.ValidarDocumentoIdentificacion(uxtxtNumDocumentoRep.Text, TipoDni) Then

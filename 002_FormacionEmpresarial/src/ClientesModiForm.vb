@@ -332,16 +332,16 @@ Public Class ClientesModiForm
                     Valido = False
                 Else
                     uxErrorProvider.SetError(uxcmbTipoDocumento, String.Empty)
-                    ' Values 10, 9 and 12 choose the NIE, DNI and CIF patterns. Value 24 skips the
+                    ' Values 10, 9 and 12 choose the CIF, DNI and NIE patterns. Value 24 skips the
                     ' pattern and only needs a non-empty number.
                     If (CInt(uxcmbTipoDocumento.SelectedValue) <> 11) And (CInt(uxcmbTipoDocumento.SelectedValue) <> 24) Then
                         Select Case CInt(uxcmbTipoDocumento.SelectedValue)
                             Case 10
-                                unTipoDocumento = Datos.RegExp.TipoDocumentoIdentificacion.NIE
+                                unTipoDocumento = Datos.RegExp.TipoDocumentoIdentificacion.CIF
                             Case 9
                                 unTipoDocumento = Datos.RegExp.TipoDocumentoIdentificacion.DNI
                             Case 12
-                                unTipoDocumento = Datos.RegExp.TipoDocumentoIdentificacion.CIF
+                                unTipoDocumento = Datos.RegExp.TipoDocumentoIdentificacion.NIE
                         End Select
 
                         'Si hubiesemos seleccionado un tipo de documento que no es pasaporte

@@ -45,6 +45,21 @@ Public Class ClientesTests
     End Sub
 
     <Test>
+    Public Sub ClientesConCifYConNieSeGuardanYSeAdhierenConRepresentanteNie()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
+        Ayuda.Guardar(NuevoCliente(lista, "B08123457"))
+        Ayuda.Guardar(NuevoCliente(lista, "X1234567L", 12))
+        Assert.That(Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B08123457").Rows, Has.Count.EqualTo(1))
+        Assert.That(Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "X1234567L").Rows, Has.Count.EqualTo(1))
+        ' En la adhesión, el CIF del cliente de la semilla y el NIE del representante.
+        Dim adhesion As Form = NuevaAdhesion(Ayuda.AbrirMenu("uxMenuClientesAgrupaciones"))
+        CType(Ayuda.Buscar(adhesion, "uxcmbTipoDocumentoRep"), ComboBox).SelectedValue = 12
+        Ayuda.Buscar(adhesion, "uxtxtNumDocumentoRep").Text = "X1234567L"
+        Ayuda.Guardar(adhesion)
+        Assert.That(Ayuda.Consulta("up_fe_EmpresasConvenio_Select", "@IdEmpresa", 2).Rows(0)("NumDocumentoRepresentante"), [Is].EqualTo("X1234567L"))
+    End Sub
+
+    <Test>
     Public Sub ClienteConDocumentoRepetidoSeRechaza()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
         Ayuda.Guardar(NuevoCliente(lista, "B76543214"))
@@ -128,13 +143,13 @@ Public Class ClientesTests
     End Function
 
     ''' <summary>
-    ''' Abre una adhesión nueva desde la lista y escribe el documento del cliente de la semilla
+    ''' Abre una adhesión nueva desde la lista y escribe el CIF del cliente de la semilla
     ''' A28000008, que trae sus datos al dejar el campo; añade la agrupación y el representante.
     ''' </summary>
     Private Shared Function NuevaAdhesion(lista As Form) As Form
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of ClientesAgrupacionModiForm))
-        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedValue = 12
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedValue = 10
         Dim documento As Control = Ayuda.Buscar(ficha, "uxtxtNumDocumento")
         documento.Text = "A28000008"
         Ayuda.Llamar(documento, "OnLostFocus", EventArgs.Empty)
@@ -150,13 +165,13 @@ Public Class ClientesTests
         Return ficha
     End Function
 
-    ''' <summary>Abre la ficha de un cliente nuevo desde la lista y la rellena con un tipo de cliente.</summary>
-    Private Shared Function NuevoCliente(lista As Form, cif As String) As Form
+    ''' <summary>Abre la ficha de un cliente nuevo desde la lista y la rellena con un tipo de cliente (documento CIF si no se da otro tipo).</summary>
+    Private Shared Function NuevoCliente(lista As Form, documento As String, Optional tipoDocumento As Integer = 10) As Form
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of ClientesModiForm))
-        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedValue = 12
-        Ayuda.Buscar(ficha, "uxtxtNumDocumento").Text = cif
-        Ayuda.Buscar(ficha, "uxtxtRazonSocial").Text = "Cliente " & cif
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedValue = tipoDocumento
+        Ayuda.Buscar(ficha, "uxtxtNumDocumento").Text = documento
+        Ayuda.Buscar(ficha, "uxtxtRazonSocial").Text = "Cliente " & documento
         Ayuda.Buscar(ficha, "uxtxtPoblacion").Text = "Madrid"
         Ayuda.Buscar(ficha, "uxtxtCP").Text = "28001"
         CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedValue = 28
