@@ -67,7 +67,7 @@ Partial Public Class CursosModiForm
             uxCursosPlataformaSelf.CargaDatos()
 
             If Id = 0 Then
-                If bLlamadoDesdePresupuestos AndAlso Not sIdsPresupuesto.Equals(String.Empty) Then
+                If bLlamadoDesdePresupuestos AndAlso Not String.IsNullOrEmpty(sIdsPresupuesto) Then
                     ' Only the first quote in a comma-separated list is used. For example,
                     ' "12,15" gives "12". A leading comma gives an empty string, which the
                     ' next check skips. A non-numeric id makes CInt throw, and the outer Catch

@@ -92,6 +92,27 @@ Public Class PresupuestosTests
     End Sub
 
     <Test>
+    Public Sub NuevoCursoDesdeLigarACursoSeCargaEntero()
+        Dim curso As CursosModiForm = Nothing
+        Dim inspecciones As Boolean = True
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2), "uxToolStripLigarCurso"),
+            Sub(d)
+                If TypeOf d Is CursosModiForm Then
+                    curso = CType(d, CursosModiForm)
+                    ' Al final de la carga, un curso nuevo pierde la pestaña de inspecciones.
+                    inspecciones = CType(Ayuda.Buscar(d, "uxTab"), TabControl).TabPages.ContainsKey("uxTabPageInspecciones")
+                    d.DialogResult = DialogResult.Cancel
+                Else
+                    Ayuda.Pulsar(d, "uxToolStripButtonNuevo")
+                    d.DialogResult = DialogResult.Cancel
+                End If
+            End Sub)
+        Assert.That(curso, [Is].Not.Null, "No se abrió la ficha del curso.")
+        Assert.That(mensajes, [Is].Empty)
+        Assert.That(inspecciones, [Is].False)
+    End Sub
+
+    <Test>
     Public Sub CursoNoSeLigaADosPresupuestosDelMismoCliente()
         Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 3), "uxToolStripLigarCurso"), AddressOf ElegirCurso)
         Assert.That(mensajes, [Is].EqualTo({"No se puede ligar un curso a dos o más presupuestos del mismo cliente."}))
