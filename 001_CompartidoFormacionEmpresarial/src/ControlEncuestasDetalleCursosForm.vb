@@ -185,6 +185,8 @@ Public Class ControlEncuestasDetalleCursosForm
             End If
 
             If Me.VerTabGesTelrivel = False Then
+                ' The page that stays is selected first: with the selected page removed, none shows.
+                Me.uxTabControl.SelectedTab = Me.uxTabPageFormacionEmpresarial
                 Me.uxTabControl.TabPages.Remove(Me.uxTabPageGesfemxa)
             End If
 

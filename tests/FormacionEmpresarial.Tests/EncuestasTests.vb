@@ -40,6 +40,11 @@ Public Class EncuestasTests
     <Test>
     Public Sub DetalleDeEncuestasDeCursosDaUnaFilaPorRespuestaFiltradaPorEncuesta()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuDetalleEncuestasCursos")
+        ' Solo queda la pestaña Sophia, que se muestra con sus filtros.
+        Dim pestanas As TabControl = CType(Ayuda.Buscar(lista, "uxTabControl"), TabControl)
+        Assert.That(pestanas.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name), [Is].EqualTo({"uxTabPageFormacionEmpresarial"}))
+        Assert.That(pestanas.SelectedTab, [Is].SameAs(pestanas.TabPages(0)))
+        Assert.That({pestanas.TabPages(0).Visible, Ayuda.Buscar(lista, "uxfltEncuestasFE").Visible, Ayuda.Buscar(lista, "uxFiltroCursosFE").Visible}, [Is].All.True)
         Dim encuestas As FiltroList = CType(Ayuda.Buscar(lista, "uxfltEncuestasFE"), FiltroList)
         encuestas.Checked = True
         encuestas.ListBox.SetSelected(encuestas.ListBox.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(f) CInt(f("idencuesta")) = 1), True)
