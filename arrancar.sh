@@ -13,7 +13,8 @@ mkdir -p "$SALIDA/SubirFTP" "$SALIDA/Actualizador" "$SALIDA/ServidorArchivos"
 cp stubs/SubirFTP/bin/Debug/SubirFTP.exe "$SALIDA/SubirFTP/"
 cp stubs/Actualizador/bin/Debug/Actualizador.exe "$SALIDA/Actualizador/"
 trap 'kill $(jobs -p) 2>/dev/null || true' EXIT
-mono stubs/Servicios/bin/Debug/Servicios.exe &
+# The distribution service reads the modules from the data file the program writes (DatosSimulados).
+mono stubs/Servicios/bin/Debug/Servicios.exe "$SALIDA/Datos/forcem2001.txt" &
 /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 2121 -w -u formacion -P formacion -d "$SALIDA/ServidorArchivos" &
 /usr/bin/python3 -m http.server 8081 --bind 127.0.0.1 --directory "$SALIDA/ServidorArchivos" &
 export MONO_IOMAP=all

@@ -1,9 +1,10 @@
 ' Servidor simulado (stand-in) de los servicios web del programa. Atiende por HTTP en 127.0.0.1 las
-' llamadas SOAP que el programa hace a DistribucionSrv (módulos de la aplicación) y a la plataforma
-' SELF SelfUsersMgmt (sesión por cookie, cursos del campus, altas de usuarios y docentes, contraseñas
-' y matrículas), con los datos de DatosServicios.xml, donde guarda los cambios. Reconoce el método por el
-' nombre del elemento del cuerpo y responde en document/literal, en el espacio de nombres de la
-' petición: <XResponse><XResult>…</XResult></XResponse>.
+' llamadas SOAP que el programa hace a DistribucionSrv (módulos de la aplicación, de la base de datos
+' del programa) y a la plataforma SELF SelfUsersMgmt (sesión por cookie, cursos del campus, altas de
+' usuarios y docentes, contraseñas y matrículas), con los datos de DatosServicios.xml, donde guarda los
+' cambios. Reconoce el método por el nombre del elemento del cuerpo y responde en document/literal, en el
+' espacio de nombres de la petición: <XResponse><XResult>…</XResult></XResponse>.
+Imports System.Data.Common
 Imports System.IO
 Imports System.Net
 Imports System.Threading
@@ -16,7 +17,6 @@ Public Class ServidorServicios
 
     ''' <summary>Tablas del archivo de datos y sus columnas.</summary>
     Private Shared ReadOnly Tablas As String() = {
-        "ModulosPorIdAplicacion:IdAplicacion,IdModulo,Nombre,VersionPrincipal,VersionSecundaria,ArchivoRAR",
         "Usuario:UserId,Login,Password,Name,Email",
         "Curso:CampusId,CourseId,CourseName",
         "Matricula:UserId,CourseId",
@@ -26,21 +26,28 @@ Public Class ServidorServicios
     Private Shared myDatos As DataSet
     Private Shared sArchivoDatos As String
     Private Shared sComentarioDatos As String
+    ''' <summary>Archivo de datos del SQL Server simulado que escribe el programa (su tabla ac_Modulo).</summary>
+    Private Shared sArchivoBaseDatos As String
     ''' <summary>Sesiones abiertas con SOAPValidateUser: valor de la cookie → UserId.</summary>
     Private Shared ReadOnly mySesiones As New Dictionary(Of String, String)
 
 #Region " Arranque "
 
-    Public Shared Sub Main()
-        Iniciar(8090)
+    ''' <summary>
+    ''' El argumento es el archivo de datos del SQL Server simulado del programa.
+    ''' </summary>
+    Public Shared Sub Main(ByVal args() As String)
+        Iniciar(8090, args(0))
         Console.WriteLine("Servicios simulados en http://127.0.0.1:8090/")
         Thread.Sleep(Timeout.Infinite)
     End Sub
 
     ''' <summary>
-    ''' Carga los datos y atiende en http://127.0.0.1:puerto/ desde un hilo aparte.
+    ''' Carga los datos y atiende en http://127.0.0.1:puerto/ desde un hilo aparte. Los módulos de las
+    ''' aplicaciones se leen de archivoBaseDatos, el archivo de datos del SQL Server simulado del programa.
     ''' </summary>
-    Public Shared Sub Iniciar(ByVal puerto As Integer)
+    Public Shared Sub Iniciar(ByVal puerto As Integer, ByVal archivoBaseDatos As String)
+        sArchivoBaseDatos = archivoBaseDatos
         CargaDatos()
         myListener = New HttpListener
         myListener.Prefixes.Add("http://127.0.0.1:" & puerto & "/")
@@ -105,6 +112,25 @@ Public Class ServidorServicios
         Dim ds As New DataSet(raiz)
         ds.Tables.Add(vista.ToTable(fila, False, columnas))
         Return ds.GetXml()
+    End Function
+
+    ''' <summary>
+    ''' XML (como DataSet.GetXml, filas ModulosPorIdAplicacion) de los módulos de la aplicación con su versión
+    ''' y archivo publicados, como los tiene la base de datos del programa: up_ac_Modulo_Select en el SQL Server
+    ''' simulado, que lee el archivo de datos de nuevo en cada petición porque lo escribe el programa.
+    ''' </summary>
+    Private Shared Function CogeModulos(ByVal idAplicacion As String) As String
+        SqlServerSimulado.ProveedorSimulado.RutaDatos = sArchivoBaseDatos
+        Using comando As DbCommand = SqlServerSimulado.ProveedorSimulado.Instance.CreateCommand()
+            comando.CommandText = "up_ac_Modulo_Select"
+            Dim parametro As DbParameter = comando.CreateParameter()
+            parametro.ParameterName = "@IdAplicacion"
+            parametro.Value = idAplicacion
+            comando.Parameters.Add(parametro)
+            Dim ds As New DataSet("NewDataSet")
+            ds.Tables.Add("ModulosPorIdAplicacion").Load(comando.ExecuteReader())
+            Return ds.GetXml()
+        End Using
     End Function
 
 #End Region
@@ -177,7 +203,7 @@ Public Class ServidorServicios
 
         Select Case metodo
             Case "CogeModulosPorIdAplicacion"
-                Return CogeXml("ModulosPorIdAplicacion", "IdAplicacion", P("idAplicacion"), "NewDataSet", "ModulosPorIdAplicacion")
+                Return CogeModulos(P("idAplicacion"))
 
             Case "SOAPValidateUser"
                 Dim usuario As DataRow = Busca("Usuario", "Login", P("user"), "Password", P("pwd"))

@@ -3,6 +3,12 @@
 Public Class ControlVersionesTests
     Inherits PruebaPrograma
 
+    ''' <summary>El primer módulo vuelve a la versión del programa (1.0) para las demás pruebas.</summary>
+    <TearDown>
+    Public Sub DevuelveModulo()
+        Datos.Execute("up_ac_Modulo_FuerzaVersion", "@IdModulo", 1, "@VersionPrincipal", 1, "@VersionSecundaria", 0, "@ArchivoRAR", "acFormacionEmpresarial1_0.rar")
+    End Sub
+
     <Test>
     Public Sub VersionPublicadaSubeElArchivoBorraLasAntiguasYFuerzaElModulo()
         Dim rar As String = Path.Combine(Declaraciones.GLOBAL_Ruta, "acFormacionEmpresarial1_3.rar")
@@ -34,6 +40,11 @@ Public Class ControlVersionesTests
         Dim modulo As DataRow = Ayuda.Consulta("up_ac_Modulo_Select", "@IdModulo", 1).Rows(0)
         Assert.That({modulo("VersionPrincipal"), modulo("VersionSecundaria"), modulo("ArchivoRAR")}, [Is].EqualTo({1, 3, "acFormacionEmpresarial1_3.rar"}))
         Assert.That(Ayuda.Consulta("up_ac_RegistroCambios_Select", "@IdRegistroCambios", id).Rows(0)("Publicado"), [Is].EqualTo(1))
+        ' El acceso siguiente la recibe del servicio de distribución como actualización.
+        Using acceso As New LoginForm()
+            Dim publicado As DataRow = acceso.CargarModulos().Rows(0)
+            Assert.That({publicado("VersionPrincipal"), publicado("VersionSecundaria"), publicado("ArchivoRAR")}, [Is].EqualTo({"1", "3", "acFormacionEmpresarial1_3.rar"}))
+        End Using
     End Sub
 
 End Class

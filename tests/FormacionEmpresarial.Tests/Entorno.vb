@@ -26,7 +26,7 @@ Public Class Entorno
         CarpetaServidor = Path.Combine(carpeta, "ServidorArchivos")
         Directory.CreateDirectory(CarpetaServidor)
         SqlServerSimulado.ProveedorSimulado.RutaDatos = Path.Combine(carpeta, "forcem2001.txt")
-        Servicios.ServidorServicios.Iniciar(PuertoServicios())
+        Servicios.ServidorServicios.Iniciar(PuertoServicios(), SqlServerSimulado.ProveedorSimulado.RutaDatos)
         Inicia(2121, "-m pyftpdlib -i 127.0.0.1 -p 2121 -w -u formacion -P formacion -d """ & CarpetaServidor & """")
         Inicia(8081, "-m http.server 8081 --bind 127.0.0.1 --directory """ & CarpetaServidor & """")
         Ayuda.Vigilar()

@@ -44,7 +44,7 @@ Public Class PrincipalTests
     Public Sub AccesoCargaLosModulosDeLaAplicacionDelServicioDeDistribucion()
         Assert.That(EntraOtraVez(), [Is].Not.Null)
         Dim modulos As DataTable = CType(GetType(GalvaraFormLogin).GetProperty("ModulosAplicacion", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), DataTable)
-        Assert.That(modulos.Rows.Cast(Of DataRow)().Select(Function(f) f("Nombre")), [Is].EqualTo({"FormacionEmpresarial", "Recursos"}))
+        Assert.That(modulos.Rows.Cast(Of DataRow)().Select(Function(f) f("Nombre")), [Is].EqualTo({"Formación Empresarial", "Recursos"}))
     End Sub
 
     <Test>
@@ -99,10 +99,15 @@ Public Class PrincipalTests
 
     <Test>
     Public Sub ActualizarConVersionNuevaPublicadaAvisaPasaAlActualizadorYCierraElPrograma()
-        Dim principal As PrincipalForm = EntraOtraVez()
+        ' La base de datos publica la 1.1 del primer módulo, como Control de versiones, antes del acceso.
+        Datos.Execute("up_ac_Modulo_FuerzaVersion", "@IdModulo", 1, "@VersionPrincipal", 1, "@VersionSecundaria", 1, "@ArchivoRAR", "acFormacionEmpresarial1_1.rar")
+        Dim principal As PrincipalForm
+        Try
+            principal = EntraOtraVez()
+        Finally
+            Datos.Execute("up_ac_Modulo_FuerzaVersion", "@IdModulo", 1, "@VersionPrincipal", 1, "@VersionSecundaria", 0, "@ArchivoRAR", "acFormacionEmpresarial1_0.rar")
+        End Try
         Dim acceso As Form = Application.OpenForms.OfType(Of LoginForm)().Last()
-        ' El servicio de distribución publica la 1.1 del primer módulo.
-        CType(GetType(GalvaraFormLogin).GetProperty("ModulosAplicacion", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), DataTable).Rows(0)("VersionSecundaria") = 1
         Dim pedidas As String = Path.Combine(Declaraciones.GLOBAL_Ruta, "Actualizador", "Actualizaciones.txt")
         File.Delete(pedidas)
         Dim aviso As Form = Nothing
