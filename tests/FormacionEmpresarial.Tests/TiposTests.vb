@@ -24,10 +24,13 @@ Public Class TiposTests
         Assert.That(combo.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")), Has.Member("Llamada de cortesía"))
     End Sub
 
-    ''' <summary>General > Presupuestos > Porcentaje de margen: la lista numérica guarda el porcentaje.</summary>
+    ''' <summary>General > Presupuestos > Porcentaje de margen: la lista numérica abre y guarda el porcentaje.</summary>
     <Test>
     Public Sub PorcentajeDeMargenSeGuarda()
         Dim tipos As Form = Ayuda.AbrirMenu("uxMenuPorcentajeMargen")
+        Assert.That(Ayuda.Seleccionar(tipos, "IdTipo", 372), [Is].EqualTo(1))
+        Dim contratado As Form = Ayuda.Pulsar(tipos, "uxToolStripButtonModificar")
+        Assert.That(CType(Ayuda.Buscar(contratado, "uxnumNombre"), LabelNumeric).Valor, [Is].EqualTo(25))
         Dim ficha As Form = Ayuda.Pulsar(tipos, "uxToolStripButtonNuevo")
         CType(Ayuda.Buscar(ficha, "uxnumNombre"), LabelNumeric).Valor = 15
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxButtonGuardar"))
