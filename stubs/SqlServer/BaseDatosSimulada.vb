@@ -89,7 +89,7 @@ Partial Friend Module BaseDatosSimulada
     ''' tipo (I entero, D fecha, M decimal, B binario; si falta lo decide el nombre), V es el valor por defecto
     ''' de una fila nueva (ver Escribir), "!" compara el texto entero, "&gt;" enlaza con la tabla cuya clave es esa columna, "&gt;Tabla" crea la relación con la
     ''' clave de Tabla que usa Parent(Columna) en las expresiones, y "=" calcula la columna (DataColumn.Expression
-    ''' o, las funciones de fecha DAY y DATENAME, CalcularFunciones).
+    ''' o, las funciones de fecha DAY, YEAR y DATENAME, CalcularFunciones).
     ''' </summary>
     Private Function CrearTabla(sTabla As String, columnas As IEnumerable(Of String)) As DataTable
         Dim tabla As DataTable = dsDatos.Tables.Add(sTabla)
@@ -104,7 +104,7 @@ Partial Friend Module BaseDatosSimulada
             If enlace.Length > 1 AndAlso enlace(1) <> String.Empty Then columna.ExtendedProperties("Destino") = enlace(1)
             If partes.Length > 1 Then columna.ExtendedProperties("Expresion") = partes(1)
             If nombreTipo.Length > 2 Then columna.DefaultValue = DesdeTexto(nombreTipo(2), columna.DataType)
-            If partes.Length > 1 AndAlso Regex.IsMatch(partes(1), "^(DAY|DATENAME)\(", RegexOptions.IgnoreCase) Then columna.ExtendedProperties("Funcion") = partes(1)
+            If partes.Length > 1 AndAlso Regex.IsMatch(partes(1), "^(DAY|YEAR|DATENAME)\(", RegexOptions.IgnoreCase) Then columna.ExtendedProperties("Funcion") = partes(1)
         Next
         Return tabla
     End Function
@@ -217,7 +217,7 @@ Partial Friend Module BaseDatosSimulada
 
     ''' <summary>
     ''' Columnas calculadas con las funciones de fecha de SQL Server que DataColumn.Expression no tiene:
-    ''' DAY(Col), el día de la fecha Col, y DATENAME(month,Col), el nombre de su mes en español.
+    ''' DAY(Col), el día de la fecha Col, YEAR(Col), su año, y DATENAME(month,Col), el nombre de su mes en español.
     ''' </summary>
     Private Sub CalcularFunciones(resultado As DataTable, tabla As DataTable)
         For Each columna As DataColumn In tabla.Columns.Cast(Of DataColumn)().Where(Function(c) c.ExtendedProperties.ContainsKey("Funcion"))
@@ -225,7 +225,8 @@ Partial Friend Module BaseDatosSimulada
             For Each fila As DataRow In resultado.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r(m.Groups(2).Value)))
                 Dim fecha As Date = CDate(fila(m.Groups(2).Value))
                 fila(columna.ColumnName) = Convertir(If(m.Groups(1).Value.Equals("DAY", StringComparison.OrdinalIgnoreCase), CObj(fecha.Day),
-                                                        CultureInfo.GetCultureInfo("es-ES").DateTimeFormat.GetMonthName(fecha.Month)), columna.DataType)
+                                                        If(m.Groups(1).Value.Equals("YEAR", StringComparison.OrdinalIgnoreCase), CObj(fecha.Year),
+                                                        CultureInfo.GetCultureInfo("es-ES").DateTimeFormat.GetMonthName(fecha.Month))), columna.DataType)
             Next
         Next
     End Sub
@@ -374,6 +375,8 @@ Partial Friend Module BaseDatosSimulada
             End If
             Dim columna As DataColumn = fila.Table.Columns(filtro.Columna)
             Dim v As Object = Convertir(filtro.Valor, columna.DataType)
+            ' Un lógico (1 o 0) frente a un texto Sí/No: 1 es Sí.
+            If {"Sí", "No"}.Contains(Convert.ToString(valorFila)) AndAlso {"1", "0"}.Contains(Convert.ToString(v)) Then v = If(CStr(v) = "1", "Sí", "No")
             If IsDBNull(valorFila) OrElse IsDBNull(v) Then Return False
             Dim iComparacion As Integer
             If TypeOf valorFila Is String Then

@@ -32,7 +32,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub PresupuestoAceptadoSoloSeModificaConSuBoton()
-        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2)
+        Dim lista As Form = AbrirEnFila(2)
         For Each boton As String In {"uxToolStripButtonModificar", "uxToolStripButtonEliminar"}
             Dim abierta As Form = Nothing
             Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() abierta = Ayuda.Pulsar(lista, boton))
@@ -47,15 +47,15 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub ConsultorDePresupuestoFacturadoNoSeCambia()
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2), "uxToolStripButtonModificarConsultor"))
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(AbrirEnFila(2), "uxToolStripButtonModificarConsultor"))
         Assert.That(mensajes, [Is].EqualTo({"El presupuesto ya ha sido facturado."}))
-        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripButtonModificarConsultor")
+        Dim ficha As Form = Ayuda.Pulsar(AbrirEnFila(1), "uxToolStripButtonModificarConsultor")
         Assert.That(Ayuda.Buscar(ficha, "uxfndConsultor").Enabled, [Is].True)
     End Sub
 
     <Test>
     Public Sub DuplicarAñadeLaCopiaALaLista()
-        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 3)
+        Dim lista As Form = AbrirEnFila(3)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
         Dim antes As Integer = rejilla.Rows.Count
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDuplicar"))
@@ -70,7 +70,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub ExportarRellenaLaPropuestaDeWordConSusTablas()
-        Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripButtonExportarPresupuesto")
+        Dim ventana As Form = Ayuda.Pulsar(AbrirEnFila(1), "uxToolStripButtonExportarPresupuesto")
         Assert.That(ventana, [Is].Not.Null, "Word no mostró el documento.")
         Using archivo As Stream = File.OpenRead(ventana.Text)
             Dim documento As New NPOI.XWPF.UserModel.XWPFDocument(archivo)
@@ -84,7 +84,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub CursoSeLigaAlPresupuestoAceptadoYSeDesliga()
-        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2)
+        Dim lista As Form = AbrirEnFila(2)
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripLigarCurso"), AddressOf ElegirCurso)
         Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 2).Rows(0)("IdCurso"), [Is].EqualTo(1))
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDesligarCurso"))
@@ -93,16 +93,16 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub CursoNoSeLigaADosPresupuestosDelMismoCliente()
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 3), "uxToolStripLigarCurso"), AddressOf ElegirCurso)
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(AbrirEnFila(3), "uxToolStripLigarCurso"), AddressOf ElegirCurso)
         Assert.That(mensajes, [Is].EqualTo({"No se puede ligar un curso a dos o más presupuestos del mismo cliente."}))
         Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdCurso"), [Is].EqualTo(DBNull.Value))
-        mensajes = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripLigarCurso"))
+        mensajes = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(AbrirEnFila(1), "uxToolStripLigarCurso"))
         Assert.That(mensajes.Single(), Does.StartWith("Seleccione presupuestos aprobados"))
     End Sub
 
     <Test>
     Public Sub PropuestaNumeradaParaPresupuestosDeUnCliente()
-        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1, 3)
+        Dim lista As Form = AbrirEnFila(1, 3)
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripCrearPropuesta"), Sub(d) Ayuda.Pulsar(d, "uxbtnGuardar"))
         Dim propuestas As List(Of Object) = {1, 3}.Select(Function(id) Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", id).Rows(0)("IdPropuesta")).ToList()
         Assert.That(propuestas(0), [Is].Not.EqualTo(DBNull.Value).And.EqualTo(propuestas(1)))
@@ -112,7 +112,7 @@ Public Class PresupuestosTests
         Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 3).Rows(0)("IdPropuesta"), [Is].EqualTo(DBNull.Value))
         Assert.That(Ayuda.Consulta("up_fe_Propuestas_Select", "@IdPropuesta", propuestas(0)).Rows, [Is].Empty)
 
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1, 2), "uxToolStripCrearPropuesta"))
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(AbrirEnFila(1, 2), "uxToolStripCrearPropuesta"))
         Assert.That(mensajes, [Is].EqualTo({"Seleccione presupuestos del mismo cliente."}))
     End Sub
 
@@ -130,7 +130,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub PropuestaSeLigaPorSuNumeroYFiltraLaLista()
-        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1)
+        Dim lista As Form = AbrirEnFila(1)
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripCrearPropuesta"), Sub(d) Ayuda.Pulsar(d, "uxbtnGuardar"))
         Dim idPropuesta As Object = Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 1).Rows(0)("IdPropuesta")
         Dim numero As String = CStr(Ayuda.Consulta("up_fe_Propuestas_Select", "@IdPropuesta", idPropuesta).Rows(0)("Numero"))
@@ -151,8 +151,36 @@ Public Class PresupuestosTests
     End Sub
 
     <Test>
+    Public Sub BusquedaFiltraPorAñoCursoLigadoCodigosYFacturado()
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        CType(Ayuda.Buscar(lista, "uxfltAño"), FiltroText).Checked = False
+        ' Filas de la lista con solo ese filtro marcado, con ese valor.
+        Dim Filtradas = Function(filtro As String, valor As Object) As List(Of DataGridViewRow)
+                            Dim control As Object = Ayuda.Buscar(lista, filtro)
+                            control.Checked = True
+                            control.Valor = valor
+                            Dim filas As List(Of DataGridViewRow) = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().ToList()
+                            control.Checked = False
+                            Return filas
+                        End Function
+        Dim Id = Function(f As DataGridViewRow) CType(f.DataBoundItem, DataRowView)("IdPresupuesto")
+        Assert.That(Filtradas("uxfltAño", "2025"), [Is].Empty)
+        Assert.That(Filtradas("uxfltAño", "2026").Select(Id), Has.Member(1).And.Member(2).And.Member(3))
+        Dim ligados As List(Of DataGridViewRow) = Filtradas("uxfltLigadoCurso", 1)
+        Assert.That(ligados.Select(Function(f) f.Cells("uxColumnLigadoCurso").Value), [Is].All.EqualTo("Sí"))
+        Dim ligado As DataGridViewRow = ligados.Single(Function(f) Id(f) = 1)
+        Assert.That({ligado.Cells("uxColumnCodigoAccionFormativa").Value, ligado.Cells("uxColumnCodigoCurso").Value}, [Is].EqualTo({"A001", "001"}))
+        Assert.That(Filtradas("uxfltLigadoCurso", 0).Select(Id), Has.Member(3).And.No.Member(1))
+        Assert.That(Filtradas("uxtxtCodigoAccion", "A001").Select(Id), Has.Member(1).And.Member(2).And.Member(3))
+        Assert.That(Filtradas("uxtxtCodigoAccion", "LA003"), [Is].Empty)
+        Assert.That(Filtradas("uxfltCodigoCurso", "001").Select(Id), Has.Member(1).And.No.Member(3))
+        Assert.That(Filtradas("uxfltFacturado", 1).Select(Id), [Is].EqualTo({2}))
+        Assert.That(Filtradas("uxfltFacturado", 0).Select(Id), Has.Member(1).And.Member(3).And.No.Member(2))
+    End Sub
+
+    <Test>
     Public Sub HistoricoMuestraLosCambiosDePresupuestosConCurso()
-        Dim lista As Form = Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1)
+        Dim lista As Form = AbrirEnFila(1)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         CType(Ayuda.Miembro(ficha, "uxtxtObservaciones"), LabelText).Valor = "Cambio registrado"
         Ayuda.Guardar(ficha)
@@ -164,7 +192,7 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub BotonWebAbreLaVentanaDeLaWebDeEmpresas()
-        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 1), "uxToolStripButtonModificar")
+        Dim ficha As Form = Ayuda.Pulsar(AbrirEnFila(1), "uxToolStripButtonModificar")
         Dim web As Form = Ayuda.Pulsar(ficha, "uxbtnWeb")
         Assert.That(web, [Is].InstanceOf(Of ClientesDatosFTFEWebForm))
         Assert.That(web.MdiParent, [Is].SameAs(Entorno.Principal))
@@ -212,6 +240,17 @@ Public Class PresupuestosTests
         Using archivo As Stream = File.OpenRead(ventana.Text)
             Return New NPOI.XWPF.Extractor.XWPFWordExtractor(New NPOI.XWPF.UserModel.XWPFDocument(archivo)).Text
         End Using
+    End Function
+
+    ''' <summary>
+    ''' Abre la lista de presupuestos de todos los años (al abrirse marca el año actual), busca y deja elegidos
+    ''' esos presupuestos (el primero como fila actual); comprueba que están todos.
+    ''' </summary>
+    Private Shared Function AbrirEnFila(ParamArray ids As Object()) As Form
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        CType(Ayuda.Buscar(lista, "uxfltAño"), FiltroText).Checked = False
+        Assert.That(Ayuda.Seleccionar(lista, "IdPresupuesto", ids), [Is].EqualTo(ids.Length), "No están los presupuestos")
+        Return lista
     End Function
 
     ''' <summary>En la lista de cursos para el presupuesto, asigna el curso 1.</summary>
