@@ -313,6 +313,8 @@ Partial Friend Module BaseDatosSimulada
         For Each parametro As DbParameter In parametros
             Dim v As Object = Valor(parametro)
             Dim n As String = Nombre(parametro)
+            ' @FE_… (filtros de los cursos de Formación Empresarial) nombra la columna sin el prefijo.
+            If n.StartsWith("FE_", StringComparison.OrdinalIgnoreCase) Then n = n.Substring(3)
             ' @Año nombra la columna Ano.
             If Not tabla.Columns.Contains(n) AndAlso tabla.Columns.Contains(n.Replace("ñ", "n")) Then n = n.Replace("ñ", "n")
             If v Is Nothing Then Continue For

@@ -265,15 +265,25 @@ Partial Friend Module BaseDatosSimulada
     ''' <summary>
     ''' Encuestas (up_en_Encuestas_Select): @IdAccionFormativaSophia y @CadenaIdsAgrupacionSophia dejan las
     ''' asignadas en Sophia a esa acción formativa (fe_EncuestasAcciones) o a alguna de esas agrupaciones
-    ''' (fe_EncuestasAgrupaciones).
+    ''' (fe_EncuestasAgrupaciones); @IdConsultorSophia, @CadenaIdsModalidadSophia y @CadenaIdsAñoSophia, las
+    ''' asignadas a una acción formativa del consultor (fe_Consultores_AccionesFormativas), de esas modalidades o
+    ''' con cursos de esos años; @PreguntasErroneas = 1, las que tienen alguna pregunta errónea (en_Preguntas).
     ''' </summary>
     Private Function EncuestasSophia(tabla As DataTable, parametros As List(Of DbParameter)) As DataTable
         Dim resultado As DataTable = Seleccionar(tabla, parametros)
-        For Each filtro As String() In {({"IdAccionFormativaSophia", "fe_EncuestasAcciones", "IdAccion"}), ({"CadenaIdsAgrupacionSophia", "fe_EncuestasAgrupaciones", "IdAgrupacion"})}
+        ' Parámetro, tabla, columna con un valor de su lista y columna de la encuesta o de la acción formativa.
+        For Each filtro As String() In {({"IdAccionFormativaSophia", "fe_EncuestasAcciones", "IdAccion", "IdEncuesta"}), ({"CadenaIdsAgrupacionSophia", "fe_EncuestasAgrupaciones", "IdAgrupacion", "IdEncuesta"}),
+                                        ({"IdConsultorSophia", "fe_Consultores_AccionesFormativas", "IdConsultor", "IdAccionFormativa"}), ({"CadenaIdsModalidadSophia", "fe_AccionesFormativas", "IdTipoModalidad", "IdAccionFormativa"}),
+                                        ({"CadenaIdsAñoSophia", "fe_Cursos", "Ano", "IdAccionFormativa"}), ({"PreguntasErroneas", "en_Preguntas", "Erronea", "IdEncuesta"})}
             Dim v As Object = ValorParametro(parametros, filtro(0))
             If v Is Nothing Then Continue For
             Dim ids As List(Of String) = Convert.ToString(v).Split(","c).Select(Function(s) s.Trim()).ToList()
-            Dim asignadas As New HashSet(Of String)(BuscarTabla(filtro(1)).Rows.Cast(Of DataRow)().Where(Function(r) ids.Contains(Convert.ToString(r(filtro(2))))).Select(Function(r) Convert.ToString(r("IdEncuesta"))))
+            Dim valores As IEnumerable(Of String) = BuscarTabla(filtro(1)).Rows.Cast(Of DataRow)().Where(Function(r) ids.Contains(Convert.ToString(r(filtro(2))))).Select(Function(r) Convert.ToString(r(filtro(3))))
+            If filtro(3) = "IdAccionFormativa" Then
+                Dim acciones As New HashSet(Of String)(valores)
+                valores = BuscarTabla("fe_EncuestasAcciones").Rows.Cast(Of DataRow)().Where(Function(r) acciones.Contains(Convert.ToString(r("IdAccion")))).Select(Function(r) Convert.ToString(r("IdEncuesta")))
+            End If
+            Dim asignadas As New HashSet(Of String)(valores)
             For i As Integer = resultado.Rows.Count - 1 To 0 Step -1
                 If Not asignadas.Contains(Convert.ToString(resultado.Rows(i)(0))) Then resultado.Rows.RemoveAt(i)
             Next

@@ -21,6 +21,27 @@ Public Class EncuestasTests
         agrupacion.ListBox.SetSelected(0, True)
         Dim asignadas As IEnumerable(Of Object) = Ayuda.Consulta("up_fe_EncuestasAgrupaciones_Select", "@IdAgrupacion", 1).Rows.Cast(Of DataRow)().Select(Function(f) f("IdEncuesta")).Distinct()
         Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("idencuesta")), [Is].EquivalentTo(asignadas).And.Member(2))
+        agrupacion.Checked = False
+        ' Con el consultor, la modalidad o el año, las asignadas a sus acciones formativas; y las de preguntas erróneas.
+        Dim Encuestas = Function() Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("idencuesta")).ToList()
+        Dim consultor As FiltroBuscar = CType(Ayuda.Buscar(lista, "uxfltConsultorSophia"), FiltroBuscar)
+        consultor.Checked = True
+        Ayuda.ElegirEnBuscador(lista, "uxfltConsultorSophia", "IdConsultor", 3)
+        Assert.That(Encuestas(), [Is].EqualTo({2}))
+        consultor.Checked = False
+        Dim modalidad As FiltroList = CType(Ayuda.Buscar(lista, "uxfltModalidadSophia"), FiltroList)
+        modalidad.Checked = True
+        modalidad.ListBox.SetSelected(modalidad.ListBox.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(f) CInt(f("IdTipo")) = 11), True)
+        Assert.That(Encuestas(), [Is].EqualTo({2}))
+        modalidad.Checked = False
+        Dim año As FiltroList = CType(Ayuda.Buscar(lista, "uxfltAñoSophia"), FiltroList)
+        año.Checked = True
+        año.ListBox.SetSelected(año.ListBox.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(f) CInt(f("Año")) = 2025), True)
+        Dim deLaAccion As IEnumerable(Of Object) = Ayuda.Consulta("up_fe_EncuestasAcciones_Select", "@IdAccion", 1).Rows.Cast(Of DataRow)().Select(Function(f) f("IdEncuesta")).Distinct()
+        Assert.That(Encuestas(), [Is].EquivalentTo(deLaAccion).And.No.Member(2))
+        año.Checked = False
+        CType(Ayuda.Buscar(lista, "uxfltPreguntasErroneas"), CheckBox).Checked = True
+        Assert.That(Encuestas(), [Is].EqualTo({2}))
     End Sub
 
     <Test>
@@ -46,6 +67,23 @@ Public Class EncuestasTests
         Dim respuestas As DataGridViewRow() = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().ToArray()
         Assert.That(respuestas.Select(Function(f) {f.Cells("uxColumnEncuesta").Value, f.Cells("uxColumnEncuestado").Value, f.Cells("uxColumnFechaRealizacion").Value}),
                     [Is].EqualTo({New Object() {"Encuesta de satisfacción", "Ana García López", New Date(2026, 1, 30)}}))
+        ' Los filtros de los cursos de Formación Empresarial, con los datos del curso de cada respuesta.
+        encuestas.Checked = False
+        Dim cursos As RecursosFE.FiltroCursos = CType(Ayuda.Buscar(lista, "uxFiltroCursosFE"), RecursosFE.FiltroCursos)
+        ' Sus listas se cargan al mostrarse (OnLoad), como su pestaña.
+        Ayuda.Llamar(cursos, "OnLoad", EventArgs.Empty)
+        cursos.CheckBoxCodigoCurso.Checked = True
+        cursos.TextBoxCodigoCurso.Text = "001"
+        cursos.CheckBoxAño.Checked = True
+        cursos.TextBoxAño.Text = "2026"
+        cursos.CheckBoxBonificado.Checked = True
+        cursos.ComboBoxBonificado.SelectedValue = 328
+        cursos.CheckBoxModalidad.Checked = True
+        cursos.ListBoxModalidad.SetSelected(cursos.ListBoxModalidad.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(f) CInt(f("IdTipo")) = 8), True)
+        Dim Filtradas = Function() Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("IdEncuestaCurso")).ToList()
+        Assert.That(Filtradas(), [Is].EquivalentTo({1, 2}))
+        cursos.ComboBoxBonificado.SelectedValue = 61
+        Assert.That(Filtradas(), [Is].Empty)
     End Sub
 
 End Class
