@@ -75,8 +75,6 @@ Public Class EncuestasTests
         ' Los filtros de los cursos de Formación Empresarial, con los datos del curso de cada respuesta.
         encuestas.Checked = False
         Dim cursos As RecursosFE.FiltroCursos = CType(Ayuda.Buscar(lista, "uxFiltroCursosFE"), RecursosFE.FiltroCursos)
-        ' Sus listas se cargan al mostrarse (OnLoad), como su pestaña.
-        Ayuda.Llamar(cursos, "OnLoad", EventArgs.Empty)
         cursos.CheckBoxCodigoCurso.Checked = True
         cursos.TextBoxCodigoCurso.Text = "001"
         cursos.CheckBoxAño.Checked = True
