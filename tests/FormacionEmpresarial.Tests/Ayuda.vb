@@ -280,6 +280,27 @@ Public Module Ayuda
         Next
     End Sub
 
+    ''' <summary>Teclea el texto en el control como el usuario: cada carácter le llega como WM_CHAR.</summary>
+    Public Sub Teclea(control As Control, texto As String)
+        For Each tecla As Char In texto
+            Llamar(control, "WndProc", Message.Create(control.Handle, &H102, New IntPtr(AscW(tecla)), IntPtr.Zero))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Teclea una fila en la fila «*» de la rejilla como el usuario: clic en su primera celda y, en cada
+    ''' celda, F2, el texto y Tab (Intro tras la última).
+    ''' </summary>
+    Public Sub TecleaFilaNueva(rejilla As DataGridView, ParamArray textos As String())
+        rejilla.Focus()
+        rejilla.CurrentCell = rejilla.Rows(rejilla.Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible AndAlso Not c.ReadOnly)
+        For i As Integer = 0 To textos.Length - 1
+            Llamar(rejilla, "OnKeyDown", New KeyEventArgs(Keys.F2))
+            Teclea(rejilla.EditingControl, textos(i))
+            Llamar(rejilla, "ProcessDialogKey", If(i < textos.Length - 1, Keys.Tab, Keys.Enter))
+        Next
+    End Sub
+
     ''' <summary>Filas de un procedimiento de consulta, para comprobar lo guardado.</summary>
     Public Function Consulta(procedimiento As String, ParamArray nombreValor As Object()) As DataTable
         Return Datos.Select(procedimiento, nombreValor)

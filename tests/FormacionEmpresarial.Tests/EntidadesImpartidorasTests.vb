@@ -20,33 +20,36 @@ Public Class EntidadesImpartidorasTests
     End Sub
 
     <Test>
-    Public Sub LugarNuevoSeGuardaConSuEntidadYSuTelefono()
+    Public Sub LugarNuevoSeGuardaConSuEntidadYSusTelefonos()
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirPorNombre("LugaresImparticionForm"), "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of LugaresImparticionModiForm))
         CType(Ayuda.Buscar(ficha, "uxcmbEntidadImpartidora"), ComboBox).SelectedValue = 1
-        ' Pasar por la fila «*» (en Mono deja un registro en blanco) no guarda un teléfono vacío.
+        ' Dos teléfonos tecleados en la fila «*» se guardan como dos filas, cada uno con su descripción.
         Dim rejilla As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdTelefonoFijo"), DataGridView)
-        rejilla.CurrentCell = rejilla.Rows(rejilla.Rows.Count - 1).Cells("uxColumnTelefonoFijoValor")
-        Rellena(ficha, "Aula de prueba", "910000008")
+        Ayuda.TecleaFilaNueva(rejilla, "910000008", "Centralita")
+        Ayuda.TecleaFilaNueva(rejilla, "910000007", "Recepción")
+        Rellena(ficha, "Aula de prueba", Nothing)
         Dim lugar As DataRow = Ayuda.Consulta("up_fe_LugaresImparticion_Select", "@RazonSocial", "Aula de prueba").Rows(0)
         Assert.That(lugar("IdEntidadImpartidora"), [Is].EqualTo(1))
-        Assert.That(Telefonos(lugar("IdLugarImparticion"), RecursosFE.ComunFE.Datos.TipoPropietario.LugaresImparticion), [Is].EquivalentTo({"910000008"}))
+        Assert.That(Telefonos(lugar("IdLugarImparticion"), RecursosFE.ComunFE.Datos.TipoPropietario.LugaresImparticion), [Is].EquivalentTo({"910000008 Centralita", "910000007 Recepción"}))
     End Sub
 
-    ''' <summary>Rellena nombre, documento y país, añade un teléfono con la tecla Insertar y guarda.</summary>
+    ''' <summary>Rellena nombre, documento y país, añade el teléfono (si lo hay) con la tecla Insertar y guarda.</summary>
     Private Shared Sub Rellena(ficha As Form, nombre As String, telefono As String)
         Ayuda.Buscar(ficha, "uxtxtRazonSocial").Text = nombre
         CType(Ayuda.Buscar(ficha, "uxcmbTipoDocumento"), ComboBox).SelectedIndex = 0
         CType(Ayuda.Buscar(ficha, "uxcmbPais"), ComboBox).SelectedValue = 60
-        Dim telefonos As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdTelefonoFijo"), DataGridView)
-        Ayuda.Llamar(telefonos, "OnKeyDown", New KeyEventArgs(Keys.Insert))
-        telefonos.EditingControl.Text = telefono
+        If telefono IsNot Nothing Then
+            Dim telefonos As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdTelefonoFijo"), DataGridView)
+            Ayuda.Llamar(telefonos, "OnKeyDown", New KeyEventArgs(Keys.Insert))
+            telefonos.EditingControl.Text = telefono
+        End If
         Ayuda.Guardar(ficha)
     End Sub
 
     Private Shared Function Telefonos(idPropietario As Object, tipoPropietario As Integer) As IEnumerable(Of Object)
         Dim datos As DataTable = Ayuda.Consulta("up_fe_DatosContacto_Select", "@IdPropietario", idPropietario, "@IdTipoPropietario", tipoPropietario, "@IdTipoDatoContacto", 31)
-        Return datos.Rows.Cast(Of DataRow)().Select(Function(f) f("Valor"))
+        Return datos.Rows.Cast(Of DataRow)().Select(Function(f) (f("Valor") & " " & Convert.ToString(f("Descripcion"))).Trim())
     End Function
 
 End Class

@@ -15,33 +15,36 @@ Public Class ModulosEconomicosTests
         CType(Ayuda.Buscar(ficha, "uxpckAño"), LabelDate).DateTimePicker.Value = New Date(2030, 1, 1)
         CType(Ayuda.Buscar(ficha, "uxnumPresencialBasico"), LabelNumeric).Valor = 10
         Dim grid As MultiDataGridView = Incrementos(ficha)
-        ' Insertar añade una fila en la rejilla, como la tecla.
-        For Each banda As Integer() In {New Integer() {1, 10, 5}, New Integer() {11, 20, 6}}
-            Ayuda.Llamar(grid, "AnadeFila")
-            grid.Rows(grid.Rows.Count - 2).Cells("uxColumnMinimo").Value = banda(0)
-            grid.Rows(grid.Rows.Count - 2).Cells("uxColumnMaximo").Value = banda(1)
-            grid.Rows(grid.Rows.Count - 2).Cells("uxColumnIncremento").Value = banda(2)
-        Next
+        ' Tres bandas tecleadas en la fila «*» (clic, F2, valor, Tab… Intro) son tres filas, sin otras en blanco
+        ' que Validacion rechace: tampoco la que abre otro clic en «*» y se deja al pulsar Guardar.
+        Ayuda.TecleaFilaNueva(grid, "1", "10", "5")
+        Ayuda.TecleaFilaNueva(grid, "11", "20", "6")
+        Ayuda.TecleaFilaNueva(grid, "21", "30", "7")
+        grid.BeginEdit(True)
+        Ayuda.Buscar(ficha, "uxbtnGuardar").Focus()
         Ayuda.Guardar(ficha)
         Dim modulo As DataRow = Ayuda.Consulta("up_fe_ModulosEconomicos_Select", "@Ano", 2030).Rows(0)
         Assert.That(modulo("PresencialBasico"), [Is].EqualTo(10))
         Dim guardados As DataTable = Ayuda.Consulta("up_fe_ModulosEconomicosIncrementos_Select", "@IdModuloEconomico", modulo("IdModuloEconomico"))
-        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) {f("Minimo"), f("Maximo"), f("Incremento")}), [Is].EqualTo({New Object() {1, 10, 5}, New Object() {11, 20, 6}}))
+        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) {f("Minimo"), f("Maximo"), f("Incremento")}), [Is].EqualTo({New Object() {1, 10, 5}, New Object() {11, 20, 6}, New Object() {21, 30, 7}}))
 
-        ' La rejilla de incrementos guarda la fila cambiada y borra con Supr solo la fila actual.
+        ' La rejilla de incrementos guarda la fila cambiada y borra con Supr solo la fila actual; en la fila
+        ' «*» en blanco Supr no borra nada.
         Ayuda.Espera(lista)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
         Assert.That(ControlUX.SeleccionaRegistro(rejilla, "uxColumnAno", 2030))
         ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         grid = Incrementos(ficha)
-        grid.CurrentCell = grid.Rows(1).Cells("uxColumnMinimo")
+        grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells("uxColumnMinimo")
+        Ayuda.Llamar(grid, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        grid.CurrentCell = grid.Rows(2).Cells("uxColumnMinimo")
         Ayuda.Llamar(grid, "OnKeyDown", New KeyEventArgs(Keys.Delete))
         grid.CurrentCell = grid.Rows(0).Cells("uxColumnIncremento")
         grid.BeginEdit(True)
         grid.EditingControl.Text = (7.5).ToString()
         Ayuda.Guardar(ficha)
         guardados = Ayuda.Consulta("up_fe_ModulosEconomicosIncrementos_Select", "@IdModuloEconomico", modulo("IdModuloEconomico"))
-        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) f("Incremento")), [Is].EqualTo({7.5}))
+        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) f("Incremento")), [Is].EqualTo({7.5, 6}))
     End Sub
 
     <Test>

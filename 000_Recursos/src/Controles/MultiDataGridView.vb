@@ -74,10 +74,7 @@ Namespace Recursos
             If Tabla Is Nothing Then Return
             ' La fila en edición queda en la tabla como cambiada aunque el foco siga en la rejilla.
             BindingContext(DataSource).EndCurrentEdit()
-            ' En Mono la fila «*» deja registros en blanco por los que solo se ha pasado: no se guardan.
-            For Each registro As DataRow In Tabla.Rows.Cast(Of DataRow)().Where(Function(f) f.RowState = DataRowState.Added AndAlso f.ItemArray.All(Function(v) IsDBNull(v) OrElse String.Empty.Equals(v))).ToList()
-                registro.Delete()
-            Next
+            QuitaFilasEnBlanco()
             If Not String.IsNullOrEmpty(CampoOrdenacion) AndAlso Tabla.Columns.Contains(CampoOrdenacion) Then
                 Dim orden As Integer = InicioOrdenacion
                 For Each fila As DataGridViewRow In Rows
@@ -109,21 +106,53 @@ Namespace Recursos
             If Not e.Handled Then MyBase.OnKeyDown(e)
         End Sub
 
+        ''' <summary>
+        ''' Las filas añadidas que se dejan en blanco salen de la tabla al dejar la rejilla (antes de que el
+        ''' formulario valide sus filas) y al guardar, como la fila «*» en Windows.
+        ''' </summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            QuitaFilasEnBlanco()
+        End Sub
+
+        Private Sub QuitaFilasEnBlanco()
+            If Tabla Is Nothing Then Return
+            Dim enBlanco As List(Of DataRow) = Tabla.Rows.Cast(Of DataRow)().Where(Function(f) f.RowState = DataRowState.Added AndAlso f.ItemArray.All(Function(v) IsDBNull(v) OrElse String.Empty.Equals(v))).ToList()
+            If enBlanco.Count = 0 Then Return
+            ' En Mono la celda actual no puede quedarse en una fila quitada: falla al salir de ella.
+            CurrentCell = Nothing
+            enBlanco.ForEach(Sub(f) Tabla.Rows.Remove(f))
+        End Sub
+
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellDoubleClick(e)
             If e.RowIndex >= 0 Then BeginEdit(True)
         End Sub
 
+        ''' <summary>
+        ''' En Mono la base, al entrar en la fila «*», abre un registro con AddNew, que la vuelve a llevar a
+        ''' «*» y abre otro: el primero queda en blanco en la tabla y lo tecleado va al segundo, que no está
+        ''' en ella. Aquí entrar en «*» no abre nada: la fila se añade al editarla (BeginEdit).
+        ''' </summary>
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            If Tabla Is Nothing Then MyBase.OnUserAddedRow(e)
+        End Sub
+
+        Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+            If Tabla Is Nothing OrElse CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> NewRowIndex Then Return MyBase.BeginEdit(selectAll)
+            AnadeFila()
+            Return IsCurrentCellInEditMode
+        End Function
+
         Private Sub AnadeFila()
             If Tabla Is Nothing Then Return
-            ' Antes se cierra el registro que Mono abre al pasar por «*»: si no, lo tecleado en la fila nueva se pierde.
-            EndEdit()
-            BindingContext(DataSource).EndCurrentEdit()
+            ' La fila nueva se edita en la columna actual.
+            Dim columna As Integer = If(CurrentCell Is Nothing, -1, CurrentCell.ColumnIndex)
             ' Sin la fila de alta mientras se añade: en Mono la rejilla pasaría a ella y crearía más registros.
             Dim conFilaAlta As Boolean = AllowUserToAddRows
             AllowUserToAddRows = False
             Tabla.Rows.Add(Tabla.NewRow())
-            Dim celda As DataGridViewCell = Rows(Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible AndAlso Not c.ReadOnly)
+            Dim celda As DataGridViewCell = Rows(Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().Where(Function(c) c.Visible AndAlso Not c.ReadOnly).OrderBy(Function(c) c.ColumnIndex <> columna).FirstOrDefault()
             AllowUserToAddRows = conFilaAlta
             If celda Is Nothing Then Return
             CurrentCell = celda
