@@ -13,11 +13,22 @@ Public Class PresupuestosTests
             Dim control As Control = Ayuda.Buscar(ficha, campo)
             Assert.That(CType(Ayuda.Miembro(control, "PanelControles"), Control).Width, [Is].EqualTo(control.Width), campo)
         Next
+        ' Nº jornadas y Nº Alumnos tecleados se ven (el texto no queda bajo los botones) y se guardan.
+        Dim jornadas As NumericUpDown = CType(Ayuda.Buscar(ficha, "uxnumNumeroJornadas"), NumericUpDown)
+        Dim alumnos As NumericUpDown = CType(Ayuda.Buscar(Ayuda.Buscar(ficha, "uxnumNumeroAlumnos"), "uxnumValor"), NumericUpDown)
+        For Each tecleado As KeyValuePair(Of NumericUpDown, String) In {New KeyValuePair(Of NumericUpDown, String)(jornadas, "3"), New KeyValuePair(Of NumericUpDown, String)(alumnos, "8")}
+            tecleado.Key.Select(0, tecleado.Key.Text.Length)
+            Ayuda.Teclea(tecleado.Key, tecleado.Value)
+            Dim texto As TextBox = tecleado.Key.Controls.OfType(Of TextBox)().Single()
+            Assert.That(texto.Text, [Is].EqualTo(tecleado.Value))
+            Assert.That(texto.Right, [Is].LessThanOrEqualTo(tecleado.Key.Controls.Cast(Of Control)().Single(Function(c) c IsNot texto).Left))
+        Next
         Dim numero As String = Ayuda.Buscar(ficha, "uxtxtNumeroPresupuesto").Text
         Ayuda.Guardar(ficha)
 
         Dim presupuesto As DataRow = Ayuda.Consulta("up_fe_Presupuestos_Select", "@Numero", numero).Rows(0)
         Assert.That(presupuesto("IdCliente"), [Is].EqualTo(1))
+        Assert.That({presupuesto("NumeroJornadas"), presupuesto("NumeroAlumnos")}, [Is].EqualTo({3, 8}))
         Assert.That(presupuesto("IdTipoPresupuesto"), [Is].EqualTo(72))
         Dim partidas As DataTable = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", presupuesto("IdPresupuesto"))
         Assert.That(partidas.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Descripcion")) & "=" & CDec(f("Importe"))), [Is].EquivalentTo({"Docencia=1000"}))
