@@ -34,6 +34,16 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Sub Derivar(resultado As DataTable)
         Select Case resultado.TableName.ToLowerInvariant()
+            ' Incidencias: el código de la acción y del curso y sus fechas, los del curso al que están ligadas.
+            Case "fe_incidencias"
+                For Each fila As DataRow In resultado.Rows
+                    Dim curso As DataRow = CursoDe(fila)
+                    If curso Is Nothing Then Continue For
+                    fila("CodigoAccionFormativa") = FilasDe("fe_AccionesFormativas", "IdAccionFormativa", curso("IdAccionFormativa")).Select(Function(r) r("Codigo")).DefaultIfEmpty(DBNull.Value).First()
+                    fila("CodigoCurso") = curso("Codigo")
+                    fila("FechaInicio") = curso("FechaInicio")
+                    fila("FechaFin") = curso("FechaFin")
+                Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
                     Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))
@@ -79,6 +89,16 @@ Partial Friend Module BaseDatosSimulada
         Return FilasDe("fe_Cursos_Documentacion", "IdCurso", idCurso).Any(
             Function(d) entidades.Any(Function(e) Not marcas.Any(Function(r) Iguales(r("IdDocumentacion"), d("IdDocumentacion")) AndAlso Iguales(r(e.Key), e.Value) AndAlso
                                                                    (e.Key <> "IdCliente" OrElse Iguales(r("IdCursoCliente"), idCurso)))))
+    End Function
+
+    ''' <summary>
+    ''' Curso (fila guardada) al que está ligada una fila: el de su IdCurso o, sin él, el de su matrícula
+    ''' (IdCursoAlumno) o su docente (IdCursoDocente); Nothing si no hay.
+    ''' </summary>
+    Private Function CursoDe(fila As DataRow) As DataRow
+        Dim idCurso As Object = fila("IdCurso")
+        If IsDBNull(idCurso) Then idCurso = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).Concat(FilasDe("fe_CursosDocentes", "IdCursoDocente", fila("IdCursoDocente"))).Select(Function(r) r("IdCurso")).DefaultIfEmpty(DBNull.Value).First()
+        Return FilasDe("fe_Cursos", "IdCurso", idCurso).FirstOrDefault()
     End Function
 
     ''' <summary>Filas guardadas de la tabla con ese valor en la columna.</summary>
