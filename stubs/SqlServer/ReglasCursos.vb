@@ -44,6 +44,18 @@ Partial Friend Module BaseDatosSimulada
                     fila("FechaInicio") = curso("FechaInicio")
                     fila("FechaFin") = curso("FechaFin")
                 Next
+            ' Alertas: el identificador de su curso, a qué están ligadas (el nombre de su tipo de relación, en
+            ' singular) y el alumno y su usuario de plataforma de su matrícula.
+            Case "fe_alertas"
+                For Each fila As DataRow In resultado.Rows
+                    Dim curso As DataRow = CursoDe(fila)
+                    Dim matricula As DataRow = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).FirstOrDefault()
+                    fila("IdentificadorCurso") = If(curso Is Nothing, DBNull.Value, curso("CodigoCompleto"))
+                    fila("LigadoA") = If(IsDBNull(fila("TipoRelacion")), DBNull.Value, CObj(CStr(fila("TipoRelacion")).Split(" "c)(0).TrimEnd("s"c)))
+                    If matricula Is Nothing Then Continue For
+                    fila("IdAlumno") = matricula("IdAlumno")
+                    fila("IdAlumnoPlataforma") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("IdAlumnoPlataforma")).DefaultIfEmpty(DBNull.Value).First()
+                Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
                     Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))
