@@ -114,6 +114,7 @@ Partial Friend Module BaseDatosSimulada
         For i As Integer = resultado.Rows.Count - 1 To 0 Step -1
             If Not Cumple(resultado.Rows(i), lista) Then resultado.Rows.RemoveAt(i)
         Next
+        Mostrar(resultado)
         Return resultado
     End Function
 

@@ -40,9 +40,22 @@ Public Class AvisosTests
         CType(Ayuda.Buscar(ficha, "uxchkLunes"), CheckBox).Checked = True
         Ayuda.Guardar(ficha)
         Dim aviso As DataRow = Ayuda.Consulta("up_fe_AvisosPorMail_Select", "@DescripcionCorta", "Aviso de prueba semanal").Rows.Cast(Of DataRow)().Single()
-        Assert.That({aviso("Tipo"), aviso("ListaCorreos"), aviso("TipoEjecucion"), aviso("Lunes"), aviso("Martes")}, [Is].EqualTo({"Aviso general", "gestion@formacion.example", 1, "1", "0"}))
+        Assert.That({aviso("Tipo"), aviso("ListaCorreos"), aviso("TipoEjecucion"), aviso("Lunes"), aviso("Martes")}, [Is].EqualTo({"Aviso general", "gestion@formacion.example", 1, "x", "-"}))
         Ayuda.Espera(lista)
-        Assert.That(Filas(lista).Select(Function(f) f("DescripcionCorta")), Has.Member("Aviso de prueba semanal"))
+        ' Sin cuenta propia, la fila lleva la cuenta 0 y la general con "(G)".
+        Dim general As Object = Ayuda.Consulta("up_fe_avisosPorMailConfiguracion_Select", "@idAvisoPorMailConfiguracion", 1).Rows(0)("IdAvisoPorMailCuenta")
+        Dim fila As DataRowView = Elige(lista, "Aviso de prueba semanal")
+        Assert.That({fila("IdAvisoPorMailCuenta"), fila("CuentaCorreo")}, [Is].EqualTo({0, "(G) " & CStr(Ayuda.Consulta("up_avisosPorMailCuentas_Select", "@idAvisoPorMailCuenta", general).Rows(0)("cuentaCorreo"))}))
+        ' Al modificarlo vuelve con su día marcado y se guarda tal cual.
+        ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+        Assert.That({CType(Ayuda.Buscar(ficha, "uxchkLunes"), CheckBox).Checked, CType(Ayuda.Buscar(ficha, "uxchkMartes"), CheckBox).Checked}, [Is].EqualTo({True, False}))
+        Ayuda.Guardar(ficha)
+        Assert.That(ficha.IsDisposed, [Is].True)
+        ' La configuración general se guarda con él como fila actual y la fila toma su cuenta.
+        Ayuda.Espera(lista)
+        fila = Elige(lista, "Aviso de prueba semanal")
+        Ayuda.Guardar(Ayuda.Pulsar(lista, "uxToolStripButtonConfigurarGeneral"))
+        Assert.That(fila("CuentaCorreo"), Does.StartWith("(G) "))
     End Sub
 
     <Test>
