@@ -128,6 +128,13 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Function FiltrosPropios(tabla As DataTable, n As String, v As Object) As List(Of Filtro)
         Dim lista As New List(Of Filtro)
+        ' Archivos: con @SoloUltimaVersion, de cada archivo (el original y las versiones que cuelgan de él por
+        ' IdArchivoPadre) solo la versión más alta.
+        If tabla.TableName.Equals("Archivos", CI) AndAlso n.Equals("SoloUltimaVersion", CI) AndAlso CBool(v) Then
+            Dim ultimas As List(Of String) = tabla.Rows.Cast(Of DataRow)().GroupBy(Function(r) Convert.ToString(If(IsDBNull(r("IdArchivoPadre")), r("IdArchivo"), r("IdArchivoPadre")))).
+                Select(Function(g) Convert.ToString(g.OrderByDescending(Function(r) Val(Convert.ToString(r("Version")))).ThenByDescending(Function(r) Val(Convert.ToString(r("VersionSecundaria")))).First()("IdArchivo"))).ToList()
+            lista.Add(New Filtro With {.Columna = "IdArchivo", .Operador = "en", .Valor = ultimas, .Parametro = n})
+        End If
         If tabla.TableName.Equals("fe_Clientes", CI) AndAlso {"IdCurso", "IdCursoAlumno"}.Contains(n, StringComparer.OrdinalIgnoreCase) Then
             Dim clientes As List(Of String) = FilasDe("fe_CursosAlumnos", n, v).Select(Function(r) Convert.ToString(r("IdCliente"))).ToList()
             lista.Add(New Filtro With {.Columna = "IdCliente", .Operador = "en", .Valor = clientes, .Parametro = n})

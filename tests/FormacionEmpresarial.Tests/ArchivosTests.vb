@@ -47,7 +47,11 @@ Public Class ArchivosTests
         Dim version As DataRow = Ayuda.Consulta("up_Archivos_Select", "@Nombre", "Normas de la red 2026").Rows.Cast(Of DataRow)().Single()
         Assert.That({version("Version"), version("IdArchivoPadre"), version("IdPropietario")}, [Is].EqualTo({2, 1, 1}))
         Ayuda.Espera(lista)
-        Assert.That(Nombres(lista), Has.Member("Normas de la red 2026"))
+        ' «Solo la última versión» (marcada al abrir) deja la versión 2 en lugar de la 1; sin marcar salen las dos.
+        Assert.That(Nombres(lista), Has.Member("Normas de la red 2026").And.No.Member("Normas de la red de agencias"))
+        CType(Ayuda.Miembro(lista, "uxchkMostrarUltimaVersion"), CheckBox).Checked = False
+        Ayuda.Busca(lista)
+        Assert.That(Nombres(lista), Has.Member("Normas de la red 2026").And.Member("Normas de la red de agencias"))
     End Sub
 
     ''' <summary>Pone los valores (campo, valor…) en una ficha de mantenimiento y la guarda.</summary>
