@@ -56,6 +56,12 @@ Partial Friend Module BaseDatosSimulada
                     fila("IdAlumno") = matricula("IdAlumno")
                     fila("IdAlumnoPlataforma") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("IdAlumnoPlataforma")).DefaultIfEmpty(DBNull.Value).First()
                 Next
+            ' Llamadas: el documento del alumno de su matrícula.
+            Case "fe_llamadas"
+                For Each fila As DataRow In resultado.Rows
+                    Dim matricula As DataRow = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).FirstOrDefault()
+                    If matricula IsNot Nothing Then fila("Documento") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("Documento")).DefaultIfEmpty(DBNull.Value).First()
+                Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
                     Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))

@@ -32,7 +32,8 @@ Public Class AlumnosCursosTests
         Dim ficha As Form = Application.OpenForms.OfType(Of CompartidoFormacionEmpresarial.DatosAlumnosModiForm)().Single()
         Assert.That(CType(Ayuda.Buscar(ficha, "uxtxtDNI"), Control).Text, [Is].EqualTo("00000000T"))
         Dim cursos As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdCursosFEMP"), DataGridView)
-        Assert.That(cursos.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdCursoAlumno"))), Has.Member(1))
+        Dim curso As DataGridViewRow = cursos.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(CType(f.DataBoundItem, DataRowView)("IdCursoAlumno")) = 1)
+        Assert.That({curso.Cells("ucColumnCodigoAccionFEMP").Value, curso.Cells("uxColumnCodigoCursoFEMP").Value}, [Is].EqualTo({"A001", "001"}))
         Assert.That(Ayuda.Buscar(ficha, "uxTabPageDocumentacionCurso").Controls.OfType(Of CursosAlumnosDocentesForm)(), [Is].Not.Empty)
         ' El botón de llamada nueva no queda bajo otro control de su pestaña.
         Dim anadir As Control = Ayuda.Buscar(ficha, "uxbtnAñadir")

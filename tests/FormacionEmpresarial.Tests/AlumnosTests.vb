@@ -29,7 +29,7 @@ Public Class AlumnosTests
         Assert.That(alumno("Email"), [Is].EqualTo("pedro.nuevo@ejemplo.example"))
         Assert.That(alumno("NIF"), [Is].EqualTo("22222222J"))
         Dim fila As DataRowView = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).Single(Function(f) CInt(f("IdAlumno")) = 2)
-        Assert.That({fila("Nombre"), fila("Email")}, [Is].EqualTo({"Pedro Luis", "pedro.nuevo@ejemplo.example"}))
+        Assert.That({fila("Nombre"), fila("Email"), fila("TipoDocumento")}, [Is].EqualTo({"Pedro Luis", "pedro.nuevo@ejemplo.example", "N.I.F."}))
     End Sub
 
 End Class

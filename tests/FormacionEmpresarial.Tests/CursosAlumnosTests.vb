@@ -50,8 +50,13 @@ Public Class CursosAlumnosTests
         Dim matricula As DataRow = Matriculas(alumno).Rows.Cast(Of DataRow)().Single()
         Assert.That(matricula("IdCliente"), [Is].EqualTo(1))
         Dim grid As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdAlumnos"), DataGridView)
+        ' La provincia del alumno de la matrícula de la semilla (Madrid).
+        Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCursoAlumno").Value) = 1).Cells("uxColumnProvinciaAlumno").Value, [Is].EqualTo("Madrid"))
         Assert.That(ControlUX.SeleccionaRegistro(grid, "uxColumnIdCursoAlumno", CInt(matricula("IdCursoAlumno"))))
         Dim ficha As Form = Ayuda.Pulsar(ventana, "uxToolStripButtonModificarAlumno")
+        ' El convenio y el CNAE guardados (los del cliente) se ven con su nombre.
+        Assert.That({CType(Ayuda.Buscar(ficha, "uxfndConvenio"), LabelBuscar).TextoTextBox, CType(Ayuda.Buscar(ficha, "uxfndCnae"), LabelBuscar).TextoTextBox},
+                    [Is].EqualTo({"99000 - Convenio general", "8559 - Otra educación"}))
         Ayuda.Buscar(ficha, "uxtxtTelefonoA").Text = "910000009"
         Ayuda.Guardar(ficha)
         Assert.That(Matriculas(alumno).Rows(0)("TelefonoAlumno"), [Is].EqualTo("910000009"))

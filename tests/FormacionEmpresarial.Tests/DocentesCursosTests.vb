@@ -45,6 +45,7 @@ Public Class DocentesCursosTests
         Dim usuario As DataRow = plataforma.Tables("Usuario").Select("Login = 'luis.martin'").Single()
         Assert.That(plataforma.Tables("Docente").Select("UserId = '" & CStr(usuario("UserId")) & "' AND CourseId = '1101'"), Has.Length.EqualTo(1))
         Assert.That(Ayuda.Consulta("up_fe_CursosDocentes_Select", "@IdCursoDocente", 1).Rows(0)("AltaPlataforma"), [Is].EqualTo(1))
+        Assert.That(Ayuda.Busca(myLista).Rows(0).Cells("uxColumnTipoEstadoPlataforma").Value, [Is].EqualTo("Dado de alta"))
     End Sub
 
     <Test>

@@ -15,6 +15,9 @@ Public Class LlamadasTests
         Ayuda.Guardar(ficha)
         Dim llamada As DataRow = Ayuda.Consulta("up_fe_Llamadas_Select", "@IdCursoAlumno", 1).Rows.Cast(Of DataRow)().Single()
         Assert.That({llamada("Numero"), llamada("TipoLlamada"), llamada("EstadoLlamada"), llamada("IdUsuario")}, [Is].EqualTo({1, "Saliente", "Pendiente", Declaraciones.GLOBAL_IdUsuario}))
+        ' La lista enseña el documento del alumno de la matrícula.
+        Dim fila As DataGridViewRow = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("uxColumnIdCursoAlumno").Value) = 1)
+        Assert.That(fila.Cells("uxColumnDocumento").Value, [Is].EqualTo("00000000T"))
     End Sub
 
 End Class
