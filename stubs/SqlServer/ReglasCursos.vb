@@ -34,6 +34,34 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Sub Derivar(resultado As DataTable)
         Select Case resultado.TableName.ToLowerInvariant()
+            ' Incidencias: el código de la acción y del curso y sus fechas, los del curso al que están ligadas.
+            Case "fe_incidencias"
+                For Each fila As DataRow In resultado.Rows
+                    Dim curso As DataRow = CursoDe(fila)
+                    If curso Is Nothing Then Continue For
+                    fila("CodigoAccionFormativa") = FilasDe("fe_AccionesFormativas", "IdAccionFormativa", curso("IdAccionFormativa")).Select(Function(r) r("Codigo")).DefaultIfEmpty(DBNull.Value).First()
+                    fila("CodigoCurso") = curso("Codigo")
+                    fila("FechaInicio") = curso("FechaInicio")
+                    fila("FechaFin") = curso("FechaFin")
+                Next
+            ' Alertas: el identificador de su curso, a qué están ligadas (el nombre de su tipo de relación, en
+            ' singular) y el alumno y su usuario de plataforma de su matrícula.
+            Case "fe_alertas"
+                For Each fila As DataRow In resultado.Rows
+                    Dim curso As DataRow = CursoDe(fila)
+                    Dim matricula As DataRow = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).FirstOrDefault()
+                    fila("IdentificadorCurso") = If(curso Is Nothing, DBNull.Value, curso("CodigoCompleto"))
+                    fila("LigadoA") = If(IsDBNull(fila("TipoRelacion")), DBNull.Value, CObj(CStr(fila("TipoRelacion")).Split(" "c)(0).TrimEnd("s"c)))
+                    If matricula Is Nothing Then Continue For
+                    fila("IdAlumno") = matricula("IdAlumno")
+                    fila("IdAlumnoPlataforma") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("IdAlumnoPlataforma")).DefaultIfEmpty(DBNull.Value).First()
+                Next
+            ' Llamadas: el documento del alumno de su matrícula.
+            Case "fe_llamadas"
+                For Each fila As DataRow In resultado.Rows
+                    Dim matricula As DataRow = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).FirstOrDefault()
+                    If matricula IsNot Nothing Then fila("Documento") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("Documento")).DefaultIfEmpty(DBNull.Value).First()
+                Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
                     Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))
@@ -81,6 +109,16 @@ Partial Friend Module BaseDatosSimulada
                                                                    (e.Key <> "IdCliente" OrElse Iguales(r("IdCursoCliente"), idCurso)))))
     End Function
 
+    ''' <summary>
+    ''' Curso (fila guardada) al que está ligada una fila: el de su IdCurso o, sin él, el de su matrícula
+    ''' (IdCursoAlumno) o su docente (IdCursoDocente); Nothing si no hay.
+    ''' </summary>
+    Private Function CursoDe(fila As DataRow) As DataRow
+        Dim idCurso As Object = fila("IdCurso")
+        If IsDBNull(idCurso) Then idCurso = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).Concat(FilasDe("fe_CursosDocentes", "IdCursoDocente", fila("IdCursoDocente"))).Select(Function(r) r("IdCurso")).DefaultIfEmpty(DBNull.Value).First()
+        Return FilasDe("fe_Cursos", "IdCurso", idCurso).FirstOrDefault()
+    End Function
+
     ''' <summary>Filas guardadas de la tabla con ese valor en la columna.</summary>
     Private Function FilasDe(sTabla As String, sColumna As String, valor As Object) As List(Of DataRow)
         Return BuscarTabla(sTabla).Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(sColumna), valor)).ToList()
@@ -96,6 +134,13 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Function FiltrosPropios(tabla As DataTable, n As String, v As Object) As List(Of Filtro)
         Dim lista As New List(Of Filtro)
+        ' Archivos: con @SoloUltimaVersion, de cada archivo (el original y las versiones que cuelgan de él por
+        ' IdArchivoPadre) solo la versión más alta.
+        If tabla.TableName.Equals("Archivos", CI) AndAlso n.Equals("SoloUltimaVersion", CI) AndAlso CBool(v) Then
+            Dim ultimas As List(Of String) = tabla.Rows.Cast(Of DataRow)().GroupBy(Function(r) Convert.ToString(If(IsDBNull(r("IdArchivoPadre")), r("IdArchivo"), r("IdArchivoPadre")))).
+                Select(Function(g) Convert.ToString(g.OrderByDescending(Function(r) Val(Convert.ToString(r("Version")))).ThenByDescending(Function(r) Val(Convert.ToString(r("VersionSecundaria")))).First()("IdArchivo"))).ToList()
+            lista.Add(New Filtro With {.Columna = "IdArchivo", .Operador = "en", .Valor = ultimas, .Parametro = n})
+        End If
         If tabla.TableName.Equals("fe_Clientes", CI) AndAlso {"IdCurso", "IdCursoAlumno"}.Contains(n, StringComparer.OrdinalIgnoreCase) Then
             Dim clientes As List(Of String) = FilasDe("fe_CursosAlumnos", n, v).Select(Function(r) Convert.ToString(r("IdCliente"))).ToList()
             lista.Add(New Filtro With {.Columna = "IdCliente", .Operador = "en", .Valor = clientes, .Parametro = n})
