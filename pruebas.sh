@@ -4,5 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build FormacionEmpresarial.sln -nologo -clp:ErrorsOnly
 export MONO_IOMAP=all
+# A crash of the runtime ends the run at once (no debugger is forked, which can hang it).
+export MONO_DEBUG=no-gdb-backtrace
 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
   tests/FormacionEmpresarial.Tests/bin/Debug/FormacionEmpresarial.Tests.dll --noresult --workers=1 --inprocess

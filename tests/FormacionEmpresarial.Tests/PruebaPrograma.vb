@@ -18,6 +18,10 @@ Public MustInherit Class PruebaPrograma
             formulario.Dispose()
         Next
         Ayuda.Procesa()
+        ' Las fuentes de las ventanas cerradas se liberan aquí y no en el hilo del finalizador durante la
+        ' siguiente prueba: libgdiplus las libera a la vez que el programa crea otras y Mono aborta (doble free).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim mensajes As List(Of String) = Ayuda.MensajesNoEsperados.ToList()
         Ayuda.MensajesNoEsperados.Clear()
         Assert.That(mensajes, [Is].Empty, "El programa mostró mensajes no esperados.")
