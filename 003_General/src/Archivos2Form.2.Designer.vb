@@ -72,7 +72,7 @@ Partial Class Archivos2Form
         uxToolStripContainer = New ToolStripContainer() With {.Dock = DockStyle.Fill, .LeftToolStripPanelVisible = False, .RightToolStripPanelVisible = False}
         uxToolStripContainer.TopToolStripPanel.Controls.AddRange(New Control() {uxToolStripGeneral, uxToolStripDatos, uxToolStripOtros, uxToolStripVersiones})
         uxToolStripContainer.BottomToolStripPanel.Controls.Add(uxStatusStrip)
-        uxToolStripContainer.ContentPanel.Size = New Size(896, 492)
+        uxToolStripContainer.Size = New Size(896, 570)
         uxToolStripContainer.ContentPanel.Controls.AddRange(New Control() {uxgrd, uxgbxFiltros})
         uxSaveFileDialog = New SaveFileDialog()
 

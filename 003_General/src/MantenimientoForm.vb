@@ -62,7 +62,7 @@ Public Class MantenimientoForm
         uxbtnBuscar.Location = New Point(uxgbxFiltros.Width - 66, 24)
         uxgbxFiltros.Controls.Add(uxbtnBuscar)
         uxgrd.SetBounds(3, 89, 780, 360)
-        contenedor.ContentPanel.Size = New Size(786, 452)
+        contenedor.Size = New Size(786, 530)
         contenedor.ContentPanel.Controls.AddRange(New Control() {uxgrd, uxgbxFiltros})
         Me.ClientSize = New Size(786, 530)
         Me.Font = New Font("Tahoma", 8.25!)

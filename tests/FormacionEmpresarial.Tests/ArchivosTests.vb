@@ -75,4 +75,18 @@ Public Class ArchivosTests
         Assert.That({ajuste("TipoPropietario"), ajuste("RutaDestino"), ajuste("TamanoMaximo")}, [Is].EqualTo({"Convenios de agrupación", "Convenios", 1048576}))
     End Sub
 
+    ''' <summary>Archivos, tipos de archivo y configuración por tipo de propietario: la rejilla, los filtros y su «Buscar» caben en su ventana.</summary>
+    <Test>
+    Public Sub VentanasDeArchivosCabenEnSuVentana()
+        For Each menu As String In {"uxMenuArchivos1", "uxMenuTiposArchivo", "uxMenuConfiguracionTipoPropietario"}
+            Dim ventana As Form = Ayuda.AbrirMenu(menu)
+            Dim filtros As GroupBox = CType(Ayuda.Miembro(ventana, "GroupBoxFiltros"), GroupBox)
+            If Not filtros.Visible Then Ayuda.Pulsar(ventana, "uxToolStripButtonFiltrar")
+            Dim area As Rectangle = ventana.RectangleToScreen(ventana.ClientRectangle)
+            For Each control As Control In {CType(Ayuda.Miembro(ventana, "GridPrincipal"), Control), filtros, CType(Ayuda.Miembro(ventana, "BotonBuscar"), Control)}
+                Assert.That(control.Visible AndAlso area.Contains(control.Parent.RectangleToScreen(control.Bounds)), [Is].True, ventana.Text & ": " & control.GetType().Name & " no cabe en la ventana")
+            Next
+        Next
+    End Sub
+
 End Class
