@@ -148,7 +148,7 @@ Partial Public Class Archivos2Form
 
     Public Overrides Function CogeFormularioAccion(ByVal tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
         Return New ArchivosModiForm With {.IdTipoPropietario = IdTipoPropietario, .CadenaIdsPropietario = sCadenaIdsPropietario, .CadenaNombresPropietario = sCadenaNombresPropietario, _
-            .ModoGuardado = ModoGuardado, .RutaDestino = RutaDestino, .TamanoMaximo = TamanoMaximo, .VerModoCopiadoArchivo = True, _
+            .ModoGuardado = ModoGuardado, .TamanoMaximo = TamanoMaximo, .VerModoCopiadoArchivo = True, _
             .VerModoAccesoDirecto = VerModoAccesoDirecto, .VerModoCarpetaTrabajo = VerModoCarpetaTrabajo}
     End Function
 
@@ -264,7 +264,7 @@ Partial Public Class Archivos2Form
         ConFilaActual(
             Sub(fila)
                 Using ficha As New ArchivosModiForm With {.IdTipoPropietario = CInt(fila("IdTipoPropietario")), .CadenaIdsPropietario = CStr(fila("IdPropietario")), _
-                        .CadenaNombresPropietario = Recursos.Comun.Datos.CogeTextoSinNulos(fila("NombrePropietario")), .ModoGuardado = ModoGuardado, .RutaDestino = RutaDestino, _
+                        .CadenaNombresPropietario = Recursos.Comun.Datos.CogeTextoSinNulos(fila("NombrePropietario")), .ModoGuardado = ModoGuardado, _
                         .TamanoMaximo = TamanoMaximo, .IdArchivoPadre = CInt(Recursos.Comun.Datos.IsNull(fila("IdArchivoPadre"), fila("IdArchivo"))), _
                         .VersionPrincipal = CInt(Recursos.Comun.Datos.IsNull(fila("Version"), 0)) + 1, .VerModoCopiadoArchivo = True}
                     If ficha.ShowDialog(Me) = DialogResult.OK Then Busqueda()

@@ -72,8 +72,6 @@ Public Class ArchivosModiForm
     Public Property AltoMaximo As Integer
     Public Property AnchoMaximo As Integer
     Public Property AutoReducir As Boolean
-    ''' <summary>Carpeta de la copia en modo carpeta de trabajo.</summary>
-    Public Property RutaDestino As String
     ''' <summary>Archivo del que el nuevo es una versión (0, ninguno).</summary>
     Public Property IdArchivoPadre As Integer
     Public Property VersionPrincipal As Integer = 1
@@ -153,10 +151,6 @@ Public Class ArchivosModiForm
             .VersionPrincipal = VersionPrincipal
             .ModoGuardado = If(uxrbtAccesoDirecto.Checked, TipoModoGuardado.GuardaNombreArchivo, If(uxrbtCarpetaTrabajo.Checked, TipoModoGuardado.Carpeta, ModoGuardado))
         End With
-        If uxrbtCarpetaTrabajo.Checked Then
-            archivo.RutaOrigenAlSubir = IO.Path.Combine(RutaDestino, archivo.Documento)
-            IO.File.Copy(ruta, archivo.RutaOrigenAlSubir, True)
-        End If
         Dim gestor As New GestorArchivos2()
         gestor.CrearArchivo(archivo)
         Id = archivo.IdArchivo

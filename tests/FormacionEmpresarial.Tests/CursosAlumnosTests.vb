@@ -133,7 +133,7 @@ Public Class CursosAlumnosTests
         Assert.That(curso()("DocumentacionPendiente"), [Is].EqualTo("No"))
     End Sub
 
-    ''' <summary>Trabajo 48: el archivo nuevo del curso se guarda y se lista entre los del curso.</summary>
+    ''' <summary>Trabajo 48: el archivo nuevo del curso se guarda y se lista entre los del curso; el del alumno se copia en su carpeta.</summary>
     <Test>
     Public Sub ArchivoDelCursoSeGuardaYSeLista()
         Dim ruta As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Programa.txt")
@@ -152,12 +152,25 @@ Public Class CursosAlumnosTests
         Dim filas As IEnumerable(Of DataRowView) = CType(Ayuda.Miembro(archivos, "GridPrincipal"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView))
         Assert.That(filas.Select(Function(f) f("Documento")), Has.Member(Path.GetFileName(ruta)))
 
-        ' El archivo del alumno en el curso se guarda con su tipo.
+        ' El archivo del alumno en el curso («Copia del archivo») se copia en la carpeta configurada
+        ' para los alumnos de cursos y se guarda con esa ruta.
+        Dim carpeta As String = Ayuda.CarpetaNueva("pruebasFE")
+        Datos.Execute("up_ArchivosTiposPropietariosConfiguracion_Insert", "@IdTipoPropietario", 9, "@ModoGuardado", "5", "@RutaDestino", carpeta)
         ficha = Ayuda.Pulsar(ventana, "uxToolStripButtonNuevoArchivoCursoAlumno")
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnExaminar"), Ayuda.EligeArchivo(ruta))
         CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = 6
         Ayuda.Guardar(ficha)
         Assert.That(ficha.IsDisposed, [Is].True)
+        Dim copia As String = Path.Combine(carpeta, Path.GetFileName(ruta))
+        Assert.That(File.ReadAllText(copia), [Is].EqualTo("Programa del curso"))
+        archivos = Ayuda.Pulsar(ventana, "uxToolStripButtonVerArchivosCursoAlumno")
+        Assert.That(Ayuda.Seleccionar(archivos, "Ruta", copia), [Is].EqualTo(1))
+
+        ' Si la copia ya no está, «Descargar» lo dice.
+        File.Move(copia, copia & ".movido")
+        Dim destino As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Descargado.txt")
+        Assert.That(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonDescargar"), Ayuda.EligeArchivo(destino)),
+                    [Is].EqualTo({"No se encuentra el archivo """ & copia & """: se ha movido o borrado."}))
     End Sub
 
     ''' <summary>Ficha de docente nuevo con ese NIF (se busca al salir de la casilla).</summary>

@@ -9,9 +9,9 @@ Namespace Recursos
     Public Module ModuloArchivos
 
         ''' <summary>
-        ''' Dónde queda el archivo. GuardaNombreArchivo (acceso directo) y Carpeta (copia que el
-        ''' llamador deja en su carpeta de trabajo) guardan su ruta; los demás, su contenido en la
-        ''' tabla ArchivosContenido.
+        ''' Dónde queda el archivo. GuardaNombreArchivo (acceso directo) y Carpeta (copia en la
+        ''' carpeta de destino configurada) guardan su ruta; los demás, su contenido en la tabla
+        ''' ArchivosContenido.
         ''' </summary>
         Public Enum TipoModoGuardado
             TablaArchivosContenido = 0
@@ -56,18 +56,26 @@ Namespace Recursos
         ''' </summary>
         Public Class GestorArchivos2
 
-            ''' <summary>
-            ''' Crea el archivo (up_Archivos_Insert), lo asigna a su propietario y, salvo en los modos
-            ''' que guardan la ruta, guarda su contenido. Deja el identificador nuevo en archivo.IdArchivo.
-            ''' Con mostrarMensaje avisa al terminar, sobre la ventana propietario.
-            ''' </summary>
             ''' <summary>Asigna el archivo a un propietario (up_ArchivosPropietarios_Insert).</summary>
             Public Sub AsignaPropietario(idArchivo As Integer, idTipoPropietario As Integer, idPropietario As Integer)
                 Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", idArchivo, "@IdTipoPropietario", idTipoPropietario, "@IdPropietario", idPropietario)
             End Sub
 
+            ''' <summary>
+            ''' Crea el archivo (up_Archivos_Insert), lo asigna a su propietario y, salvo en los modos
+            ''' que guardan la ruta, guarda su contenido. En modo Carpeta lo copia antes en la carpeta de
+            ''' destino de su tipo de propietario o, si no la tiene, en la general, y guarda esa ruta.
+            ''' Deja el identificador nuevo en archivo.IdArchivo. Con mostrarMensaje avisa al terminar,
+            ''' sobre la ventana propietario.
+            ''' </summary>
             Public Sub CrearArchivo(archivo As Archivo, Optional propietario As IWin32Window = Nothing, Optional mostrarMensaje As Boolean = False)
                 Dim guardaRuta As Boolean = archivo.ModoGuardado = TipoModoGuardado.GuardaNombreArchivo OrElse archivo.ModoGuardado = TipoModoGuardado.Carpeta
+                If archivo.ModoGuardado = TipoModoGuardado.Carpeta Then
+                    Dim destino As String = Comun.Datos.CogeTextoSinNulos(Comun.Datos.SelectRegistro("up_ArchivosTiposPropietariosConfiguracion_Select", "@IdTipoPropietario", archivo.IdTipoPropietario)?("RutaDestino"))
+                    If destino = String.Empty Then destino = CStr(Comun.Datos.SelectRegistro("up_ArchivosConfiguracion_Select")("RutaDestino"))
+                    File.Copy(archivo.RutaOrigenAlSubir, Path.Combine(destino, archivo.Documento), True)
+                    archivo.RutaOrigenAlSubir = Path.Combine(destino, archivo.Documento)
+                End If
                 Dim parametros As New Comun.Datos.GestorParametros
                 Dim id As Data.SqlClient.SqlParameter = parametros.Add("@IdArchivo", 0, ParameterDirection.Output)
                 With archivo
