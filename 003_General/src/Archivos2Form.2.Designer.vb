@@ -67,7 +67,7 @@ Partial Class Archivos2Form
             .Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right}
         uxgrd.Columns.AddRange(New DataGridViewColumn() {uxColumnIdArchivoPropietario2, uxColumnIdArchivoPadre2, uxColumnIcono2, uxColumnCodigo2, uxColumnNombre2, _
             uxColumnDocumento2, uxColumnVersion2, uxColumnModoTrabajo2, uxColumnFechaModificacion2, uxColumnUsuarioModificacion2})
-        uxgrd.SetBounds(3, 89, 890, 400)
+        uxgrd.SetBounds(3, 89, 890, 431)
 
         uxToolStripContainer = New ToolStripContainer() With {.Dock = DockStyle.Fill, .LeftToolStripPanelVisible = False, .RightToolStripPanelVisible = False}
         uxToolStripContainer.TopToolStripPanel.Controls.AddRange(New Control() {uxToolStripGeneral, uxToolStripDatos, uxToolStripOtros, uxToolStripVersiones})

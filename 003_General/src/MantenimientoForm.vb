@@ -61,7 +61,7 @@ Public Class MantenimientoForm
         uxgbxFiltros.SetBounds(3, 3, 780, 80)
         uxbtnBuscar.Location = New Point(uxgbxFiltros.Width - 66, 24)
         uxgbxFiltros.Controls.Add(uxbtnBuscar)
-        uxgrd.SetBounds(3, 89, 780, 360)
+        uxgrd.SetBounds(3, 89, 780, 391)
         contenedor.Size = New Size(786, 530)
         contenedor.ContentPanel.Controls.AddRange(New Control() {uxgrd, uxgbxFiltros})
         Me.ClientSize = New Size(786, 530)
