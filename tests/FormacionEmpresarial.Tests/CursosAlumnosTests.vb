@@ -158,8 +158,8 @@ Public Class CursosAlumnosTests
         Assert.That(filas.Select(Function(f) f("Documento")), Has.Member(Path.GetFileName(ruta)))
 
         ' El archivo del alumno en el curso («Copia del archivo») se copia en la carpeta configurada
-        ' para los alumnos de cursos y se guarda con esa ruta.
-        Dim carpeta As String = Ayuda.CarpetaNueva("pruebasFE")
+        ' para los alumnos de cursos, que se crea si aún no está, y se guarda con esa ruta.
+        Dim carpeta As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Alumnos")
         Datos.Execute("up_ArchivosTiposPropietariosConfiguracion_Insert", "@IdTipoPropietario", 9, "@ModoGuardado", "5", "@RutaDestino", carpeta)
         ficha = Ayuda.Pulsar(ventana, "uxToolStripButtonNuevoArchivoCursoAlumno")
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnExaminar"), Ayuda.EligeArchivo(ruta))

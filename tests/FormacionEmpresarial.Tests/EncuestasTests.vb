@@ -87,6 +87,9 @@ Public Class EncuestasTests
         Assert.That(Filtradas(), [Is].EquivalentTo({1, 2}))
         cursos.ComboBoxBonificado.SelectedValue = 61
         Assert.That(Filtradas(), [Is].Empty)
+        cursos.ComboBoxBonificado.SelectedValue = 328
+        cursos.TextBoxCodigoCurso.Text = "002"
+        Assert.That(Filtradas(), [Is].Empty)
     End Sub
 
 End Class

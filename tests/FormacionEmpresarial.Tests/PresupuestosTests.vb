@@ -106,7 +106,7 @@ Public Class PresupuestosTests
     Public Sub NuevoCursoDesdeLigarACursoSeCargaEntero()
         Dim curso As CursosModiForm = Nothing
         Dim inspecciones As Boolean = True
-        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuPresupuestos", "IdPresupuesto", 2), "uxToolStripLigarCurso"),
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(AbrirEnFila(2), "uxToolStripLigarCurso"),
             Sub(d)
                 If TypeOf d Is CursosModiForm Then
                     curso = CType(d, CursosModiForm)

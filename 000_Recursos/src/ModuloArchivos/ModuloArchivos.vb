@@ -64,7 +64,8 @@ Namespace Recursos
             ''' <summary>
             ''' Crea el archivo (up_Archivos_Insert), lo asigna a su propietario y, salvo en los modos
             ''' que guardan la ruta, guarda su contenido. En modo Carpeta lo copia antes en la carpeta de
-            ''' destino de su tipo de propietario o, si no la tiene, en la general, y guarda esa ruta.
+            ''' destino de su tipo de propietario o, si no la tiene, en la general (creándola si aún no
+            ''' está), y guarda esa ruta.
             ''' Deja el identificador nuevo en archivo.IdArchivo. Con mostrarMensaje avisa al terminar,
             ''' sobre la ventana propietario.
             ''' </summary>
@@ -73,6 +74,7 @@ Namespace Recursos
                 If archivo.ModoGuardado = TipoModoGuardado.Carpeta Then
                     Dim destino As String = Comun.Datos.CogeTextoSinNulos(Comun.Datos.SelectRegistro("up_ArchivosTiposPropietariosConfiguracion_Select", "@IdTipoPropietario", archivo.IdTipoPropietario)?("RutaDestino"))
                     If destino = String.Empty Then destino = CStr(Comun.Datos.SelectRegistro("up_ArchivosConfiguracion_Select")("RutaDestino"))
+                    Directory.CreateDirectory(destino)
                     File.Copy(archivo.RutaOrigenAlSubir, Path.Combine(destino, archivo.Documento), True)
                     archivo.RutaOrigenAlSubir = Path.Combine(destino, archivo.Documento)
                 End If
