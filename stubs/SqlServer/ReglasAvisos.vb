@@ -12,14 +12,14 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Sub Mostrar(resultado As DataTable)
         If Not resultado.TableName.Equals("fe_AvisosPorMail", CI) Then Return
-        Dim general As Object = FilasDe("fe_avisosPorMailConfiguracion", "idAvisoPorMailConfiguracion", 1).Select(Function(r) r("IdAvisoPorMailCuenta")).DefaultIfEmpty(DBNull.Value).First()
+        Dim general As Object = ValorDe("fe_avisosPorMailConfiguracion", "idAvisoPorMailConfiguracion", 1, "IdAvisoPorMailCuenta")
         For Each fila As DataRow In resultado.Rows
             For Each sDia As String In {"Lunes", "Martes", "Miercoles", "Jueves", "Viernes", "Sabado", "Domingo"}
                 fila(sDia) = If(Convert.ToString(fila(sDia)) = "1", "x", "-")
             Next
             Dim bPropia As Boolean = Not IsDBNull(fila("IdAvisoPorMailCuenta"))
             Dim cuenta As Object = If(bPropia, fila("IdAvisoPorMailCuenta"), general)
-            fila("CuentaCorreo") = If(bPropia, "(P) ", "(G) ") & FilasDe("avisosPorMailCuentas", "idAvisoPorMailCuenta", cuenta).Select(Function(r) Convert.ToString(r("cuentaCorreo"))).DefaultIfEmpty(String.Empty).First()
+            fila("CuentaCorreo") = If(bPropia, "(P) ", "(G) ") & Convert.ToString(ValorDe("avisosPorMailCuentas", "idAvisoPorMailCuenta", cuenta, "cuentaCorreo"))
             If Not bPropia Then fila("IdAvisoPorMailCuenta") = 0
         Next
     End Sub

@@ -39,7 +39,7 @@ Partial Friend Module BaseDatosSimulada
                 For Each fila As DataRow In resultado.Rows
                     Dim curso As DataRow = CursoDe(fila)
                     If curso Is Nothing Then Continue For
-                    fila("CodigoAccionFormativa") = FilasDe("fe_AccionesFormativas", "IdAccionFormativa", curso("IdAccionFormativa")).Select(Function(r) r("Codigo")).DefaultIfEmpty(DBNull.Value).First()
+                    fila("CodigoAccionFormativa") = ValorDe("fe_AccionesFormativas", "IdAccionFormativa", curso("IdAccionFormativa"), "Codigo")
                     fila("CodigoCurso") = curso("Codigo")
                     fila("FechaInicio") = curso("FechaInicio")
                     fila("FechaFin") = curso("FechaFin")
@@ -54,13 +54,13 @@ Partial Friend Module BaseDatosSimulada
                     fila("LigadoA") = If(IsDBNull(fila("TipoRelacion")), DBNull.Value, CObj(CStr(fila("TipoRelacion")).Split(" "c)(0).TrimEnd("s"c)))
                     If matricula Is Nothing Then Continue For
                     fila("IdAlumno") = matricula("IdAlumno")
-                    fila("IdAlumnoPlataforma") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("IdAlumnoPlataforma")).DefaultIfEmpty(DBNull.Value).First()
+                    fila("IdAlumnoPlataforma") = ValorDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno"), "IdAlumnoPlataforma")
                 Next
             ' Llamadas: el documento del alumno de su matrícula.
             Case "fe_llamadas"
                 For Each fila As DataRow In resultado.Rows
                     Dim matricula As DataRow = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).FirstOrDefault()
-                    If matricula IsNot Nothing Then fila("Documento") = FilasDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno")).Select(Function(r) r("Documento")).DefaultIfEmpty(DBNull.Value).First()
+                    If matricula IsNot Nothing Then fila("Documento") = ValorDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno"), "Documento")
                 Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
@@ -75,12 +75,12 @@ Partial Friend Module BaseDatosSimulada
             Case "fe_enviosmaterial"
                 For Each fila As DataRow In resultado.Rows
                     If IsDBNull(fila("IdEnvioMaterial")) Then
-                        fila("IdTipoMaterial") = FilasDe("fe_Manuales", "IdManual", fila("IdManual")).Select(Function(r) r("IdTipoManual")).DefaultIfEmpty(DBNull.Value).First()
+                        fila("IdTipoMaterial") = ValorDe("fe_Manuales", "IdManual", fila("IdManual"), "IdTipoManual")
                         fila("Cantidad") = 0
                         fila("Stock") = 0
                         fila("StockTexto") = "No"
                     End If
-                    fila("TipoMaterial") = FilasDe("fe_TiposMateriales", "IdTipoMaterial", fila("IdTipoMaterial")).Select(Function(r) r("Nombre")).DefaultIfEmpty(DBNull.Value).First()
+                    fila("TipoMaterial") = ValorDe("fe_TiposMateriales", "IdTipoMaterial", fila("IdTipoMaterial"), "Nombre")
                 Next
             Case "archivos"
                 For Each fila As DataRow In resultado.Rows
@@ -122,6 +122,11 @@ Partial Friend Module BaseDatosSimulada
     ''' <summary>Filas guardadas de la tabla con ese valor en la columna.</summary>
     Private Function FilasDe(sTabla As String, sColumna As String, valor As Object) As List(Of DataRow)
         Return BuscarTabla(sTabla).Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(sColumna), valor)).ToList()
+    End Function
+
+    ''' <summary>Campo de la primera fila guardada de la tabla con ese valor en la columna (DBNull si no hay).</summary>
+    Private Function ValorDe(sTabla As String, sColumna As String, valor As Object, sCampo As String) As Object
+        Return FilasDe(sTabla, sColumna, valor).Select(Function(r) r(sCampo)).DefaultIfEmpty(DBNull.Value).First()
     End Function
 
 #End Region
