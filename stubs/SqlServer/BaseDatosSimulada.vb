@@ -39,8 +39,8 @@ Partial Friend Module BaseDatosSimulada
     ''' <summary>
     ''' Lee la copia de trabajo (creándola desde la semilla si falta). Formato, línea a línea: "'" comentario;
     ''' "[Tabla]=Otra" alias; "[Vista]=Tabla(Condición) Col=Origen…" vista (ver ActualizarVistas); "[Tabla] Col
-    ''' Col…" cabecera (la primera columna es la clave, ver CrearTabla); las demás, una fila con los valores
-    ''' separados por "|" en el orden de las columnas no calculadas.
+    ''' Col…" cabecera (la primera columna es la clave, ver CrearTabla; "[Tabla:N]", N la última clave dada, ver
+    ''' NuevaClave); las demás, una fila con los valores separados por "|" en el orden de las columnas no calculadas.
     ''' </summary>
     Private Sub Cargar()
         Dim ruta As String = ProveedorSimulado.RutaDatos
@@ -68,7 +68,9 @@ Partial Friend Module BaseDatosSimulada
                 ElseIf resto.StartsWith("=") Then
                     dicAlias(sTabla) = resto.Substring(1).Trim()
                 Else
-                    tabla = CrearTabla(sTabla, Regex.Matches(resto, "(?:'[^']*'|\S)+").Cast(Of Match)().Select(Function(m) m.Value))
+                    Dim partes As String() = sTabla.Split(":"c)
+                    tabla = CrearTabla(partes(0), Regex.Matches(resto, "(?:'[^']*'|\S)+").Cast(Of Match)().Select(Function(m) m.Value))
+                    If partes.Length > 1 Then tabla.ExtendedProperties("Identidad") = CInt(partes(1))
                 End If
             Else
                 Dim columnas As List(Of DataColumn) = ColumnasDatos(tabla)
@@ -93,7 +95,7 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Function CrearTabla(sTabla As String, columnas As IEnumerable(Of String)) As DataTable
         Dim tabla As DataTable = dsDatos.Tables.Add(sTabla)
-        tabla.ExtendedProperties("Cabecera") = "[" & sTabla & "] " & String.Join(" ", columnas)
+        tabla.ExtendedProperties("Cabecera") = String.Join(" ", columnas)
         For Each definicion As String In columnas.ToList()
             Dim partes As String() = definicion.Split({"="c}, 2)
             Dim enlace As String() = partes(0).Split(">"c)
@@ -136,7 +138,7 @@ Partial Friend Module BaseDatosSimulada
         Next
         For Each tabla As DataTable In dsDatos.Tables
             If Not tabla.ExtendedProperties.ContainsKey("Cabecera") Then Continue For
-            texto.AppendLine(CStr(tabla.ExtendedProperties("Cabecera")))
+            texto.AppendLine("[" & tabla.TableName & If(tabla.ExtendedProperties.ContainsKey("Identidad"), ":" & CStr(tabla.ExtendedProperties("Identidad")), "") & "] " & CStr(tabla.ExtendedProperties("Cabecera")))
             Dim columnas As List(Of DataColumn) = ColumnasDatos(tabla)
             For Each fila As DataRow In tabla.Rows
                 Dim valores As List(Of String) = columnas.Select(Function(c) ATexto(fila(c))).ToList()

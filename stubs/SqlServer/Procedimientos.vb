@@ -135,7 +135,8 @@ Partial Friend Module BaseDatosSimulada
 
     ''' <summary>
     ''' Completa las columnas vacías con las del mismo nombre de la fila enlazada (columnas "&gt;": la fila de
-    ''' la tabla cuya clave es esa columna, completada a su vez), como haría una vista.
+    ''' la tabla cuya clave es esa columna, completada a su vez), como haría una vista; y las que son otro nombre de
+    ''' una columna completada.
     ''' </summary>
     Private Sub Enriquecer(resultado As DataTable, tabla As DataTable)
         If Not lstEnriqueciendo.Add(tabla) Then Return
@@ -150,6 +151,12 @@ Partial Friend Module BaseDatosSimulada
                     For Each c As DataColumn In filasPadre.Columns
                         If resultado.Columns.Contains(c.ColumnName) AndAlso IsDBNull(fila(c.ColumnName)) Then fila(c.ColumnName) = Convertir(origen(c), resultado.Columns(c.ColumnName).DataType)
                     Next
+                Next
+            Next
+            ' Una columna que es otro nombre de otra (Col=Otra) toma lo que esa ha recibido.
+            For Each columna As DataColumn In tabla.Columns.Cast(Of DataColumn)().Where(Function(c) tabla.Columns.Contains(c.Expression))
+                For Each fila As DataRow In resultado.Rows.Cast(Of DataRow)().Where(Function(r) IsDBNull(r(columna.ColumnName)))
+                    fila(columna.ColumnName) = Convertir(fila(columna.Expression), resultado.Columns(columna.ColumnName).DataType)
                 Next
             Next
         Finally
@@ -297,7 +304,7 @@ Partial Friend Module BaseDatosSimulada
 #Region "Escrituras"
 
     ''' <summary>
-    ''' Insert añade una fila con clave nueva (máximo + 1, devuelta en el parámetro de la clave; _Duplicar copia
+    ''' Insert añade una fila con clave nueva (NuevaClave, devuelta en el parámetro de la clave; _Duplicar copia
     ''' la fila de @&lt;Clave&gt;Original, ver DuplicarDetalle); las columnas que quedan vacías toman su valor por
     ''' defecto. Update cambia la fila de la clave (o de la lista @Ids…); en _&lt;Marca&gt;
     ''' con una columna numérica no enviada, la marca vale 1 en esa fila y 0 en las que comparten los demás
@@ -318,7 +325,7 @@ Partial Friend Module BaseDatosSimulada
                 Asignar(fila, parametros)
                 ColumnasDatos(tabla).Where(Function(c) IsDBNull(fila(c)) AndAlso Not IsDBNull(c.DefaultValue)).ToList().ForEach(Sub(c) fila(c) = c.DefaultValue)
                 Numerar(fila)
-                fila(clave) = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(If(IsDBNull(r(0)), 0, r(0)))).DefaultIfEmpty(0).Max()
+                fila(clave) = NuevaClave(tabla)
                 tabla.Rows.Add(fila)
                 If q = "duplicar" Then DuplicarDetalle(tabla, ValorParametro(parametros, clave.ColumnName & "Original"), fila)
                 Devolver(parametros, clave.ColumnName, fila(clave))
@@ -345,6 +352,16 @@ Partial Friend Module BaseDatosSimulada
                 End If
         End Select
         Return Copia(tabla, filas)
+    End Function
+
+    ''' <summary>
+    ''' Clave de una fila nueva, como la identidad de SQL Server: la mayor de la última dada (guardada con la tabla)
+    ''' y de las guardadas, más 1; la de una fila borrada no se da otra vez.
+    ''' </summary>
+    Private Function NuevaClave(tabla As DataTable) As Integer
+        Dim iClave As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) CInt(If(IsDBNull(r(0)), 0, r(0)))).Concat({CInt(If(tabla.ExtendedProperties("Identidad"), 0))}).Max()
+        tabla.ExtendedProperties("Identidad") = iClave
+        Return iClave
     End Function
 
     ''' <summary>Filas que cumplen todos los filtros; ninguna sin filtros.</summary>
@@ -384,7 +401,7 @@ Partial Friend Module BaseDatosSimulada
                 Dim nueva As DataRow = detalle.NewRow()
                 ColumnasDatos(detalle).ForEach(Sub(c) nueva(c) = linea(c))
                 nueva(sClave) = copia(sClave)
-                nueva(0) = Siguiente(detalle, detalle.Columns(0).ColumnName, New List(Of DbParameter)).Rows(0)(0)
+                nueva(0) = NuevaClave(detalle)
                 detalle.Rows.Add(nueva)
             Next
         Next

@@ -62,6 +62,11 @@ Partial Friend Module BaseDatosSimulada
                     Dim matricula As DataRow = FilasDe("fe_CursosAlumnos", "IdCursoAlumno", fila("IdCursoAlumno")).FirstOrDefault()
                     If matricula IsNot Nothing Then fila("Documento") = ValorDe("fe_Alumnos", "IdAlumno", matricula("IdAlumno"), "Documento")
                 Next
+            ' Presupuestos: el tipo de documento de su cliente.
+            Case "fe_presupuestos"
+                For Each fila As DataRow In resultado.Rows
+                    fila("TipoDocumentoIdentificacion") = ValorDe("fx_Tipos", "IdTipo", ValorDe("fe_Clientes", "IdCliente", fila("IdCliente"), "IdTipoDocumentoIdentificacion"), "Nombre")
+                Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
                     Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))

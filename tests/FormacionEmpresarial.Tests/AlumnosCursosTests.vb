@@ -18,6 +18,8 @@ Public Class AlumnosCursosTests
         CType(Ayuda.Miembro(filtro, "TextBoxCodigoCurso"), TextBox).Text = "002"
         Dim grid As DataGridView = Ayuda.Busca(lista)
         Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CInt(f.Cells("uxColumnIdCursoAlumno").Value)), [Is].EquivalentTo({2, 3}))
+        ' Con el código completo y el tipo de producto de su curso.
+        Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnCodigoCompleto").Value & "/" & f.Cells("uxColumnTipoProducto").Value), [Is].All.EqualTo("002/Formación a medida"))
         CType(Ayuda.Miembro(filtro, "CheckBoxCodigoCurso"), CheckBox).Checked = False
         CType(Ayuda.Miembro(filtro, "CheckBoxAño"), CheckBox).Checked = True
         CType(Ayuda.Miembro(filtro, "TextBoxAño"), TextBox).Text = "2026"

@@ -96,6 +96,9 @@ Public Class ClientesTests
         Assert.That(adhesion("IdConvenioAgrupacion"), [Is].EqualTo(1))
         Assert.That(adhesion("IdCnae"), [Is].EqualTo(1))
         Assert.That(adhesion("NumDocumento"), [Is].EqualTo("A28000008"))
+        ' Al abrirla de nuevo muestra el código y el nombre de su convenio y de su CNAE.
+        ficha = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuClientesAgrupaciones", "IdEmpresaConvenio", adhesion("IdEmpresaConvenio")), "uxToolStripButtonModificar")
+        Assert.That({"uxtxtCodConvenio", "uxtxtNombreConvenio", "uxtxtCodCnae", "uxtxtNombreCnae"}.Select(Function(c) Ayuda.Buscar(ficha, c).Text), [Is].EqualTo({"99000", "Convenio general", "8559", "Otra educación"}))
     End Sub
 
     <Test>

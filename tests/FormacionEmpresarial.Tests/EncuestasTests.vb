@@ -72,6 +72,8 @@ Public Class EncuestasTests
         Dim respuestas As DataGridViewRow() = Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().ToArray()
         Assert.That(respuestas.Select(Function(f) {f.Cells("uxColumnEncuesta").Value, f.Cells("uxColumnEncuestado").Value, f.Cells("uxColumnFechaRealizacion").Value}),
                     [Is].EqualTo({New Object() {"Encuesta de satisfacción", "Ana García López", New Date(2026, 1, 30)}}))
+        ' La respuesta guarda solo su curso: lleva su año, denominación, horas y estado.
+        Assert.That({"uxColumnAño", "uxColumnDenominacionAccion", "uxColumnHoras", "uxColumnEstadoCurso"}.Select(Function(c) Convert.ToString(respuestas(0).Cells(c).Value)), [Is].EqualTo({"2026", "Prevención de riesgos laborales", "20", "En preparación"}))
         ' Los filtros de los cursos de Formación Empresarial, con los datos del curso de cada respuesta.
         encuestas.Checked = False
         Dim cursos As RecursosFE.FiltroCursos = CType(Ayuda.Buscar(lista, "uxFiltroCursosFE"), RecursosFE.FiltroCursos)

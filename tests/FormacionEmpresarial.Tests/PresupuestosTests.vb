@@ -23,6 +23,7 @@ Public Class PresupuestosTests
             Assert.That(texto.Text, [Is].EqualTo(tecleado.Value))
             Assert.That(texto.Right, [Is].LessThanOrEqualTo(tecleado.Key.Controls.Cast(Of Control)().Single(Function(c) c IsNot texto).Left))
         Next
+        CType(Ayuda.Buscar(ficha, "uxcmbTipoEnvioClaves"), LabelCombo).Valor = 1
         Dim numero As String = Ayuda.Buscar(ficha, "uxtxtNumeroPresupuesto").Text
         Ayuda.Guardar(ficha)
 
@@ -35,8 +36,11 @@ Public Class PresupuestosTests
 
         ' La lista muestra sus tipos, estado y delegación, y su propuesta de Word lleva su importe y su fecha.
         Assert.That(Ayuda.Seleccionar(lista, "Numero", numero), [Is].EqualTo(1))
-        Dim fila As DataRowView = CType(CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).CurrentRow.DataBoundItem, DataRowView)
+        Dim actual As DataGridViewRow = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView).CurrentRow
+        Dim fila As DataRowView = CType(actual.DataBoundItem, DataRowView)
         Assert.That({fila("TipoPresupuesto"), fila("TipoProducto"), fila("TipoEstadoPresupuesto"), fila("Delegacion")}, [Is].EqualTo({"Acción a medida", "Formación a medida", "Pendiente", "Madrid"}))
+        ' Y el tipo de documento de su cliente y el nombre de su envío de claves.
+        Assert.That({actual.Cells("uxColumnTipoDocumentoIdentificacion").Value, actual.Cells("uxColumnEnvioClaves").Value}, [Is].EqualTo({"CIF", "Sí"}))
         ' Importe total: el precio final, las partidas con el margen por defecto (20 %).
         Assert.That(TextoExportado(lista), Does.Contain("Importe total" & vbTab & "1200,00 €").And.Contain("a " & Date.Today.ToString("d 'de' MMMM", New Globalization.CultureInfo("es-ES")) & "."))
     End Sub
@@ -66,13 +70,19 @@ Public Class PresupuestosTests
 
     <Test>
     Public Sub DuplicarAñadeLaCopiaALaLista()
+        ' Un presupuesto borrado: su clave no se da a la copia, que no hereda sus partidas.
+        Dim ficha As Form = NuevoPresupuesto(Ayuda.AbrirMenu("uxMenuPresupuestos"))
+        Ayuda.Guardar(ficha)
+        Dim borrado As Integer = CType(ficha, PresupuestosModiForm).Id
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(AbrirEnFila(borrado), "uxToolStripButtonEliminar"))
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", borrado).Rows, [Is].Empty)
         Dim lista As Form = AbrirEnFila(3)
         Dim rejilla As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
         Dim antes As Integer = rejilla.Rows.Count
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripDuplicar"))
         Assert.That(rejilla.Rows.Count, [Is].EqualTo(antes + 1))
         Dim copia As DataRowView = CType(rejilla.Rows(rejilla.Rows.Count - 1).DataBoundItem, DataRowView)
-        Assert.That(copia("IdPresupuesto"), [Is].Not.EqualTo(3))
+        Assert.That(copia("IdPresupuesto"), [Is].GreaterThan(borrado))
         Assert.That(copia("CodigoInterno") & "/" & copia("IdCliente"), [Is].EqualTo("E-003/1"))
         Assert.That(copia("Numero"), [Is].GreaterThan(3))
         Dim partidas As DataTable = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", copia("IdPresupuesto"))
