@@ -195,10 +195,12 @@ Public Module Ayuda
 
     ''' <summary>
     ''' Vigila los diálogos modales de cualquier hilo: dentro de Contestar los contesta como se pidió; fuera,
-    ''' anota su texto en MensajesNoEsperados y los cierra, para que ninguna prueba se quede esperando.
+    ''' anota su texto en MensajesNoEsperados y los cierra, para que ninguna prueba se quede esperando. También
+    ''' anota los errores no atendidos de la interfaz (Mono terminaría el programa).
     ''' </summary>
     Public Sub Vigilar()
         myVigilante = New Threading.Timer(AddressOf Revisa, Nothing, 50, 50)
+        AddHandler Application.ThreadException, Sub(s, e) MensajesNoEsperados.Add(e.Exception.ToString())
     End Sub
 
     Private Sub Revisa(estado As Object)
@@ -287,13 +289,20 @@ Public Module Ayuda
         Next
     End Sub
 
+    ''' <summary>Clic del ratón en la celda de la rejilla: le llegan WM_LBUTTONDOWN y WM_LBUTTONUP.</summary>
+    Public Sub Pincha(celda As DataGridViewCell)
+        Dim punto As Point = celda.DataGridView.GetCellDisplayRectangle(celda.ColumnIndex, celda.RowIndex, False).Location + New Size(5, 5)
+        For Each mensaje As Integer In {&H201, &H202}
+            Llamar(celda.DataGridView, "WndProc", Message.Create(celda.DataGridView.Handle, mensaje, New IntPtr(&H202 - mensaje), New IntPtr(punto.Y << 16 Or punto.X)))
+        Next
+    End Sub
+
     ''' <summary>
     ''' Teclea una fila en la fila «*» de la rejilla como el usuario: clic en su primera celda y, en cada
     ''' celda, F2, el texto y Tab (Intro tras la última).
     ''' </summary>
     Public Sub TecleaFilaNueva(rejilla As DataGridView, ParamArray textos As String())
-        rejilla.Focus()
-        rejilla.CurrentCell = rejilla.Rows(rejilla.Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible AndAlso Not c.ReadOnly)
+        Pincha(rejilla.Rows(rejilla.Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible AndAlso Not c.ReadOnly))
         For i As Integer = 0 To textos.Length - 1
             Llamar(rejilla, "OnKeyDown", New KeyEventArgs(Keys.F2))
             Teclea(rejilla.EditingControl, textos(i))

@@ -24,14 +24,17 @@ Public Class EntidadesImpartidorasTests
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirPorNombre("LugaresImparticionForm"), "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of LugaresImparticionModiForm))
         CType(Ayuda.Buscar(ficha, "uxcmbEntidadImpartidora"), ComboBox).SelectedValue = 1
-        ' Dos teléfonos tecleados en la fila «*» se guardan como dos filas, cada uno con su descripción.
+        ' Tres teléfonos tecleados en la fila «*» se guardan como tres filas, cada uno con su descripción:
+        ' también el que se teclea tras un clic en el primero, que no cambia el último.
         Dim rejilla As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdTelefonoFijo"), DataGridView)
         Ayuda.TecleaFilaNueva(rejilla, "910000008", "Centralita")
         Ayuda.TecleaFilaNueva(rejilla, "910000007", "Recepción")
+        Ayuda.Pincha(rejilla.Rows(0).Cells("uxColumnTelefonoFijoValor"))
+        Ayuda.TecleaFilaNueva(rejilla, "910000006", "Aulas")
         Rellena(ficha, "Aula de prueba", Nothing)
         Dim lugar As DataRow = Ayuda.Consulta("up_fe_LugaresImparticion_Select", "@RazonSocial", "Aula de prueba").Rows(0)
         Assert.That(lugar("IdEntidadImpartidora"), [Is].EqualTo(1))
-        Assert.That(Telefonos(lugar("IdLugarImparticion"), RecursosFE.ComunFE.Datos.TipoPropietario.LugaresImparticion), [Is].EquivalentTo({"910000008 Centralita", "910000007 Recepción"}))
+        Assert.That(Telefonos(lugar("IdLugarImparticion"), RecursosFE.ComunFE.Datos.TipoPropietario.LugaresImparticion), [Is].EquivalentTo({"910000008 Centralita", "910000007 Recepción", "910000006 Aulas"}))
     End Sub
 
     ''' <summary>Rellena nombre, documento y país, añade el teléfono (si lo hay) con la tecla Insertar y guarda.</summary>

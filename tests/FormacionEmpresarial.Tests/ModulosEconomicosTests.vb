@@ -22,6 +22,11 @@ Public Class ModulosEconomicosTests
         Ayuda.TecleaFilaNueva(grid, "21", "30", "7")
         grid.BeginEdit(True)
         Ayuda.Buscar(ficha, "uxbtnGuardar").Focus()
+        ' Ni la que se empieza en «*» y se cancela con Escape; la rejilla sigue atendiendo teclas.
+        Ayuda.Pincha(grid.Rows(grid.NewRowIndex).Cells("uxColumnMinimo"))
+        Ayuda.Teclea(grid, "7")
+        Ayuda.Llamar(grid, "ProcessDialogKey", Keys.Escape)
+        Assert.That(grid.Focused)
         Ayuda.Guardar(ficha)
         Dim modulo As DataRow = Ayuda.Consulta("up_fe_ModulosEconomicos_Select", "@Ano", 2030).Rows(0)
         Assert.That(modulo("PresencialBasico"), [Is].EqualTo(10))
@@ -42,9 +47,17 @@ Public Class ModulosEconomicosTests
         grid.CurrentCell = grid.Rows(0).Cells("uxColumnIncremento")
         grid.BeginEdit(True)
         grid.EditingControl.Text = (7.5).ToString()
+        ' Un clic en «*» desde la primera fila añade una banda, sin cambiar la última.
+        Ayuda.TecleaFilaNueva(grid, "21", "30", "8")
+        ' La banda que se deja en blanco (F2 e Intro en «*» dejan el editor abierto) sale al dejar la rejilla,
+        ' y se vuelve a ella sin errores.
+        Ayuda.Pincha(grid.Rows(0).Cells("uxColumnMinimo"))
+        Ayuda.TecleaFilaNueva(grid, "")
+        Ayuda.Buscar(ficha, "uxnumPresencialBasico").Focus()
+        Ayuda.Pincha(grid.Rows(0).Cells("uxColumnMinimo"))
         Ayuda.Guardar(ficha)
         guardados = Ayuda.Consulta("up_fe_ModulosEconomicosIncrementos_Select", "@IdModuloEconomico", modulo("IdModuloEconomico"))
-        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) f("Incremento")), [Is].EqualTo({7.5, 6}))
+        Assert.That(guardados.Rows.Cast(Of DataRow)().Select(Function(f) f("Incremento")), [Is].EqualTo({7.5, 6, 8}))
     End Sub
 
     <Test>

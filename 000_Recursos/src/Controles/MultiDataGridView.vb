@@ -119,10 +119,26 @@ Namespace Recursos
             If Tabla Is Nothing Then Return
             Dim enBlanco As List(Of DataRow) = Tabla.Rows.Cast(Of DataRow)().Where(Function(f) f.RowState = DataRowState.Added AndAlso f.ItemArray.All(Function(v) IsDBNull(v) OrElse String.Empty.Equals(v))).ToList()
             If enBlanco.Count = 0 Then Return
-            ' En Mono la celda actual no puede quedarse en una fila quitada: falla al salir de ella.
+            ' En Mono la celda actual no puede quedarse en una fila quitada: falla al salir de ella. Con su
+            ' editor abierto (Mono no guarda un texto vacío en una columna numérica) no deja la fila.
+            If IsCurrentCellInEditMode Then CancelEdit()
             CurrentCell = Nothing
             enBlanco.ForEach(Sub(f) Tabla.Rows.Remove(f))
         End Sub
+
+        ''' <summary>
+        ''' Escape deja la fila empezada en «*» fuera de la tabla si queda en blanco, como en Windows. En Mono
+        ''' la base, al cancelar, no devuelve el foco a la rejilla, que ya no atendería teclas.
+        ''' </summary>
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If keyData <> Keys.Escape OrElse Not IsCurrentCellInEditMode Then Return MyBase.ProcessDialogKey(keyData)
+            Dim columna As Integer = CurrentCell.ColumnIndex
+            CancelEdit()
+            Focus()
+            QuitaFilasEnBlanco()
+            If CurrentCell Is Nothing AndAlso AllowUserToAddRows Then CurrentCell = Rows(NewRowIndex).Cells(columna)
+            Return True
+        End Function
 
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellDoubleClick(e)
@@ -137,6 +153,15 @@ Namespace Recursos
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
             If Tabla Is Nothing Then MyBase.OnUserAddedRow(e)
         End Sub
+
+        ''' <summary>
+        ''' En Mono entrar en «*» lleva la posición de los datos al último registro y, si cambia, la rejilla
+        ''' pasa a él: lo tecleado cambiaría esa fila. Se pasa antes por él para quedarse en «*».
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If Tabla IsNot Nothing AndAlso rowIndex > 0 AndAlso rowIndex = NewRowIndex Then BindingContext(DataSource).Position = rowIndex - 1
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
 
         Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
             If Tabla Is Nothing OrElse CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> NewRowIndex Then Return MyBase.BeginEdit(selectAll)
