@@ -72,15 +72,18 @@ Public Class ClientesTests
 
     <Test>
     Public Sub ClienteModificadoMuestraYGuardaSuProvincia()
+        ' El cliente nuevo y el de la semilla, que ya tiene su tipo de cliente.
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
         Ayuda.Guardar(NuevoCliente(lista, "B23456783"))
-        Ayuda.Seleccionar(lista, "CIF", "B23456783")
-        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
-        Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedValue, [Is].EqualTo(28))
-        Ayuda.Buscar(ficha, "uxtxtTelefono").Text = "910000009"
-        Ayuda.Guardar(ficha)
-        Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B23456783").Rows(0)
-        Assert.That({cliente("Telefono"), cliente("IdProvincia")}, [Is].EqualTo({"910000009", 28}))
+        For Each cif As String In {"B23456783", "B11111119"}
+            Ayuda.Seleccionar(lista, "CIF", cif)
+            Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+            Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedValue, [Is].EqualTo(28))
+            Ayuda.Buscar(ficha, "uxtxtTelefono").Text = "910000009"
+            Ayuda.Guardar(ficha)
+            Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", cif).Rows(0)
+            Assert.That({cliente("Telefono"), cliente("IdProvincia")}, [Is].EqualTo({"910000009", 28}), cif)
+        Next
     End Sub
 
     <Test>

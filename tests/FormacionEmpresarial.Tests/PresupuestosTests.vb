@@ -231,10 +231,14 @@ Public Class PresupuestosTests
     End Sub
 
     <Test>
-    Public Sub PartidaNuevaSeEligeEnLasLineasDelPresupuesto()
+    Public Sub TipoYPartidaNuevosSeBuscanEnLasLineasDelPresupuesto()
+        ' El tipo añadido en «Tipos de partidas» se ofrece en la partida y en la línea, que busca lo tecleado entre las partidas de su tipo.
+        Dim tipo As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuTiposPartidas"), "uxToolStripButtonNuevo")
+        Ayuda.Buscar(tipo, "uxTextBoxNombre").Text = "Material"
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(tipo, "uxButtonGuardar"))
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuPartidasPresupuestos"), "uxToolStripButtonNuevo")
         Assert.That(ficha, [Is].InstanceOf(Of PartidasModiForm))
-        CType(Ayuda.Buscar(ficha, "uxcmbTipoPartidas"), ComboBox).SelectedIndex = 0
+        Elige(ficha, "uxcmbTipoPartidas", "Material")
         Ayuda.Buscar(ficha, "uxtxtDescripcion").Text = "Material de apoyo"
         Ayuda.Guardar(ficha)
         Dim partida As DataRow = Ayuda.Consulta("up_fe_Partidas_Select", "@Descripcion", "Material de apoyo").Rows(0)
@@ -243,7 +247,34 @@ Public Class PresupuestosTests
         CType(Ayuda.Buscar(presupuesto, "uxcmbTipoPresupuesto"), ComboBox).SelectedValue = 72
         CType(Ayuda.Buscar(presupuesto, "uxcmbTipo"), LabelCombo).Valor = 0
         Ayuda.ElegirEnBuscador(presupuesto, "uxfndDescripcion", "IdPartida", partida("IdPartida"))
-        Assert.That(CType(Ayuda.Buscar(presupuesto, "uxfndDescripcion"), LabelBuscar).TextoTextBox, [Is].EqualTo("Material de apoyo"))
+        Dim descripcion As LabelBuscar = CType(Ayuda.Buscar(presupuesto, "uxfndDescripcion"), LabelBuscar)
+        Assert.That(descripcion.TextoTextBox, [Is].EqualTo("Material de apoyo"))
+        Dim Teclea = Function(tipoPartida As String, texto As String)
+                         Elige(presupuesto, "uxcmbTiposPartida", tipoPartida)
+                         descripcion.TextoTextBox = texto
+                         Ayuda.Llamar(Ayuda.Buscar(descripcion, "uxtxtBuscar"), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                         Return descripcion.DataTable.Rows.Cast(Of DataRow)().Select(Function(f) f("Descripcion"))
+                     End Function
+        Assert.That(Teclea("Material", "apoyo"), [Is].EqualTo({"Material de apoyo"}))
+        Assert.That(descripcion.Valor, [Is].EqualTo(partida("IdPartida")))
+        Assert.That(Teclea("Formación", "Excel"), [Is].EquivalentTo({"Docencia Excel avanzado", "Tutorías Excel avanzado"}))
+    End Sub
+
+    <Test>
+    Public Sub TarifaDeLaLineaDaSuCantidad()
+        Dim ficha As Form = Ayuda.Pulsar(AbrirEnFila(3), "uxToolStripButtonModificarPresupuestoAceptado")
+        Dim rejilla As DataGridView = CType(Ayuda.Buscar(ficha, "uxgrdPartida"), DataGridView)
+        Ayuda.Llamar(rejilla, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        Dim cantidad As Control = Ayuda.Buscar(ficha, "uxtxtCantidad")
+        Assert.That({Ayuda.Buscar(ficha, "uxcmbTiposPartida").Text, Ayuda.Buscar(ficha, "uxcmbTipoTarifa").Text, cantidad.Text}, [Is].EqualTo({"Formación", "Alumno", "10"}))
+        ' Grupo: 1; jornada: Nº jornadas; horas: las horas totales; alumno: Nº Alumnos.
+        CType(Ayuda.Buscar(ficha, "uxnumNumeroJornadas"), NumericUpDown).Value = 2
+        Dim cantidades As New List(Of String)
+        For Each tarifa As String In {"Grupo", "Jornada", "Horas", "Alumno"}
+            Elige(ficha, "uxcmbTipoTarifa", tarifa)
+            cantidades.Add(cantidad.Text)
+        Next
+        Assert.That(cantidades, [Is].EqualTo({"1", "2", "20", "10"}))
     End Sub
 
     <Test>
@@ -263,6 +294,13 @@ Public Class PresupuestosTests
         Assert.That(lista, [Is].InstanceOf(Of FacturacionForm))
         Dim facturas As DataGridView = Ayuda.Busca(lista)
         Assert.That(facturas.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("RazonSocial")), Has.Member("Empresa Agrupable S.A."))
+    End Sub
+
+    ''' <summary>Elige en el desplegable de la ficha la opción de ese texto, que ha de estar.</summary>
+    Private Shared Sub Elige(ficha As Form, nombre As String, texto As String)
+        Dim combo As ComboBox = CType(Ayuda.Buscar(ficha, nombre), ComboBox)
+        combo.SelectedIndex = combo.FindStringExact(texto)
+        Assert.That(combo.Text, [Is].EqualTo(texto), nombre)
     End Sub
 
     ''' <summary>Exporta a Word el presupuesto actual de la lista y devuelve el texto del documento que muestra.</summary>

@@ -45,8 +45,8 @@ Namespace ComunFE
             TC_ParametrosModuloEconomico = 74
             DM_ImporteComunidadAutonomaPresupuesto = 75
             TipoPartida = 76
-            TiposAFTipoPartida = 77
-            PartidasImportes = 78
+            TiposAFTipoPartida = TipoPartida
+            PartidasImportes = TipoPartida
             PorcentajeMargenContratado = 79
             TiposClientes = 80
             AcuerdoPorcentajeCualificacion = PorcentajeMargenContratado
