@@ -162,6 +162,8 @@ Partial Public Class Archivos2Form
                 End Using
             Catch ex As OutOfMemoryException
                 ' No es una imagen: sin miniatura.
+            Catch ex As IO.FileNotFoundException
+                ' Su copia ya no está: tampoco tiene miniatura.
             End Try
         Next
     End Sub
@@ -208,18 +210,18 @@ Partial Public Class Archivos2Form
                       End Sub)
     End Sub
 
-    ''' <summary>Asigna el archivo actual a otro propietario (del tipo de la ventana, si lo tiene).</summary>
+    ''' <summary>Asigna el archivo actual a otro propietario del tipo de la ventana, si lo tiene, o del elegido en la ficha.</summary>
     Private Sub AsignarPropietario(ByVal sender As Object, ByVal e As EventArgs)
         ConFilaActual(
             Sub(fila)
                 Dim campos As New List(Of CampoFicha)
                 Dim parametros As New Dictionary(Of String, Object) From {{"@IdArchivo", fila("IdArchivo")}}
                 Dim propietario As New CampoFicha With {.Titulo = "Propietario", .Nombre = "IdPropietario", .ProcLista = "up_Propietarios_Select", .Mostrar = "Nombre", .Valor = "IdPropietario", .Obligatorio = True}
+                propietario.ParametrosLista.Add("@IdTipoPropietario", IdTipoPropietario)
                 If IdTipoPropietario = 0 Then
                     campos.Add(New CampoFicha With {.Titulo = "Tipo de propietario", .Nombre = "IdTipoPropietario", .ProcLista = "up_TiposPropietarios_Select", .Mostrar = "Nombre", .Valor = "IdTipoPropietario", .Obligatorio = True})
                 Else
                     parametros.Add("@IdTipoPropietario", IdTipoPropietario)
-                    propietario.ParametrosLista.Add("@IdTipoPropietario", IdTipoPropietario)
                 End If
                 campos.Add(propietario)
                 Using ficha As New FichaForm("Asignar propietario - " & CStr(fila("Nombre")), campos, parametros) With {.ProcSelect = "up_ArchivosPropietarios_Select", _

@@ -41,6 +41,7 @@ Public Class FichaForm
                     combo.ParametrosSelect.Add(New SqlParameter(p.Key, p.Value))
                 Next
                 combo.CargaDatos()
+                AddHandler combo.SelectedValueChanged, AddressOf ListaElegida
                 control = combo
             End If
             control.NombreCampo = c.Nombre
@@ -66,6 +67,15 @@ Public Class FichaForm
         Me.Text = titulo
         Me.BotonGuardar = uxbtnGuardar
         Me.BotonSalir = uxbtnSalir
+    End Sub
+
+    ''' <summary>Las listas que llevan el parámetro del campo elegido (como @IdTipoPropietario) se cargan de nuevo con su valor.</summary>
+    Private Sub ListaElegida(ByVal sender As Object, ByVal e As EventArgs)
+        Dim elegida As LabelCombo = CType(sender, LabelCombo)
+        For Each combo As LabelCombo In myControles.Values.OfType(Of LabelCombo)().Where(Function(c) c.ParametrosSelect.Parametros(elegida.NombreParametro) IsNot Nothing)
+            combo.ParametrosSelect.Parametros(elegida.NombreParametro).Value = elegida.Valor
+            combo.CargaDatos()
+        Next
     End Sub
 
     Public Overrides Function ValidarDatos() As Boolean

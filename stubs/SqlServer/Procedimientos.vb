@@ -93,6 +93,8 @@ Partial Friend Module BaseDatosSimulada
                 Dim sClave As String = tabla.Columns(0).ColumnName
                 Return Seleccionar(tabla, parametros, True, Sub(f) If f.Columna.Equals(sClave, CI) Then f.Operador = "<>")
             Case q = "descendientes" : Return Descendientes(tabla, parametros)
+            Case tabla.TableName.Equals("Archivos", CI) : Return ArchivosAsignados(tabla, parametros)
+            Case tabla.TableName.Equals("Propietarios", CI) : Return PropietariosDelTipo(tabla, parametros)
             Case q.StartsWith("pivot_") : Return PivotDocumentacion(sCalificador.Substring(6), parametros)
             Case q = "pivot" : Return PivotHorario(parametros)
             ' La clave 0 es la de un registro nuevo (las claves empiezan en 1): ninguna fila.

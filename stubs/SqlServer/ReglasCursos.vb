@@ -1,6 +1,7 @@
 ' Stand-in (stubs/SqlServer): reglas del SQL Server simulado para lo que los procedimientos de cursos
 ' calculan de otras tablas: el código y el año de un curso nuevo, el número de una incidencia, los recuentos
-' del curso, el material de un envío, los clientes de un curso y el propietario de un archivo.
+' del curso, el material de un envío, los clientes de un curso, el propietario de un archivo, los archivos
+' de cada propietario y los propietarios de un tipo.
 
 Partial Friend Module BaseDatosSimulada
 
@@ -151,6 +152,46 @@ Partial Friend Module BaseDatosSimulada
             lista.Add(New Filtro With {.Columna = "IdCliente", .Operador = "en", .Valor = clientes, .Parametro = n})
         End If
         Return lista
+    End Function
+
+#End Region
+
+#Region "Archivos y propietarios"
+
+    ''' <summary>
+    ''' Archivos (up_Archivos_Select): una fila por asignación (ArchivosPropietarios) con su IdArchivoPropietario
+    ''' y el tipo y el propietario asignados, que son los que filtran @IdTipoPropietario y @CadenaIdsPropietario;
+    ''' con @MostrarNoAsignados, también los archivos sin asignar.
+    ''' </summary>
+    Private Function ArchivosAsignados(tabla As DataTable, parametros As List(Of DbParameter)) As DataTable
+        Dim filas As DataTable = Copia(tabla, {})
+        filas.Columns.Add("IdArchivoPropietario", GetType(Integer))
+        For Each archivo As DataRow In tabla.Rows
+            Dim asignaciones As List(Of DataRow) = FilasDe("ArchivosPropietarios", "IdArchivo", archivo("IdArchivo"))
+            If asignaciones.Count = 0 AndAlso CBool(If(ValorParametro(parametros, "MostrarNoAsignados"), False)) Then filas.Rows.Add(archivo.ItemArray)
+            For Each asignacion As DataRow In asignaciones
+                Dim fila As DataRow = filas.Rows.Add(archivo.ItemArray)
+                For Each sColumna As String In {"IdArchivoPropietario", "IdTipoPropietario", "IdPropietario"}
+                    fila(sColumna) = asignacion(sColumna)
+                Next
+            Next
+        Next
+        Return Seleccionar(filas, parametros)
+    End Function
+
+    ''' <summary>
+    ''' Propietarios (up_Propietarios_Select) de @IdTipoPropietario: las filas de la tabla que TiposPropietarios
+    ''' da a ese tipo, con su clave y su campo como Nombre; sin tabla (o sin tipo), las de la vista.
+    ''' </summary>
+    Private Function PropietariosDelTipo(vista As DataTable, parametros As List(Of DbParameter)) As DataTable
+        Dim tipo As DataRow = FilasDe("TiposPropietarios", "IdTipoPropietario", ValorParametro(parametros, "IdTipoPropietario")).FirstOrDefault()
+        Dim origen As DataTable = If(tipo Is Nothing, Nothing, BuscarTabla(Convert.ToString(tipo("Tabla"))))
+        If origen Is Nothing OrElse origen Is vista Then Return Seleccionar(vista, parametros)
+        Dim resultado As DataTable = Copia(vista, {})
+        For Each fila As DataRow In Seleccionar(origen, New List(Of DbParameter)).Rows
+            resultado.Rows.Add(fila(0), tipo(0), fila(Convert.ToString(tipo("Campo"))))
+        Next
+        Return resultado
     End Function
 
 #End Region

@@ -6,14 +6,22 @@
 Public Class ArchivosTests
     Inherits PruebaPrograma
 
-    Private Function Nombres(lista As Form) As List(Of String)
-        Return CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CStr(CType(f.DataBoundItem, DataRowView)("Nombre"))).ToList()
+    Private Function Filas(lista As Form) As IEnumerable(Of DataRowView)
+        Return CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView))
     End Function
 
-    ''' <summary>Rellena la ficha de un archivo nuevo con un archivo de texto y el tipo, y la guarda.</summary>
-    Private Sub SubeArchivo(ficha As Form, nombre As String, tipo As Integer)
-        Dim ruta As String = Path.Combine(Declaraciones.GLOBAL_Ruta, nombre & ".txt")
-        File.WriteAllText(ruta, nombre)
+    Private Function Nombres(lista As Form) As List(Of String)
+        Return Filas(lista).Select(Function(f) CStr(f("Nombre"))).ToList()
+    End Function
+
+    ''' <summary>Rellena la ficha de un archivo nuevo con un archivo de texto (o un acceso directo a ruta) y el tipo, y la guarda.</summary>
+    Private Sub SubeArchivo(ficha As Form, nombre As String, tipo As Integer, Optional ruta As String = Nothing)
+        If ruta Is Nothing Then
+            ruta = Path.Combine(Declaraciones.GLOBAL_Ruta, nombre & ".txt")
+            File.WriteAllText(ruta, nombre)
+        Else
+            CType(Ayuda.Miembro(ficha, "uxrbtAccesoDirecto"), RadioButton).Checked = True
+        End If
         CType(Ayuda.Miembro(ficha, "uxtxtRuta"), LabelText).Valor = ruta
         CType(Ayuda.Miembro(ficha, "uxtxtNombre"), LabelText).Valor = nombre
         CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = tipo
@@ -40,7 +48,7 @@ Public Class ArchivosTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuArchivos1")
         Ayuda.Busca(lista)
         Assert.That(Nombres(lista), Has.Member("Normas de la red de agencias"))
-        Dim normas As DataRowView = CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).First(Function(f) CStr(f("Nombre")) = "Normas de la red de agencias")
+        Dim normas As DataRowView = Filas(lista).First(Function(f) CStr(f("Nombre")) = "Normas de la red de agencias")
         Assert.That({normas("NombrePropietario"), normas("Version")}, [Is].EqualTo({"1-Red de agencias", 1}))
         Ayuda.Seleccionar(lista, "Nombre", "Normas de la red de agencias")
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonNuevaVersionConArchivo"), Sub(ficha) SubeArchivo(ficha, "Normas de la red 2026", 5))
@@ -52,6 +60,38 @@ Public Class ArchivosTests
         CType(Ayuda.Miembro(lista, "uxchkMostrarUltimaVersion"), CheckBox).Checked = False
         Ayuda.Busca(lista)
         Assert.That(Nombres(lista), Has.Member("Normas de la red 2026").And.Member("Normas de la red de agencias"))
+
+        ' «Asignar propietario»: con el tipo «Cursos» la lista es la de los cursos; el curso elegido queda
+        ' asignado y el archivo sale una vez por propietario.
+        Dim propietarios As New List(Of Object)
+        Ayuda.Seleccionar(lista, "Nombre", "Normas de la red 2026")
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonAsignarPropietario"),
+                        Sub(ficha)
+                            Ayuda.RellenaFicha(ficha, "IdTipoPropietario", 2)
+                            Dim combo As LabelCombo = CType(Ayuda.Miembro(ficha, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values.OfType(Of LabelCombo)().Last()
+                            propietarios.AddRange(combo.ComboBox.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")))
+                            Ayuda.RellenaFicha(ficha, "IdPropietario", 2)
+                            Ayuda.Pulsar(ficha, "uxbtnGuardar")
+                            If ficha.DialogResult <> DialogResult.OK Then ficha.Close() ' sin propietario elegido no se guarda
+                        End Sub)
+        Assert.That(propietarios, Has.Member("002").And.No.Member("Cliente de Ejemplo S.L."))
+        Ayuda.Espera(lista)
+        Assert.That(Filas(lista).Where(Function(f) CStr(f("Nombre")) = "Normas de la red 2026").Select(Function(f) f("NombrePropietario")), [Is].EquivalentTo({"1-Red de agencias", "002"}))
+
+        ' Miniaturas: la copia que ya no está queda sin ella, como lo que no es una imagen, y la imagen siguiente tiene la suya.
+        Dim carpeta As String = Ayuda.CarpetaNueva("pruebasFE")
+        For Each nombre As String In {"Foto perdida", "Foto"}
+            Using imagen As New Bitmap(8, 8)
+                imagen.Save(Path.Combine(carpeta, nombre & ".png"), Imaging.ImageFormat.Png)
+            End Using
+            Ayuda.Seleccionar(lista, "Nombre", "Normas de la red 2026")
+            Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(lista, "uxToolStripButtonNuevaVersionConArchivo"), Sub(ficha) SubeArchivo(ficha, nombre, 5, Path.Combine(carpeta, nombre & ".png")))
+        Next
+        File.Delete(Path.Combine(carpeta, "Foto perdida.png"))
+        Ayuda.Pulsar(lista, "uxToolStripButtonCambiarModo")
+        Ayuda.Espera(lista)
+        Dim icono As Integer = CType(Ayuda.Miembro(lista, "uxColumnIcono2"), DataGridViewColumn).Index
+        Assert.That(CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView).Rows.Cast(Of DataGridViewRow)().Where(Function(f) f.Cells(icono).Value IsNot Nothing).Select(Function(f) CType(f.DataBoundItem, DataRowView)("Nombre")), [Is].EqualTo({"Foto"}))
     End Sub
 
     ''' <summary>Pone los valores (campo, valor…) en una ficha de mantenimiento y la guarda.</summary>

@@ -47,9 +47,10 @@ Public Class ConsultoresTests
         CType(Ayuda.Miembro(ficha, "uxtxtRuta"), LabelText).Valor = documento
         CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = 3
         Ayuda.Guardar(ficha)
-        Dim archivo As DataRowView = CType(Ayuda.Busca(archivos).Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, DataRowView)
-        Assert.That(archivo("Documento"), [Is].EqualTo("Tarifas red.txt"))
-        Dim propietarios As DataTable = Ayuda.Consulta("up_ArchivosPropietarios_Select", "@IdArchivo", archivo("IdArchivo"), "@IdTipoPropietario", 25)
+        ' Una fila por consultor al que está asignado.
+        Dim filas As List(Of DataRowView) = Ayuda.Busca(archivos).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).ToList()
+        Assert.That(filas.Select(Function(f) f("Documento")), [Is].EqualTo({"Tarifas red.txt", "Tarifas red.txt"}))
+        Dim propietarios As DataTable = Ayuda.Consulta("up_ArchivosPropietarios_Select", "@IdArchivo", filas(0)("IdArchivo"), "@IdTipoPropietario", 25)
         Assert.That(propietarios.Rows.Cast(Of DataRow)().Select(Function(f) f("IdPropietario")), [Is].EquivalentTo({1, 3}))
     End Sub
 

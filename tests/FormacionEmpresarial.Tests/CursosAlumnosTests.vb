@@ -176,6 +176,41 @@ Public Class CursosAlumnosTests
         Dim destino As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Descargado.txt")
         Assert.That(Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonDescargar"), Ayuda.EligeArchivo(destino)),
                     [Is].EqualTo({"No se encuentra el archivo """ & copia & """: se ha movido o borrado."}))
+
+        ' Curso 2: un acta de Ana (2) y Pedro (3) y otra del mismo nombre solo de Pedro guardan cada una su
+        ' copia; la de los dos sale una vez por alumno y, desasignada de Pedro, sigue siendo de Ana.
+        ventana = Ayuda.Pulsar(Ayuda.AbrirCursos(2), "uxToolStripButtonVerAlumnosYDocentes")
+        Ayuda.Espera(ventana)
+        Dim alumnos As DataGridView = CType(Ayuda.Buscar(ventana, "uxgrdAlumnos"), DataGridView)
+        ruta = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "acta_grupo_v3.txt")
+        alumnos.SelectAll()
+        For Each texto As String In {"Acta del grupo", "Nota de Pedro"}
+            File.WriteAllText(ruta, texto)
+            ficha = Ayuda.Pulsar(ventana, "uxToolStripButtonNuevoArchivoCursoAlumno")
+            Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnExaminar"), Ayuda.EligeArchivo(ruta))
+            CType(Ayuda.Miembro(ficha, "uxcmbTipo"), LabelCombo).Valor = 6
+            Ayuda.Guardar(ficha)
+            alumnos.ClearSelection()
+            alumnos.Rows.Cast(Of DataGridViewRow)().First(Function(f) CType(f.DataBoundItem, DataRowView)("IdCursoAlumno").Equals(3)).Selected = True
+        Next
+        alumnos.SelectAll()
+        archivos = Ayuda.Pulsar(ventana, "uxToolStripButtonVerArchivosCursoAlumno")
+        Dim actas As Func(Of List(Of DataRowView)) = Function() Ayuda.Busca(archivos).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)).Where(Function(f) f("Documento").Equals("acta_grupo_v3.txt")).ToList()
+        Dim textos As Func(Of IEnumerable(Of String)) = Function() actas().Select(Function(f) CStr(f("IdPropietario")) & " " & File.ReadAllText(CStr(f("Ruta"))))
+        Assert.That(textos(), [Is].EquivalentTo({"2 Acta del grupo", "3 Acta del grupo", "3 Nota de Pedro"}))
+        Dim comun As Object = actas().First(Function(f) f("IdPropietario").Equals(2))("IdArchivo")
+        Ayuda.Seleccionar(archivos, "IdArchivoPropietario", actas().First(Function(f) f("IdPropietario").Equals(3) AndAlso f("IdArchivo").Equals(comun))("IdArchivoPropietario"))
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonDeasignarArchivos"))
+        Assert.That(textos(), [Is].EquivalentTo({"2 Acta del grupo", "3 Nota de Pedro"}))
+
+        ' «Asignar propietario» desde los archivos de los alumnos ofrece los alumnos de los cursos.
+        Dim propietarios As New List(Of Object)
+        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonAsignarPropietario"),
+                        Sub(dialogo)
+                            propietarios.AddRange(CType(Ayuda.Miembro(dialogo, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values.OfType(Of LabelCombo)().Single().ComboBox.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")))
+                            dialogo.Close()
+                        End Sub)
+        Assert.That(propietarios, Has.Member("Ana García López").And.No.Member("Cliente de Ejemplo S.L."))
     End Sub
 
     ''' <summary>Ficha de docente nuevo con ese NIF (se busca al salir de la casilla).</summary>

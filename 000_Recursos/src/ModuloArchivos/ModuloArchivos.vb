@@ -65,7 +65,8 @@ Namespace Recursos
             ''' Crea el archivo (up_Archivos_Insert), lo asigna a su propietario y, salvo en los modos
             ''' que guardan la ruta, guarda su contenido. En modo Carpeta lo copia antes en la carpeta de
             ''' destino de su tipo de propietario o, si no la tiene, en la general (creándola si aún no
-            ''' está), y guarda esa ruta.
+            ''' está), con un nombre libre en ella (nombre (2).ext… si otro archivo ya tiene el suyo), y
+            ''' guarda esa ruta.
             ''' Deja el identificador nuevo en archivo.IdArchivo. Con mostrarMensaje avisa al terminar,
             ''' sobre la ventana propietario.
             ''' </summary>
@@ -75,8 +76,14 @@ Namespace Recursos
                     Dim destino As String = Comun.Datos.CogeTextoSinNulos(Comun.Datos.SelectRegistro("up_ArchivosTiposPropietariosConfiguracion_Select", "@IdTipoPropietario", archivo.IdTipoPropietario)?("RutaDestino"))
                     If destino = String.Empty Then destino = CStr(Comun.Datos.SelectRegistro("up_ArchivosConfiguracion_Select")("RutaDestino"))
                     Directory.CreateDirectory(destino)
-                    File.Copy(archivo.RutaOrigenAlSubir, Path.Combine(destino, archivo.Documento), True)
-                    archivo.RutaOrigenAlSubir = Path.Combine(destino, archivo.Documento)
+                    Dim ruta As String = Path.Combine(destino, archivo.Documento)
+                    Dim i As Integer = 1
+                    While File.Exists(ruta)
+                        i += 1
+                        ruta = Path.Combine(destino, Path.GetFileNameWithoutExtension(archivo.Documento) & " (" & i & ")" & Path.GetExtension(archivo.Documento))
+                    End While
+                    File.Copy(archivo.RutaOrigenAlSubir, ruta)
+                    archivo.RutaOrigenAlSubir = ruta
                 End If
                 Dim parametros As New Comun.Datos.GestorParametros
                 Dim id As Data.SqlClient.SqlParameter = parametros.Add("@IdArchivo", 0, ParameterDirection.Output)
