@@ -145,13 +145,6 @@ Partial Friend Module BaseDatosSimulada
     ''' </summary>
     Private Function FiltrosPropios(tabla As DataTable, n As String, v As Object) As List(Of Filtro)
         Dim lista As New List(Of Filtro)
-        ' Archivos: con @SoloUltimaVersion, de cada archivo (el original y las versiones que cuelgan de él por
-        ' IdArchivoPadre) solo la versión más alta.
-        If tabla.TableName.Equals("Archivos", CI) AndAlso n.Equals("SoloUltimaVersion", CI) AndAlso CBool(v) Then
-            Dim ultimas As List(Of String) = tabla.Rows.Cast(Of DataRow)().GroupBy(Function(r) Convert.ToString(If(IsDBNull(r("IdArchivoPadre")), r("IdArchivo"), r("IdArchivoPadre")))).
-                Select(Function(g) Convert.ToString(g.OrderByDescending(Function(r) Val(Convert.ToString(r("Version")))).ThenByDescending(Function(r) Val(Convert.ToString(r("VersionSecundaria")))).First()("IdArchivo"))).ToList()
-            lista.Add(New Filtro With {.Columna = "IdArchivo", .Operador = "en", .Valor = ultimas, .Parametro = n})
-        End If
         If tabla.TableName.Equals("fe_Clientes", CI) AndAlso {"IdCurso", "IdCursoAlumno"}.Contains(n, StringComparer.OrdinalIgnoreCase) Then
             Dim clientes As List(Of String) = FilasDe("fe_CursosAlumnos", n, v).Select(Function(r) Convert.ToString(r("IdCliente"))).ToList()
             lista.Add(New Filtro With {.Columna = "IdCliente", .Operador = "en", .Valor = clientes, .Parametro = n})
@@ -166,14 +159,14 @@ Partial Friend Module BaseDatosSimulada
     ''' <summary>
     ''' Archivos (up_Archivos_Select): una fila por asignación (ArchivosPropietarios) con su IdArchivoPropietario
     ''' y el tipo y el propietario asignados, que son los que filtran @IdTipoPropietario y @CadenaIdsPropietario;
-    ''' con @MostrarNoAsignados, también los archivos sin asignar.
+    ''' con @MostrarNoAsignados, también los archivos sin asignar, como el que se pide por su @IdArchivo.
     ''' </summary>
     Private Function ArchivosAsignados(tabla As DataTable, parametros As List(Of DbParameter)) As DataTable
         Dim filas As DataTable = Copia(tabla, {})
         filas.Columns.Add("IdArchivoPropietario", GetType(Integer))
         For Each archivo As DataRow In tabla.Rows
             Dim asignaciones As List(Of DataRow) = FilasDe("ArchivosPropietarios", "IdArchivo", archivo("IdArchivo"))
-            If asignaciones.Count = 0 AndAlso CBool(If(ValorParametro(parametros, "MostrarNoAsignados"), False)) Then filas.Rows.Add(archivo.ItemArray)
+            If asignaciones.Count = 0 AndAlso (CBool(If(ValorParametro(parametros, "MostrarNoAsignados"), False)) OrElse ValorParametro(parametros, "IdArchivo") IsNot Nothing) Then filas.Rows.Add(archivo.ItemArray)
             For Each asignacion As DataRow In asignaciones
                 Dim fila As DataRow = filas.Rows.Add(archivo.ItemArray)
                 For Each sColumna As String In {"IdArchivoPropietario", "IdTipoPropietario", "IdPropietario"}
@@ -181,6 +174,13 @@ Partial Friend Module BaseDatosSimulada
                 Next
             Next
         Next
+        ' Con @SoloUltimaVersion, de cada archivo (el original y las versiones que cuelgan de él por IdArchivoPadre)
+        ' solo la versión más alta de cada propietario: una versión nueva es del propietario que la sube.
+        If CBool(If(ValorParametro(parametros, "SoloUltimaVersion"), False)) Then
+            For Each grupo As IGrouping(Of String, DataRow) In filas.Rows.Cast(Of DataRow)().GroupBy(Function(r) String.Join("|", If(IsDBNull(r("IdArchivoPadre")), r("IdArchivo"), r("IdArchivoPadre")), r("IdTipoPropietario"), r("IdPropietario"))).ToList()
+                grupo.OrderByDescending(Function(r) Val(Convert.ToString(r("Version")))).ThenByDescending(Function(r) Val(Convert.ToString(r("VersionSecundaria")))).Skip(1).ToList().ForEach(Sub(r) filas.Rows.Remove(r))
+            Next
+        End If
         Return Seleccionar(filas, parametros)
     End Function
 

@@ -92,6 +92,10 @@ Public Class ArchivosTests
         Ayuda.Espera(lista)
         Dim icono As Integer = CType(Ayuda.Miembro(lista, "uxColumnIcono2"), DataGridViewColumn).Index
         Assert.That(CType(Ayuda.Miembro(lista, "uxgrd"), DataGridView).Rows.Cast(Of DataGridViewRow)().Where(Function(f) f.Cells(icono).Value IsNot Nothing).Select(Function(f) CType(f.DataBoundItem, DataRowView)("Nombre")), [Is].EqualTo({"Foto"}))
+        ' «Solo la última versión» deja la más alta de cada propietario: las versiones nuevas no son del otro.
+        CType(Ayuda.Miembro(lista, "uxchkMostrarUltimaVersion"), CheckBox).Checked = True
+        Ayuda.Busca(lista)
+        Assert.That(Filas(lista).Where(Function(f) Not IsDBNull(f("IdArchivoPadre"))).Select(Function(f) f("NombrePropietario")), [Is].EquivalentTo({"1-Red de agencias", "002"}))
     End Sub
 
     ''' <summary>Pone los valores (campo, valor…) en una ficha de mantenimiento y la guarda.</summary>
