@@ -289,11 +289,15 @@ Public Module Ayuda
         Next
     End Sub
 
-    ''' <summary>Clic del ratón en la celda de la rejilla: le llegan WM_LBUTTONDOWN y WM_LBUTTONUP.</summary>
+    ''' <summary>Clic del ratón en la celda de la rejilla.</summary>
     Public Sub Pincha(celda As DataGridViewCell)
-        Dim punto As Point = celda.DataGridView.GetCellDisplayRectangle(celda.ColumnIndex, celda.RowIndex, False).Location + New Size(5, 5)
+        Pincha(celda.DataGridView, celda.DataGridView.GetCellDisplayRectangle(celda.ColumnIndex, celda.RowIndex, False).Location + New Size(5, 5))
+    End Sub
+
+    ''' <summary>Clic del ratón en ese punto del control: le llegan WM_LBUTTONDOWN y WM_LBUTTONUP.</summary>
+    Public Sub Pincha(control As Control, punto As Point)
         For Each mensaje As Integer In {&H201, &H202}
-            Llamar(celda.DataGridView, "WndProc", Message.Create(celda.DataGridView.Handle, mensaje, New IntPtr(&H202 - mensaje), New IntPtr(punto.Y << 16 Or punto.X)))
+            Llamar(control, "WndProc", Message.Create(control.Handle, mensaje, New IntPtr(&H202 - mensaje), New IntPtr(punto.Y << 16 Or punto.X)))
         Next
     End Sub
 

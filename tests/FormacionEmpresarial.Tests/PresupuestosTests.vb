@@ -268,6 +268,12 @@ Public Class PresupuestosTests
         Assert.That(Teclea("Material", "apoyo"), [Is].EqualTo({"Material de apoyo"}))
         Assert.That(descripcion.Valor, [Is].EqualTo(partida("IdPartida")))
         Assert.That(Teclea("Formación", "Excel"), [Is].EquivalentTo({"Docencia Excel avanzado", "Tutorías Excel avanzado"}))
+        ' La lista desplegada enseña las dos filas y un clic donde se ve la segunda la asigna.
+        Dim lista As ListBox = CType(Ayuda.Miembro(Ayuda.Miembro(descripcion, "oBuscador"), "uxlstResultados"), ListBox)
+        Dim fila As DataRowView = CType(lista.Items(1), DataRowView)
+        Assert.That(lista.Parent.ClientRectangle.Contains(lista.Bounds) AndAlso lista.ClientSize.Height >= 2 * lista.ItemHeight, "La lista no enseña las dos filas.")
+        Ayuda.Pincha(lista, New Point(5, lista.ItemHeight * 3 \ 2))
+        Assert.That({descripcion.TextoTextBox, descripcion.Valor}, [Is].EqualTo({fila("Descripcion"), fila("IdPartida")}))
     End Sub
 
     <Test>

@@ -25,8 +25,8 @@ Namespace Recursos
     ''' <summary>
     ''' Caja de texto y botón "..." de un buscador. Intro busca lo escrito con ProcSelect (el texto
     ''' va en NombreParametroFiltrado o, sin él, se filtran las filas cargadas): una fila se asigna y
-    ''' varias se despliegan para elegir. El botón o F4 lanzan ClickBoton y, con ControlEnlazado, abren
-    ''' ese formulario para elegir el registro.
+    ''' varias se despliegan para elegir con un clic o con las flechas e Intro. El botón o F4 lanzan
+    ''' ClickBoton y, con ControlEnlazado, abren ese formulario para elegir el registro.
     ''' </summary>
     Friend Class NucleoBuscador
 
@@ -34,7 +34,8 @@ Namespace Recursos
         Private ReadOnly oDueño As IBuscador
         Private ReadOnly uxlstResultados As New ListBox() With {.IntegralHeight = False, .BindingContext = New BindingContext()}
         Private ReadOnly uxDesplegable As New ToolStripDropDown() With {.Padding = Padding.Empty}
-        Private ReadOnly uxHost As New ToolStripControlHost(uxlstResultados) With {.AutoSize = False, .Margin = Padding.Empty}
+        ' Arriba a la izquierda: Mono coloca la lista al cambiar su tamaño según el hueco anterior (centrada, fuera de la vista).
+        Private ReadOnly uxHost As New ToolStripControlHost(uxlstResultados) With {.AutoSize = False, .Margin = Padding.Empty, .ControlAlign = ContentAlignment.TopLeft}
         Private iValor As Integer
         Private bAsignando As Boolean
 
@@ -55,7 +56,9 @@ Namespace Recursos
             AddHandler TextBox.KeyDown, AddressOf TextBox_KeyDown
             AddHandler TextBox.TextChanged, Sub() If Not bAsignando Then Valor = 0
             AddHandler TextBox.Validated, AddressOf TextBox_Validated
-            AddHandler uxlstResultados.DoubleClick, Sub() Elige()
+            AddHandler uxlstResultados.Click, Sub() Elige()
+            ' En Mono el desplegable se queda las teclas (flechas, Intro) salvo que se las deje a la lista.
+            AddHandler uxDesplegable.PreviewKeyDown, Sub(sender, e) e.IsInputKey = e.KeyCode <> Keys.Escape
             AddHandler uxlstResultados.KeyDown, Sub(sender, e) If e.KeyCode = Keys.Enter Then Elige()
         End Sub
 
@@ -161,6 +164,8 @@ Namespace Recursos
             uxlstResultados.DataSource = Nothing
             uxlstResultados.DisplayMember = oDueño.MiembroMostrar
             uxlstResultados.DataSource = tabla
+            ' La letra del campo: la del desplegable no le llega a la lista hasta mostrarla y las filas se medirían cortas.
+            uxlstResultados.Font = TextBox.Font
             uxHost.Size = New Size(If(oDueño.AnchoListBox > 0, oDueño.AnchoListBox, TextBox.Width + Boton.Width), Math.Min(200, filas.Count * uxlstResultados.ItemHeight + 6))
             uxDesplegable.Show(TextBox, New Point(0, TextBox.Height))
             uxlstResultados.Focus()
