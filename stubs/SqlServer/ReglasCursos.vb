@@ -164,9 +164,10 @@ Partial Friend Module BaseDatosSimulada
     Private Function ArchivosAsignados(tabla As DataTable, parametros As List(Of DbParameter)) As DataTable
         Dim filas As DataTable = Copia(tabla, {})
         filas.Columns.Add("IdArchivoPropietario", GetType(Integer))
+        Dim bSinAsignar As Boolean = CBool(If(ValorParametro(parametros, "MostrarNoAsignados"), False)) OrElse ValorParametro(parametros, "IdArchivo") IsNot Nothing
         For Each archivo As DataRow In tabla.Rows
             Dim asignaciones As List(Of DataRow) = FilasDe("ArchivosPropietarios", "IdArchivo", archivo("IdArchivo"))
-            If asignaciones.Count = 0 AndAlso (CBool(If(ValorParametro(parametros, "MostrarNoAsignados"), False)) OrElse ValorParametro(parametros, "IdArchivo") IsNot Nothing) Then filas.Rows.Add(archivo.ItemArray)
+            If asignaciones.Count = 0 AndAlso bSinAsignar Then filas.Rows.Add(archivo.ItemArray)
             For Each asignacion As DataRow In asignaciones
                 Dim fila As DataRow = filas.Rows.Add(archivo.ItemArray)
                 For Each sColumna As String In {"IdArchivoPropietario", "IdTipoPropietario", "IdPropietario"}
