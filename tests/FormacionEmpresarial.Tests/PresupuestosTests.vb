@@ -221,6 +221,37 @@ Public Class PresupuestosTests
     End Sub
 
     <Test>
+    Public Sub ClienteElegidoEnLaListaDelBuscadorFiltraLaBusqueda()
+        ' Con varios clientes para lo tecleado, el elegido en la lista, con un clic o con las flechas e Intro, marca
+        ' el filtro como cuando casa uno solo (con la casilla sin marcar al elegir) y la búsqueda deja sus presupuestos.
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        CType(Ayuda.Buscar(lista, "uxfltAño"), FiltroText).Checked = False
+        Dim cliente As FiltroBuscar = CType(Ayuda.Buscar(lista, "uxfltCliente"), FiltroBuscar)
+        Dim resultados As ListBox = CType(Ayuda.Miembro(Ayuda.Miembro(cliente, "oBuscador"), "uxlstResultados"), ListBox)
+        Dim Filtrados = Function(texto As String, nombre As String, conClic As Boolean) As IEnumerable(Of Object)
+                            cliente.TextBox.Focus()
+                            cliente.TextBox.SelectAll()
+                            Ayuda.Teclea(cliente.TextBox, texto)
+                            Ayuda.Llamar(cliente.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                            cliente.Checked = False
+                            Dim indice As Integer = resultados.FindStringExact(nombre)
+                            Assert.That(resultados.Items.Count, [Is].GreaterThan(1))
+                            If conClic Then
+                                Ayuda.Pincha(resultados, New Point(5, resultados.ItemHeight * indice + resultados.ItemHeight \ 2))
+                            Else
+                                ' Cada tecla le llega a la lista como WM_KEYDOWN.
+                                For Each tecla As Keys In Enumerable.Repeat(Keys.Down, indice - resultados.SelectedIndex).Concat({Keys.Enter})
+                                    Ayuda.Llamar(resultados, "WndProc", Message.Create(resultados.Handle, &H100, New IntPtr(tecla), IntPtr.Zero))
+                                Next
+                            End If
+                            Assert.That({cliente.TextoTextBox, cliente.Checked}, [Is].EqualTo({nombre, True}))
+                            Return Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CType(f.DataBoundItem, DataRowView)("IdPresupuesto"))
+                        End Function
+        Assert.That(Filtrados("Empresa", "Empresa Agrupable", False), [Is].EqualTo({2}))
+        Assert.That(Filtrados("e", "Cliente de Ejemplo", True), [Is].EquivalentTo({1, 3}))
+    End Sub
+
+    <Test>
     Public Sub HistoricoMuestraLosCambiosDePresupuestosConCurso()
         Dim lista As Form = AbrirEnFila(1)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")

@@ -173,9 +173,9 @@ Namespace Recursos
 
         Private Sub Elige()
             If uxlstResultados.SelectedItem Is Nothing Then Return
-            Asigna(CType(uxlstResultados.SelectedItem, DataRowView).Row)
             uxDesplegable.Close()
             TextBox.Focus()
+            Asigna(CType(uxlstResultados.SelectedItem, DataRowView).Row)
         End Sub
 
         ''' <summary>
