@@ -382,6 +382,8 @@ Partial Friend Module BaseDatosSimulada
             ' Un lógico (1 o 0) frente a un texto Sí/No: 1 es Sí.
             If {"Sí", "No"}.Contains(Convert.ToString(valorFila)) AndAlso {"1", "0"}.Contains(Convert.ToString(v)) Then v = If(CStr(v) = "1", "Sí", "No")
             If IsDBNull(valorFila) OrElse IsDBNull(v) Then Return False
+            ' Hasta una fecha llega al final de ese día: la hora guardada no cuenta.
+            If filtro.Operador = "<=" AndAlso TypeOf valorFila Is Date Then valorFila = CDate(valorFila).Date
             Dim iComparacion As Integer
             If TypeOf valorFila Is String Then
                 If filtro.Operador = "=" AndAlso Not filtro.Exacto Then

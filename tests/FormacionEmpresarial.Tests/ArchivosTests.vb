@@ -61,6 +61,20 @@ Public Class ArchivosTests
         Ayuda.Busca(lista)
         Assert.That(Nombres(lista), Has.Member("Normas de la red 2026").And.Member("Normas de la red de agencias"))
 
+        ' «Modificado» deja los archivos modificados entre esas fechas: en enero, el de la semilla; hoy (un solo
+        ' día, a cualquier hora), los subidos ahora y no el de la semilla.
+        Dim modificado As FiltroDateDesdeHasta = CType(Ayuda.Miembro(lista, "uxfltFechaModificacionArchivo"), FiltroDateDesdeHasta)
+        modificado.Checked = True
+        Ayuda.TecleaFecha(modificado.DateTimePickerDesde, #2026-01-01#)
+        Ayuda.TecleaFecha(modificado.DateTimePickerHasta, #2026-01-31#)
+        Ayuda.Busca(lista)
+        Assert.That(Nombres(lista), [Is].EqualTo({"Normas de la red de agencias"}))
+        Ayuda.TecleaFecha(modificado.DateTimePickerDesde, Date.Today)
+        Ayuda.TecleaFecha(modificado.DateTimePickerHasta, Date.Today)
+        Ayuda.Busca(lista)
+        Assert.That(Nombres(lista), Has.Member("Normas de la red 2026").And.No.Member("Normas de la red de agencias"))
+        modificado.Checked = False
+
         ' «Asignar propietario»: con el tipo «Cursos» la lista es la de los cursos; el curso elegido queda
         ' asignado y el archivo sale una vez por propietario.
         Dim propietarios As New List(Of Object)

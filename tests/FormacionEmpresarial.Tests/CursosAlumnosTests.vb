@@ -203,14 +203,22 @@ Public Class CursosAlumnosTests
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonDeasignarArchivos"))
         Assert.That(textos(), [Is].EquivalentTo({"2 Acta del grupo", "3 Nota de Pedro"}))
 
-        ' «Asignar propietario» desde los archivos de los alumnos ofrece los alumnos de los cursos.
+        ' «Asignar propietario» desde los archivos de los alumnos ofrece los alumnos de los cursos, cada matrícula
+        ' con el código de su curso: Ana, en los cursos 001 y 002, sale dos veces y se distingue; elegida la del
+        ' 002, la nota de Pedro sale también para ella en este curso.
         Dim propietarios As New List(Of Object)
-        Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonAsignarPropietario"),
+        Ayuda.Seleccionar(archivos, "IdArchivoPropietario", actas().Single(Function(f) Not f("IdArchivo").Equals(comun))("IdArchivoPropietario"))
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonAsignarPropietario"),
                         Sub(dialogo)
-                            propietarios.AddRange(CType(Ayuda.Miembro(dialogo, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values.OfType(Of LabelCombo)().Single().ComboBox.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")))
-                            dialogo.Close()
+                            Dim combo As ComboBox = CType(Ayuda.Miembro(dialogo, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values.OfType(Of LabelCombo)().Single().ComboBox
+                            propietarios.AddRange(combo.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")))
+                            combo.SelectedIndex = propietarios.IndexOf("Ana García López (002)")
+                            Ayuda.Pulsar(dialogo, "uxbtnGuardar")
+                            If dialogo.DialogResult <> DialogResult.OK Then dialogo.Close()
                         End Sub)
-        Assert.That(propietarios, Has.Member("Ana García López").And.No.Member("Cliente de Ejemplo S.L."))
+        Assert.That(propietarios, Has.Member("Ana García López (001)").And.Member("Ana García López (002)").And.No.Member("Cliente de Ejemplo S.L."))
+        Assert.That(propietarios, [Is].Unique)
+        Assert.That(textos(), [Is].EquivalentTo({"2 Acta del grupo", "2 Nota de Pedro", "3 Nota de Pedro"}))
     End Sub
 
     ''' <summary>Ficha de docente nuevo con ese NIF (se busca al salir de la casilla).</summary>
