@@ -30,6 +30,13 @@ Public Class ClientesTests
         Assert.That(Ayuda.Consulta("up_fe_Clientes_TiposClientes_Select", "@IdCliente", cliente("IdCliente")).Rows, Has.Count.EqualTo(1))
         Dim grid As DataGridView = CType(Ayuda.Miembro(lista, "GridPrincipal"), DataGridView)
         Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Any(Function(f) CStr(f.Cells("uxColumnCIF").Value) = "B12345674"))
+        ' Abiertos de nuevo, el cliente nuevo y el de la semilla muestran su CNAE, su convenio y su delegación.
+        For Each cif As String In {"B12345674", "B11111119"}
+            Ayuda.Seleccionar(lista, "CIF", cif)
+            ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+            Assert.That({"uxtxtAñoCnae", "uxtxtCodCnae", "uxtxtNombreCnae", "uxtxtCodConvenio", "uxtxtNombreConvenio", "uxtxtDelegacion"}.Select(Function(c) Ayuda.Buscar(ficha, c).Text), [Is].EqualTo({"2009", "8559", "Otra educación", "99000", "Convenio general", "Madrid"}), cif)
+            ficha.Close()
+        Next
     End Sub
 
     <Test>
@@ -91,6 +98,8 @@ Public Class ClientesTests
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientesAgrupaciones")
         Dim ficha As Form = NuevaAdhesion(lista)
         Assert.That(Ayuda.Buscar(ficha, "uxtxtRazonSocial").Text, [Is].EqualTo("Empresa Agrupable S.A."))
+        ' El cliente escrito trae también el CNAE, el convenio y la delegación que guarda.
+        Assert.That({"uxtxtCodCnae", "uxtxtNombreCnae", "uxtxtCodConvenio", "uxtxtNombreConvenio", "uxtxtDelegacion"}.Select(Function(c) Ayuda.Buscar(ficha, c).Text), [Is].EqualTo({"8559", "Otra educación", "99000", "Convenio general", "Madrid"}))
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarCnae"), Sub(d) Ayuda.Elegir(d, "Codigo", "8559"))
         Ayuda.Contestar(DialogResult.OK, Sub() Ayuda.Pulsar(ficha, "uxbtnAsignarConvenio"), Sub(d) Ayuda.Elegir(d, "Codigo", "99000"))
         Assert.That(Ayuda.Buscar(ficha, "uxtxtCodCnae").Text & Ayuda.Buscar(ficha, "uxtxtCodConvenio").Text, [Is].EqualTo("855999000"))
