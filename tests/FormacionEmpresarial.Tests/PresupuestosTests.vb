@@ -87,6 +87,12 @@ Public Class PresupuestosTests
         Assert.That(copia("Numero"), [Is].GreaterThan(3))
         Dim partidas As DataTable = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", copia("IdPresupuesto"))
         Assert.That(partidas.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Descripcion")) & "=" & CDec(f("Importe"))), [Is].EquivalentTo({"Formación=1500"}))
+        ' Guardada sin cambios, la copia conserva su partida y su total.
+        Assert.That(Ayuda.Seleccionar(lista, "IdPresupuesto", copia("IdPresupuesto")), [Is].EqualTo(1))
+        Ayuda.Guardar(Ayuda.Pulsar(lista, "uxToolStripButtonModificarPresupuestoAceptado"))
+        partidas = Ayuda.Consulta("up_fe_Presupuestos_Partidas_Select", "@IdPresupuesto", copia("IdPresupuesto"))
+        Assert.That(partidas.Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Descripcion")) & "=" & CDec(f("Importe"))), [Is].EquivalentTo({"Formación=1500"}))
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", copia("IdPresupuesto")).Rows(0)("Total"), [Is].EqualTo(1500))
     End Sub
 
     <Test>
@@ -226,6 +232,8 @@ Public Class PresupuestosTests
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         CType(Ayuda.Miembro(ficha, "uxtxtObservaciones"), LabelText).Valor = "Cambio registrado"
         Ayuda.Guardar(ficha)
+        ' Sin tocar sus importes, el presupuesto de catálogo guarda el mismo total.
+        Assert.That(Ayuda.Consulta("up_fe_Presupuestos_Select", "@IdPresupuesto", 1).Rows(0)("Total"), [Is].EqualTo(1500))
         Dim historico As Form = Ayuda.Pulsar(lista, "uxToolStripButtonHistoricos")
         Assert.That(historico, [Is].InstanceOf(Of General.HistoricosModificacionesForm))
         Dim cambios As IEnumerable(Of String) = Ayuda.Busca(historico).Rows.Cast(Of DataGridViewRow)().Select(Function(f) Convert.ToString(f.Cells("uxColumnCampo").Value) & "=" & Convert.ToString(f.Cells("uxColumnValorNuevo").Value))
