@@ -305,6 +305,37 @@ Public Class PresupuestosTests
     End Sub
 
     <Test>
+    Public Sub ListaSeDesplazaHastaSuUltimaColumna()
+        ' La rejilla empieza con 13 columnas ocultas (los Id); la última visible es «Envío claves».
+        Dim lista As Form = Ayuda.AbrirMenu("uxMenuPresupuestos")
+        CType(Ayuda.Buscar(lista, "uxfltAño"), FiltroText).Checked = False
+        Dim rejilla As DataGridView = Ayuda.Busca(lista)
+        Dim primera As DataGridViewColumn = rejilla.Columns("uxColumnNumero")
+        Dim ultima As DataGridViewColumn = rejilla.Columns("uxColumnEnvioClaves")
+        Dim barra As HScrollBar = rejilla.Controls.OfType(Of HScrollBar)().Single()
+        ' La columna se ve entera en la rejilla pintada, sin quedar bajo la barra vertical.
+        Dim SeVe = Function(columna As DataGridViewColumn) As Boolean
+                       rejilla.Refresh()
+                       Dim ancho As Integer = rejilla.ClientSize.Width - rejilla.Controls.OfType(Of VScrollBar)().Where(Function(b) b.Visible).Sum(Function(b) b.Width)
+                       Dim rectangulo As Rectangle = rejilla.GetColumnDisplayRectangle(columna.Index, False)
+                       Return columna.Displayed AndAlso rectangulo.Width > 0 AndAlso rectangulo.Left >= rejilla.RowHeadersWidth AndAlso rectangulo.Right <= ancho
+                   End Function
+        Assert.That(barra.Visible AndAlso SeVe(primera) AndAlso Not SeVe(ultima), "La lista cabe sin desplazarse.")
+        ' Clics en la barra, a la izquierda de su flecha derecha, hasta su final.
+        For i As Integer = 1 To 10
+            Ayuda.Pincha(barra, New Point(barra.Width - barra.Height - 5, barra.Height \ 2))
+        Next
+        Assert.That(barra.Value, [Is].EqualTo(barra.Maximum - barra.LargeChange + 1))
+        Assert.That(SeVe(ultima), "La barra al final no enseña la última columna.")
+        ' Fin lleva a la última columna e Inicio vuelve a la primera.
+        For Each tecla As KeyValuePair(Of Keys, DataGridViewColumn) In New Dictionary(Of Keys, DataGridViewColumn) From {{Keys.End, ultima}, {Keys.Home, primera}}
+            Ayuda.Llamar(rejilla, "OnKeyDown", New KeyEventArgs(tecla.Key))
+            Assert.That(rejilla.CurrentCell.OwningColumn, [Is].SameAs(tecla.Value), tecla.Key.ToString())
+            Assert.That(SeVe(tecla.Value), tecla.Key.ToString())
+        Next
+    End Sub
+
+    <Test>
     Public Sub FacturacionListaLoFacturado()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuFacturacion")
         Assert.That(lista, [Is].InstanceOf(Of FacturacionForm))

@@ -255,6 +255,41 @@ Namespace Recursos.Comun
             Next
         End Sub
 
+        ''' <summary>Columna desde la que Mono pinta la rejilla desplazada (en Windows no está).</summary>
+        Private ReadOnly myPrimeraColumnaMono As Reflection.FieldInfo = GetType(DataGridView).GetField("first_col_index", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+
+        ''' <summary>
+        ''' Mono pinta la rejilla desde la columna en la que cae la posición de su barra horizontal, pero la
+        ''' busca sumando también el ancho de las columnas ocultas, que la barra no cuenta: con ocultas delante
+        ''' (los Id) ni la barra ni las flechas llegaban a las últimas columnas. Aquí, al empezar, tras cada
+        ''' desplazamiento y al pintar, la primera es la visible que empieza en la posición de la barra o tras
+        ''' ella (el final de la barra enseña entera la última). En Mono FirstDisplayedScrollingColumnIndex no
+        ''' la cambia.
+        ''' </summary>
+        Friend Sub DesplazamientoSinOcultas(grid As DataGridView)
+            If myPrimeraColumnaMono Is Nothing Then Return
+            Dim barra As HScrollBar = grid.Controls.OfType(Of HScrollBar)().First()
+            Dim Ajusta As Action = Sub()
+                                       Dim visibles As List(Of DataGridViewColumn) = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+                                       ' Con Fin, Mono deja la barra más allá de su recorrido: Inicio y ← no volverían atrás.
+                                       Dim recorrido As Integer = barra.Maximum - barra.LargeChange + 1
+                                       If barra.Visible AndAlso barra.Value > recorrido Then barra.Value = recorrido
+                                       Dim resto As Integer = If(barra.Visible, Math.Min(grid.HorizontalScrollingOffset, recorrido), 0)
+                                       Dim primera As Integer = 0
+                                       While resto > 0 AndAlso primera < visibles.Count - 1
+                                           resto -= visibles(primera).Width
+                                           primera += 1
+                                       End While
+                                       If visibles.Count = 0 OrElse CInt(myPrimeraColumnaMono.GetValue(grid)) = visibles(primera).DisplayIndex Then Return
+                                       myPrimeraColumnaMono.SetValue(grid, visibles(primera).DisplayIndex)
+                                       grid.Invalidate()
+                                   End Sub
+            Ajusta()
+            AddHandler barra.Scroll, Sub() Ajusta()
+            AddHandler grid.Scroll, Sub() Ajusta()
+            AddHandler grid.Paint, Sub() Ajusta()
+        End Sub
+
         Public Sub FormatoRapidoGrid(grid As DataGridView, Optional modoAncho As DataGridViewAutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells, Optional orden As DataGridViewColumnSortMode = DataGridViewColumnSortMode.Automatic, Optional anchoMinimo As Integer = 0)
             grid.AutoSizeColumnsMode = modoAncho
             For Each columna As DataGridViewColumn In grid.Columns

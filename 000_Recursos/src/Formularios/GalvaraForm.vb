@@ -6,8 +6,9 @@ Namespace Recursos.Comun
     Partial Public Module ControlUX
 
         ''' <summary>
-        ''' Base de todos los formularios: al cargar quita la hora a los selectores de fecha y pone los
-        ''' iconos por su Tag y los textos de ayuda de ToolTipColeccion; guarda los procedimientos del
+        ''' Base de todos los formularios: al cargar quita la hora a los selectores de fecha, pone los
+        ''' iconos por su Tag y los textos de ayuda de ToolTipColeccion y deja que las rejillas lleguen en
+        ''' Mono a sus últimas columnas (DesplazamientoSinOcultas); guarda los procedimientos del
         ''' registro y ofrece [Select]
         ''' (dentro de un formulario, Control.Select oculta la función del módulo Datos).
         ''' </summary>
@@ -51,6 +52,7 @@ Namespace Recursos.Comun
                         selector.Value = selector.Value.Date
                     Next
                     CargaIconos(Me)
+                    ControlesDe(Of DataGridView)(Me).ForEach(AddressOf DesplazamientoSinOcultas)
                     For Each fila As ToolTipRow In ToolTipColeccion.Where(Function(f) f.Control IsNot Nothing)
                         myToolTip.SetToolTip(fila.Control, fila.Texto)
                     Next
