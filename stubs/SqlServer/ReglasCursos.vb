@@ -68,10 +68,10 @@ Partial Friend Module BaseDatosSimulada
                 For Each fila As DataRow In resultado.Rows
                     fila("TipoDocumentoIdentificacion") = ValorDe("fx_Tipos", "IdTipo", ValorDe("fe_Clientes", "IdCliente", fila("IdCliente"), "IdTipoDocumentoIdentificacion"), "Nombre")
                 Next
-            ' Matrículas: el alumno con el código de su curso, que distingue las de un mismo alumno (propietarios de archivos).
+            ' Matrículas: el alumno con los códigos de la acción y del curso, que distinguen las de un mismo alumno (propietarios de archivos).
             Case "fe_cursosalumnos"
                 For Each fila As DataRow In resultado.Rows
-                    fila("AlumnoYCurso") = Convert.ToString(fila("NombreCompletoAlumno")) & " (" & Convert.ToString(fila("CodigoCompleto")) & ")"
+                    fila("AlumnoYCurso") = Convert.ToString(fila("NombreCompletoAlumno")) & " (" & Convert.ToString(fila("CodigoAccionFormativa")) & "/" & Convert.ToString(fila("CodigoCompleto")) & ")"
                 Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows

@@ -212,11 +212,11 @@ Public Class CursosAlumnosTests
                         Sub(dialogo)
                             Dim combo As ComboBox = CType(Ayuda.Miembro(dialogo, "myControles"), Dictionary(Of General.CampoFicha, LabelBase)).Values.OfType(Of LabelCombo)().Single().ComboBox
                             propietarios.AddRange(combo.Items.Cast(Of DataRowView)().Select(Function(f) f("Nombre")))
-                            combo.SelectedIndex = propietarios.IndexOf("Ana García López (002)")
+                            combo.SelectedIndex = propietarios.IndexOf("Ana García López (A001/002)")
                             Ayuda.Pulsar(dialogo, "uxbtnGuardar")
                             If dialogo.DialogResult <> DialogResult.OK Then dialogo.Close()
                         End Sub)
-        Assert.That(propietarios, Has.Member("Ana García López (001)").And.Member("Ana García López (002)").And.No.Member("Cliente de Ejemplo S.L."))
+        Assert.That(propietarios, Has.Member("Ana García López (A001/001)").And.Member("Ana García López (A001/002)").And.No.Member("Cliente de Ejemplo S.L."))
         Assert.That(propietarios, [Is].Unique)
         Assert.That(textos(), [Is].EquivalentTo({"2 Acta del grupo", "2 Nota de Pedro", "3 Nota de Pedro"}))
     End Sub

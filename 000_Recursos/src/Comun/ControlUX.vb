@@ -288,6 +288,8 @@ Namespace Recursos.Comun
             AddHandler barra.Scroll, Sub() Ajusta()
             AddHandler grid.Scroll, Sub() Ajusta()
             AddHandler grid.Paint, Sub() Ajusta()
+            ' Mono no la vuelve a la primera al quitar columnas, y pintaría desde una que ya no está.
+            AddHandler grid.ColumnRemoved, Sub() myPrimeraColumnaMono.SetValue(grid, 0)
         End Sub
 
         Public Sub FormatoRapidoGrid(grid As DataGridView, Optional modoAncho As DataGridViewAutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells, Optional orden As DataGridViewColumnSortMode = DataGridViewColumnSortMode.Automatic, Optional anchoMinimo As Integer = 0)
