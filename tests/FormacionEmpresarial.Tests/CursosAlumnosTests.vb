@@ -204,8 +204,8 @@ Public Class CursosAlumnosTests
         Assert.That(textos(), [Is].EquivalentTo({"2 Acta del grupo", "3 Nota de Pedro"}))
 
         ' «Asignar propietario» desde los archivos de los alumnos ofrece los alumnos de los cursos, cada matrícula
-        ' con el código de su curso: Ana, en los cursos 001 y 002, sale dos veces y se distingue; elegida la del
-        ' 002, la nota de Pedro sale también para ella en este curso.
+        ' con los códigos de su acción y de su curso: Ana, en los cursos 001 y 002, sale dos veces y se distingue;
+        ' elegida la del 002, la nota de Pedro sale también para ella en este curso.
         Dim propietarios As New List(Of Object)
         Ayuda.Seleccionar(archivos, "IdArchivoPropietario", actas().Single(Function(f) Not f("IdArchivo").Equals(comun))("IdArchivoPropietario"))
         Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(archivos, "uxToolStripButtonAsignarPropietario"),
