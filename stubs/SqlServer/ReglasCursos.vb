@@ -73,6 +73,12 @@ Partial Friend Module BaseDatosSimulada
                 For Each fila As DataRow In resultado.Rows
                     fila("AlumnoYCurso") = Convert.ToString(fila("NombreCompletoAlumno")) & " (" & Convert.ToString(fila("CodigoAccionFormativa")) & "/" & Convert.ToString(fila("CodigoCompleto")) & ")"
                 Next
+            ' Adhesiones: la delegación y el consultor del cliente de su empresa.
+            Case "fe_empresasconvenio"
+                For Each fila As DataRow In resultado.Rows
+                    fila("Delegacion") = ValorDe("fe_Clientes", "IdEmpresa", fila("IdEmpresa"), "Delegacion")
+                    fila("Consultor") = ValorDe("fe_Clientes", "IdEmpresa", fila("IdEmpresa"), "Consultor")
+                Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows
                     Dim envios As List(Of DataRow) = FilasDe("fe_EnviosMaterial", "IdCursoFormacionEmpresarial", fila("IdCurso"))

@@ -13,6 +13,8 @@ Public Class ClientesTests
             Ayuda.Buscar(ficha, par(0)).Text = par(1)
         Next
         Ayuda.Pulsar(ficha, "uxbtnGenerarIban")
+        ' Sin elegirlo, no hay consultor de comisión.
+        Assert.That(Ayuda.Buscar(ficha, "uxcmbConsultorComision").Text, [Is].Empty.Or.EqualTo("(Sin asignar)"))
         Dim logo As String = Path.Combine(Entorno.CarpetaServidor, "logo.jpg")
         Using imagen As New Bitmap(8, 8)
             imagen.Save(logo, Imaging.ImageFormat.Jpeg)
@@ -24,6 +26,7 @@ Public Class ClientesTests
         Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", "B12345674").Rows(0)
         Assert.That(cliente("IdCnae"), [Is].EqualTo(1))
         Assert.That(cliente("IdConvenio"), [Is].EqualTo(1))
+        Assert.That(cliente("IdConsultorComision"), [Is].EqualTo(DBNull.Value))
         Assert.That(CStr(cliente("Iban")).Replace("-", "").Replace(" ", ""), [Is].EqualTo("ES9121000418450200051332"))
         Assert.That(CType(cliente("Logo"), Byte()), [Is].Not.Empty)
         Assert.That(Ayuda.Consulta("up_fx_Empresas_Select", "@IdEmpresa", cliente("IdEmpresa")).Rows(0)("NumDocumento"), [Is].EqualTo("B12345674"))
@@ -78,8 +81,12 @@ Public Class ClientesTests
     End Sub
 
     <Test>
-    Public Sub ClienteModificadoMuestraYGuardaSuProvincia()
-        ' El cliente nuevo y el de la semilla, que ya tiene su tipo de cliente.
+    Public Sub ClienteModificadoMuestraYGuardaSuProvinciaYLaDelegacionDeSuConsultor()
+        ' Un consultor de otra delegación.
+        Datos.Execute("up_fe_Delegaciones_Insert", "@Nombre", "Barcelona Norte", "@Activo", 1)
+        Datos.Execute("up_fe_Consultores_Insert", "@Nombre", "Consultora Barcelona", "@Activo", 1, "@IdDelegacion", Ayuda.Consulta("up_fe_Delegaciones_Select", "@Nombre", "Barcelona Norte").Rows(0)("IdDelegacion"))
+        Dim idConsultor As Object = Ayuda.Consulta("up_fe_Consultores_Select", "@Nombre", "Consultora Barcelona").Rows(0)("IdConsultor")
+        ' El cliente nuevo y el de la semilla, que ya tiene su tipo de cliente y guarda una delegación.
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuClientes")
         Ayuda.Guardar(NuevoCliente(lista, "B23456783"))
         For Each cif As String In {"B23456783", "B11111119"}
@@ -87,10 +94,20 @@ Public Class ClientesTests
             Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
             Assert.That(CType(Ayuda.Buscar(ficha, "uxcmbProvincia"), ComboBox).SelectedValue, [Is].EqualTo(28))
             Ayuda.Buscar(ficha, "uxtxtTelefono").Text = "910000009"
+            CType(Ayuda.Buscar(ficha, "uxcmbConsultor"), ComboBox).SelectedValue = idConsultor
+            Assert.That(Ayuda.Buscar(ficha, "uxtxtDelegacion").Text, [Is].EqualTo("Barcelona Norte"), cif)
+            CType(Ayuda.Buscar(ficha, "uxcmbConsultorComision"), ComboBox).SelectedValue = 1
             Ayuda.Guardar(ficha)
             Dim cliente As DataRow = Ayuda.Consulta("up_fe_Clientes_Select", "@CIF", cif).Rows(0)
-            Assert.That({cliente("Telefono"), cliente("IdProvincia")}, [Is].EqualTo({"910000009", 28}), cif)
+            Assert.That({cliente("Telefono"), cliente("IdProvincia"), cliente("IdConsultorComision")}, [Is].EqualTo({"910000009", 28, 1}), cif)
+            ' Abierto de nuevo muestra la delegación de su consultor.
+            Ayuda.Seleccionar(lista, "CIF", cif)
+            ficha = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
+            Assert.That(Ayuda.Buscar(ficha, "uxtxtDelegacion").Text, [Is].EqualTo("Barcelona Norte"), cif)
+            ficha.Close()
         Next
+        ' El cliente de la semilla vuelve a su consultor, que usan las demás pruebas.
+        Datos.Execute("up_fe_Clientes_Update", "@IdCliente", 1, "@IdConsultorFormacionEmpresarial", 1)
     End Sub
 
     <Test>
@@ -108,9 +125,13 @@ Public Class ClientesTests
         Assert.That(adhesion("IdConvenioAgrupacion"), [Is].EqualTo(1))
         Assert.That(adhesion("IdCnae"), [Is].EqualTo(1))
         Assert.That(adhesion("NumDocumento"), [Is].EqualTo("A28000008"))
-        ' Al abrirla de nuevo muestra el código y el nombre de su convenio y de su CNAE.
-        ficha = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuClientesAgrupaciones", "IdEmpresaConvenio", adhesion("IdEmpresaConvenio")), "uxToolStripButtonModificar")
-        Assert.That({"uxtxtCodConvenio", "uxtxtNombreConvenio", "uxtxtCodCnae", "uxtxtNombreCnae"}.Select(Function(c) Ayuda.Buscar(ficha, c).Text), [Is].EqualTo({"99000", "Convenio general", "8559", "Otra educación"}))
+        ' Al abrirla de nuevo, ella y la de la semilla muestran el código y el nombre de su convenio y de su CNAE,
+        ' y la delegación y el consultor de su cliente.
+        For Each id As Object In {adhesion("IdEmpresaConvenio"), 1}
+            ficha = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuClientesAgrupaciones", "IdEmpresaConvenio", id), "uxToolStripButtonModificar")
+            Assert.That({"uxtxtCodConvenio", "uxtxtNombreConvenio", "uxtxtCodCnae", "uxtxtNombreCnae", "uxtxtDelegacion", "uxtxtConsultor"}.Select(Function(c) Ayuda.Buscar(ficha, c).Text), [Is].EqualTo({"99000", "Convenio general", "8559", "Otra educación", "Madrid", "Consultor de ejemplo"}), id.ToString())
+            ficha.Close()
+        Next
     End Sub
 
     <Test>

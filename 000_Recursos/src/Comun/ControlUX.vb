@@ -382,6 +382,8 @@ Namespace Recursos.Comun
         Public Function CargaCombo(combo As ComboBox, tabla As DataTable, mostrar As String, valor As String, Optional sinSeleccion As Boolean = False, Optional sinAsignar As Boolean = False) As DataTable
             EnlazaLista(combo, tabla, mostrar, valor, sinSeleccion)
             If sinAsignar Then AñadeElementoSinAsignar(combo)
+            ' La fila insertada al principio mueve la selección: se quita de nuevo.
+            If sinAsignar AndAlso sinSeleccion Then combo.SelectedIndex = -1
             Return tabla
         End Function
 
