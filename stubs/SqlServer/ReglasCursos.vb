@@ -76,8 +76,10 @@ Partial Friend Module BaseDatosSimulada
             ' Adhesiones: la delegación y el consultor del cliente de su empresa.
             Case "fe_empresasconvenio"
                 For Each fila As DataRow In resultado.Rows
-                    fila("Delegacion") = ValorDe("fe_Clientes", "IdEmpresa", fila("IdEmpresa"), "Delegacion")
-                    fila("Consultor") = ValorDe("fe_Clientes", "IdEmpresa", fila("IdEmpresa"), "Consultor")
+                    Dim cliente As DataRow = FilasDe("fe_Clientes", "IdEmpresa", fila("IdEmpresa")).FirstOrDefault()
+                    If cliente Is Nothing Then Continue For
+                    fila("Delegacion") = cliente("Delegacion")
+                    fila("Consultor") = cliente("Consultor")
                 Next
             Case "fe_cursos"
                 For Each fila As DataRow In resultado.Rows

@@ -382,17 +382,18 @@ Namespace Recursos.Comun
         Public Function CargaCombo(combo As ComboBox, tabla As DataTable, mostrar As String, valor As String, Optional sinSeleccion As Boolean = False, Optional sinAsignar As Boolean = False) As DataTable
             EnlazaLista(combo, tabla, mostrar, valor, sinSeleccion)
             If sinAsignar Then AñadeElementoSinAsignar(combo)
-            ' La fila insertada al principio mueve la selección: se quita de nuevo.
-            If sinAsignar AndAlso sinSeleccion Then combo.SelectedIndex = -1
             Return tabla
         End Function
 
         ''' <summary>
-        ''' Añade al principio de la tabla del combo el elemento "(Sin asignar)", sin valor.
+        ''' Añade al principio de la tabla del combo el elemento "(Sin asignar)", sin valor; un combo sin
+        ''' elemento elegido sigue sin él (la fila insertada movía la selección).
         ''' </summary>
         Public Sub AñadeElementoSinAsignar(combo As ComboBox)
             Dim tabla As DataTable = TryCast(combo.DataSource, DataTable)
+            Dim sinSeleccion As Boolean = combo.SelectedIndex = -1
             If tabla IsNot Nothing Then InsertaFilaSinAsignar(tabla, combo.DisplayMember)
+            If sinSeleccion Then combo.SelectedIndex = -1
         End Sub
 
         ''' <summary>
