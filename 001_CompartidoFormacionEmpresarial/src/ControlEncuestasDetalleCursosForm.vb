@@ -457,11 +457,12 @@ Public Class ControlEncuestasDetalleCursosForm
                     Me.sCadenaIdsTiposPlan = Me.uxFiltroPA.IdsTiposPlanSeleccionados
                     Me.sCadenaIdsPlanes = Me.uxFiltroPA.IdsPlanesSeleccionados
                     Me.sCadenaIdsModalidades = Me.uxFiltroPA.IdsModalidadesSeleccionadas
-                    ' When the modality string contains a 0, the 0 characters are removed from it
+                    ' When the modality list contains a 0 entry, that entry is removed from it
                     ' and @SinModalidad = 1 is sent as well. The stripped string is what gets kept
                     ' for the next comparison.
-                    If InStr(Me.sCadenaIdsModalidades, "0") > 0 Then
-                        Me.sCadenaIdsModalidades = Replace(Me.sCadenaIdsModalidades, "0", "")
+                    Dim lIdsModalidades As New System.Collections.Generic.List(Of String)(Split(Me.sCadenaIdsModalidades, ","))
+                    If lIdsModalidades.RemoveAll(Function(s) s.Trim() = "0") > 0 Then
+                        Me.sCadenaIdsModalidades = Join(lIdsModalidades.ToArray(), ",")
                         SinModalidad = True
                     End If
                     ' Empty selections add no parameter, so the procedure does not narrow by them.
