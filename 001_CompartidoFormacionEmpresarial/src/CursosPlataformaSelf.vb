@@ -361,6 +361,7 @@ Public Class CursosPlataformaSelf
                 ' and the buttons and filter do nothing.
                 If sNombreCursoTabla = String.Empty OrElse sNombreIdTabla = String.Empty Then
                     MsgBox("El nombre que hace referencia a la Id o al Nombre del curso están en blanco.", MsgBoxStyle.Exclamation, "Control errores")
+                    Cursor = Cursors.Default
                     Exit Sub
                 End If
 
@@ -415,8 +416,9 @@ Public Class CursosPlataformaSelf
             End If
 
             Cursor = Cursors.Default
-        Catch
-
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            Log(ex, myForm)
         End Try
     End Sub
 
@@ -523,6 +525,11 @@ Public Class CursosPlataformaSelf
             If myDataTableComboCursosPlataforma Is Nothing OrElse myDataTableComboCursosPlataforma.Rows.Count <= 0 Then
                 CargaDataTableCombo()
             End If
+            ' A campus without courses leaves no table, and the combo stays empty.
+            If myDataTableComboCursosPlataforma Is Nothing Then
+                Cursor = Cursors.Default
+                Exit Sub
+            End If
 
             myDataTableComboCursosPlataforma.DefaultView.Sort = "CourseName ASC, CourseId ASC"
 
@@ -540,8 +547,9 @@ Public Class CursosPlataformaSelf
             CargaCombo(uxcmbCursosPlataforma.ComboBox, myDataTableComboCursosPlataforma.DefaultView.ToTable, "NombreCursoCompleto", "CourseId")
             Cursor = Cursors.Default
 
-        Catch
-
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            Log(ex, myForm)
         End Try
     End Sub
 
@@ -590,8 +598,8 @@ Public Class CursosPlataformaSelf
             ' duplicate or an exception.
             RaiseEvent ClickAnadir(sender, e)
 
-        Catch
-
+        Catch ex As Exception
+            Log(ex, myForm)
         End Try
 
     End Sub
@@ -711,7 +719,8 @@ Public Class CursosPlataformaSelf
 
             Cursor = Cursors.Default
         Catch
-
+            Cursor = Cursors.Default
+            Throw
         End Try
     End Sub
 
