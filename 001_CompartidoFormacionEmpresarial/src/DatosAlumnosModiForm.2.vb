@@ -181,11 +181,10 @@ Partial Public Class DatosAlumnosModiForm
                     iIdCurso = dr("IdCurso")
                     iIdCursoAlumno = dr("IdCursoAlumno")
 
-                    ' Both document forms must be assigned before a row is clicked. If either is
-                    ' Nothing, the exception is logged and ActualizaDatos is not reached for this
-                    ' click.
-                    myDocumentacionCursoForm.Refrescar(iIdCurso, iIdCursoAlumno)
-                    myDocumentacionAlumnoForm.ActualizaValorPropiedad(iIdCursoAlumno)
+                    ' A document form that was not assigned is skipped, so ActualizaDatos still
+                    ' runs for this click.
+                    If myDocumentacionCursoForm IsNot Nothing Then myDocumentacionCursoForm.Refrescar(iIdCurso, iIdCursoAlumno)
+                    If myDocumentacionAlumnoForm IsNot Nothing Then myDocumentacionAlumnoForm.ActualizaValorPropiedad(iIdCursoAlumno)
                 End If
                 ' This runs even when no row is current. In that case the ids from the previous
                 ' selection are reused.

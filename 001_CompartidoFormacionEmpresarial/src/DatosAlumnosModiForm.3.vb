@@ -420,7 +420,9 @@ Partial Public Class DatosAlumnosModiForm
                 iIdCursoAlumno = registroActual.Item("IdCursoAlumno")
                 ' The documentation form is refreshed with the re-read keys before the detail
                 ' grids reload.
-                myDocumentacionCursoForm.Refrescar(iIdCurso, iIdCursoAlumno)
+                If myDocumentacionCursoForm IsNot Nothing Then
+                    myDocumentacionCursoForm.Refrescar(iIdCurso, iIdCursoAlumno)
+                End If
             End If
 
             ' Detail data for this platform is reloaded only after the course list arrives, so the
