@@ -117,6 +117,7 @@ Partial Public Class DatosAlumnosModiForm
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
