@@ -41,20 +41,23 @@ Public Module Modulo
                 Throw New System.Exception("No se ha validado el acceso a la plataforma. El nombre de usuario o la contraseña son incorrectos.")
             End If
 
-            Dim sXmlResultado As String = oSelf.SOAPGetCampusCourses(campusId)
-            If sXmlResultado = String.Empty Then
-                oTotalRequerimiento = Nothing
-            Else
-                Dim oRdr As New System.IO.StringReader(sXmlResultado)
-                Dim oXmlRdr As System.Xml.XmlReader = System.Xml.XmlReader.Create(oRdr, New System.Xml.XmlReaderSettings With {.DtdProcessing = System.Xml.DtdProcessing.Ignore, .XmlResolver = Nothing})
-                oDatosResultado.ReadXml(oXmlRdr, XmlReadMode.InferSchema)
-                oTotalRequerimiento = oDatosResultado.Tables("row")
-            End If
+            Try
+                Dim sXmlResultado As String = oSelf.SOAPGetCampusCourses(campusId)
+                If sXmlResultado = String.Empty Then
+                    oTotalRequerimiento = Nothing
+                Else
+                    Dim oRdr As New System.IO.StringReader(sXmlResultado)
+                    Dim oXmlRdr As System.Xml.XmlReader = System.Xml.XmlReader.Create(oRdr, New System.Xml.XmlReaderSettings With {.DtdProcessing = System.Xml.DtdProcessing.Ignore, .XmlResolver = Nothing})
+                    oDatosResultado.ReadXml(oXmlRdr, XmlReadMode.InferSchema)
+                    oTotalRequerimiento = oDatosResultado.Tables("row")
+                End If
 
-            'antes de salir, Logout...
-            If bLogoutRequired Then
-                oSelf.SOAPLogOutUser()
-            End If
+            Finally
+                'antes de salir, Logout...
+                If bLogoutRequired Then
+                    oSelf.SOAPLogOutUser()
+                End If
+            End Try
 
             oSelf = Nothing
 
