@@ -275,6 +275,7 @@ Public Class AccionesFormativasForm
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -326,6 +327,7 @@ Public Class AccionesFormativasForm
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -447,7 +449,7 @@ Public Class AccionesFormativasForm
                     acaAccionesAsync.Archivo = IsNullOrNothing(row("NombreArchivoFichaAccionWeb"), String.Empty)
                     ' The download folder is the chosen path with the file name removed, e.g.
                     ' "C:\Fichas\a.pdf" minus "a.pdf" gives "C:\Fichas\".
-                    acaAccionesAsync.RutaDescarga = Replace(sfdNombreArchivo.FileName, row("NombreArchivoFichaAccionWeb"), String.Empty)
+                    acaAccionesAsync.RutaDescarga = sfdNombreArchivo.FileName.Substring(0, sfdNombreArchivo.FileName.Length - System.IO.Path.GetFileName(sfdNombreArchivo.FileName).Length)
                     acaAccionesAsync.Servidor = IsNullOrNothing(.Item("Direccion"), String.Empty)
                     acaAccionesAsync.Usuario = IsNullOrNothing(.Item("Usuario"), String.Empty)
                     acaAccionesAsync.Contrasena = IsNullOrNothing(.Item("Pswd"), String.Empty)
@@ -531,6 +533,7 @@ Public Class AccionesFormativasForm
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
