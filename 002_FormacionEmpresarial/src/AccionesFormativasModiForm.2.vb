@@ -260,6 +260,7 @@ Partial Public Class AccionesFormativasModiForm
             If Not bArchivoModificado Then Me.Close()
         Catch ex As Exception
             ' An exception stops the remaining steps. Steps that already ran are not undone here.
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
 
@@ -306,7 +307,7 @@ Partial Public Class AccionesFormativasModiForm
             If bResultado AndAlso bLatam Then 'cualquier modificación posterior
                 ' This check only runs when everything above passed, and the comparison ignores
                 ' case.
-                If Not uxtxtCodigo.TextBox.Text.ToLower.Contains("LA".ToLower()) Then
+                If Not uxtxtCodigo.TextBox.Text.ToLower.StartsWith("LA".ToLower()) Then
                     bResultado = False
                     uxErrorProvider.SetError(uxtxtCodigo, "El código debe empezar con el prefijo LA.")
                 Else

@@ -3,8 +3,9 @@
 Public Class LatamTests
     Inherits PruebaPrograma
 
-    <Test>
-    Public Sub CatalogoListaSoloAccionesLatamYExigeElPrefijoLA()
+    <TestCase("X003")>
+    <TestCase("XLA003")>
+    Public Sub CatalogoListaSoloAccionesLatamYExigeElPrefijoLA(codigoNuevo As String)
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuCatalogo")
         Assert.That(Ayuda.Buscar(lista, "uxfltLatam").Enabled, [Is].False)
         Dim acciones As DataGridView = Ayuda.Busca(lista)
@@ -12,7 +13,7 @@ Public Class LatamTests
         ControlUX.SeleccionaRegistro(acciones, "uxColumnIdAccionFormativa", 3)
         Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonModificar")
         Dim codigo As LabelText = CType(Ayuda.Buscar(ficha, "uxtxtCodigo"), LabelText)
-        codigo.Valor = "X003"
+        codigo.Valor = codigoNuevo
         Ayuda.Guardar(ficha)
         Assert.That(CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider).GetError(codigo), [Is].EqualTo("El código debe empezar con el prefijo LA."))
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@IdAccionFormativa", 3).Rows(0)("Codigo"), [Is].EqualTo("LA003"))
