@@ -181,6 +181,8 @@ Partial Public Class AccionesFormativasModiForm
 			End If
 		Catch ex As Exception
 			Log(ex, Me)
+		Finally
+			FormularioSectorPlanForm.Dispose()
 		End Try
 	End Sub
 
@@ -290,6 +292,8 @@ Partial Public Class AccionesFormativasModiForm
 
 		Catch ex As Exception
 			Log(ex, Me)
+		Finally
+			frmPlantillaAccion.Dispose()
 		End Try
 	End Sub
 
@@ -443,6 +447,8 @@ Partial Public Class AccionesFormativasModiForm
 
 		Catch ex As Exception
 			Log(ex, Me)
+		Finally
+			frmContenidosElearning.Dispose()
 		End Try
 
 	End Sub
