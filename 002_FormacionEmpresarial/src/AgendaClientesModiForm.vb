@@ -265,6 +265,7 @@ Public Class AgendaClientesModiForm
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             ' After a failed save the form stays open, so the user can retry.
+            Me.Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me)
 
         End Try
