@@ -35,6 +35,7 @@ Partial Public Class AgrupacionesModiForm
             Cursor = Cursors.Default
 
         Catch Ex As Exception
+            Cursor = Cursors.Default
             Comun.ControlErrores.Log(Ex, Me)
         End Try
     End Sub
@@ -55,6 +56,12 @@ Partial Public Class AgrupacionesModiForm
         End Try
         Return siguienteNum
     End Function
+
+    Private Sub CargaLogo(ByVal pictureBox As PictureBox, ByVal fileName As String)
+        Dim anterior As System.Drawing.Image = pictureBox.Image
+        pictureBox.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(fileName)))
+        If anterior IsNot Nothing Then anterior.Dispose()
+    End Sub
 
 #End Region
 
@@ -81,14 +88,16 @@ Partial Public Class AgrupacionesModiForm
                     uxErrorProvider.SetError(uxbtnBuscarLogoCabecera, "La extensión del archivo no es válida")
                 Else
                     uxErrorProvider.SetError(uxbtnBuscarLogoCabecera, String.Empty)
-                    ' The picture box keeps the image decoded from the stream the dialog opened. A
+                    ' The picture box keeps the image decoded from an in-memory copy of the file. A
                     ' file that is not a valid image throws here, and the exception is logged by
                     ' the catch below.
-                    uxPictureBoxLogoCabecera.Image = System.Drawing.Image.FromStream(openFileDialog1.OpenFile)
+                    CargaLogo(uxPictureBoxLogoCabecera, openFileDialog1.FileName)
                 End If
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+        Finally
+            openFileDialog1.Dispose()
         End Try
     End Sub
 
@@ -105,11 +114,13 @@ Partial Public Class AgrupacionesModiForm
                     uxErrorProvider.SetError(uxbtnBuscarLogoPie, "La extensión del archivo no es válida")
                 Else
                     uxErrorProvider.SetError(uxbtnBuscarLogoPie, String.Empty)
-                    uxPictureBoxLogoPie.Image = System.Drawing.Image.FromStream(openFileDialog1.OpenFile)
+                    CargaLogo(uxPictureBoxLogoPie, openFileDialog1.FileName)
                 End If
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+        Finally
+            openFileDialog1.Dispose()
         End Try
     End Sub
 
@@ -144,7 +155,7 @@ Partial Public Class AgrupacionesModiForm
                     uxErrorProvider.SetError(uxbtnBuscarLogoCabeceraPrescriptor, "La extensión del archivo no es válida")
                 Else
                     uxErrorProvider.SetError(uxbtnBuscarLogoCabeceraPrescriptor, String.Empty)
-                    uxPictureBoxLogoCabeceraPrescriptor.Image = System.Drawing.Image.FromStream(openFileDialog1.OpenFile)
+                    CargaLogo(uxPictureBoxLogoCabeceraPrescriptor, openFileDialog1.FileName)
                 End If
             End If
         Catch ex As Exception
@@ -173,7 +184,7 @@ Partial Public Class AgrupacionesModiForm
                     uxErrorProvider.SetError(uxbtnBuscarLogoPiePrescriptor, "La extensión del archivo no es válida")
                 Else
                     uxErrorProvider.SetError(uxbtnBuscarLogoPiePrescriptor, String.Empty)
-                    uxPictureBoxLogoPiePrescriptor.Image = System.Drawing.Image.FromStream(openFileDialog1.OpenFile)
+                    CargaLogo(uxPictureBoxLogoPiePrescriptor, openFileDialog1.FileName)
                 End If
             End If
         Catch ex As Exception
