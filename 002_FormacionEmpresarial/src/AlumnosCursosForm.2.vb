@@ -56,6 +56,7 @@ Partial Public Class AlumnosCursosForm
     Private Sub PlantillaForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim oDt As DataTable
         Dim iIndex As Integer
+        Dim bBuscarCliente As Boolean = False
         Try
             myThreadConsulta = New Recursos.Comun.Threads.ThreadConsulta(Me, ProcSelect, myDataTable)
             myThreadConsulta.DataGridView = uxgrd
@@ -111,9 +112,9 @@ Partial Public Class AlumnosCursosForm
                     ' Locking the control keeps the search tied to the client passed in.
                     uxfltCliente.Enabled = False
 
-                    ' The search starts here, before the product-type preset further down is
+                    ' The search starts once the product-type preset further down is
                     ' applied.
-                    Buscar(Me, EventArgs.Empty)
+                    bBuscarCliente = True
                 End If
             End If
 
@@ -138,6 +139,10 @@ Partial Public Class AlumnosCursosForm
                         uxFiltroCursos.ListBoxTipoProducto.SelectedItems.Add(uxFiltroCursos.ListBoxTipoProducto.Items(iIndex))
                     End If
                 Next
+            End If
+
+            If bBuscarCliente Then
+                Buscar(Me, EventArgs.Empty)
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
