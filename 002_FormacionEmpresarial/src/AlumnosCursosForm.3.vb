@@ -278,7 +278,10 @@ Partial Public Class AlumnosCursosForm
                         ' this same record only while the selection is unchanged.
                         DesmatricularAlumno(sender, e)
                         'Volvemos a ejecutar la funcion para marcarlo como baja
-                        RecursosFE.ComunFE.Datos.BajaAlumno(Row("IdCursoAlumno"))
+                        If Not RecursosFE.ComunFE.Datos.BajaAlumno(Row("IdCursoAlumno")) Then
+                            MsgBox("No se ha podido dar de baja al alumno.", MsgBoxStyle.Exclamation, "Baja de alumno")
+                            Exit Sub
+                        End If
                     Else
                         ' Declining leaves the grid unrefreshed and shows no confirmation.
                         Exit Sub
