@@ -75,6 +75,7 @@ Partial Public Class AlumnosCursosForm
                 End If
             End If
         Catch excepcionNoControlada As Exception
+            Call ControlErrores.Log(excepcionNoControlada, Me)
         End Try
     End Sub
 
