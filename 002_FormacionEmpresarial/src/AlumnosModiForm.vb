@@ -68,15 +68,15 @@ Public Class AlumnosModiForm
 
         Try
 
-            ' Text of only spaces passes this check, and the saved value is trimmed.
-            If String.IsNullOrEmpty(uxpnlDatosPersonales.TextBoxNombre.Text) Then
+            ' Text of only spaces fails this check, as the saved value is trimmed.
+            If String.IsNullOrEmpty(uxpnlDatosPersonales.TextBoxNombre.Text.Trim()) Then
                 uxErrorProvider.SetError(uxpnlDatosPersonales.TextBoxNombre, "Por favor, introduzca un nombre.")
                 retorno = False
             Else
                 uxErrorProvider.SetError(uxpnlDatosPersonales.TextBoxNombre, String.Empty)
             End If
 
-            If String.IsNullOrEmpty(uxpnlDatosPersonales.TextBoxPrimerApellido.Text) Then
+            If String.IsNullOrEmpty(uxpnlDatosPersonales.TextBoxPrimerApellido.Text.Trim()) Then
                 uxErrorProvider.SetError(uxpnlDatosPersonales.TextBoxPrimerApellido, "Por favor, introduzca el primer apellido.")
                 retorno = False
             Else
