@@ -132,28 +132,28 @@ Partial Public Class AgrupacionesModiForm
                 If uxPictureBoxLogoCabecera.Image IsNot Nothing Then
                     mmsImagen = New IO.MemoryStream()
                     uxPictureBoxLogoCabecera.Image.Save(mmsImagen, ImageFormat.Jpeg)
-                    .Add("LogoCabecera", "@LogoCabecera", SqlDbType.Image).Valor() = mmsImagen.GetBuffer()
+                    .Add("LogoCabecera", "@LogoCabecera", SqlDbType.Image).Valor() = mmsImagen.ToArray()
                 Else
                     .Add("LogoCabecera", "@LogoCabecera", SqlDbType.Image).Valor() = DBNull.Value
                 End If
                 If uxPictureBoxLogoPie.Image IsNot Nothing Then
                     mmsImagenPie = New IO.MemoryStream()
                     uxPictureBoxLogoPie.Image.Save(mmsImagenPie, ImageFormat.Jpeg)
-                    .Add("LogoPie", "@LogoPie", SqlDbType.Image).Valor() = mmsImagenPie.GetBuffer()
+                    .Add("LogoPie", "@LogoPie", SqlDbType.Image).Valor() = mmsImagenPie.ToArray()
                 Else
                     .Add("LogoPie", "@LogoPie", SqlDbType.Image).Valor() = DBNull.Value
                 End If
                 If uxPictureBoxLogoCabeceraPrescriptor.Image IsNot Nothing Then
                     mmsImagen = New IO.MemoryStream()
                     uxPictureBoxLogoCabeceraPrescriptor.Image.Save(mmsImagen, ImageFormat.Jpeg)
-                    .Add("LogoCabeceraPrescriptor", "@LogoCabeceraPrescriptor", SqlDbType.Image).Valor() = mmsImagen.GetBuffer()
+                    .Add("LogoCabeceraPrescriptor", "@LogoCabeceraPrescriptor", SqlDbType.Image).Valor() = mmsImagen.ToArray()
                 Else
                     .Add("LogoCabeceraPrescriptor", "@LogoCabeceraPrescriptor", SqlDbType.Image).Valor() = DBNull.Value
                 End If
                 If uxPictureBoxLogoPiePrescriptor.Image IsNot Nothing Then
                     mmsImagenPie = New IO.MemoryStream()
                     uxPictureBoxLogoPiePrescriptor.Image.Save(mmsImagenPie, ImageFormat.Jpeg)
-                    .Add("LogoPiePrescriptor", "@LogoPiePrescriptor", SqlDbType.Image).Valor() = mmsImagenPie.GetBuffer()
+                    .Add("LogoPiePrescriptor", "@LogoPiePrescriptor", SqlDbType.Image).Valor() = mmsImagenPie.ToArray()
                 Else
                     .Add("LogoPiePrescriptor", "@LogoPiePrescriptor", SqlDbType.Image).Valor() = DBNull.Value
                 End If

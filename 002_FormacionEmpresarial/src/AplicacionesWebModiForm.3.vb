@@ -99,7 +99,7 @@ Partial Public Class AplicacionesWebModiForm
                 myMemoryStream = New MemoryStream
                 ' The logo is always re-encoded as JPEG, whatever format the loaded image had.
                 Me.uxPictureBoxLogo.Image.Save(myMemoryStream, ImageFormat.Jpeg)
-                enlaces.ParametrosExtra.Add("@Logo", myMemoryStream.GetBuffer, SqlDbType.VarBinary)
+                enlaces.ParametrosExtra.Add("@Logo", myMemoryStream.ToArray, SqlDbType.VarBinary)
             Else
                 ' With no logo, @Logo is still sent, as a database null.
                 enlaces.ParametrosExtra.Add("@Logo", DBNull.Value, SqlDbType.VarBinary)
@@ -212,7 +212,7 @@ Partial Public Class AplicacionesWebModiForm
 
             ' The extension is checked again because the user can type any file name in the
             ' dialog. Image.FromStream needs its stream to stay open for as long as the image is
-            ' used.
+            ' used, so a copy of the image is shown and the file is closed.
             If ofdAbrir.ShowDialog = DialogResult.OK Then
                 'Comprobamos que la extensión de la imagen es jpg o jpeg.
                 If Not ofdAbrir.FileNames(0).ToLower.EndsWith("jpeg") And Not ofdAbrir.FileNames(0).ToLower.EndsWith("jpg") Then
@@ -223,7 +223,11 @@ Partial Public Class AplicacionesWebModiForm
                     Me.uxErrorProvider.SetError(Me.uxbtnBuscarLogo, String.Empty)
 
                     ' Mostramos la imagen en el control.
-                    Me.uxPictureBoxLogo.Image = Image.FromStream(ofdAbrir.OpenFile)
+                    Using myStream As Stream = ofdAbrir.OpenFile
+                        Using myImagen As Image = Image.FromStream(myStream)
+                            Me.uxPictureBoxLogo.Image = New Bitmap(myImagen)
+                        End Using
+                    End Using
                 End If
             End If
 
