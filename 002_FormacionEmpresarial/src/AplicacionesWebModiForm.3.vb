@@ -321,7 +321,7 @@ Partial Public Class AplicacionesWebModiForm
             End If
 
             ' The row is removed only after the user confirms.
-            If MsgBox("¿Confirma la eliminación del registro seleccionado?", vbYesNo + vbCritical + vbQuestion, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro seleccionado?", vbYesNo + vbQuestion, "Confirmación") = MsgBoxResult.Yes Then
 
                 Call EliminarRegistro(Me.uxgrdAccionesFormativas)
 

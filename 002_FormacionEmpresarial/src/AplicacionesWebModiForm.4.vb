@@ -165,7 +165,7 @@ If myDataRow Is Nothing Then
 	uxErrorProvider.SetError(uxbtnEliminarFechaInicio, "Por favor, seleccione un registro.")
 	Exit Sub
 End If
-If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
 	' Delete marks the row Deleted instead of removing it; ValidacionFechaInicio
 	' skips such rows.
 	CType(uxgrdFechasInicio.CurrentRow.DataBoundItem, DataRowView).Row.Delete()
