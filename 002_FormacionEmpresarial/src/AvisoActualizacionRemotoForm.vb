@@ -45,6 +45,13 @@ Public Class AvisoActualizacionRemotoForm
 		Me.Close()
 	End Sub
 
+	Private Sub AvisoActualizacionRemotoForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+		If myTimer IsNot Nothing Then
+			myTimer.Stop()
+			myTimer.Dispose()
+		End If
+	End Sub
+
 #End Region
 
 End Class
