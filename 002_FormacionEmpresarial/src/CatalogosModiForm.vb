@@ -36,6 +36,8 @@ Public Class CatalogosModiForm
         Try
             ValidarDatos = True
             uxErrorProvider.Clear()
+            iIdCatalogoDesmarcarPorDefecto = 0
+            PreguntarAlGuardar = bPreguntarAlGuardarAnterior
 
             If String.IsNullOrEmpty(uxtxtNombre.Valor) Then
                 uxErrorProvider.SetError(uxtxtNombre, "Por favor, introduzca un nombre.")

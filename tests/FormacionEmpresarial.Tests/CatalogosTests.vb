@@ -43,4 +43,19 @@ Public Class CatalogosTests
         Assert.That({"Catálogo general", "Catálogo Pack Pro"}.Select(Function(n) Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", n).Rows(0)("PorDefecto")), [Is].EqualTo({0, 1}))
     End Sub
 
+    <Test>
+    Public Sub CatalogoQueSeDesmarcaTrasNoGuardarseNoQuitaElPorDefecto()
+        Dim catalogos As Form = AbreCatalogos()
+        Dim porDefecto As Object = Ayuda.Consulta("up_fe_Catalogos_Select", "@PorDefecto", 1).Rows(0)("Nombre")
+        Dim nuevo As Form = Ayuda.Pulsar(catalogos, "uxToolStripButtonNuevo")
+        CType(Ayuda.Buscar(nuevo, "uxchkPorDefecto"), CheckBox).Checked = True
+        ' Sin nombre no se guarda, aunque se acepte desmarcar el otro.
+        Ayuda.Guardar(nuevo)
+        CType(Ayuda.Buscar(nuevo, "uxtxtNombre"), LabelText).Valor = "Catálogo secundario"
+        CType(Ayuda.Buscar(nuevo, "uxchkPorDefecto"), CheckBox).Checked = False
+        Ayuda.Guardar(nuevo)
+        Assert.That(Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", "Catálogo secundario").Rows(0)("PorDefecto"), [Is].EqualTo(0))
+        Assert.That(Ayuda.Consulta("up_fe_Catalogos_Select", "@Nombre", porDefecto).Rows(0)("PorDefecto"), [Is].EqualTo(1))
+    End Sub
+
 End Class
