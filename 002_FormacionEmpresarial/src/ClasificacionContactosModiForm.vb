@@ -56,6 +56,7 @@ Public Class ClasificacionContactosModiForm
             Me.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -63,7 +64,7 @@ Public Class ClasificacionContactosModiForm
     Private Function Validacion() As Boolean
         Try
             Validacion = True
-            If String.IsNullOrEmpty(uxtxtNombre.Text) Then
+            If String.IsNullOrEmpty(uxtxtNombre.Text.Trim) Then
                 uxErrorProvider.SetError(uxtxtNombre, "Por favor, introduzca un nombre.")
                 Return False
             Else
