@@ -222,6 +222,7 @@ Public Class ClientesAgrupacionModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
 
@@ -619,6 +620,8 @@ Public Class ClientesAgrupacionModiForm
 
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
+        Finally
+            Form.Dispose()
         End Try
 
     End Sub
@@ -645,6 +648,8 @@ Public Class ClientesAgrupacionModiForm
 
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
+        Finally
+            Form.Dispose()
         End Try
     End Sub
 

@@ -643,6 +643,8 @@ Public Class ClientesModiForm
             End If
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            CnaeForm.Dispose()
         End Try
     End Sub
 
@@ -662,6 +664,8 @@ Public Class ClientesModiForm
             End If
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            conveniosForm.Dispose()
         End Try
     End Sub
 
