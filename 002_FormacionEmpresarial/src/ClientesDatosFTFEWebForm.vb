@@ -157,13 +157,13 @@ Public Class ClientesDatosFTFEWebForm
 				MsgBox("No existe el control txtCif")
 				Exit Sub
 			End If
-			myObjHTMLElement.InnerText = "B00000000"
+			myObjHTMLElement.SetAttribute("value", "B00000000")
 			myObjHTMLElement = uxWebBrowser.Document.GetElementById("txtClave")
 			If myObjHTMLElement Is Nothing Then
 				MsgBox("No existe el control txtClave")
 				Exit Sub
 			End If
-			myObjHTMLElement.InnerText = "CLAVE_ACCESO"
+			myObjHTMLElement.SetAttribute("value", "CLAVE_ACCESO")
 			myObjHTMLElement = uxWebBrowser.Document.GetElementById("botonImagenAceptar")
 			If myObjHTMLElement Is Nothing Then
 				MsgBox("No existe el control botonImagenAceptar")
