@@ -150,7 +150,7 @@ Partial Class ClientesModiForm
         'uxbtnGenerarCuentaBancaria
         '
         Me.uxbtnGenerarCuentaBancaria.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnGenerarCuentaBancaria.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnGenerarCuentaBancaria.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnGenerarCuentaBancaria.Location = New System.Drawing.Point(527, 234)
         Me.uxbtnGenerarCuentaBancaria.Name = "uxbtnGenerarCuentaBancaria"
         Me.uxbtnGenerarCuentaBancaria.Size = New System.Drawing.Size(22, 22)
@@ -161,7 +161,7 @@ Partial Class ClientesModiForm
         'uxbtnGenerarIban
         '
         Me.uxbtnGenerarIban.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnGenerarIban.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnGenerarIban.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnGenerarIban.Location = New System.Drawing.Point(527, 259)
         Me.uxbtnGenerarIban.Name = "uxbtnGenerarIban"
         Me.uxbtnGenerarIban.Size = New System.Drawing.Size(22, 22)
