@@ -187,7 +187,7 @@ Public Class ClientesModiForm
                 If Not uxPictureBoxLogo.Image Is Nothing Then
                     Dim stream As New System.IO.MemoryStream
                     uxPictureBoxLogo.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    gParam.Add("@Logo", stream.GetBuffer)
+                    gParam.Add("@Logo", stream.ToArray)
                 End If
 
                 Datos.Execute("up_fe_Clientes_Insert", gParam)
@@ -242,7 +242,7 @@ Public Class ClientesModiForm
                 If Not uxPictureBoxLogo.Image Is Nothing Then
                     Dim stream As New System.IO.MemoryStream
                     uxPictureBoxLogo.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    gParam.Add("@Logo", stream.GetBuffer)
+                    gParam.Add("@Logo", stream.ToArray)
                 End If
                 Datos.Execute("up_fe_Clientes_Update", gParam)
             End If
@@ -562,7 +562,7 @@ Public Class ClientesModiForm
                     ' partial-fill message.
                     uxErrorProvider.SetError(uxbtnGenerarIban, "Debe introducir correctamente el número de cuenta")
                     valido = False
-                Else
+                ElseIf valido Then
                     uxErrorProvider.SetError(uxbtnGenerarIban, String.Empty)
                 End If
             End If
@@ -829,9 +829,15 @@ Public Class ClientesModiForm
                     uxErrorProvider.SetError(uxbtnBuscarLogo, "La extensión del archivo no es válida")
                 Else
                     uxErrorProvider.SetError(uxbtnBuscarLogo, String.Empty)
-                    ' The stream from OpenFile is left open, because an image built with
-                    ' FromStream needs its stream for as long as the image lives.
-                    uxPictureBoxLogo.Image = Image.FromStream(openFileDialog1.OpenFile())
+                    ' The image read from OpenFile is copied, so its stream can be closed and the
+                    ' previous image released.
+                    Dim anterior As Image = uxPictureBoxLogo.Image
+                    Using fs As System.IO.Stream = openFileDialog1.OpenFile()
+                        Using img As Image = Image.FromStream(fs)
+                            uxPictureBoxLogo.Image = New Bitmap(img)
+                        End Using
+                    End Using
+                    If anterior IsNot Nothing Then anterior.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -843,7 +849,9 @@ Public Class ClientesModiForm
         Try
             If uxPictureBoxLogo.Image IsNot Nothing Then
                 ' A cleared logo only takes effect on the next save, which then sends no @Logo.
+                Dim anterior As Image = uxPictureBoxLogo.Image
                 uxPictureBoxLogo.Image = Nothing
+                anterior.Dispose()
             End If
         Catch ex As Exception
             Log(ex, Me)
