@@ -181,7 +181,7 @@ Partial Class ComprasPorInternetForm
         Me.uxgrdLineas.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
         Me.uxgrdLineas.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.uxgrdLineas.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdCompraLinea, Me.uxColumnIdCompraL, Me.uxColumnIdCurso, Me.uxColumnDenominacionAccion, Me.uxColumnIdentificadorCurso, Me.uxColumnFechaInicio, Me.uxColumnFechaFin, Me.uxColumnPrecioPorAlumno, Me.uxColumnNumeroAlumnos})
-        Me.uxgrdLineas.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
         Me.uxgrdLineas.GridColor = System.Drawing.Color.LightSkyBlue
         Me.uxgrdLineas.Location = New System.Drawing.Point(3, 418)
         Me.uxgrdLineas.Name = "uxgrdLineas"
