@@ -75,10 +75,12 @@ Public Class ComprasPorInternetForm
 
     Public Overrides Sub DespuesCargarDatos()
         Try
-            ' The lines grid is only refreshed by a cell click, so a search with no results must
-            ' clear it here or it keeps the previous request's lines.
+            ' The lines grid is otherwise only refreshed by a cell click, so after each search it is
+            ' cleared or reloaded here, or it keeps the previous request's lines.
             If myDataTable.Rows.Count = 0 Then  'Select sin resultados
                 uxgrdLineas.DataSource = Nothing
+            Else
+                uxgrd_CellClick(uxgrd, Nothing)
             End If
 
         Catch ex As Exception
