@@ -435,8 +435,9 @@ Public Class ConsultoresModiForm
 
 
                 Else
-                    ' No collaborator was found, so the copied fields are cleared. The document
-                    ' type, number and delegation keep their current values.
+                    ' No collaborator was found, so the link and the copied fields are cleared. The
+                    ' document type, number and delegation keep their current values.
+                    Me.iIdClienteColaboradorTelrivel = 0
                     Recursos.Comun.ControlUX.PonerValor(DBNull.Value, Me.uxtxtNombre)
                     Recursos.Comun.ControlUX.PonerValor(DBNull.Value, Me.uxpnlDireccion.TextBoxDireccion)
                     Recursos.Comun.ControlUX.PonerValor(DBNull.Value, Me.uxpnlDireccion.ComboBoxPais)
