@@ -194,6 +194,7 @@ Partial Public Class AgrupacionesModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub

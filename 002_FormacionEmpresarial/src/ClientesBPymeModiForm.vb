@@ -131,6 +131,7 @@ Public Class ClientesBPymeModiForm
             End If
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub

@@ -300,6 +300,7 @@ Public Class ClientesModiForm
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub

@@ -194,6 +194,7 @@ Public Class ContactosModiForm
             Close()
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub

@@ -65,6 +65,7 @@ Public Class MaterialesEstandarModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
