@@ -136,6 +136,7 @@ Public Class ControlVersionesModiForm : Inherits Recursos.Comun.ControlUX.Inteco
 
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
+            Me.Cursor = Cursors.Default
         End Try
 
     End Sub
@@ -181,24 +182,28 @@ Public Class ControlVersionesModiForm : Inherits Recursos.Comun.ControlUX.Inteco
                 If Not myLocalDataTable Is Nothing Then
 
                     ' A new record (Id = 0) must have no match for module, major and minor
-                    ' version. An existing record finds itself, so only two or more matches count
-                    ' as a duplicate.
+                    ' version. An existing record finds itself, so only a match with another Id
+                    ' counts as a duplicate.
                     If Id = 0 Then
                         If myLocalDataTable.Rows.Count >= 1 Then
                             MsgBox("La versión que ha introducido ya existe.", MsgBoxStyle.Information, "Atención")
                             bCorrecto = False
                         End If
                     Else
-                        If myLocalDataTable.Rows.Count >= 2 Then
-                            MsgBox("La versión que ha introducido ya existe.", MsgBoxStyle.Information, "Atención")
-                            bCorrecto = False
-                        End If
+                        For Each myLocalDataRow As DataRow In myLocalDataTable.Rows
+                            If CInt(myLocalDataRow(NombreIdRegistro)) <> Id Then
+                                MsgBox("La versión que ha introducido ya existe.", MsgBoxStyle.Information, "Atención")
+                                bCorrecto = False
+                                Exit For
+                            End If
+                        Next
                     End If
                 End If
             End If
 
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
+            bCorrecto = False
         End Try
 
         Return bCorrecto
@@ -328,27 +333,34 @@ Public Class ControlVersionesModiForm : Inherits Recursos.Comun.ControlUX.Inteco
         Dim sCarpetaRemota As String = "ftp://" + myUploader.Usuario + ":" + myUploader.Contrasena + "@" + myUploader.Servidor + "/"
         Dim aInfo As ArchivoSubirInfo
 
-        peticion = WebRequest.Create(sCarpetaRemota)
-        peticion.Method = WebRequestMethods.Ftp.ListDirectory
-        sr = New StreamReader(peticion.GetResponse().GetResponseStream())
-        linea = sr.ReadLine()
+        Try
+            peticion = WebRequest.Create(sCarpetaRemota)
+            peticion.Method = WebRequestMethods.Ftp.ListDirectory
+            sr = New StreamReader(peticion.GetResponse().GetResponseStream())
+            linea = sr.ReadLine()
 
-        Do Until linea Is Nothing
+            Do Until linea Is Nothing
 
-            Try
-                ' CreaInformacionArchivo returns Nothing instead of throwing, so entries that
-                ' don't parse are stored as Nothing here and filtered out below.
-                lista.Add(CreaInformacionArchivo(linea))
+                Try
+                    ' CreaInformacionArchivo returns Nothing instead of throwing, so entries that
+                    ' don't parse are stored as Nothing here and filtered out below.
+                    lista.Add(CreaInformacionArchivo(linea))
+                Catch
+                End Try
                 linea = sr.ReadLine()
-            Catch
-            End Try
 
-        Loop
+            Loop
 
-        sr.Close()
-        sr.Dispose()
-        sr = Nothing
-        peticion = Nothing
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me)
+        Finally
+            If Not sr Is Nothing Then
+                sr.Close()
+                sr.Dispose()
+                sr = Nothing
+            End If
+            peticion = Nothing
+        End Try
 
         For Each aInfo In lista
             Try
@@ -362,9 +374,7 @@ Public Class ControlVersionesModiForm : Inherits Recursos.Comun.ControlUX.Inteco
                     ' with new 5_4: 3_x and 5_2 are offered, while 4_4 and 5_3 are kept.
                     If aInfo.VersionPrincipal < myArchivoSubirInfoActual.VersionPrincipal - 1 Then
                         EliminaVersionAntigua(aInfo.Nombre)
-                    End If
-
-                    If aInfo.VersionSecundaria < myArchivoSubirInfoActual.VersionSecundaria - 1 Then
+                    ElseIf aInfo.VersionSecundaria < myArchivoSubirInfoActual.VersionSecundaria - 1 Then
                         EliminaVersionAntigua(aInfo.Nombre)
                     End If
 
@@ -401,7 +411,7 @@ Public Class ControlVersionesModiForm : Inherits Recursos.Comun.ControlUX.Inteco
 
             ' The minor version comes from the text after the last '_'. A name with no '_' or no
             ' '.' makes Substring throw, and the function then returns Nothing.
-            aInfo.VersionSecundaria = sCadena.Substring(i + 1, k - i)
+            aInfo.VersionSecundaria = sCadena.Substring(i + 1, k - i - 1)
             sExtension = sCadena.Substring(0, i)
 
             For Each c In sExtension
@@ -470,7 +480,7 @@ Public Class ControlVersionesModiForm : Inherits Recursos.Comun.ControlUX.Inteco
 
             peticion = WebRequest.Create(sCarpetaRemota)
             peticion.Method = WebRequestMethods.Ftp.DeleteFile
-            peticion.GetResponse()
+            peticion.GetResponse().Close()
 
         End If
     End Sub

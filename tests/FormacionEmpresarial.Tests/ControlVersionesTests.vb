@@ -47,4 +47,23 @@ Public Class ControlVersionesTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub VersionCambiadaALaDeOtroRegistroDelModuloSeRechaza()
+        ' Dos registros del segundo módulo, de las versiones 1.1 y 1.2; la 1.2 se cambia a la 1.1.
+        For Each secundaria As Integer In {1, 2}
+            Datos.Execute("up_ac_RegistroCambios_Insert", "@IdModulo", 2, "@FechaInicioDesarrollo", Date.Today, "@VersionPrincipal", 1, "@VersionSecundaria", secundaria, "@Texto", "Cambios de la versión 1." & secundaria, "@Publicado", 0)
+        Next
+        Dim ids As Object() = Ayuda.Consulta("up_ac_RegistroCambios_Select", "@IdModulo", 2).Rows.Cast(Of DataRow)().Select(Function(f) f("IdRegistroCambios")).ToArray()
+        Dim id As Object = Ayuda.Consulta("up_ac_RegistroCambios_Select", "@IdModulo", 2, "@VersionSecundaria", 2).Rows(0)("IdRegistroCambios")
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuControlVersiones", "IdRegistroCambios", id), "uxToolStripButtonModificar")
+        Ayuda.Buscar(ficha, "uxTextBoxVersionSecundaria").Text = "1"
+        Dim mensajes As List(Of String) = Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxButtonGuardar"))
+        Assert.That(mensajes, Has.Member("La versión que ha introducido ya existe."))
+        Assert.That(Ayuda.Consulta("up_ac_RegistroCambios_Select", "@IdRegistroCambios", id).Rows(0)("VersionSecundaria"), [Is].EqualTo(2))
+        ficha.Close()
+        For Each idRegistro As Object In ids
+            Datos.Execute("up_ac_RegistroCambios_Delete", "@IdRegistroCambios", idRegistro)
+        Next
+    End Sub
+
 End Class
