@@ -64,6 +64,7 @@ Public Class CosteMedioHorasModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
