@@ -52,6 +52,7 @@ Partial Public Class CursosAlumnosDocentesForm
                 End If
             End If
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
@@ -117,6 +118,7 @@ Partial Public Class CursosAlumnosDocentesForm
                 End If
             End If
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
@@ -263,6 +265,7 @@ Partial Public Class CursosAlumnosDocentesForm
             ' any call throws, the flag stays set.
             Me.bCambiosRealizados = False
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
@@ -282,6 +285,7 @@ Partial Public Class CursosAlumnosDocentesForm
             Else
                 myEstadoAlumnoModiForm.Id = myRowActual("IdCursoAlumno")
                 myEstadoAlumnoModiForm.ShowDialog()
+                myEstadoAlumnoModiForm.Dispose()
                 ' This local table hides the form field of the same name. The row is read again
                 ' after the dialog closes, whether or not anything was saved there.
                 Dim myDataTableAlumnos As DataTable = Datos.Select("up_fe_CursosAlumnos_Select", "@IdCursoAlumno", CInt(myRowActual("IdCursoAlumno")))
