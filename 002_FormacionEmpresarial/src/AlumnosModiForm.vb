@@ -21,10 +21,9 @@ Public Class AlumnosModiForm
                 PonerValor(.Item("apellidos"), uxpnlDatosPersonales.TextBoxPrimerApellido)
                 PonerValor(.Item("apellidos2"), uxpnlDatosPersonales.TextBoxSegundoApellido)
                 PonerValor(.Item("fechanac"), uxpnlDatosPersonales.DateTimePickerFechaNacimiento)
-                ' "V" maps to 0 and every other value to 1, matching the V=0 / M=1 rows of the sex
-                ' combo's custom table. A DBNull here makes CStr throw, so the fields below stay
-                ' unloaded.
-                PonerValor(IIf(CStr(.Item("sexo")) = "V", 0, 1), uxpnlDatosPersonales.ComboBoxSexo)
+                ' "V" maps to 0 and every other value, DBNull included, to 1, matching the V=0 / M=1
+                ' rows of the sex combo's custom table.
+                PonerValor(IIf(CStr(IsNull(.Item("sexo"), "")) = "V", 0, 1), uxpnlDatosPersonales.ComboBoxSexo)
                 PonerValor(.Item("nuss"), uxpnlDatosPersonales.TextBoxNuss)
 
                 PonerValor(.Item("tiponif"), uxpnlDocumento.ComboBoxTipoDocumento)

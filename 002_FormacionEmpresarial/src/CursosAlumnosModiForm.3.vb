@@ -177,7 +177,7 @@ Partial Public Class CursosAlumnosModiForm
                     PonerValor(.Item("SegundoApellido"), uxPanelDatosPersonalesA.TextBoxSegundoApellido)
                     PonerValor(.Item("FechaNacimiento"), uxPanelDatosPersonalesA.DateTimePickerFechaNacimiento)
                     ' A stored "V" selects 0 and any other value selects 1.
-                    PonerValor(IIf(CStr(.Item("Sexo")) = "V", 0, 1), uxPanelDatosPersonalesA.ComboBoxSexo)
+                    PonerValor(IIf(CStr(IsNull(.Item("Sexo"), "")) = "V", 0, 1), uxPanelDatosPersonalesA.ComboBoxSexo)
                     PonerValor(.Item("Nuss"), uxPanelDatosPersonalesA.TextBoxNuss)
                 End With
                 '

@@ -62,7 +62,7 @@ Partial Public Class CursosAlumnosModiForm
                 Comun.ControlUX.PonerValor(.Item("FechaNacimiento"), Me.uxPanelDatosPersonalesA.DateTimePickerFechaNacimiento)
 
                 ' "V" maps to 0; any other value maps to 1.
-                Comun.ControlUX.PonerValor(IIf(CStr(.Item("Sexo")) = "V", 0, 1), Me.uxPanelDatosPersonalesA.ComboBoxSexo)
+                Comun.ControlUX.PonerValor(IIf(CStr(Comun.Datos.IsNull(.Item("Sexo"), "")) = "V", 0, 1), Me.uxPanelDatosPersonalesA.ComboBoxSexo)
                 Comun.ControlUX.PonerValor(.Item("Nuss"), Me.uxPanelDatosPersonalesA.TextBoxNuss)
 
                 Comun.ControlUX.PonerValor(.Item("Direccion"), Me.uxPanelDireccionA.TextBoxDireccion)
