@@ -158,6 +158,7 @@ Partial Public Class CursosAlumnosModiForm
 
         Catch ex As Exception
             ' On error the form stays open, so the user can retry.
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
 
