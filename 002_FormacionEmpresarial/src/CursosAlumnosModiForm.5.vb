@@ -183,8 +183,10 @@ Partial Public Class CursosAlumnosModiForm
                         Comun.ControlUX.PonerValor(.Item("IdProvincia"), Me.uxPanelDireccionE.ComboBoxProvincia)
 
                     Else
-                        ' When membership fails, only the error is shown. iIdCliente and the
-                        ' company fields keep whatever they held before.
+                        ' When membership fails, the error is shown and iIdCliente and the
+                        ' company name are reset, as when no client is found.
+                        iIdCliente = 0
+                        Comun.ControlUX.PonerValor(DBNull.Value, Me.uxtxtRazonSocialE)
                         Me.uxErrorProvider.SetError(Me.uxPanelDocumentoE, "La empresa no pertenece a la agrupación del curso.")
                     End If
                     'Fin código empresa Agrupación
@@ -337,6 +339,7 @@ Partial Public Class CursosAlumnosModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As System.Exception
+            Me.Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
