@@ -351,6 +351,7 @@ Public Class CursosDocentesModiForm
             Me.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ' The form stays open, and steps already executed before the failure are not undone.
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
@@ -605,6 +606,9 @@ Public Class CursosDocentesModiForm
                             uxErrorProvider.SetError(uxtxtCccEntidadClienteDigitosControl, String.Empty)
                         End If
                     End If
+                ElseIf Not IsNumeric(uxtxtCccEntidadClienteDigitosControl.Text.Trim) Then
+                    uxErrorProvider.SetError(uxtxtCccEntidadClienteDigitosControl, "Debe introducir correctamente los dígitos de control")
+                    Validacion = False
                 End If
             End If
 
@@ -652,7 +656,7 @@ Public Class CursosDocentesModiForm
             ' and CStr(Nothing) is "", so leaving an empty field the first time does not query.
             uxtxtDocumento.Tag = uxtxtDocumento.Text.Trim
             myParam.Add("@TipoDocumento", uxcmbTipoDocumento.SelectedValue)
-            myParam.Add("@Documento", uxtxtDocumento.Text)
+            myParam.Add("@Documento", uxtxtDocumento.Text.Trim)
             myDataTableDocentes = Recursos.Comun.Datos.Select("up_fe_Docentes_Select", myParam)
 
             ' If the document is found, the identity fields are filled and locked. If not, they

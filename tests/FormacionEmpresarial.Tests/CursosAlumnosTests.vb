@@ -255,6 +255,22 @@ Public Class CursosAlumnosTests
         Assert.That(asignados().Rows, [Is].Empty)
     End Sub
 
+    ''' <summary>Trabajo 45: el NIF de un docente existente tecleado con espacios lo encuentra: se asigna ese docente y no se crea otro.</summary>
+    <Test>
+    Public Sub DocenteConEspaciosEnElNifNoSeDuplica()
+        Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(2), "uxToolStripButtonVerAlumnosYDocentes")
+        Dim ficha As Form = FichaDocente(ventana, " 11111111H ")
+        Try
+            Ayuda.Guardar(ficha)
+            Assert.That(Ayuda.Consulta("up_fe_Docentes_Select", "@Documento", "11111111H").Rows, Has.Count.EqualTo(1))
+            Assert.That(Ayuda.Consulta("up_fe_CursosDocentes_Select", "@IdCurso", 2, "@IdDocente", 1).Rows, Has.Count.EqualTo(1))
+        Finally
+            For Each asignado As DataRow In Ayuda.Consulta("up_fe_CursosDocentes_Select", "@IdCurso", 2).Rows
+                Datos.Execute("up_fe_CursosDocentes_Delete", "@IdCursoDocente", asignado("IdCursoDocente"))
+            Next
+        End Try
+    End Sub
+
     ''' <summary>Trabajo 45: un docente ya asignado al curso no se asigna otra vez.</summary>
     <Test>
     Public Sub DocenteYaAsignadoSeRechaza()
