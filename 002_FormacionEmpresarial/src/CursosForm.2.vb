@@ -128,13 +128,14 @@ Partial Public Class CursosForm
             ' The timetable lookup and delete use the course id from the selected row, passed as
             ' @IdCurso.
             Dim tablaHorarios As DataTable = Datos.Select("up_fe_CursosHorarios_Select", "@IdCurso", Drv(NombreIdRegistro))
+            Dim borrarHorario As Boolean = False
             ' A null result is treated the same as a course with no timetable rows.
             If Not tablaHorarios Is Nothing Then
                 If tablaHorarios.Rows.Count > 0 Then
                     If MsgBoxResult.Yes = MsgBox("Este curso tiene horario introducido, ¿desea eliminar el horario para poder eliminar el curso?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Atención") Then
-                        ' The timetable delete runs at once, before the final confirmation below.
-                        ' Declining that confirmation does not restore the timetable.
-                        Datos.Execute("up_fe_CursosHorarios_Delete", "@IdCurso", Drv(NombreIdRegistro))
+                        ' The timetable delete waits for the final confirmation below.
+                        ' Declining that confirmation leaves the timetable in place.
+                        borrarHorario = True
                     Else
                         Exit Sub
                     End If
@@ -145,6 +146,8 @@ Partial Public Class CursosForm
                 ' The wait cursor covers only the delete, after every confirmation has been
                 ' answered.
                 Cursor = Cursors.WaitCursor
+
+                If borrarHorario Then Datos.Execute("up_fe_CursosHorarios_Delete", "@IdCurso", Drv(NombreIdRegistro))
 
                 ' The row leaves the grid only after the database delete returns. If the delete
                 ' throws, the list stays unchanged and the error is logged.
@@ -160,6 +163,7 @@ Partial Public Class CursosForm
             End If
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
 
@@ -265,9 +269,9 @@ Partial Public Class CursosForm
                 MsgBox("Por favor seleccione un curso.", MsgBoxStyle.Information, "Atención")
                 Exit Sub
             Else
-                ' This only stops the user when both dates are null. A course with just one date
-                ' gets past this check, unlike VerHorario, which requires both dates.
-                If drv("FechaInicio") Is DBNull.Value And drv("FechaFin") Is DBNull.Value Then
+                ' This stops the user when either date is null. Like VerHorario, it requires
+                ' both dates.
+                If drv("FechaInicio") Is DBNull.Value Or drv("FechaFin") Is DBNull.Value Then
                     MsgBox("Para poder modificar o ver el horario debe asignar a este curso una fecha de inicio y de fin.", MsgBoxStyle.Information, "Atención")
                     Exit Sub
                 End If
