@@ -27,10 +27,10 @@ Partial Public Class CursosForm
             AddHandler f.FinGuardado, AddressOf Me.ModiForm_FinGuardado_Modi_Ubicacion
             AddHandler f.FormClosed, AddressOf Me.ModiForm_FormClosed
 
+            f.Id = CInt(row.Item(NombreIdRegistro))
             ColeccionIds.Add(f.Id, f.Name)
             f.MdiParent = GLOBAL_FormularioPrincipalInstancia
 
-            f.Id = CInt(row.Item(NombreIdRegistro))
             f.Show()
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
