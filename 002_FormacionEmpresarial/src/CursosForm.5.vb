@@ -208,6 +208,9 @@ Partial Public Class CursosForm
 
             Else
 
+                'Formateamos antes de introducirlo para evitar valores no deseados
+                FormateaDataTable(myDataTableTemp, uxgrd)
+
                 'Importamos la fila al DataTable original para que aparezca en el grid
                 myDataTable.ImportRow(myDataTableTemp.Rows(0))
 
