@@ -262,7 +262,8 @@ Public Class CursosHorarioDistanciaForm
 
 
                         ' One call per student and date, covering both sessions. An exception is
-                        ' only logged, so calls already made for earlier dates are not repeated.
+                        ' passed on to the caller, which logs it and keeps the form open; calls
+                        ' already made for earlier dates are not repeated.
                         Execute("up_fe_CursosAlumnosHorariosDistancia_InsertYUpdate", gpDatos)
 
                     Next
@@ -271,7 +272,7 @@ Public Class CursosHorarioDistanciaForm
             Next
 
         Catch ex As Exception
-            Log(ex, Me)
+            Throw
         End Try
 
     End Sub
@@ -316,7 +317,7 @@ Public Class CursosHorarioDistanciaForm
                     strFecha = Replace(Replace(myDataColumn.ColumnName, "Mañana ", ""), "Tarde ", "")
                     ' Turns the column date into a capitalised weekday name. The column name has
                     ' its "Mañana "/"Tarde " prefix removed first, so CDate sees only the date.
-                    strDiaSemana = PrimeraLetraMayuscula(WeekdayName(Weekday(CDate(strFecha), FirstDayOfWeek.Monday), False, FirstDayOfWeek.System))
+                    strDiaSemana = PrimeraLetraMayuscula(WeekdayName(Weekday(CDate(strFecha), FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday))
 
                     myDataRow(myDataColumn.ColumnName) = strDiaSemana
                 End If
