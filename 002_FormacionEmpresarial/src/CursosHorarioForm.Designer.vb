@@ -167,7 +167,7 @@ Partial Class CursosHorarioForm
         Me.uxlblFaltaJustificada.Name = "uxlblFaltaJustificada"
         Me.uxlblFaltaJustificada.Size = New System.Drawing.Size(121, 13)
         Me.uxlblFaltaJustificada.TabIndex = 1
-        Me.uxlblFaltaJustificada.Text = "J -> Falta no justificada"
+        Me.uxlblFaltaJustificada.Text = "J -> Falta justificada"
         '
         'uxlblFaltaNoJustificada
         '
