@@ -175,8 +175,7 @@ Public Class CursosHorarioForm
 
             ' Order matters. CargaHorario may change dtFechaInicioCurso before the other grids add
             ' their columns. PintarColumnasDomingos needs all three grids filled.
-            ' CalcularHorasTotalesCurso replaces the running total built up by the day toggles
-            ' during loading with one sum over all columns.
+            ' CalcularHorasTotalesCurso sums the day totals of all columns.
             CargaHorario()
             CargaAlumnos()
             CargaDocentes()
@@ -410,11 +409,11 @@ Public Class CursosHorarioForm
         'Ahora introducimos las filas, que valdra el nombre del día
         'y rellenamos el resto de estas filas con información de la base de datos
         For i As Int32 = 0 To DateDiff(DateInterval.Day, dtFechaInicioCurso, dtFechaFinCurso)
-            ' Weekday counts from Monday (Monday = 1, Sunday = 7), while WeekdayName reads that
-            ' number from the system's first day of the week. The names therefore come out right
-            ' only where the system week starts on Monday. PintarColumnasDomingos depends on the
+            ' Weekday counts from Monday (Monday = 1, Sunday = 7), and WeekdayName reads that
+            ' number counting from Monday as well. The names therefore come out right whatever the
+            ' system's first day of the week. PintarColumnasDomingos depends on the
             ' Sunday name being "Domingo".
-            strDiaSemena = Datos.PrimeraLetraMayuscula(WeekdayName(Weekday(uxgrdHorario.Columns(i).HeaderText, FirstDayOfWeek.Monday), False, FirstDayOfWeek.System))
+            strDiaSemena = Datos.PrimeraLetraMayuscula(WeekdayName(Weekday(uxgrdHorario.Columns(i).HeaderText, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday))
             uxgrdHorario.Rows(RegistrosHorario.DiaSemana).Cells(i).Value = strDiaSemena
             uxgrdHorario.Rows(RegistrosHorario.DiaSemana).Cells(i).Style.Alignment = DataGridViewContentAlignment.MiddleCenter
             If myDataTableHorario.Rows.Count > 0 Then
@@ -441,9 +440,8 @@ Public Class CursosHorarioForm
                             If CInt(myDataTableHorario.Rows(j).Item("Realizado")) = 1 Then
                                 uxgrdHorario_CellDoubleClick(Me, New DataGridViewCellEventArgs(i, RegistrosHorario.Realizado))
                             End If
-                            ' CalcularHorasTotales first subtracts the total already in the column
-                            ' from uxtxtHorasCurso, so running it a second time for this day does
-                            ' not count the day twice.
+                            ' CalcularHorasTotales sums the course hours again over all columns, so
+                            ' running it a second time for this day does not count the day twice.
                             CalcularHorasTotales(i)
                         End If
                         'Asignamos el identificador del dato en la base datos al valor Tag de la columna
@@ -625,12 +623,8 @@ Public Class CursosHorarioForm
             Select Case e.RowIndex
 
                 Case RegistrosHorario.Dia
-                    ' Unmarking subtracts the day's total from the course hours before the total
-                    ' cell is blanked a few lines below, so this order matters. A marked day
-                    ' always has an "hh:mm" total, because marking runs CalcularHorasTotales.
+                    ' Unmarking blanks the day's total and then sums the course hours again.
                     If Datos.IsNullOrNothing(uxgrdHorario.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, String.Empty) = "X" Then
-                        'Restamos las horas que el usuario en el día en el que se a deseleccionado el día.
-                        uxtxtHorasCurso.Text = ((uxtxtHorasCurso.Text * 60) - ConvierteHorasAMinutos((uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(e.ColumnIndex).Value))) / 60
                         'Eliminamos el día Y sus horas de las otras filas
                         uxgrdHorario.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = String.Empty
                         uxgrdHorario.Rows(RegistrosHorario.HoraInicioManana).Cells(e.ColumnIndex).Value = String.Empty
@@ -639,6 +633,7 @@ Public Class CursosHorarioForm
                         uxgrdHorario.Rows(RegistrosHorario.HoraFinTarde).Cells(e.ColumnIndex).Value = String.Empty
                         uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(e.ColumnIndex).Value = String.Empty
                         uxgrdHorario.Rows(RegistrosHorario.Realizado).Cells(e.ColumnIndex).Value = String.Empty
+                        CalcularHorasTotalesCurso()
 
                         'Eliminamos la hora del alumno
                         For iFila = 0 To uxgrdAlumnos.Rows.Count - 1
@@ -998,9 +993,8 @@ Public Class CursosHorarioForm
     End Sub
 
     ''' <summary>
-    ''' Recomputes one day's total and keeps the course hours in step by subtracting the old total,
-    ''' computing the new one and adding it. For example, 09:00–14:00 and 16:00–19:00 give 300 + 180
-    ''' = 480 minutes, shown as "08:00", which adds 8 to the course hours.
+    ''' Recomputes one day's total and then the course hours. For example, 09:00–14:00 and
+    ''' 16:00–19:00 give 300 + 180 = 480 minutes, shown as "08:00".
     ''' </summary>
     Private Sub CalcularHorasTotales(ByVal iColumna As Int32)
         Dim dtHoraInicioManana As Date
@@ -1013,14 +1007,6 @@ Public Class CursosHorarioForm
         dtHoraFinManana = IIf(Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HoraFinManana).Cells(iColumna).Value, Date.MinValue) = String.Empty, Date.MinValue, Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HoraFinManana).Cells(iColumna).Value, Date.MinValue))
         dtHoraInicioTarde = IIf(Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HoraInicioTarde).Cells(iColumna).Value, Date.MinValue) = String.Empty, Date.MinValue, Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HoraInicioTarde).Cells(iColumna).Value, Date.MinValue))
         dtHoraFinTarde = IIf(Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HoraFinTarde).Cells(iColumna).Value, Date.MinValue) = String.Empty, Date.MinValue, Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HoraFinTarde).Cells(iColumna).Value, Date.MinValue))
-
-        'Verificamos que si hay horas totales en la columna, se resten las horas en la suma total de horas del curso.
-        If Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(iColumna).Value, "") <> "" Then
-            ' uxtxtHorasCurso holds decimal hours, which are turned into minutes, adjusted and
-            ' turned back. For example, 12.50 hours is 750 minutes, and removing a 02:30 day (150
-            ' minutes) leaves 600 minutes, which is 10 hours.
-            uxtxtHorasCurso.Text = ((uxtxtHorasCurso.Text * 60) - ConvierteHorasAMinutos(uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(iColumna).Value)) / 60
-        End If
 
         'Si no existe ninguna fecha de inico o final de alguna franja, no calculamos y ponemos 00:00
         If (dtHoraInicioManana <> Date.MinValue) And (dtHoraFinManana <> Date.MinValue) Then
@@ -1041,26 +1027,28 @@ Public Class CursosHorarioForm
         End If
 
         'Añadimos las horas al total de horas del curso.
-        uxtxtHorasCurso.Text = ((uxtxtHorasCurso.Text * 60) + ConvierteHorasAMinutos(uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(iColumna).Value)) / 60
+        CalcularHorasTotalesCurso()
 
     End Sub
 
     ''' <summary>
-    ''' Rebuilds the course hours from scratch as the sum of every day total. After loading it
-    ''' replaces the running total built up by the toggles.
+    ''' Rebuilds the course hours from scratch as the sum of every day total, in minutes, so the
+    ''' two-decimal text is written once and its rounding does not add up.
     ''' </summary>
     Private Sub CalcularHorasTotalesCurso()
         'Inicializamos las horas totales del curso a 0
         uxtxtHorasCurso.Text = 0
+        Dim lMinutosTotales As Int64 = 0
 
         'Recorremos el grid para calcular las horas totales del curso.
         For i As Int32 = 0 To uxgrdHorario.Columns.Count - 1
             'Si contiene algún valor en la celda, total horas, se suman al total del curso
             If Datos.IsNullOrNothing(uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(i).Value, "") <> "" Then
                 Dim lMinutos As Int64 = ConvierteHorasAMinutos(uxgrdHorario.Rows(RegistrosHorario.HorasToTales).Cells(i).Value)
-                uxtxtHorasCurso.Text = ((uxtxtHorasCurso.Text * 60) + lMinutos) / 60
+                lMinutosTotales += lMinutos
             End If
         Next
+        uxtxtHorasCurso.Text = lMinutosTotales / 60
     End Sub
 
     Private Sub InsertaAlumno(ByVal iColumna As Int32, ByVal iFila As Int32)
