@@ -239,6 +239,7 @@ Partial Public Class CursosModiForm
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             Call Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
 
