@@ -80,6 +80,8 @@ Partial Public Class CursosModiForm
                 If uxpckFechaFin.Value < uxpckFechaInicio.Value Then
                     uxErrorProvider.SetError(uxbtnGuardar, "La fecha de fin no puede ser anterior a la de inicio.")
                     Validacion = False
+                Else
+                    uxErrorProvider.SetError(uxbtnGuardar, String.Empty)
                 End If
             Else : uxErrorProvider.SetError(uxbtnGuardar, String.Empty)
             End If
@@ -152,8 +154,8 @@ Partial Public Class CursosModiForm
                 ' count counts as 0.
                 If CInt(IsNullOrNothing(myDataTable.Rows(0).Item("AlumnosCurso"), 0)) > 0 Then
 
-                    If (myDataTable.Rows(0).Item("IdAgrupacion") Is DBNull.Value AndAlso uxcmbAgrupacion.SelectedValue IsNot DBNull.Value) _
-                    OrElse CInt(myDataTable.Rows(0).Item("IdAgrupacion")) <> CInt(uxcmbAgrupacion.SelectedValue) Then
+                    If ((myDataTable.Rows(0).Item("IdAgrupacion") Is DBNull.Value) <> (uxcmbAgrupacion.SelectedValue Is Nothing OrElse uxcmbAgrupacion.SelectedValue Is DBNull.Value)) _
+                    OrElse (myDataTable.Rows(0).Item("IdAgrupacion") IsNot DBNull.Value AndAlso CInt(myDataTable.Rows(0).Item("IdAgrupacion")) <> CInt(uxcmbAgrupacion.SelectedValue)) Then
 
                         uxErrorProvider.SetError(uxcmbAgrupacion, "No puede modificar la agrupación del curso debido a que hay alumnos matriculados y tienen asignada otra agrupación.")
                         Validacion = False
