@@ -198,6 +198,7 @@ Public Class CursosPresupuestosForm
             If myDataTable.Rows.Count > 0 Then
                 CargaGrid(myDataTable, uxgrd)
                 FormatoRapidoGrid(uxgrd)
+                PintarGrid()
             Else
                 Busqueda()
             End If
