@@ -87,6 +87,7 @@ Public Class DelegacionesModiForm
             Me.Close()
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -102,7 +103,7 @@ Public Class DelegacionesModiForm
             blnTodoCorrecto = True
 
             '-- Comprobación Nombre.
-            If String.IsNullOrEmpty(uxtxtNombre.Text) Then
+            If String.IsNullOrEmpty(uxtxtNombre.Text.Trim()) Then
                 uxErrorProvider.SetError(uxtxtNombre, "Por favor, introduzca un nombre.")
                 blnTodoCorrecto = False
             Else
