@@ -180,7 +180,7 @@ Public Class DocentesCursosForm
 
             If .CheckBoxAño.Checked Then
                 parametros.Add("@Año", .TextBoxAño.Text)
-                CreaCadenaFiltro(Me.uxToolStripStatusLabelFiltro.Text, .CheckBoxAño, .TextBoxAño, CadenaArgs.I_Es_Igual_a)
+                CreaCadenaFiltro(cadenaFiltrado, .CheckBoxAño, .TextBoxAño, CadenaArgs.I_Es_Igual_a)
             End If
 
             If .CheckBoxDenominacion.Checked Then
@@ -247,7 +247,7 @@ Public Class DocentesCursosForm
 
             If .CheckBoxAgrupacion.Checked Then
                 parametros.Add("@IdAgrupacion", .ComboBoxAgrupacion.SelectedValue)
-                CreaCadenaFiltro(Me.uxToolStripStatusLabelFiltro.Text, .CheckBoxAgrupacion, .ComboBoxAgrupacion)
+                CreaCadenaFiltro(cadenaFiltrado, .CheckBoxAgrupacion, .ComboBoxAgrupacion)
             End If
 
         End With
