@@ -60,6 +60,7 @@ Public Class DocumentacionEstandarModiForm
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me)
 
         End Try
