@@ -98,7 +98,7 @@ Public Class DocumentosEstandarModiForm
             uxpnlDocumentos.ParametrosSelectDisponibles.Parametros.Clear()
 
             'Documentos
-            sIdsDocumentosParam = CreaListaEnteros(uxpnlDocumentos.GridAsignados, "IdDocumento", ",", True, ControlUX.FormaSeleccion.SoloSeleccionado)
+            sIdsDocumentosParam = CreaListaEnteros(uxpnlDocumentos.GridAsignados, "IdDocumento", ",", True, ControlUX.FormaSeleccion.Todos)
             ' The search gets the ids already in the assigned grid; when there are none it sends
             ' DBNull instead of an empty string.
             uxpnlDocumentos.ParametrosSelectDisponibles.Parametros.Add("@IdsDocumentos", IIf(String.IsNullOrEmpty(sIdsDocumentosParam), DBNull.Value, sIdsDocumentosParam))
