@@ -110,7 +110,7 @@ Public Class DocumentosModiForm
                 ' The same condition is used for all five file fields, so they are either all sent
                 ' as DBNull or all sent with their values together.
                 .Add(uxtxtArchivo.NombreCampo, uxtxtArchivo.NombreParametro).Valor = _
-                                IIf(sArchivo = String.Empty And bCambioArchivo, DBNull.Value, sArchivo)
+                                IIf(sArchivo = String.Empty And bCambioArchivo, DBNull.Value, IIf(bCambioArchivo, sArchivo, uxtxtArchivo.Valor))
                 .Add(uxcmbExtension.NombreCampo, uxcmbExtension.NombreParametro).Valor = _
                                 IIf(sArchivo = String.Empty And bCambioArchivo, DBNull.Value, uxcmbExtension.Valor)
                 .Add(uxpckFecha.NombreCampo, uxpckFecha.NombreParametro).Valor = _
@@ -208,6 +208,7 @@ Public Class DocumentosModiForm
             ' Estado del cursor por defecto.
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -260,6 +261,7 @@ Public Class DocumentosModiForm
             .Tag = Me.Tag
             .ShowDialog()
             Me.uxcmbTipo.CargaDatos()
+            .Dispose()
         End With
     End Sub
 #End Region
@@ -306,11 +308,10 @@ Public Class DocumentosModiForm
             uxcmbExtension.ComboBox.Text = ficheroInformacion.Extension
 
             ' comprobamos si los últimos dígitos son un número y los tomamos como versión
-            If IsNumeric(sArchivo.Substring(sArchivo.Length - 2)) Then
-                ' Only the last two characters are read as the version, so "Manual_123" yields 23.
-                ' A one-digit suffix such as "Manual_3" fails the two-character test, because "_3"
-                ' is not numeric, and falls through to the single-character check.
-                uxtxtVersion.Valor = sArchivo.Substring(sArchivo.Length - 2)
+            If IsNumeric(sArchivo.Substring(sArchivoSinVersion.Length)) Then
+                ' All characters after the last underscore are read as the version, so
+                ' "Manual_123" yields 123 and "Manual_3" yields 3.
+                uxtxtVersion.Valor = sArchivo.Substring(sArchivoSinVersion.Length)
             ElseIf IsNumeric(sArchivo.Substring(sArchivo.Length - 1)) Then
                 uxtxtVersion.Valor = sArchivo.Substring(sArchivo.Length - 1)
             End If
@@ -363,6 +364,7 @@ Public Class DocumentosModiForm
 
             myProcess.Start()
             myProcess.WaitForExit()
+            myProcess.Dispose()
 
             ' Eliminamos las versiones anteriores a la -2
             If CInt(uxtxtVersion.Valor) >= 2 Then

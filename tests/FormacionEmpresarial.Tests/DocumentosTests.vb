@@ -24,6 +24,13 @@ Public Class DocumentosTests
     End Sub
 
     <Test>
+    Public Sub DocumentoModificadoSinElegirArchivoConservaSuArchivo()
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuDocumentos", "IdDocumento", 6), "uxToolStripButtonModificar")
+        Ayuda.Guardar(ficha)
+        Assert.That(Ayuda.Consulta("up_fe_Documentos_Select", "@IdDocumento", 6).Rows(0)("Archivo"), [Is].EqualTo("FichaCurso"))
+    End Sub
+
+    <Test>
     Public Sub DiplomasListaSoloDiplomasYGuardaLosNuevosComoDiploma()
         Dim lista As Form = Ayuda.AbrirMenu("uxMenuDiplomas")
         Assert.That(Ayuda.Busca(lista).Rows.Cast(Of DataGridViewRow)().Select(Function(f) CInt(f.Cells("uxColumnIdDocumento").Value)), [Is].EqualTo({2}))
