@@ -750,7 +750,7 @@ Public Class CursosDocentesModiForm
         Dim myDataRow As DataRow = Recursos.Comun.ControlUX.CogeRegistroActual(uxcmbPais)
         ' Only Spain (id 60) shows the province combo. Other countries clear it with index -1, so
         ' SelectedValue is Nothing and Validacion skips the postal-code-against-province check.
-        If CInt(Recursos.Comun.Datos.IsNull(myDataRow.Item("IdPais"), 0)) = 60 Then ' 60 corresponde a España
+        If myDataRow IsNot Nothing AndAlso CInt(Recursos.Comun.Datos.IsNull(myDataRow.Item("IdPais"), 0)) = 60 Then ' 60 corresponde a España
             uxlblProvincia.Visible = True
             uxcmbProvincia.Visible = True
             uxcmbProvincia.SelectedIndex = 0

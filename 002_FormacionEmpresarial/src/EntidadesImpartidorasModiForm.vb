@@ -137,6 +137,7 @@ Public Class EntidadesImpartidorasModiForm
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
@@ -183,7 +184,7 @@ Public Class EntidadesImpartidorasModiForm
         Dim drActual As DataRow = CogeRegistroActual(uxcmbPais)
 
         ' A null country counts as 0, which never matches Spain, so the province stays disabled.
-        If CInt(IsNull(drActual.Item("IdPais"), 0)) = RecursosFE.ComunFE.Datos.Paises.Espana Then
+        If drActual IsNot Nothing AndAlso CInt(IsNull(drActual.Item("IdPais"), 0)) = RecursosFE.ComunFE.Datos.Paises.Espana Then
             uxlblProvincia.Enabled = True
             uxcmbProvincia.Enabled = True
             If uxcmbProvincia.Items.Count > 0 Then
