@@ -73,8 +73,8 @@ Public Class EnviosMaterialModiForm
 
             Else
                 MsgBox("Este curso no tiene materiales asignados.", MsgBoxStyle.Information, "Información")
-                If Not Me.IsHandleCreated Then
-                    Me.Close()
+                If Me.IsHandleCreated Then
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 End If
             End If
 
@@ -159,6 +159,7 @@ Public Class EnviosMaterialModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
 
