@@ -123,6 +123,7 @@ Public Class FechaEntregaDocumentosModiForm
             Me.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Call ControlErrores.Log(ex, Me)
         End Try
     End Sub
