@@ -139,7 +139,7 @@ Public Class GestionBonosForm
         uxgrd.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
 
         ' Pintamos el literal del grupo de columnas
-        Dim StrFmt As New StringFormat
+        Using StrFmt As New StringFormat, backBrush As New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.BackColor), foreBrush As New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.ForeColor)
         StrFmt.Alignment = StringAlignment.Center
         StrFmt.LineAlignment = StringAlignment.Center
         Dim index1, index2 As Integer
@@ -160,14 +160,14 @@ Public Class GestionBonosForm
             If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
         Next
         Rect.Width -= 3
-        ' "/" gives a Double that is rounded on assignment. A 50-pixel header gives 17 + 3 = 20
-        ' pixels here, and 17 - 3 = 14 for the other two bands.
-        Rect.Height = (Rect.Height / 3) + 3
+        ' "/" gives a Double that is rounded on assignment. A 50-pixel header gives 17 - 3 = 14
+        ' pixels here, as for the other two bands.
+        Rect.Height = (Rect.Height / 3) - 3
 
         'Pintamos el recuadro
-        e.Graphics.FillRectangle(New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.BackColor), Rect)
+        e.Graphics.FillRectangle(backBrush, Rect)
         'Pintamos el literal del grupo de columnas
-        e.Graphics.DrawString("Cliente", uxgrd.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.ForeColor), Rect, StrFmt)
+        e.Graphics.DrawString("Cliente", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
 
 
         ''Segundo grupo
@@ -186,9 +186,9 @@ Public Class GestionBonosForm
         Rect.Height = (Rect.Height / 3) - 3
 
         'Pintamos el recuadro
-        e.Graphics.FillRectangle(New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.BackColor), Rect)
+        e.Graphics.FillRectangle(backBrush, Rect)
         'Pintamos el literal del grupo de columnas
-        e.Graphics.DrawString("Curso bonificado", uxgrd.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.ForeColor), Rect, StrFmt)
+        e.Graphics.DrawString("Curso bonificado", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
 
 
         'terecer cabecera
@@ -208,9 +208,10 @@ Public Class GestionBonosForm
         Rect.Height = (Rect.Height / 3) - 3
 
         'Pintamos el recuadro
-        e.Graphics.FillRectangle(New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.BackColor), Rect)
+        e.Graphics.FillRectangle(backBrush, Rect)
         'Pintamos el literal del grupo de columnas
-        e.Graphics.DrawString("Curso regalo", uxgrd.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.ForeColor), Rect, StrFmt)
+        e.Graphics.DrawString("Curso regalo", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
+        End Using
 
     End Sub
     ''' <summary>
