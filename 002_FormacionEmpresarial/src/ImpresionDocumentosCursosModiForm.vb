@@ -412,6 +412,7 @@ Public Class ImpresionDocumentosCursosModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Call Log(ex, Me)
         End Try
 
@@ -684,7 +685,7 @@ Public Class ImpresionDocumentosCursosModiForm
 
                 drFila = myDataTableDocumentosCurso.Rows(e.RowIndex)
 
-                If CStr(drFila("Version")) <> CStr(drFila("VersionDescargada")) Then
+                If CStr(IsNullOrNothing(drFila("Version"), String.Empty)) <> CStr(drFila("VersionDescargada")) Then
 
                     If IsNumeric(drFila("Version")) AndAlso CInt(drFila("Version")) > 0 Then
 
@@ -899,7 +900,7 @@ Public Class ImpresionDocumentosCursosModiForm
                             Dim sAlumnos As String = String.Empty
                             Dim sDocentes As String = String.Empty
 
-                            If Not enBlanco OrElse drRegistroDocumento.Item("CampoVisualizar") IsNot DBNull.Value Then
+                            If Not enBlanco AndAlso drRegistroDocumento.Item("CampoVisualizar") IsNot DBNull.Value Then
 
                                 sCampo = CStr(drRegistroDocumento.Item("CampoVisualizar"))
 
@@ -996,7 +997,7 @@ Public Class ImpresionDocumentosCursosModiForm
                                 End Select
 
                             Else
-                                'Visualización en blanco sin campo asociado al informe.
+                                'Visualización en blanco o sin campo asociado al informe.
                                 sCampo = "0 = 1"
                             End If
 

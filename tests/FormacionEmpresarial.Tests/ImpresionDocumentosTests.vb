@@ -35,11 +35,12 @@ Public Class ImpresionDocumentosTests
         Assert.That(Ayuda.FilasVisor(visor).Rows.Cast(Of DataRow)().Select(Function(f) f(columna)), [Is].EqualTo({valor}))
     End Sub
 
-    ''' <summary>Incidencia 7: la vista en blanco de un documento sin campo de filtro no muestra registros (0 = 1).</summary>
-    <Test>
-    Public Sub VistaEnBlancoSinRegistros()
+    ''' <summary>Incidencia 7: la vista en blanco de un documento, sin campo de filtro (6) o con él (1), no muestra registros (0 = 1).</summary>
+    <TestCase(6)>
+    <TestCase(1)>
+    Public Sub VistaEnBlancoSinRegistros(idDocumento As Integer)
         Dim impresion As Form = AbreImpresion("uxToolStripButtonImprimirDocumentos")
-        MarcaDocumento(impresion, 6)
+        MarcaDocumento(impresion, idDocumento)
         Dim visor As VisualizadorForm = CType(Ayuda.Pulsar(impresion, "uxbtnVisualizarEnBlanco"), VisualizadorForm)
         Assert.That(visor.Filtro, [Is].EqualTo("0 = 1"))
         Assert.That(Ayuda.FilasVisor(visor).Rows, Has.Count.EqualTo(0))
