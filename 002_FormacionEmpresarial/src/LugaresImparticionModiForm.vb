@@ -220,7 +220,7 @@ Public Class LugaresImparticionModiForm
         Dim myRow As DataRow = CogeRegistroActual(uxcmbPais)
         ' Only IdPais 60 uses provinces. Any other country disables the province box and clears
         ' its selection. A missing row counts as 0.
-        If IsNull(myRow.Item("IdPais"), 0) = 60 Then 'Si es de España.
+        If myRow IsNot Nothing AndAlso IsNull(myRow.Item("IdPais"), 0) = 60 Then 'Si es de España.
             uxlblProvincia.Enabled = True
             uxcmbProvincia.Enabled = True
             uxcmbProvincia.SelectedIndex = 0
