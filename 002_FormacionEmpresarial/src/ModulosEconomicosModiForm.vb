@@ -29,9 +29,9 @@ Public Class ModulosEconomicosModiForm
 
             If myDataTable.Rows.Count > 0 Then
                 With myDataTable.Rows(0)
-                    ' Only the year is stored, so today's day and month are added to build a full
+                    ' Only the year is stored, so the first of January is added to build a full
                     ' date the picker can show.
-                    Dim sDate As String = Date.Now.Day & "/" & Date.Now.Month & "/" & CStr(.Item(uxpckAño.NombreCampo))
+                    Dim sDate As String = "1/1/" & CStr(.Item(uxpckAño.NombreCampo))
                     uxpckAño.DateTimePicker.Value = CDate(sDate)
                     ControlUX.PonerValor(.Item(uxnumPresencialBasico.NombreCampo), uxnumPresencialBasico)
                     ControlUX.PonerValor(.Item(uxnumPresencialMedioSuperior.NombreCampo), uxnumPresencialMedioSuperior)
@@ -97,6 +97,7 @@ Public Class ModulosEconomicosModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
 
         End Try
