@@ -63,6 +63,7 @@ Public Class PartidasModiForm
             Me.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
