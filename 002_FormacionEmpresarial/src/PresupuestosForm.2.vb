@@ -264,17 +264,17 @@ Partial Public Class PresupuestosForm
             If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor
 
+                ' If this call throws, the catch logs it and the row stays in the grid, so the
+                ' grid never shows a delete that did not reach the database.
+                Datos.Execute(ProcDelete, NombreId, CStr(oRow(NombreIdRegistro)))
+
                 ' A history entry is written only for budgets linked to a course, and it is
-                ' written before the delete, while the row still has its data.
+                ' written after the database delete, while the row still has its data.
                 If Not oRow("IdCurso") Is System.DBNull.Value Then
                     Datos.HistoricoDelete(1, oRow("IdPresupuesto"), Declaraciones.GLOBAL_IdUsuario, _
                                   Declaraciones.GLOBAL_IdTipoUsuario, oRow("Numero"))
 
                 End If
-
-                ' If this call throws, the catch logs it and the row stays in the grid, so the
-                ' grid never shows a delete that did not reach the database.
-                Datos.Execute(ProcDelete, NombreId, CStr(oRow(NombreIdRegistro)))
 
                 ' The row is marked deleted only after the database delete, and every value read
                 ' from it (IdCurso, IdPresupuesto, Numero, the id) is taken before this line.
@@ -289,6 +289,7 @@ Partial Public Class PresupuestosForm
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
