@@ -31,6 +31,7 @@ Partial Public Class PresupuestosForm
                 myModiForm.DataTablePresupuestos = DataTable.Copy
                 myModiForm.ShowDialog()
                 IdPropuesta = myModiForm.Id
+                myModiForm.Dispose()
                 Me.Cursor = Cursors.WaitCursor
                 ' An Id of zero means no proposal was saved, so the grid is left unchanged.
                 If Not IdPropuesta = 0 Then
@@ -271,6 +272,9 @@ Partial Public Class PresupuestosForm
 
                 myGestorWord.MuestraWord()
                 Me.Cursor = Cursors.Default
+            Else
+                Me.Cursor = Cursors.Default
+                MsgBox("No hay datos para exportar.", MsgBoxStyle.Information, "Información")
             End If
 
         Catch ex As Exception
