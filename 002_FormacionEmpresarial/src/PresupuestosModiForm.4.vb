@@ -222,6 +222,7 @@ Partial Public Class PresupuestosModiForm
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
