@@ -166,6 +166,8 @@ Partial Public Class PresupuestosModiForm
                     ' ValidarPartida returns True when there is an error, so True aborts the add.
                     If ValidarPartida() Then Exit Sub
 
+                    Dim cantidad As Integer = CInt(uxtxtCantidad.Text)
+
                     ' NewRow is appended at the end, so the last index is the row just added. It
                     ' is filled after being added to the table.
                     myDataTablePartidas.Rows.Add(myDataTablePartidas.NewRow)
@@ -187,9 +189,9 @@ Partial Public Class PresupuestosModiForm
                     fila.Item("Precio") = uxnumPrecio.Value
                     fila.Item("IdTipoTarifa") = uxcmbTipoTarifa.SelectedValue
                     fila.Item("TipoTarifa") = uxcmbTipoTarifa.Text
-                    ' Cantidad must parse as an integer. Otherwise the exception is logged and the
-                    ' row already added keeps only the fields set before this line.
-                    fila.Item("Cantidad") = CInt(uxtxtCantidad.Text)
+                    ' Cantidad must parse as an integer. It is parsed before the row is added, so
+                    ' an invalid value is logged and no row is added.
+                    fila.Item("Cantidad") = cantidad
                     ' Importe is copied as shown in uxtxtImporte and is not recomputed from price
                     ' and quantity here.
                     fila.Item("Importe") = uxtxtImporte.Text
@@ -199,6 +201,8 @@ Partial Public Class PresupuestosModiForm
                     TotalImportePartidas()
                 Else
                     If ValidarManual() Then Exit Sub
+
+                    Dim cantidad As Integer = CInt(uxtxtCantidad.Text)
 
                     myDataTablePartidas.Rows.Add(myDataTablePartidas.NewRow)
                     Dim filaNumero As Integer = myDataTablePartidas.Rows.Count - 1
@@ -211,7 +215,7 @@ Partial Public Class PresupuestosModiForm
                     fila.Item("Precio") = uxnumPrecio.Value
                     fila.Item("IdTipoTarifa") = uxcmbTipoTarifa.SelectedValue
                     fila.Item("TipoTarifa") = uxcmbTipoTarifa.Text
-                    fila.Item("Cantidad") = CInt(uxtxtCantidad.Text)
+                    fila.Item("Cantidad") = cantidad
                     fila.Item("Importe") = uxtxtImporte.Text
 
                     'Reinicio de los datos de partida
@@ -235,6 +239,8 @@ Partial Public Class PresupuestosModiForm
                 If CInt(uxcmbTipo.Valor) = 0 Then 'partida
                     If ValidarPartida() Then Exit Sub
 
+                    Dim cantidad As Integer = CInt(uxtxtCantidad.Text)
+
                     myDataRowPartida("IdTipoPartida") = uxcmbTiposPartida.SelectedValue
                     ' Clearing the material ids keeps exactly one of IdTipoPartida and
                     ' IdTipoManual set, which the grid click relies on to tell the two kinds
@@ -252,11 +258,13 @@ Partial Public Class PresupuestosModiForm
                     myDataRowPartida("Precio") = uxnumPrecio.Value
                     myDataRowPartida("IdTipoTarifa") = uxcmbTipoTarifa.SelectedValue
                     myDataRowPartida("TipoTarifa") = uxcmbTipoTarifa.Text
-                    myDataRowPartida("Cantidad") = CInt(uxtxtCantidad.Text)
+                    myDataRowPartida("Cantidad") = cantidad
                     myDataRowPartida("Importe") = uxtxtImporte.Text
 
                 Else 'material
                     If ValidarManual() Then Exit Sub
+
+                    Dim cantidad As Integer = CInt(uxtxtCantidad.Text)
 
                     ' Clearing the cost-item ids keeps exactly one of IdTipoPartida and
                     ' IdTipoManual set, which the grid click relies on to tell the two kinds
@@ -270,7 +278,7 @@ Partial Public Class PresupuestosModiForm
                     myDataRowPartida("Precio") = uxnumPrecio.Value
                     myDataRowPartida("IdTipoTarifa") = uxcmbTipoTarifa.SelectedValue
                     myDataRowPartida("TipoTarifa") = uxcmbTipoTarifa.Text
-                    myDataRowPartida("Cantidad") = CInt(uxtxtCantidad.Text)
+                    myDataRowPartida("Cantidad") = cantidad
                     myDataRowPartida("Importe") = uxtxtImporte.Text
                 End If
 
