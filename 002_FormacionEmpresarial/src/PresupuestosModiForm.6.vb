@@ -303,7 +303,7 @@ Partial Public Class PresupuestosModiForm
 
             ' A blank or zero final handling price shows 0 instead of dividing by it.
             If Not String.IsNullOrEmpty(uxtxtPrecioFinalGB.Text) AndAlso _
-                CInt(uxtxtPrecioFinalGB.Text) <> 0 Then
+                CDec(uxtxtPrecioFinalGB.Text) <> 0 Then
 
                 ' This is the handling cost's share of the final handling price. For example, 150
                 ' of 600 gives 25.00.
