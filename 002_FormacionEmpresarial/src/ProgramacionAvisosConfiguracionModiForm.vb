@@ -184,7 +184,8 @@ Public Class ProgramacionAvisosConfiguracionModiForm
 
 
         Catch ex As Exception
-            Comun.ControlErrores.Log(ex, Me)
+            ' Guardar registra el error y deja el formulario abierto
+            Throw
         End Try
 
     End Sub
