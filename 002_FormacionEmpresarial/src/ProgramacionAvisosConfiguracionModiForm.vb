@@ -167,16 +167,16 @@ Public Class ProgramacionAvisosConfiguracionModiForm
                 Comun.Datos.Execute(Me.ProcUpdate, gParametros)
             Else
                 gParametros.Add("@IdAvisoPorMail", Me.iIdAvisoPorMail)
-                If Not Me.uxcboCuentaCorreo.Valor Is DBNull.Value Then
+                If Not (Me.uxcboCuentaCorreo.Valor Is Nothing Or Me.uxcboCuentaCorreo.Valor Is DBNull.Value) Then
                     Me.iIdAvisoPorMailCuenta = CInt(Me.uxcboCuentaCorreo.Valor)
                     Me.sCuentaCorreo = "(P) " + Me.uxcboCuentaCorreo.ComboBox.Text
                 Else
                     ' No account is picked for this notice, so the combo falls back to the general
                     ' account from the loaded row, and the "(G)" prefix reports that. The
                     ' @IdAvisoPorMailCuenta parameter was added before this reset and keeps the
-                    ' empty value.
+                    ' empty value, and the notice's own account id stays 0.
                     Comun.ControlUX.PonerValor(Me.myDataTable.Rows(0).Item("idAvisoPorMailCuenta"), Me.uxcboCuentaCorreo)
-                    Me.iIdAvisoPorMailCuenta = CInt(Me.uxcboCuentaCorreo.Valor)
+                    Me.iIdAvisoPorMailCuenta = 0
                     Me.sCuentaCorreo = "(G) " + Me.uxcboCuentaCorreo.ComboBox.Text
                 End If
                 Comun.Datos.Execute("up_fe_avisosPorMail_Update_Cuenta", gParametros)

@@ -88,11 +88,13 @@ Public Class ProgramacionAvisosForm
             End If
             dr("CuentaCorreo") = myProgramacionAvisosConfiguracionModiForm.CuentaCorreo
         Else
-            ' Only rows still on the general account (id 0 and a CuentaCorreo starting with "(G)")
+            ' Only rows still on the general account (no id or id 0, and a CuentaCorreo starting with "(G)")
             ' take the new general account name. Rows with their own account keep it.
-            If CInt(dr("IdAvisoPorMailCuenta")) = 0 And Strings.Left(CType(dr("CuentaCorreo"), String), 3) = "(G)" Then
-                dr("CuentaCorreo") = myProgramacionAvisosConfiguracionModiForm.CuentaCorreo
-            End If
+            For Each fila As DataRow In dr.Table.Rows
+                If (IsDBNull(fila("IdAvisoPorMailCuenta")) OrElse CInt(fila("IdAvisoPorMailCuenta")) = 0) And Strings.Left(CType(fila("CuentaCorreo"), String), 3) = "(G)" Then
+                    fila("CuentaCorreo") = myProgramacionAvisosConfiguracionModiForm.CuentaCorreo
+                End If
+            Next
         End If
 
     End Sub

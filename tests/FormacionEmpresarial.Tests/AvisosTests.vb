@@ -114,6 +114,27 @@ Public Class AvisosTests
         Datos.Execute("up_fe_avisosPorMailConfiguracion_Update", "@IdAvisoPorMailConfiguracion", 1, "@IdAvisoPorMailCuenta", 1)
     End Sub
 
+    ''' <summary>La cuenta general nueva se ve en todas las filas sin cuenta propia, no solo en la actual, y sigue tras guardar sin cambios la de una de ellas.</summary>
+    <Test>
+    Public Sub ConfiguracionGeneralCambiaLaCuentaDeLasFilasSinCuentaPropia()
+        Dim propia As Object = Ayuda.Consulta("up_fe_AvisosPorMail_Select", "@IdAvisoPorMail", 2).Rows(0)("IdAvisoPorMailCuenta")
+        Dim lista As Form = AbreLista()
+        Dim sinCuenta As DataRowView = Elige(lista, "Aviso de bonos caducados")
+        Dim seleccionado As Form = Ayuda.Pulsar(lista, "uxToolStripButtonConfigurarSeleccionado")
+        CType(Ayuda.Buscar(seleccionado, "uxcboCuentaCorreo"), LabelCombo).Valor = DBNull.Value
+        Ayuda.Guardar(seleccionado)
+        Elige(lista, "Aviso de cursos que empiezan")
+        Dim ficha As Form = Ayuda.Pulsar(lista, "uxToolStripButtonConfigurarGeneral")
+        CType(Ayuda.Buscar(ficha, "uxcboCuentaCorreo"), LabelCombo).Valor = 2
+        Ayuda.Guardar(ficha)
+        Dim general As Object = sinCuenta("CuentaCorreo")
+        Elige(lista, "Aviso de bonos caducados")
+        Ayuda.Guardar(Ayuda.Pulsar(lista, "uxToolStripButtonConfigurarSeleccionado"))
+        Datos.Execute("up_fe_avisosPorMailConfiguracion_Update", "@IdAvisoPorMailConfiguracion", 1, "@IdAvisoPorMailCuenta", 1)
+        Datos.Execute("up_fe_avisosPorMail_Update_Cuenta", "@IdAvisoPorMail", 2, "@IdAvisoPorMailCuenta", propia)
+        Assert.That({general, sinCuenta("CuentaCorreo")}, [Is].All.EqualTo("(G) " & CStr(Ayuda.Consulta("up_avisosPorMailCuentas_Select", "@idAvisoPorMailCuenta", 2).Rows(0)("cuentaCorreo"))))
+    End Sub
+
     ''' <summary>Configurar seleccionado: la cuenta propia del aviso elegido se guarda y se ve en su fila.</summary>
     <Test>
     Public Sub ConfiguracionDelAvisoElegidoGuardaSuCuenta()
