@@ -163,7 +163,7 @@ Public Class ProgramacionAvisosModiForm
                     uxErrorProvider.SetError(uxtxtTextoMail, "Por favor, introduzca un texto del aviso.")
                     ValidarDatos = False
                 Else
-                    uxErrorProvider.SetError(uxtxtConsultaTextoMail, String.Empty)
+                    uxErrorProvider.SetError(uxtxtTextoMail, String.Empty)
 
 
                     ' Once the alert is valid, every field that does not apply is emptied. This
