@@ -167,6 +167,7 @@ Public Class TiposModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
 
@@ -184,7 +185,7 @@ Public Class TiposModiForm
             ' El campo nombre sólo se valida para el resto de definiciones.
             If iIdTipoDefinicion <> TipoDefinicion.AcuerdoPorcentajeCualificacion Then
                 ' El nombre es obligatorio.
-                If String.IsNullOrEmpty(uxTextBoxNombre.Text) Then
+                If String.IsNullOrEmpty(uxTextBoxNombre.Text.Trim()) Then
                     uxErrorProvider.SetError(uxTextBoxNombre, "Por favor, introduzca un nombre.")
                     Validacion = False
                 Else

@@ -62,4 +62,14 @@ Public Class TiposTests
         Assert.That(Ayuda.Buscar(ficha, "uxTextBoxNombre").Enabled, [Is].False)
     End Sub
 
+    <Test>
+    Public Sub TipoConNombreDeSoloEspaciosNoSeGuarda()
+        Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirMenu("uxMenuTiposLlamadas"), "uxToolStripButtonNuevo")
+        Dim nombre As Control = Ayuda.Buscar(ficha, "uxTextBoxNombre")
+        nombre.Text = "   "
+        Ayuda.Contestar(DialogResult.Yes, Sub() Ayuda.Pulsar(ficha, "uxButtonGuardar"))
+        Assert.That(ficha.IsDisposed, [Is].False)
+        Assert.That(CType(Ayuda.Miembro(ficha, "uxErrorProvider"), ErrorProvider).GetError(nombre), [Is].Not.Empty)
+    End Sub
+
 End Class
