@@ -28,9 +28,11 @@ Namespace ComunFE
             ' with nothing saved and no message.
             If numeroAlumnos <= 0 Then
                 MsgBox("El numero de alumnos debe ser mayor que 0.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Atención")
+                objExcel.Quit()
                 Exit Sub
             End If
 
+            Try
             'Abrimos el fichero.
             With objExcel
                 .SheetsInNewWorkbook = 1
@@ -162,7 +164,7 @@ DatosAlumnoCorrectos:
                     End If
 
                     ' Comprobamos si existe el alumno
-                    dtExistePersona = Recursos.Comun.Datos.Select("up_fe_Alumnos_Select", "@Documento", hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString)
+                    dtExistePersona = Recursos.Comun.Datos.Select("up_fe_Alumnos_Select", "@Documento", Convert.ToString(hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value))
                     ' The student is matched by document number, and the first match gives
                     ' idAlumno. A value of 0 below means no student with that document exists yet.
                     If dtExistePersona.Rows.Count > 0 Then
@@ -175,7 +177,7 @@ DatosAlumnoCorrectos:
                     If idAlumno <> 0 Then
                         dtIntroducido = Recursos.Comun.Datos.Select("up_fe_CursosAlumnos_Select", "@IdAlumno", idAlumno, "@IdCurso", idCurso)
                         If Not dtIntroducido Is Nothing AndAlso dtIntroducido.Rows.Count > 0 Then
-                            det &= " - El alumno con documento '" & hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString & "' ya fue introducido en el curso." & vbNewLine
+                            det &= " - El alumno con documento '" & Convert.ToString(hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value) & "' ya fue introducido en el curso." & vbNewLine
                         End If
                     End If
 
@@ -323,6 +325,10 @@ DatosEmpresaCorrectos:
                 .Visible = True
 
             End With
+            Catch
+                objExcel.Quit()
+                Throw
+            End Try
 
             ' Only the local references are dropped. The Excel instance keeps running.
             objExcel = Nothing
