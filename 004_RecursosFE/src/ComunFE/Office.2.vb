@@ -19,6 +19,7 @@ Namespace ComunFE
             Dim dtIntroducido As DataTable
             Dim det As String = String.Empty
             Dim hoja As Object
+            Dim documentosAlumnos As New System.Collections.Generic.HashSet(Of String)
 
             ' Student data starts at spreadsheet row 3. With numeroAlumnos = 5, rows 3 to 7 are
             ' read, in both the check loop and the insert loop.
@@ -62,6 +63,8 @@ Namespace ComunFE
                             idTipoDocumentoIdentificacion = 12
                         Case "CIF"
                             idTipoDocumentoIdentificacion = 10
+                        Case Else
+                            idTipoDocumentoIdentificacion = 0
                     End Select
                     'Comprobamos que la empresa exista
                     oParametros = New Recursos.Comun.Datos.GestorParametros
@@ -179,6 +182,9 @@ DatosAlumnoCorrectos:
                         If Not dtIntroducido Is Nothing AndAlso dtIntroducido.Rows.Count > 0 Then
                             det &= " - El alumno con documento '" & Convert.ToString(hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value) & "' ya fue introducido en el curso." & vbNewLine
                         End If
+                    End If
+                    If Not Recursos.Comun.Datos.IsNullOrNothingOrEmpty(hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value) AndAlso Not documentosAlumnos.Add(hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString) Then
+                        det &= " - El alumno con documento '" & hoja.Cells(fila, Office.ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString & "' está repetido en el fichero." & vbNewLine
                     End If
 
                     If Not Recursos.Comun.Datos.IsNullOrNothingOrEmpty(hoja.Cells(fila, Office.ColumnasExcelAlumnos.EmailAlumnoCurso).Value) Then

@@ -72,6 +72,7 @@ Partial Public Class Office
             Dim gp As GestorParametros
             Dim dtAlumnos As DataTable
             Dim alumnoYaExiste As Boolean
+            Dim documentosAlumnos As New System.Collections.Generic.List(Of String)
 
             'Iniciamos las cadenas
             Dim mensaje As String = String.Empty
@@ -92,8 +93,8 @@ Partial Public Class Office
             'RECORREMOS TODOS LOS ELEMENTOS
             For c = RowIni To numFilas + RowIni - 1
 
-                ' A type other than the four listed keeps idTipoDocumento from the previous row,
-                ' or 0 on the first row. An empty type is also reported further down.
+                ' A type other than the four listed sets idTipoDocumento to 0. An empty type is
+                ' also reported further down.
                 Select Case hojaExcel.Cells(c, ColumnasExcelAlumnos.TipoDocumentoEmpresa).Value
                     Case "DNI"
                         idTipoDocumento = 9
@@ -103,6 +104,8 @@ Partial Public Class Office
                         idTipoDocumento = 12
                     Case "CIF"
                         idTipoDocumento = 10
+                    Case Else
+                        idTipoDocumento = 0
                 End Select
 
                 gp = New GestorParametros
@@ -202,7 +205,16 @@ Partial Public Class Office
                 End If
 
                 'Obtener si el empleado ya está dado de alta, por el DNI del alumno
-                dtAlumnos = [Select]("up_fe_Alumnos_Select", "@Documento", hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString)
+                If IsNullOrNothingOrEmpty(hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value) Then
+                    dtAlumnos = New DataTable
+                Else
+                    dtAlumnos = [Select]("up_fe_Alumnos_Select", "@Documento", hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString)
+                    If documentosAlumnos.Contains(hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString) Then
+                        mensaje += " - El alumno con documento '" & hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString & "' está repetido en el fichero." & vbNewLine
+                    Else
+                        documentosAlumnos.Add(hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString)
+                    End If
+                End If
                 If dtAlumnos.Rows.Count > 0 Then
                     idAlumno = dtAlumnos.Rows(0)("IdAlumno")
                 Else
@@ -215,9 +227,9 @@ Partial Public Class Office
                 If idAlumno <> 0 Then
                     'Si ya está introducido en este curso
                     dtCursoAlumnosExp = [Select]("up_fe_CursosAlumnos_Select", "@IdAlumno", idAlumno, "@IdCurso", gestorDocumentos.Id)
-                    ' Only enrolments already in the database are found. Two rows with the same
-                    ' document in one file both pass, because nothing is inserted until every row
-                    ' has been checked.
+                    ' Only enrolments already in the database are found here. A document repeated
+                    ' within the file is reported above, because nothing is inserted until every
+                    ' row has been checked.
                     If dtCursoAlumnosExp IsNot Nothing AndAlso dtCursoAlumnosExp.Rows.Count > 0 Then
                         mensaje += " - El alumno con documento '" & hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString & "' ya fue introducido en el curso." & vbNewLine
                     End If
@@ -359,6 +371,10 @@ Partial Public Class Office
         Catch ex As Exception
             ' Any exception in either pass ends here and is logged.
             LogModulo(ex)
+            Try
+                aplicacionExcel.Quit()
+            Catch
+            End Try
         End Try
 
     End Sub 'ImportarExcelAlumnos
