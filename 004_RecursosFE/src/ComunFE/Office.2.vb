@@ -249,6 +249,9 @@ DatosEmpresaCorrectos:
                     If Recursos.Comun.Datos.IsNullOrNothingOrEmpty(hoja.Cells(fila, Office.ColumnasExcelAlumnos.RazonSocialEmpresa).Value) Then
                         det &= " - No ha introducido la razón social de la empresa." & vbNewLine
                     End If
+                    If Not Recursos.Comun.Datos.IsNullOrNothingOrEmpty(hoja.Cells(fila, Office.ColumnasExcelAlumnos.HorasAportacionPrivada).Value) AndAlso Not IsNumeric(hoja.Cells(fila, Office.ColumnasExcelAlumnos.HorasAportacionPrivada).Value) Then
+                        det &= " - Las horas de aportación privada del alumno son incorrectas." & vbNewLine
+                    End If
                 Next
 
                 ' Rows are saved only when no problem was found in any row. Each row is read again

@@ -293,6 +293,10 @@ Partial Public Class Office
                     mensaje += " - No ha introducido la razón social de la empresa." & vbNewLine
                 End If
 
+                If Not IsNullOrNothingOrEmpty(hojaExcel.Cells(c, ColumnasExcelAlumnos.HorasAportacionPrivada).Value) AndAlso Not IsNumeric(hojaExcel.Cells(c, ColumnasExcelAlumnos.HorasAportacionPrivada).Value) Then
+                    mensaje += " - Las horas de aportación privada del alumno son incorrectas." & vbNewLine
+                End If
+
             Next
 
             ' All or nothing: a single message from any row cancels the whole import, and no
@@ -333,7 +337,8 @@ Partial Public Class Office
                     gp.Add("@@TelefonoAlumnoCurso", hojaExcel.Cells(c, ColumnasExcelAlumnos.TelefonoAlumnoCurso).Value, SqlDbType.VarChar)
                     gp.Add("@@TelefonoMovilAlumnoCurso", hojaExcel.Cells(c, ColumnasExcelAlumnos.TelefonoMovilAlumnoCurso).Value, SqlDbType.VarChar)
                     gp.Add("@@EmailAlumnoCurso", hojaExcel.Cells(c, ColumnasExcelAlumnos.EmailAlumnoCurso).Value, SqlDbType.VarChar)
-                    ' The only numeric parameter. This cell is not validated above.
+                    ' The only numeric parameter. The first pass checks that a non-empty cell
+                    ' here is numeric.
                     gp.Add("@@HorasAportacionPrivada", hojaExcel.Cells(c, ColumnasExcelAlumnos.HorasAportacionPrivada).Value, SqlDbType.Decimal)
                     gp.Add("@@TipoDocumentoEmpresa", hojaExcel.Cells(c, ColumnasExcelAlumnos.TipoDocumentoEmpresa).Value, SqlDbType.VarChar)
                     gp.Add("@@DocumentoEmpresa", hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoEmpresa).Value, SqlDbType.VarChar)

@@ -107,6 +107,9 @@ Namespace ComunFE
                     incidencias &= " - No se pueden introducir alumnos en el curso porque está bonificado." & vbNewLine
                 End If
 
+                Dim documentosLeidos As New System.Collections.Generic.HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+                Dim emailsNuevos As New System.Collections.Generic.HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+
                 For Each row As DataRow In tabla.Rows
                     Dim ParamsCliente As New GestorParametros()
                     ' DataRow lookups ignore case when column names differ only by case, so "Cif"
@@ -187,13 +190,16 @@ Namespace ComunFE
                         IdAlumno = 0
                     End If
 
-                    ' Duplicates are checked only against students already recorded in this
-                    ' course, not against other rows of the same sheet.
+                    ' Duplicates are checked against students already recorded in this course
+                    ' and against other rows of the same sheet.
                     If IdAlumno <> 0 Then
                         Dim orowCursoAlumnos As DataRow = SelectRegistro("up_fe_CursosAlumnos_Select", "@IdAlumno", IdAlumno, "@IdCurso", gestorDocumentos.Id)
                         If Not orowCursoAlumnos Is Nothing Then
                             incidencias += " - El alumno con documento '" & row("Documento") & "' ya fue introducido en el curso." & vbNewLine
                         End If
+                    End If
+                    If Not IsNullOrNothingOrEmpty(row("Documento")) AndAlso Not documentosLeidos.Add(CStr(row("Documento")).Trim()) Then
+                        incidencias += " - El alumno con documento '" & row("Documento") & "' está repetido en el archivo." & vbNewLine
                     End If
 
                     If Not IsNullOrNothingOrEmpty(row("E-mail (no pres# o dis#)")) Then
@@ -203,6 +209,8 @@ Namespace ComunFE
                             Dim oAlumnoEmail As DataRow = SelectRegistro("up_fe_Alumnos_Select", "@Email", row("E-mail (no pres# o dis#)"))
                             If Not oAlumnoEmail Is Nothing Then
                                 incidencias += " - El e-mail '" & row("E-mail (no pres# o dis#)") & "' ya está asignado a otro alumno." & vbNewLine
+                            ElseIf Not emailsNuevos.Add(CStr(row("E-mail (no pres# o dis#)")).Trim()) Then
+                                incidencias += " - El e-mail '" & row("E-mail (no pres# o dis#)") & "' está repetido en el archivo." & vbNewLine
                             End If
                         End If
                     End If
@@ -215,6 +223,10 @@ Namespace ComunFE
 
                     If IsNullOrNothingOrEmpty(row("Razón social")) Then
                         incidencias += " - No ha introducido la razón social de la empresa." & vbNewLine
+                    End If
+
+                    If Not IsNullOrNothingOrEmpty(row("Horas aport# privada")) AndAlso Not IsNumeric(row("Horas aport# privada")) Then
+                        incidencias += " - Las horas de aportación privada del alumno son incorrectas." & vbNewLine
                     End If
                 Next
 
@@ -250,8 +262,8 @@ Namespace ComunFE
                         Params.Add("@@TelefonoAlumnoCurso", row("Teléfono"), SqlDbType.VarChar)
                         Params.Add("@@TelefonoMovilAlumnoCurso", row("Tlf# Móvil"), SqlDbType.VarChar)
                         Params.Add("@@EmailAlumnoCurso", row("E-mail (no pres# o dis#)"), SqlDbType.VarChar)
-                        ' Hours are the only field sent as Decimal, so a non-numeric cell here
-                        ' fails only during the insert.
+                        ' Hours are the only field sent as Decimal; the first pass checks that a
+                        ' non-empty cell here is numeric.
                         Params.Add("@@HorasAportacionPrivada", row("Horas aport# privada"), SqlDbType.Decimal)
                         Params.Add("@@DocumentoEmpresa", row("CIF"), SqlDbType.VarChar)
                         Params.Add("@@RazonSocialEmpresa", row("Razón social"), SqlDbType.VarChar)
