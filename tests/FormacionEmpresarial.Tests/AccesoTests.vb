@@ -1,4 +1,4 @@
-''' <summary>Trabajo 1: acceso al programa.</summary>
+''' <summary>Acceso al programa.</summary>
 <TestFixture>
 Public Class AccesoTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 34 a 41: acciones formativas, desde su menú y los botones de su lista.</summary>
+''' <summary>Acciones formativas, desde su menú y los botones de su lista.</summary>
 <TestFixture>
 Public Class AccionesFormativasTests
     Inherits PruebaPrograma
@@ -99,7 +99,7 @@ Public Class AccionesFormativasTests
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Latam", 0).Rows, Has.Count.EqualTo(filas + 1))
     End Sub
 
-    ''' <summary>Trabajo 39: la ficha web se descarga en la carpeta elegida; sin ficha en el FTP, avisa del error.</summary>
+    ''' <summary>La ficha web se descarga en la carpeta elegida; sin ficha en el FTP, avisa del error.</summary>
     <TestCase(1, "A001", True)>
     <TestCase(2, "A002", False)>
     Public Sub FichaWebSeDescargaSiEstaEnElFtp(idAccion As Integer, codigo As String, enFtp As Boolean)
@@ -112,7 +112,7 @@ Public Class AccionesFormativasTests
         Assert.That(File.Exists(destino) AndAlso File.ReadAllText(destino) = "Ficha de " & codigo, [Is].EqualTo(enFtp))
     End Sub
 
-    ''' <summary>Trabajo 40: la columna del estado en el FTP marca cada acción listada.</summary>
+    ''' <summary>La columna del estado en el FTP marca cada acción listada.</summary>
     <Test>
     Public Sub EstadoDeLasFichasEnElFtpSeMarcaEnLaRejilla()
         Ayuda.SubeAlFtp("FichaA001.pdf", Text.Encoding.UTF8.GetBytes("Ficha de A001"))
@@ -127,7 +127,7 @@ Public Class AccionesFormativasTests
     End Sub
 
     ''' <summary>
-    ''' Trabajo 34: la ficha elegida en Pack Pro se sube al FTP al guardar la acción; si el FTP la
+    ''' La ficha elegida en Pack Pro se sube al FTP al guardar la acción; si el FTP la
     ''' rechaza, se avisa del error. En ambos casos la ficha se cierra al terminar.
     ''' </summary>
     <TestCase("formacion", True)>
@@ -156,7 +156,7 @@ Public Class AccionesFormativasTests
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_Select", "@Codigo", "A9" & If(subida, "1", "2")).Rows(0)("NombreArchivoFichaAccionWeb"), [Is].EqualTo(Path.GetFileName(archivo)))
     End Sub
 
-    ''' <summary>Trabajo 34: la pestaña Plataforma lista los cursos del campus de la acción y guarda el elegido.</summary>
+    ''' <summary>La pestaña Plataforma lista los cursos del campus de la acción y guarda el elegido.</summary>
     <Test>
     Public Sub PlataformaDeLaAccionGuardaUnCursoDelCampus()
         Dim ficha As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 2), "uxToolStripButtonModificarAccionCerrada")
@@ -170,7 +170,7 @@ Public Class AccionesFormativasTests
         Assert.That(Ayuda.Consulta("up_fe_AccionesFormativas_CursosPlataforma_Select", "IdAccionFormativa", 2).Rows.Cast(Of DataRow)().Select(Function(f) f("NombreCursoPlataforma")), [Is].EqualTo({"Ofimática básica"}))
     End Sub
 
-    ''' <summary>Trabajo 41: instancias de plataforma e-learning asignadas a la acción.</summary>
+    ''' <summary>Instancias de plataforma e-learning asignadas a la acción.</summary>
     <Test>
     Public Sub InstanciaDePlataformaSeAsignaALaAccion()
         Dim instancias As Form = Ayuda.Pulsar(Ayuda.AbrirEnFila("uxMenuAccionesFormativas", "IdAccionFormativa", 1), "uxToolStripPlataformasInstancias")
@@ -183,7 +183,7 @@ Public Class AccionesFormativasTests
         Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnInstancia").Value), [Is].EqualTo({"Campus"}))
     End Sub
 
-    ''' <summary>Trabajos 36 y 37: lo estándar elegido se asigna a cada acción nueva.</summary>
+    ''' <summary>Lo estándar elegido se asigna a cada acción nueva.</summary>
     <TestCase("uxToolStripDocumentacionEstandar", "uxbtnBuscarDocumentacion", "uxpnlDocumentacion", 112, "IdDocumentacion")>
     <TestCase("uxToolStripDocumentosEstandar", "uxbtnBuscarDocumentos", "uxpnlDocumentos", 111, "IdDocumento")>
     Public Sub EstandarElegidoSeAsignaALaAccionNueva(boton As String, buscar As String, panel As String, idTipo As Integer, columna As String)

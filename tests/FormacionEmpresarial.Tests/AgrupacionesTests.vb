@@ -1,4 +1,4 @@
-''' <summary>Trabajo 16: agrupaciones (convenios), desde su menú.</summary>
+''' <summary>Agrupaciones (convenios), desde su menú.</summary>
 <TestFixture>
 Public Class AgrupacionesTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 76: alertas, desde su menú.</summary>
+''' <summary>Alertas, desde su menú.</summary>
 <TestFixture>
 Public Class AlertasTests
     Inherits PruebaPrograma

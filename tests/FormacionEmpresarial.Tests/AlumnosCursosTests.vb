@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajos 65 a 69: alumnos de cursos (lista), ficha 360° del alumno, matrícula en la plataforma,
+''' Alumnos de cursos (lista), ficha 360° del alumno, matrícula en la plataforma,
 ''' contraseña de la plataforma y baja del alumno, desde Acciones formativas > Cursos > Alumnos de cursos.
 ''' </summary>
 <TestFixture>
@@ -53,7 +53,7 @@ Public Class AlumnosCursosTests
         Assert.That(Matricula(1)("MatriculadoPlataforma"), [Is].EqualTo(0))
     End Sub
 
-    ''' <summary>Incidencia 8: con una contraseña de plataforma errónea en los datos de acceso la plataforma rechaza la sesión.</summary>
+    ''' <summary>Con una contraseña de plataforma errónea en los datos de acceso la plataforma rechaza la sesión.</summary>
     <Test>
     Public Sub PlataformaRechazaElAccesoConContrasenaErronea()
         Dim lista As Form = Ayuda.AbrirEnFila("uxMenuAlumnosCursos", "IdCursoAlumno", 2)

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 64: alumnos (buscar, ver y modificar sus datos), desde su menú.</summary>
+''' <summary>Alumnos (buscar, ver y modificar sus datos), desde su menú.</summary>
 <TestFixture>
 Public Class AlumnosTests
     Inherits PruebaPrograma

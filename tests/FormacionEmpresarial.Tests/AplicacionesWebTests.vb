@@ -1,4 +1,4 @@
-''' <summary>Trabajo 86: aplicaciones web, desde su menú.</summary>
+''' <summary>Aplicaciones web, desde su menú.</summary>
 <TestFixture>
 Public Class AplicacionesWebTests
     Inherits PruebaPrograma

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajos 95 a 97, módulo de archivos: repositorio general (versiones), configuración y
+''' Módulo de archivos: repositorio general (versiones), configuración y
 ''' documentación general de la red de agencias (archivos del convenio al abrir, subida).
 ''' </summary>
 <TestFixture>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajos 92 a 94, avisos automáticos por correo: programación (alta, filtro y contador, ficha que
+''' Avisos automáticos por correo: programación (alta, filtro y contador, ficha que
 ''' no se guarda sin descripción, activar y desactivar), cuenta de envío general y tipos de aviso.
 ''' </summary>
 <TestFixture>

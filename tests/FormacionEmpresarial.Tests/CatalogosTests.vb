@@ -1,4 +1,4 @@
-''' <summary>Trabajo 38: catálogos Pack Pro, desde la lista de acciones formativas.</summary>
+''' <summary>Catálogos Pack Pro, desde la lista de acciones formativas.</summary>
 <TestFixture>
 Public Class CatalogosTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 10 a 15: clientes, clientes de agrupaciones, contactos, datos FTFE y CNAE, desde sus menús.</summary>
+''' <summary>Clientes, clientes de agrupaciones, contactos, datos FTFE y CNAE, desde sus menús.</summary>
 <TestFixture>
 Public Class ClientesTests
     Inherits PruebaPrograma

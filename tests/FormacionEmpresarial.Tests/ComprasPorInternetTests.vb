@@ -1,4 +1,4 @@
-''' <summary>Trabajo 84: solicitudes de servicios de formación (compras por internet), desde su menú.</summary>
+''' <summary>Solicitudes de servicios de formación (compras por internet), desde su menú.</summary>
 <TestFixture>
 Public Class ComprasPorInternetTests
     Inherits PruebaPrograma

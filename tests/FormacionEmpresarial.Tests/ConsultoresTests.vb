@@ -1,4 +1,4 @@
-''' <summary>Trabajos 18 a 21: consultores, su catálogo y documentos de red de agencias y su árbol, desde su menú.</summary>
+''' <summary>Consultores, su catálogo y documentos de red de agencias y su árbol, desde su menú.</summary>
 <TestFixture>
 Public Class ConsultoresTests
     Inherits PruebaPrograma

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajos 12 y 13: clasificaciones de contactos, desde su menú, y contactos con clientes, desde su menú y
+''' Clasificaciones de contactos, desde su menú, y contactos con clientes, desde su menú y
 ''' desde el nombre de formulario que abre la ventana principal (accesos directos).
 ''' </summary>
 <TestFixture>

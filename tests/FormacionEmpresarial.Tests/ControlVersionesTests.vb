@@ -1,4 +1,4 @@
-''' <summary>Trabajo 98: publicación de versiones del programa (Ayuda > Control de versiones).</summary>
+''' <summary>Publicación de versiones del programa (Ayuda > Control de versiones).</summary>
 <TestFixture>
 Public Class ControlVersionesTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 85 y 88: convocatorias web y de Latam, desde sus menús.</summary>
+''' <summary>Convocatorias web y de Latam, desde sus menús.</summary>
 <TestFixture>
 Public Class ConvocatoriasTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 44 a 48: alumnos, docentes, documentación y archivos de un curso, desde la lista de cursos.</summary>
+''' <summary>Alumnos, docentes, documentación y archivos de un curso, desde la lista de cursos.</summary>
 <TestFixture>
 Public Class CursosAlumnosTests
     Inherits PruebaPrograma
@@ -41,7 +41,7 @@ Public Class CursosAlumnosTests
         Return Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1, "@IdAlumno", idAlumno)
     End Function
 
-    ''' <summary>Trabajo 44: el alumno nuevo se crea y se matricula; se modifica y se quita.</summary>
+    ''' <summary>El alumno nuevo se crea y se matricula; se modifica y se quita.</summary>
     <Test>
     Public Sub AlumnoNuevoSeMatriculaSeModificaYSeQuita()
         Dim ventana As Form = AlumnosYDocentes()
@@ -65,7 +65,7 @@ Public Class CursosAlumnosTests
         Assert.That(Matriculas(alumno).Rows, [Is].Empty)
     End Sub
 
-    ''' <summary>Trabajo 44: no se matricula dos veces al mismo alumno ni con una empresa sin presupuesto del curso.</summary>
+    ''' <summary>No se matricula dos veces al mismo alumno ni con una empresa sin presupuesto del curso.</summary>
     <TestCase("00000000T", "B11111119", "El alumno ya está añadido al curso.")>
     <TestCase("87654321X", "B33333337", "No existe ningún presupuesto asignado a este curso con la empresa (cliente) indicada.")>
     Public Sub MatriculaIncorrectaSeRechaza(dni As String, cif As String, aviso As String)
@@ -77,7 +77,7 @@ Public Class CursosAlumnosTests
         Assert.That(Ayuda.Consulta("up_fe_CursosAlumnos_Select", "@IdCurso", 1).Rows, Has.Count.EqualTo(antes))
     End Sub
 
-    ''' <summary>Trabajo 44: «Copiar datos de la empresa» pasa al centro de trabajo el país y la provincia de la empresa.</summary>
+    ''' <summary>«Copiar datos de la empresa» pasa al centro de trabajo el país y la provincia de la empresa.</summary>
     <Test>
     Public Sub DatosDeLaEmpresaSeCopianAlCentroDeTrabajo()
         Dim ficha As Form = Ayuda.Pulsar(AlumnosYDocentes(), "uxToolStripButtonAsignarAlumno")
@@ -89,7 +89,7 @@ Public Class CursosAlumnosTests
         Assert.That({Ayuda.Buscar(ficha, "uxtxtRazonSocialC").Text, centro.ComboBoxProvincia.SelectedValue}, [Is].EqualTo({"Cliente de Ejemplo S.L.", 28}))
     End Sub
 
-    ''' <summary>Trabajo 46: el estado nuevo del alumno se guarda y se ve en la rejilla de alumnos.</summary>
+    ''' <summary>El estado nuevo del alumno se guarda y se ve en la rejilla de alumnos.</summary>
     <Test>
     Public Sub EstadoDelAlumnoSeCambia()
         Dim ventana As Form = AlumnosYDocentes()
@@ -109,7 +109,7 @@ Public Class CursosAlumnosTests
         End Try
     End Sub
 
-    ''' <summary>Trabajo 47: el doble clic cambia la documentación del curso y Guardar la registra.</summary>
+    ''' <summary>El doble clic cambia la documentación del curso y Guardar la registra.</summary>
     <Test>
     Public Sub DocumentacionDelCursoSeRegistra()
         Dim cursos As Form = Ayuda.AbrirCursos(1)
@@ -138,7 +138,7 @@ Public Class CursosAlumnosTests
         Assert.That(curso()("DocumentacionPendiente"), [Is].EqualTo("No"))
     End Sub
 
-    ''' <summary>Trabajo 48: el archivo nuevo del curso se guarda y se lista entre los del curso; el del alumno se copia en su carpeta.</summary>
+    ''' <summary>El archivo nuevo del curso se guarda y se lista entre los del curso; el del alumno se copia en su carpeta.</summary>
     <Test>
     Public Sub ArchivoDelCursoSeGuardaYSeLista()
         Dim ruta As String = Path.Combine(Ayuda.CarpetaNueva("pruebasFE"), "Programa.txt")
@@ -235,7 +235,7 @@ Public Class CursosAlumnosTests
         Return ficha
     End Function
 
-    ''' <summary>Trabajo 45: el docente nuevo se crea y se asigna al curso; se modifica y se quita.</summary>
+    ''' <summary>El docente nuevo se crea y se asigna al curso; se modifica y se quita.</summary>
     <Test>
     Public Sub DocenteNuevoSeAsignaSeModificaYSeQuita()
         Dim ventana As Form = AlumnosYDocentes()
@@ -255,7 +255,7 @@ Public Class CursosAlumnosTests
         Assert.That(asignados().Rows, [Is].Empty)
     End Sub
 
-    ''' <summary>Trabajo 45: el NIF de un docente existente tecleado con espacios lo encuentra: se asigna ese docente y no se crea otro.</summary>
+    ''' <summary>El NIF de un docente existente tecleado con espacios lo encuentra: se asigna ese docente y no se crea otro.</summary>
     <Test>
     Public Sub DocenteConEspaciosEnElNifNoSeDuplica()
         Dim ventana As Form = Ayuda.Pulsar(Ayuda.AbrirCursos(2), "uxToolStripButtonVerAlumnosYDocentes")
@@ -271,7 +271,7 @@ Public Class CursosAlumnosTests
         End Try
     End Sub
 
-    ''' <summary>Trabajo 45: un docente ya asignado al curso no se asigna otra vez.</summary>
+    ''' <summary>Un docente ya asignado al curso no se asigna otra vez.</summary>
     <Test>
     Public Sub DocenteYaAsignadoSeRechaza()
         Dim ficha As Form = FichaDocente(AlumnosYDocentes(), "11111111H")

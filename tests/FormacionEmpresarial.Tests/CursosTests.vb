@@ -1,4 +1,4 @@
-''' <summary>Trabajo 43: cursos, desde su menú.</summary>
+''' <summary>Cursos, desde su menú.</summary>
 <TestFixture>
 Public Class CursosTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 17: delegaciones, desde su menú.</summary>
+''' <summary>Delegaciones, desde su menú.</summary>
 <TestFixture>
 Public Class DelegacionesTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 70–73 y 75 (docentes): lista de docentes de cursos y sus botones.</summary>
+''' <summary>Lista de docentes de cursos y sus botones.</summary>
 <TestFixture>
 Public Class DocentesCursosTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 80: tipos de documentación requerida, desde su menú.</summary>
+''' <summary>Tipos de documentación requerida, desde su menú.</summary>
 <TestFixture>
 Public Class DocumentacionTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 78 y 79: plantillas de documentos y de diplomas, desde su menú.</summary>
+''' <summary>Plantillas de documentos y de diplomas, desde su menú.</summary>
 <TestFixture>
 Public Class DocumentosTests
     Inherits PruebaPrograma

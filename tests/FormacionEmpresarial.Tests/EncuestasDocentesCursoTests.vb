@@ -1,4 +1,4 @@
-''' <summary>Trabajo 63: docentes del curso asignados a los tipos de encuesta, desde la lista de cursos.</summary>
+''' <summary>Docentes del curso asignados a los tipos de encuesta, desde la lista de cursos.</summary>
 <TestFixture>
 Public Class EncuestasDocentesCursoTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 81–83: encuestas, su asignación en Sophia y las respuestas de los cursos, desde sus menús.</summary>
+''' <summary>Encuestas, su asignación en Sophia y las respuestas de los cursos, desde sus menús.</summary>
 <TestFixture>
 Public Class EncuestasTests
     Inherits PruebaPrograma

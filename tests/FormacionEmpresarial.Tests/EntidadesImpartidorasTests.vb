@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajos 22 y 23: entidades impartidoras, desde su menú, y lugares de impartición, desde el
+''' Entidades impartidoras, desde su menú, y lugares de impartición, desde el
 ''' nombre de formulario que abre la ventana principal.
 ''' </summary>
 <TestFixture>

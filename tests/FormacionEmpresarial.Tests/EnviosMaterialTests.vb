@@ -1,4 +1,4 @@
-''' <summary>Trabajos 56 y 57: envíos de material de un curso y listado de envíos de los cursos elegidos.</summary>
+''' <summary>Envíos de material de un curso y listado de envíos de los cursos elegidos.</summary>
 <TestFixture>
 Public Class EnviosMaterialTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 59 a 61: exportaciones XML para la FTFE desde la lista de cursos.</summary>
+''' <summary>Exportaciones XML para la FTFE desde la lista de cursos.</summary>
 <TestFixture>
 Public Class ExportacionFTFETests
     Inherits PruebaPrograma

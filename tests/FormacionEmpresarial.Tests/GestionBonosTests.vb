@@ -1,4 +1,4 @@
-''' <summary>Trabajo 77: bonos de cursos CLUB, desde su menú.</summary>
+''' <summary>Bonos de cursos CLUB, desde su menú.</summary>
 <TestFixture>
 Public Class GestionBonosTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 49 y 50: horario presencial y horario a distancia de un curso, desde la lista de cursos.</summary>
+''' <summary>Horario presencial y horario a distancia de un curso, desde la lista de cursos.</summary>
 <TestFixture>
 Public Class HorariosCursosTests
     Inherits PruebaPrograma

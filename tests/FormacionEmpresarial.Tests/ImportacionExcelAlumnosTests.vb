@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajo 62: importación de alumnos de un curso desde Excel. La lectura del libro por OleDb (ACE) no
+''' Importación de alumnos de un curso desde Excel. La lectura del libro por OleDb (ACE) no
 ''' funciona en Mono: la prueba llega hasta el archivo guardado en el curso y el aviso de esa lectura.
 ''' </summary>
 <TestFixture>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajos 52 a 55: impresión y envío de documentos y diplomas de un curso, fechas de entrega, etiquetas
+''' Impresión y envío de documentos y diplomas de un curso, fechas de entrega, etiquetas
 ''' y direcciones de los alumnos, desde la lista de cursos.
 ''' </summary>
 <TestFixture>
@@ -21,7 +21,7 @@ Public Class ImpresionDocumentosTests
         Ayuda.Llamar(impresion, "uxgrdCursosDocumentos_DoubleClick", documentos, EventArgs.Empty)
     End Sub
 
-    ''' <summary>Trabajo 52 e incidencia 7: fórmula de selección según los datos del documento (curso, acción, docentes).</summary>
+    ''' <summary>Fórmula de selección según los datos del documento (curso, acción, docentes).</summary>
     <TestCase(1, "{vw_fe_Cursos.IdCurso}=1", "Código", "001")>
     <TestCase(3, "{vw_fe_AccionesFormativas.IdAccionFormativa}=1", "Código", "A001")>
     <TestCase(4, "{vw_fe_Cursos.IdCurso}=1", "Código", "001")>
@@ -35,7 +35,7 @@ Public Class ImpresionDocumentosTests
         Assert.That(Ayuda.FilasVisor(visor).Rows.Cast(Of DataRow)().Select(Function(f) f(columna)), [Is].EqualTo({valor}))
     End Sub
 
-    ''' <summary>Incidencia 7: la vista en blanco de un documento, sin campo de filtro (6) o con él (1), no muestra registros (0 = 1).</summary>
+    ''' <summary>La vista en blanco de un documento, sin campo de filtro (6) o con él (1), no muestra registros (0 = 1).</summary>
     <TestCase(6)>
     <TestCase(1)>
     Public Sub VistaEnBlancoSinRegistros(idDocumento As Integer)

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 75: incidencias, desde su menú y desde la lista de cursos.</summary>
+''' <summary>Incidencias, desde su menú y desde la lista de cursos.</summary>
 <TestFixture>
 Public Class IncidenciasTests
     Inherits PruebaPrograma
@@ -28,7 +28,7 @@ Public Class IncidenciasTests
 
     ''' <summary>
     ''' La incidencia de una matrícula lleva los códigos y fechas de su curso, el filtro de código de curso la
-    ''' encuentra y la matrícula queda con incidencias (trabajos 75 y 65).
+    ''' encuentra y la matrícula queda con incidencias.
     ''' </summary>
     <Test>
     Public Sub IncidenciaDelAlumnoTomaSuCursoYLaMatriculaQuedaConIncidencias()

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 58: inspecciones de cursos, desde la lista de cursos.</summary>
+''' <summary>Inspecciones de cursos, desde la lista de cursos.</summary>
 <TestFixture>
 Public Class InspeccionesCursosTests
     Inherits PruebaPrograma

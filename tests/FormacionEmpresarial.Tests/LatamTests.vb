@@ -1,4 +1,4 @@
-''' <summary>Trabajos 87 y 89: catálogo y preinscriptores de Latam, desde sus menús.</summary>
+''' <summary>Catálogo y preinscriptores de Latam, desde sus menús.</summary>
 <TestFixture>
 Public Class LatamTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 74: registro de llamadas, desde su menú.</summary>
+''' <summary>Registro de llamadas, desde su menú.</summary>
 <TestFixture>
 Public Class LlamadasTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajo 42: módulos económicos y sus incrementos, desde su menú.</summary>
+''' <summary>Módulos económicos y sus incrementos, desde su menú.</summary>
 <TestFixture>
 Public Class ModulosEconomicosTests
     Inherits PruebaPrograma

@@ -1,4 +1,4 @@
-''' <summary>Trabajos 90 y 91: plataformas e-learning y sus instancias, desde sus menús.</summary>
+''' <summary>Plataformas e-learning y sus instancias, desde sus menús.</summary>
 <TestFixture>
 Public Class PlataformasElearningTests
     Inherits PruebaPrograma

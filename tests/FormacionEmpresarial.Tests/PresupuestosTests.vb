@@ -1,4 +1,4 @@
-''' <summary>Trabajos 24 a 30: presupuestos y las acciones de su lista, desde su menú.</summary>
+''' <summary>Presupuestos y las acciones de su lista, desde su menú.</summary>
 <TestFixture>
 Public Class PresupuestosTests
     Inherits PruebaPrograma

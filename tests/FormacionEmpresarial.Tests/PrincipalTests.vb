@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Trabajos 2 a 9, la ventana principal: conexión, contraseña, actualización, acerca de, ayuda,
+''' La ventana principal: conexión, contraseña, actualización, acerca de, ayuda,
 ''' manuales, ventanas y fondo, salir y el panel Tareas; y los módulos que carga el acceso.
 ''' </summary>
 <TestFixture>

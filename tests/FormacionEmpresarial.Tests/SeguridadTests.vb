@@ -1,4 +1,4 @@
-''' <summary>Trabajo 99: editor de seguridad (menú Inteco), permisos por usuario, grupo y formulario.</summary>
+''' <summary>Editor de seguridad (menú Inteco), permisos por usuario, grupo y formulario.</summary>
 <TestFixture>
 Public Class SeguridadTests
     Inherits PruebaPrograma

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trabajo 100: listas de tipos de cada definición (TiposForm y TiposModiForm), desde sus menús.
+''' Listas de tipos de cada definición (TiposForm y TiposModiForm), desde sus menús.
 ''' </summary>
 <TestFixture>
 Public Class TiposTests

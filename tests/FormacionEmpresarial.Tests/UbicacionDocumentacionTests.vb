@@ -1,4 +1,4 @@
-''' <summary>Trabajo 51: dónde se guarda la documentación de un curso, desde la lista de cursos.</summary>
+''' <summary>Dónde se guarda la documentación de un curso, desde la lista de cursos.</summary>
 <TestFixture>
 Public Class UbicacionDocumentacionTests
     Inherits PruebaPrograma
