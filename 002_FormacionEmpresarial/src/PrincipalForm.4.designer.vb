@@ -1,4 +1,0 @@
-Partial Class PrincipalForm
-    Inherits Recursos.Comun.ControlUX.GalvaraFormPrincipal
-
-End Class
