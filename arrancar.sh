@@ -6,7 +6,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build FormacionEmpresarial.sln -nologo -clp:ErrorsOnly
-SALIDA=002_FormacionEmpresarial/src/bin/Debug
+SALIDA=FormacionEmpresarial/src/bin/Debug
 cp stubs/FormacionEmpresarial.exe.config stubs/SqlServer/bin/Debug/SqlServerSimulado.dll stubs/SqlServer/forcem2001.txt "$SALIDA/"
 cp stubs/Office/bin/Debug/*.dll "$SALIDA/"
 mkdir -p "$SALIDA/SubirFTP" "$SALIDA/Actualizador" "$SALIDA/ServidorArchivos"
