@@ -32,7 +32,7 @@ Partial Public Class CursosAlumnosModiForm
                 iIdTipoProducto = dt.Rows(0).Item("IdTipoProducto")
             End If
             'Mostrar campos LATAM
-            If iIdTipoProducto = 233 Then
+            If iIdTipoProducto = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                 ' Visibility is only switched on here, never off. For other product types the
                 ' group keeps its designer setting.
                 uxgbxPreinscriptorLatam.Visible = True
@@ -201,7 +201,7 @@ Partial Public Class CursosAlumnosModiForm
             End If
 
             'CAMPO INTRODUCIR DATOS EMPRESA
-            If iIdTipoProducto = 233 Or iIdTipoProducto = 236 Then
+            If iIdTipoProducto = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Or iIdTipoProducto = 236 Then
                 ' The checkbox is shown only for these two product types. It stays in its designer
                 ' state for all others.
                 uxchkIntroducirDatosEmpresa.Visible = True

@@ -312,13 +312,13 @@ Partial Public Class CursosAlumnosModiForm
                 uxgbxDatosCentroTrabajo.Visible = True
 
             Else
-                ' dt starts as an empty table, so any product type other than 233 or 236 loads no
+                ' dt starts as an empty table, so any product type other than eTipoProducto.Producto_Latam or 236 loads no
                 ' company. The company fields then keep their current values while both group
                 ' boxes are hidden.
                 dt = New DataTable
 
                 '12/04/11: Añadimos Cliente según a que curso sea
-                If iIdTipoProducto = 233 Then
+                If iIdTipoProducto = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     dt = Recursos.Comun.Datos.Select("up_fe_Clientes_Select", "@IdCliente", 474297)
                 ElseIf iIdTipoProducto = 236 Then
                     dt = Recursos.Comun.Datos.Select("up_fe_Clientes_Select", "@IdCliente", 494449)

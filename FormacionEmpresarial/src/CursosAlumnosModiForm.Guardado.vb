@@ -185,9 +185,9 @@ Partial Public Class CursosAlumnosModiForm
                 iIdTipoProducto = odt.Rows(0)("IdTipoProducto")
             End If
 
-            ' Only product type 233 needs a preinscriptor. A value of 0 means none has been
+            ' Only product type eTipoProducto.Producto_Latam needs a preinscriptor. A value of 0 means none has been
             ' chosen.
-            If iIdTipoProducto = 233 AndAlso uxfndIdPreinscriptorLatam.Valor = 0 Then
+            If iIdTipoProducto = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam AndAlso uxfndIdPreinscriptorLatam.Valor = 0 Then
                 uxErrorProvider.SetError(uxfndIdPreinscriptorLatam, "Debe seleccionar el preinscriptor del alumno.")
                 bOK = False
             Else
@@ -200,7 +200,7 @@ Partial Public Class CursosAlumnosModiForm
                 If Not uxPanelDocumentoA.Validar() Then
                     bOK = False
                 End If
-                If iIdTipoProducto <> 233 Then
+                If iIdTipoProducto <> RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     If uxPanelDatosPersonalesA.TextBoxNuss.Text.Trim = String.Empty Then
                         uxErrorProvider.SetError(uxPanelDatosPersonalesA, "Debe introducir el número de la seguridad social")
                         bOK = False
@@ -244,11 +244,11 @@ Partial Public Class CursosAlumnosModiForm
                 End If
             End If
 
-            ' Product types 233 and 236 skip the company and budget checks. Any other type needs a
+            ' Product types eTipoProducto.Producto_Latam and 236 skip the company and budget checks. Any other type needs a
             ' client that appears in one of the course's budgets.
             Select Case iIdTipoProducto
 
-                Case 233, 236
+                Case RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam, 236
 
 
                 Case Else
@@ -272,7 +272,7 @@ Partial Public Class CursosAlumnosModiForm
             End Select
 
             If uxcmbEstudios.ComboBox.SelectedIndex = -1 Then
-                If iIdTipoProducto <> 233 Then
+                If iIdTipoProducto <> RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     uxErrorProvider.SetError(uxcmbEstudios, "Seleccione los estudios del alumno.")
                     bOK = False
                 End If
@@ -281,7 +281,7 @@ Partial Public Class CursosAlumnosModiForm
             End If
 
             If uxcmbCategoriaProfesional.ComboBox.SelectedIndex = -1 Then
-                If iIdTipoProducto <> 233 Then
+                If iIdTipoProducto <> RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     uxErrorProvider.SetError(uxcmbCategoriaProfesional, "Seleccione la categoría profesional del alumno.")
                     bOK = False
                 End If
@@ -290,7 +290,7 @@ Partial Public Class CursosAlumnosModiForm
             End If
 
             If uxcmbAreaFuncional.ComboBox.SelectedIndex = -1 Then
-                If iIdTipoProducto <> 233 Then
+                If iIdTipoProducto <> RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     uxErrorProvider.SetError(uxcmbAreaFuncional, "Seleccione el area funcional del alumno.")
                     bOK = False
                 End If
@@ -299,7 +299,7 @@ Partial Public Class CursosAlumnosModiForm
             End If
 
             If uxcmbGrupoCotizacion.ComboBox.SelectedIndex = -1 Then
-                If iIdTipoProducto <> 233 Then
+                If iIdTipoProducto <> RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     uxErrorProvider.SetError(uxcmbGrupoCotizacion, "Seleccione el grupo de cotización del alumno.")
                     bOK = False
                 End If
@@ -319,7 +319,7 @@ Partial Public Class CursosAlumnosModiForm
             ' The same two product types skip the workplace and company social security checks.
             ' These numbers accept 11 or 12 digits.
             Select Case iIdTipoProducto
-                Case 233, 236
+                Case RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam, 236
 
 
                 Case Else

@@ -60,7 +60,7 @@ Partial Public Class CursosForm
             AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Nuevo
             AddHandler myModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myModiForm.Id = 0
-            myModiForm.IdTipoProducto = 233
+            myModiForm.IdTipoProducto = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam
             myModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
             myModiForm.Show()
         Catch ex As Exception

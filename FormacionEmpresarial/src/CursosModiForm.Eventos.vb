@@ -58,8 +58,8 @@ Partial Public Class CursosModiForm
         Try
             If Not bCargandoTiposProducto Then
                 ' IsNullOrNothing turns a missing selection into 0 before CInt, so an empty combo
-                ' loads the unfiltered list. Only value 233 adds @Latam = 1.
-                If CInt(Datos.IsNullOrNothing(uxcmbTipoProducto.SelectedValue, 0)) = 233 Then
+                ' loads the unfiltered list. Only eTipoProducto.Producto_Latam adds @Latam = 1.
+                If CInt(Datos.IsNullOrNothing(uxcmbTipoProducto.SelectedValue, 0)) = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                     ControlUX.CargaCombo(uxcmbAccionFormativa, "up_fe_AccionesFormativas_Select_Corto", "NombreLargo", "IdAccionFormativa", "@Latam", 1)
                 Else
                     ControlUX.CargaCombo(uxcmbAccionFormativa, "up_fe_AccionesFormativas_Select_Corto", "NombreLargo", "IdAccionFormativa")
@@ -326,8 +326,8 @@ Partial Public Class CursosModiForm
     Private Sub uxpckFechaInicio_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxpckFechaInicio.Enter
         Try
             ' The session hint appears on entry only for a new course with the date checked and
-            ' product type 233. Otherwise it stays as it was.
-            If Not bCargando AndAlso Me.Id = 0 AndAlso Me.uxpckFechaInicio.Checked AndAlso CInt(Datos.IsNullOrNothing(uxcmbTipoProducto.SelectedValue, 0)) = 233 Then
+            ' product type eTipoProducto.Producto_Latam. Otherwise it stays as it was.
+            If Not bCargando AndAlso Me.Id = 0 AndAlso Me.uxpckFechaInicio.Checked AndAlso CInt(Datos.IsNullOrNothing(uxcmbTipoProducto.SelectedValue, 0)) = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                 uxlblConvocatoriasLatam.Visible = True
             End If
         Catch ex As Exception
@@ -339,7 +339,7 @@ Partial Public Class CursosModiForm
         Try
             ' The same conditions as on entry gate the lookup, so existing courses and other
             ' product types never query sessions.
-            If Not bCargando AndAlso Me.Id = 0 AndAlso CInt(Datos.IsNullOrNothing(uxcmbTipoProducto.SelectedValue, 0)) = 233 Then
+            If Not bCargando AndAlso Me.Id = 0 AndAlso CInt(Datos.IsNullOrNothing(uxcmbTipoProducto.SelectedValue, 0)) = RecursosFE.ComunFE.Datos.eTipoProducto.Producto_Latam Then
                 If uxpckFechaInicio.Checked Then
                     uxlblConvocatoriasLatam.Visible = True
                 Else
