@@ -370,7 +370,7 @@ Public Class AccionesFormativasForm
         Dim formTemp As New DocumentacionEstandarModiForm
 
         formTemp.Text = "Documentación estándar al crear acción formativa"
-        formTemp.IdTipo = 112
+        formTemp.IdTipo = TipoOrigenDocumento.Documentacion
         formTemp.MdiParent = GLOBAL_FormularioPrincipalInstancia
         formTemp.Show()
     End Sub
@@ -380,7 +380,7 @@ Public Class AccionesFormativasForm
 
         formTemp.Text = "Documentos estándar al crear acción formativa"
         formTemp.EsDiploma = 0
-        formTemp.IdTipo = 111
+        formTemp.IdTipo = TipoOrigenDocumento.Documento
         formTemp.MdiParent = GLOBAL_FormularioPrincipalInstancia
         formTemp.Show()
     End Sub
