@@ -359,7 +359,7 @@ Partial Public Class AccionesFormativasModiForm
 				iIdTipoModalidad = CType(uxcmbIdTipoModalidad.SelectedValue, Integer)
 
 				Select Case iIdTipoModalidad
-					Case 8 ' Presencial
+					Case RecursosFE.ComunFE.Datos.eTipoModalidad.Presencial ' Presencial
 						uxnumHorasPresenciales.Visible = True
 						uxnumHorasDistancia.Visible = False
 						uxnumHorasTeleformacion.Visible = False
@@ -367,20 +367,20 @@ Partial Public Class AccionesFormativasModiForm
 						' recomputes the total as the sum of all three.
 						uxtxtHorasTotales.Valor = CStr(uxnumHorasPresenciales.Valor)
 						bMostrarTabPlataforma = False
-					Case 9 ' A distancia
+					Case RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia ' A distancia
 						uxnumHorasPresenciales.Visible = False
 						uxnumHorasDistancia.Visible = True
 						uxnumHorasTeleformacion.Visible = False
 						uxtxtHorasTotales.Valor = CStr(uxnumHorasDistancia.Valor + uxnumHorasPresenciales.Valor + uxnumHorasTeleformacion.Valor)
 						bMostrarTabPlataforma = False
-					Case 10 ' Mixta
+					Case RecursosFE.ComunFE.Datos.eTipoModalidad.Mixta ' Mixta
 						uxnumHorasPresenciales.Visible = True
 						uxnumHorasDistancia.Visible = True
 						uxnumHorasTeleformacion.Visible = True
 						uxtxtHorasTotales.Valor = CStr(uxnumHorasPresenciales.Valor + uxnumHorasDistancia.Valor + uxnumHorasTeleformacion.Valor)
 						bMostrarTabPlataforma = True
 
-					Case 11 ' E-learning
+					Case RecursosFE.ComunFE.Datos.eTipoModalidad.Teleformacion ' E-learning
 						uxnumHorasPresenciales.Visible = False
 						uxnumHorasDistancia.Visible = False
 						uxnumHorasTeleformacion.Visible = True
@@ -391,7 +391,7 @@ Partial Public Class AccionesFormativasModiForm
 
                 ' Modalities 9 and 11 lock the level combo and force it to NoAplica. Every other
                 ' value, including ones not in the Select Case, enables it again.
-                If CInt(uxcmbIdTipoModalidad.SelectedValue) <> 9 And CInt(uxcmbIdTipoModalidad.SelectedValue) <> 11 Then
+                If CInt(uxcmbIdTipoModalidad.SelectedValue) <> RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia And CInt(uxcmbIdTipoModalidad.SelectedValue) <> RecursosFE.ComunFE.Datos.eTipoModalidad.Teleformacion Then
                     uxcmbNivel.Enabled = True
                 Else
                     uxcmbNivel.Enabled = False

@@ -107,22 +107,22 @@ Partial Public Class AccionesFormativasModiForm
                 ' still sitting in a hidden field is not stored. A modality other than 8 to 11
                 ' adds none of the three hour parameters.
                 Select Case CType(uxcmbIdTipoModalidad.SelectedValue, Integer)
-                    Case 8 'Presencial
+                    Case RecursosFE.ComunFE.Datos.eTipoModalidad.Presencial 'Presencial
                         .Add("HorasPresenciales", "@HorasPresenciales").Valor = uxnumHorasPresenciales.Valor
                         .Add("HorasDistancia", "@HorasDistancia").Valor = 0
                         .Add("HorasTeleformacion", "@HorasTeleformacion").Valor = 0
 
-                    Case 9 'Distancia
+                    Case RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia 'Distancia
                         .Add("HorasPresenciales", "@HorasPresenciales").Valor = 0
                         .Add("HorasDistancia", "@HorasDistancia").Valor = uxnumHorasDistancia.Valor
                         .Add("HorasTeleformacion", "@HorasTeleformacion").Valor = 0
 
-                    Case 10 'Mixta
+                    Case RecursosFE.ComunFE.Datos.eTipoModalidad.Mixta 'Mixta
                         .Add("HorasPresenciales", "@HorasPresenciales").Valor = uxnumHorasPresenciales.Valor
                         .Add("HorasDistancia", "@HorasDistancia").Valor = uxnumHorasDistancia.Valor
                         .Add("HorasTeleformacion", "@HorasTeleformacion").Valor = uxnumHorasTeleformacion.Valor
 
-                    Case 11 'Teleformación
+                    Case RecursosFE.ComunFE.Datos.eTipoModalidad.Teleformacion 'Teleformación
                         .Add("HorasPresenciales", "@HorasPresenciales").Valor = 0
                         .Add("HorasDistancia", "@HorasDistancia").Valor = 0
                         .Add("HorasTeleformacion", "@HorasTeleformacion").Valor = uxnumHorasTeleformacion.Valor
@@ -340,7 +340,7 @@ Partial Public Class AccionesFormativasModiForm
                 uxErrorProvider.SetError(uxcmbNivel, String.Empty)
                 ' Level 135 is rejected unless the modality is 9 or 11 (Distancia or
                 ' Teleformación).
-                If CType(uxcmbIdTipoModalidad.SelectedValue, Integer) <> 9 And Not CType(uxcmbIdTipoModalidad.SelectedValue, Integer) = 11 Then
+                If CType(uxcmbIdTipoModalidad.SelectedValue, Integer) <> RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia And Not CType(uxcmbIdTipoModalidad.SelectedValue, Integer) = RecursosFE.ComunFE.Datos.eTipoModalidad.Teleformacion Then
                     If CType(uxcmbNivel.Valor, Integer) = 135 Then
                         uxErrorProvider.SetError(uxcmbNivel, "Por favor, introduzca un nivel válido para la modalidad.")
                         bResultado = False

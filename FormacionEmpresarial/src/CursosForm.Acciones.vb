@@ -280,7 +280,7 @@ Partial Public Class CursosForm
                 ' while modality 10 also needs HorasDistancia above zero. VB's Or and And do not
                 ' short-circuit, so all three conversions run for every row, and a null in any of
                 ' those columns throws and ends in the log instead of the message.
-                If CInt(drv("IdTipoModalidad")) = 9 Or CInt(drv("IdTipoModalidad")) = 10 And CDec(drv("HorasDistancia")) > 0 Then
+                If CInt(drv("IdTipoModalidad")) = RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia Or CInt(drv("IdTipoModalidad")) = RecursosFE.ComunFE.Datos.eTipoModalidad.Mixta And CDec(drv("HorasDistancia")) > 0 Then
 
                     myForm.Id = drv("IdCurso")
                     myForm.MdiParent = GLOBAL_FormularioPrincipalInstancia

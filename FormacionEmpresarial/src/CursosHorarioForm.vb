@@ -94,7 +94,7 @@ Public Class CursosHorarioForm
                         ' Modalities 8 and 10 both read the PR columns, 9 reads AD and 11 reads
                         ' TE. Any other value leaves the calendar at its defaults, with no times
                         ' and no days, so nothing is pre-marked.
-                        Case 8
+                        Case RecursosFE.ComunFE.Datos.eTipoModalidad.Presencial
                             ' Date.MinValue stands for "no time" throughout the form. Stored times
                             ' are moved forward by the current year so DateTimePicker can show
                             ' them, since it rejects dates before 1753. This also means they never
@@ -110,7 +110,7 @@ Public Class CursosHorarioForm
                             myDatosCalendario.Viernes = Datos.IsNull(.Item("ViernesPR"), 0)
                             myDatosCalendario.Sabado = Datos.IsNull(.Item("SabadoPR"), 0)
                             myDatosCalendario.Domingo = Datos.IsNull(.Item("DomingoPR"), 0)
-                        Case 9
+                        Case RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia
                             If .Item("HoraMananaDeAD") Is DBNull.Value Then myDatosCalendario.HoraMananaDe = Date.MinValue Else myDatosCalendario.HoraMananaDe = CDate(.Item("HoraMananaDeAD")).AddYears(Date.Today.Year)
                             If .Item("HoraMananaAAD") Is DBNull.Value Then myDatosCalendario.HoraMananaA = Date.MinValue Else myDatosCalendario.HoraMananaA = CDate(.Item("HoraMananaAAD")).AddYears(Date.Today.Year)
                             If .Item("HoraTardeDeAD") Is DBNull.Value Then myDatosCalendario.HoraTardeDe = Date.MinValue Else myDatosCalendario.HoraTardeDe = CDate(.Item("HoraTardeDeAD")).AddYears(Date.Today.Year)
@@ -122,7 +122,7 @@ Public Class CursosHorarioForm
                             myDatosCalendario.Viernes = Datos.IsNull(.Item("ViernesAD"), 0)
                             myDatosCalendario.Sabado = Datos.IsNull(.Item("SabadoAD"), 0)
                             myDatosCalendario.Domingo = Datos.IsNull(.Item("DomingoAD"), 0)
-                        Case 10
+                        Case RecursosFE.ComunFE.Datos.eTipoModalidad.Mixta
                             If .Item("HoraMananaDePR") Is DBNull.Value Then myDatosCalendario.HoraMananaDe = Date.MinValue Else myDatosCalendario.HoraMananaDe = CDate(.Item("HoraMananaDePR")).AddYears(Date.Today.Year)
                             If .Item("HoraMananaAPR") Is DBNull.Value Then myDatosCalendario.HoraMananaA = Date.MinValue Else myDatosCalendario.HoraMananaA = CDate(.Item("HoraMananaAPR")).AddYears(Date.Today.Year)
                             If .Item("HoraTardeDePR") Is DBNull.Value Then myDatosCalendario.HoraTardeDe = Date.MinValue Else myDatosCalendario.HoraTardeDe = CDate(.Item("HoraTardeDePR")).AddYears(Date.Today.Year)
@@ -134,7 +134,7 @@ Public Class CursosHorarioForm
                             myDatosCalendario.Viernes = Datos.IsNull(.Item("ViernesPR"), 0)
                             myDatosCalendario.Sabado = Datos.IsNull(.Item("SabadoPR"), 0)
                             myDatosCalendario.Domingo = Datos.IsNull(.Item("DomingoPR"), 0)
-                        Case 11
+                        Case RecursosFE.ComunFE.Datos.eTipoModalidad.Teleformacion
                             If .Item("HoraMananaDeTE") Is DBNull.Value Then myDatosCalendario.HoraMananaDe = Date.MinValue Else myDatosCalendario.HoraMananaDe = CDate(.Item("HoraMananaDeTE")).AddYears(Date.Today.Year)
                             If .Item("HoraMananaATE") Is DBNull.Value Then myDatosCalendario.HoraMananaA = Date.MinValue Else myDatosCalendario.HoraMananaA = CDate(.Item("HoraMananaATE")).AddYears(Date.Today.Year)
                             If .Item("HoraTardeDeTE") Is DBNull.Value Then myDatosCalendario.HoraTardeDe = Date.MinValue Else myDatosCalendario.HoraTardeDe = CDate(.Item("HoraTardeDeTE")).AddYears(Date.Today.Year)

@@ -302,7 +302,7 @@ Partial Public Class CursosModiForm
         ' Tag is checked for Nothing before CInt. The campus URL is copied from the selected
         ' grouping row only when the modality tag is neither 8 nor 9, the combo is enabled and a
         ' row is selected.
-        If Me.uxtxtModalidad.Tag IsNot Nothing AndAlso CInt(Me.uxtxtModalidad.Tag) <> 8 AndAlso CInt(Me.uxtxtModalidad.Tag) <> 9 AndAlso uxcmbAgrupacion.Enabled AndAlso uxcmbAgrupacion.SelectedIndex <> -1 Then
+        If Me.uxtxtModalidad.Tag IsNot Nothing AndAlso CInt(Me.uxtxtModalidad.Tag) <> RecursosFE.ComunFE.Datos.eTipoModalidad.Presencial AndAlso CInt(Me.uxtxtModalidad.Tag) <> RecursosFE.ComunFE.Datos.eTipoModalidad.ADistancia AndAlso uxcmbAgrupacion.Enabled AndAlso uxcmbAgrupacion.SelectedIndex <> -1 Then
             Dim dRow As DataRow
             dRow = ControlUX.CogeRegistroActual(Me.uxcmbAgrupacion)
             ' CogeTextoSinNulos keeps a null DireccionUrlCampus from reaching the text value.
