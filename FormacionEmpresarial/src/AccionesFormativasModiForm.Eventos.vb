@@ -127,14 +127,14 @@ Partial Public Class AccionesFormativasModiForm
 
 			' Only values 39, 40 and 82 change the cost fields, and 39 and 82 give the same
 			' layout. Any other value leaves visibility as it was.
-			If CInt(uxcmbTipoAccionFormativa.SelectedValue) = 39 Then
+			If CInt(uxcmbTipoAccionFormativa.SelectedValue) = RecursosFE.ComunFE.Datos.TipoAccionFormativa.AMedida Then
 				uxlblCostesAlumno.Visible = False
 				uxnumCostesAlumno.Visible = False
 				uxlblCostesImparticion.Visible = True
 				uxnumCostesImparticion.Visible = True
 				uxlblEuros.Visible = True
 
-			ElseIf CInt(uxcmbTipoAccionFormativa.SelectedValue) = 40 Then
+			ElseIf CInt(uxcmbTipoAccionFormativa.SelectedValue) = RecursosFE.ComunFE.Datos.TipoAccionFormativa.Catalogo Then
 				uxlblCostesAlumno.Visible = True
 				uxnumCostesAlumno.Visible = True
 				uxlblCostesImparticion.Visible = False

@@ -29,7 +29,7 @@ Partial Public Class AccionesFormativasModiForm
                     ' The hours go before the modality and the total after it, since a modality
                     ' change recomputes the total.
                     Dim campos As String() = {"IdTipoAccionFormativa", "IdTipoEstado", "Denominacion", "HorasPresenciales", "HorasDistancia", "HorasTeleformacion", "IdTipoModalidad", "IdTipoNivel", "HorasTotales", "Contenidos", "Objetivos", "IdEntidadImpartidora", "Bonificar", "CostesAccion"}
-                    Dim controles As Control() = {uxcmbTipoAccionFormativa, uxcmbIdTipoEstado, uxtxtDenominacion, uxnumHorasPresenciales, uxnumHorasDistancia, uxnumHorasTeleformacion, uxcmbIdTipoModalidad, uxcmbNivel, uxtxtHorasTotales, uxtxtContenidos, uxtxtObjetivos, uxcmbIdEntidadImpartidora, uxcmbBonificar, If(CInt(.Item("IdTipoAccionFormativa")) = 40, uxnumCostesAlumno, uxnumCostesImparticion)}
+                    Dim controles As Control() = {uxcmbTipoAccionFormativa, uxcmbIdTipoEstado, uxtxtDenominacion, uxnumHorasPresenciales, uxnumHorasDistancia, uxnumHorasTeleformacion, uxcmbIdTipoModalidad, uxcmbNivel, uxtxtHorasTotales, uxtxtContenidos, uxtxtObjetivos, uxcmbIdEntidadImpartidora, uxcmbBonificar, If(CInt(.Item("IdTipoAccionFormativa")) = RecursosFE.ComunFE.Datos.TipoAccionFormativa.Catalogo, uxnumCostesAlumno, uxnumCostesImparticion)}
                     For i As Integer = 0 To campos.Length - 1
                         ControlUX.PonerValor(.Item(campos(i)), controles(i))
                     Next
@@ -138,10 +138,10 @@ Partial Public Class AccionesFormativasModiForm
                 ' Cost and Bonificar are only sent for types 39, 40 and 82. Type 40 takes the cost
                 ' per student and stores Bonificar as null. Any other type sends neither
                 ' parameter.
-                If CType(uxcmbTipoAccionFormativa.SelectedValue, Integer) = 39 Then
+                If CType(uxcmbTipoAccionFormativa.SelectedValue, Integer) = RecursosFE.ComunFE.Datos.TipoAccionFormativa.AMedida Then
                     .Add("CostesAccion", "@CostesAccion").Valor = uxnumCostesImparticion.Value
                     .Add("Bonificar", "@Bonificar").Valor = uxcmbBonificar.SelectedValue
-                ElseIf CType(uxcmbTipoAccionFormativa.SelectedValue, Integer) = 40 Then
+                ElseIf CType(uxcmbTipoAccionFormativa.SelectedValue, Integer) = RecursosFE.ComunFE.Datos.TipoAccionFormativa.Catalogo Then
                     .Add("CostesAccion", "@CostesAccion").Valor = uxnumCostesAlumno.Value
                     .Add("Bonificar", "@Bonificar").Valor = DBNull.Value
                 ElseIf CType(uxcmbTipoAccionFormativa.SelectedValue, Integer) = 82 Then
