@@ -52,7 +52,7 @@ Partial Public Class PresupuestosModiForm
             If Not CType(uxcmbIva.ComboBox, ComboBox).DataSource Is Nothing Then
                 ' Default VAT chosen by date thresholds, only when the VAT combo has a data
                 ' source. This runs before the record is read, so it tests the date set at the
-                ' start of the load. For budget type 73 the stored VAT loaded further down
+                ' start of the load. For budget type TipoPresupuesto.GastionBonificacion the stored VAT loaded further down
                 ' overwrites it.
                 If uxpckFecha.Value < CDate("01/07/2010") Then
                     ControlUX.PonerValor(7, uxcmbIva)
@@ -148,18 +148,18 @@ Partial Public Class PresupuestosModiForm
                     ' Each budget type fills only its own price fields. Fields of the other types
                     ' keep their defaults.
                     Select Case CInt(uxcmbTipoPresupuesto.SelectedValue)
-                        Case 71
+                        Case RecursosFE.ComunFE.Datos.TipoPresupuesto.Catalogo
 
                             ControlUX.PonerValor(.Item("PrecioAlumno"), uxnumPrecioAlumnoCatalogo)
                             ControlUX.PonerValor(.Item("PorcentajeDescuento"), uxnumPorcentajeDescuento)
 
-                        Case 72
+                        Case RecursosFE.ComunFE.Datos.TipoPresupuesto.AccionAMedida
 
                             ControlUX.PonerValor(.Item("PorcentajeMargen"), uxnumPorcentajeMargen)
                             ControlUX.PonerValor(.Item(uxnumDescuento.NombreCampo), uxnumDescuento)
                             ControlUX.PonerValor(.Item(uxtxtPrecioFinalMedida.NombreCampo), uxtxtPrecioFinalMedida)
 
-                        Case 73
+                        Case RecursosFE.ComunFE.Datos.TipoPresupuesto.GastionBonificacion
                             ControlUX.PonerValor(.Item("PrecioAlumno"), uxnumPrecioAlumnoGestionBonificacion)
 
                             ControlUX.PonerValor(.Item("PrecioImparticion"), uxnumPrecioImparticion)
@@ -214,12 +214,12 @@ Partial Public Class PresupuestosModiForm
             ' Each budget type has its own steps first, then the shared chain of invoices, labour
             ' costs and subsidised amounts.
             Select Case CInt(uxcmbTipoPresupuesto.SelectedValue)
-                Case 71
+                Case RecursosFE.ComunFE.Datos.TipoPresupuesto.Catalogo
 
                     ImporteTotalCatalogo()
                     PrecioFinalCatalogo()
 
-                Case 72
+                Case RecursosFE.ComunFE.Datos.TipoPresupuesto.AccionAMedida
 
                     Call TotalImportePartidas()
                     Call ImportePartida()
@@ -227,7 +227,7 @@ Partial Public Class PresupuestosModiForm
                     Call CalculaPrecioFinal()
                     CalculaFacturaImparticion()
 
-                Case 73
+                Case RecursosFE.ComunFE.Datos.TipoPresupuesto.GastionBonificacion
                     ImporteTotalGestionBonificacion()
                     PrecioCursoGestionBonificacion()
                     PorcentajeCostesGB()
