@@ -265,8 +265,8 @@ Partial Public Class CursosAlumnosDocentesForm
         Try
             ' The check needs myDataTableCurso to hold at least one row with a non-null
             ' IdTipoBonificacion. An empty table or a null value throws here and is only logged,
-            ' so nothing opens. When the value is 61, students are not assigned.
-            If CInt(myDataTableCurso.Rows(0)("IdTipoBonificacion")) = 61 Then
+            ' so nothing opens. When the value is TipoBonificacionCurso.Bonificado, students are not assigned.
+            If CInt(myDataTableCurso.Rows(0)("IdTipoBonificacion")) = RecursosFE.ComunFE.Datos.TipoBonificacionCurso.Bonificado Then
 
                 MsgBox("No se pueden asignar alumnos al curso porque está bonificado.", MsgBoxStyle.Information, "Atención")
 

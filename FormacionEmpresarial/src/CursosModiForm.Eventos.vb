@@ -34,9 +34,9 @@ Partial Public Class CursosModiForm
 
 
     Private Sub uxcmbBonificacion_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxcmbBonificacion.SelectedValueChanged
-        ' Only value 61 shows the subsidy date. Any other value, including a missing one that CInt
+        ' Only TipoBonificacionCurso.Bonificado shows the subsidy date. Any other value, including a missing one that CInt
         ' turns into 0, hides it.
-        If CInt(Me.uxcmbBonificacion.SelectedValue) = 61 Then
+        If CInt(Me.uxcmbBonificacion.SelectedValue) = RecursosFE.ComunFE.Datos.TipoBonificacionCurso.Bonificado Then
             Me.uxlblFechaBonificacion.Visible = True
             Me.uxpckFechaBonificacion.Visible = True
         Else
