@@ -60,7 +60,7 @@ Partial Public Class CursosAlumnosModiForm
                 uxPanelDocumentoE.ComboBoxTipoDocumento.SelectedValue = uxPanelDocumentoE.IdTipoCif
                 ' LimpiarEmpresa da España a la empresa cuando el diseñador marca uxchkIntroducirDatosEmpresa,
                 ' antes de cargarse la lista de países: se le da aquí, con la lista ya cargada.
-                uxPanelDireccionE.ComboBoxPais.SelectedValue = 60
+                uxPanelDireccionE.ComboBoxPais.SelectedValue = CInt(RecursosFE.ComunFE.Datos.Paises.Espana)
                 ' An index of -1 leaves the combo with no selection, so the first list item is not
                 ' taken as a value by default.
                 uxcmbEstudios.ComboBox.SelectedIndex = -1

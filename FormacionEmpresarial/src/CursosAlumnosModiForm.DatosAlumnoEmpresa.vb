@@ -67,8 +67,8 @@ Partial Public Class CursosAlumnosModiForm
 
                 Comun.ControlUX.PonerValor(.Item("Direccion"), Me.uxPanelDireccionA.TextBoxDireccion)
                 Comun.ControlUX.PonerValor(.Item("CodigoPostal"), Me.uxPanelDireccionA.TextBoxCodigoPostal)
-                ' The country is always set to 60, not read from the row.
-                Comun.ControlUX.PonerValor(60, Me.uxPanelDireccionA.ComboBoxPais)
+                ' The country is always set to Paises.Espana, not read from the row.
+                Comun.ControlUX.PonerValor(CInt(RecursosFE.ComunFE.Datos.Paises.Espana), Me.uxPanelDireccionA.ComboBoxPais)
                 Comun.ControlUX.PonerValor(.Item("IdProvincia"), Me.uxPanelDireccionA.ComboBoxProvincia)
                 Comun.ControlUX.PonerValor(.Item("Poblacion"), Me.uxPanelDireccionA.TextBoxPoblacion)
                 Comun.ControlUX.PonerValor(.Item("Discapacitado"), Me.uxcmbDiscapacitadoA)
@@ -253,7 +253,7 @@ Partial Public Class CursosAlumnosModiForm
 
             'Limpieza de los datos en el Panel de Dirección
             uxPanelDireccionE.TextBoxDireccion.Text = String.Empty
-            uxPanelDireccionE.ComboBoxPais.SelectedValue = 60  'Se le asigna el país "SPAIN"
+            uxPanelDireccionE.ComboBoxPais.SelectedValue = CInt(RecursosFE.ComunFE.Datos.Paises.Espana)  'Se le asigna el país "SPAIN"
             uxPanelDireccionE.TextBoxCodigoPostal.Text = String.Empty
             uxPanelDireccionE.TextBoxPoblacion.Text = String.Empty
 

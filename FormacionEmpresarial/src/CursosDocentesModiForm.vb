@@ -120,7 +120,7 @@ Public Class CursosDocentesModiForm
                 uxcmbTipoDocumento.Enabled = True
                 ' Setting the country fires its SelectedIndexChanged, which shows the province
                 ' combo.
-                uxcmbPais.SelectedValue = 60
+                uxcmbPais.SelectedValue = CInt(RecursosFE.ComunFE.Datos.Paises.Espana)
             Else
                 uxtxtDocumento.Enabled = False
                 uxcmbTipoDocumento.Enabled = False
@@ -750,7 +750,7 @@ Public Class CursosDocentesModiForm
         Dim myDataRow As DataRow = Recursos.Comun.ControlUX.CogeRegistroActual(uxcmbPais)
         ' Only Spain (id 60) shows the province combo. Other countries clear it with index -1, so
         ' SelectedValue is Nothing and Validacion skips the postal-code-against-province check.
-        If myDataRow IsNot Nothing AndAlso CInt(Recursos.Comun.Datos.IsNull(myDataRow.Item("IdPais"), 0)) = 60 Then ' 60 corresponde a España
+        If myDataRow IsNot Nothing AndAlso CInt(Recursos.Comun.Datos.IsNull(myDataRow.Item("IdPais"), 0)) = RecursosFE.ComunFE.Datos.Paises.Espana Then ' 60 corresponde a España
             uxlblProvincia.Visible = True
             uxcmbProvincia.Visible = True
             uxcmbProvincia.SelectedIndex = 0
@@ -769,7 +769,7 @@ Public Class CursosDocentesModiForm
         ' The province comes from the leading digits of a Spanish postal code. For example,
         ' "28001" gives 28, and "08001" gives 8 because "08" converts to the integer 8. The
         ' pattern rejects codes starting with "00".
-        If uxtxtCp.Text.Length > 1 AndAlso CInt(Recursos.Comun.Datos.IsNull(uxcmbPais.SelectedValue, 0)) = 60 AndAlso Regex.IsMatch(uxtxtCp.Text, "^([1-9]{2}|[0-9][1-9]|[1-9][0-9])[0-9]{3}$") Then
+        If uxtxtCp.Text.Length > 1 AndAlso CInt(Recursos.Comun.Datos.IsNull(uxcmbPais.SelectedValue, 0)) = RecursosFE.ComunFE.Datos.Paises.Espana AndAlso Regex.IsMatch(uxtxtCp.Text, "^([1-9]{2}|[0-9][1-9]|[1-9][0-9])[0-9]{3}$") Then
             Dim IdProvincia As Integer
             If uxtxtCp.Text.Length = 4 Then
                 IdProvincia = uxtxtCp.Text.Substring(0, 1)

@@ -145,7 +145,7 @@ Public Class DelegacionesModiForm
 
         ' A null IdPais counts as 0, so it is treated as not Spain and the province stays
         ' disabled.
-        If myDataRow IsNot Nothing AndAlso Comun.Datos.IsNull(myDataRow.Item("IdPais"), 0) = 60 Then    '-- 60 == Código del país España en la B.D. Origen.
+        If myDataRow IsNot Nothing AndAlso Comun.Datos.IsNull(myDataRow.Item("IdPais"), 0) = CInt(ComunFE.Datos.Paises.Espana) Then    '-- 60 == Código del país España en la B.D. Origen.
             uxlblProvincia.Enabled = True
             uxcmbProvincia.Enabled = True
             uxcmbProvincia.SelectedIndex = 0

@@ -129,7 +129,7 @@ Public Class LugaresImparticionModiForm
                 .Add("CodigoPostal", "@CodigoPostal").Valor = uxtxtCodigoPostal.Text
                 .Add("Poblacion", "@Poblacion").Valor = uxtxtPoblacion.Text
                 .Add("IdPais", "@IdPais").Valor = uxcmbPais.SelectedValue
-                ' When the province box is disabled (any country but 60), DBNull is sent, so a
+                ' When the province box is disabled (any country but Paises.Espana), DBNull is sent, so a
                 ' province left over from an earlier choice is never stored.
                 .Add("IdProvincia", "@IdProvincia").Valor = IIf(uxcmbProvincia.Enabled, uxcmbProvincia.SelectedValue, DBNull.Value)
                 .Add("PersonaContacto", "@PersonaContacto").Valor = uxtxtPersonaContacto.Text
@@ -218,9 +218,9 @@ Public Class LugaresImparticionModiForm
     End Function
     Private Sub uxcmbPais_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxcmbPais.SelectedIndexChanged
         Dim myRow As DataRow = CogeRegistroActual(uxcmbPais)
-        ' Only IdPais 60 uses provinces. Any other country disables the province box and clears
+        ' Only IdPais Paises.Espana uses provinces. Any other country disables the province box and clears
         ' its selection. A missing row counts as 0.
-        If myRow IsNot Nothing AndAlso IsNull(myRow.Item("IdPais"), 0) = 60 Then 'Si es de España.
+        If myRow IsNot Nothing AndAlso IsNull(myRow.Item("IdPais"), 0) = CInt(RecursosFE.ComunFE.Datos.Paises.Espana) Then 'Si es de España.
             uxlblProvincia.Enabled = True
             uxcmbProvincia.Enabled = True
             uxcmbProvincia.SelectedIndex = 0
