@@ -140,77 +140,77 @@ Public Class GestionBonosForm
 
         ' Pintamos el literal del grupo de columnas
         Using StrFmt As New StringFormat, backBrush As New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.BackColor), foreBrush As New SolidBrush(uxgrd.ColumnHeadersDefaultCellStyle.ForeColor)
-        StrFmt.Alignment = StringAlignment.Center
-        StrFmt.LineAlignment = StringAlignment.Center
-        Dim index1, index2 As Integer
-        ' Groups are defined by column Index, so each group's columns must stay contiguous in the
-        ' grid's column order.
-        index1 = uxColumnRazonSocial.Index
-        index2 = uxColumnEmailCliente.Index
+            StrFmt.Alignment = StringAlignment.Center
+            StrFmt.LineAlignment = StringAlignment.Center
+            Dim index1, index2 As Integer
+            ' Groups are defined by column Index, so each group's columns must stay contiguous in the
+            ' grid's column order.
+            index1 = uxColumnRazonSocial.Index
+            index2 = uxColumnEmailCliente.Index
 
-        Dim Rect As Rectangle = uxgrd.GetCellDisplayRectangle(index1, -1, True)
-        ' The one-pixel inset, with Width -= 3 below, keeps the header border lines visible around
-        ' the filled band.
-        Rect.X += 1
-        Rect.Y += 1
+            Dim Rect As Rectangle = uxgrd.GetCellDisplayRectangle(index1, -1, True)
+            ' The one-pixel inset, with Width -= 3 below, keeps the header border lines visible around
+            ' the filled band.
+            Rect.X += 1
+            Rect.Y += 1
 
-        ' Only visible columns are added, so hidden id columns inside a range do not widen the
-        ' band. Columns scrolled off-screen give an empty rectangle and add nothing.
-        For i As Integer = index1 + 1 To index2
-            If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
-        Next
-        Rect.Width -= 3
-        ' "/" gives a Double that is rounded on assignment. A 50-pixel header gives 17 - 3 = 14
-        ' pixels here, as for the other two bands.
-        Rect.Height = (Rect.Height / 3) - 3
+            ' Only visible columns are added, so hidden id columns inside a range do not widen the
+            ' band. Columns scrolled off-screen give an empty rectangle and add nothing.
+            For i As Integer = index1 + 1 To index2
+                If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
+            Next
+            Rect.Width -= 3
+            ' "/" gives a Double that is rounded on assignment. A 50-pixel header gives 17 - 3 = 14
+            ' pixels here, as for the other two bands.
+            Rect.Height = (Rect.Height / 3) - 3
 
-        'Pintamos el recuadro
-        e.Graphics.FillRectangle(backBrush, Rect)
-        'Pintamos el literal del grupo de columnas
-        e.Graphics.DrawString("Cliente", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
-
-
-        ''Segundo grupo
-        index1 = uxColumnCodigoCompletoCursoBonificado.Index
-        index2 = uxColumnFechaFinCursoBonificado.Index
-        Rect = uxgrd.GetCellDisplayRectangle(index1, -1, True)
-        Rect.X += 1
-        Rect.Y += 1
+            'Pintamos el recuadro
+            e.Graphics.FillRectangle(backBrush, Rect)
+            'Pintamos el literal del grupo de columnas
+            e.Graphics.DrawString("Cliente", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
 
 
-        For i As Integer = index1 + 1 To index2
-            If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
-        Next
-        Rect.Width -= 3
-
-        Rect.Height = (Rect.Height / 3) - 3
-
-        'Pintamos el recuadro
-        e.Graphics.FillRectangle(backBrush, Rect)
-        'Pintamos el literal del grupo de columnas
-        e.Graphics.DrawString("Curso bonificado", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
+            ''Segundo grupo
+            index1 = uxColumnCodigoCompletoCursoBonificado.Index
+            index2 = uxColumnFechaFinCursoBonificado.Index
+            Rect = uxgrd.GetCellDisplayRectangle(index1, -1, True)
+            Rect.X += 1
+            Rect.Y += 1
 
 
-        'terecer cabecera
-        index1 = uxColumnCodigoCursoRegalo.Index
-        index2 = uxColumnEmailAlumno.Index
-        Rect = uxgrd.GetCellDisplayRectangle(index1, -1, True)
-        Rect.X += 1
-        Rect.Y += 1
+            For i As Integer = index1 + 1 To index2
+                If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
+            Next
+            Rect.Width -= 3
+
+            Rect.Height = (Rect.Height / 3) - 3
+
+            'Pintamos el recuadro
+            e.Graphics.FillRectangle(backBrush, Rect)
+            'Pintamos el literal del grupo de columnas
+            e.Graphics.DrawString("Curso bonificado", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
 
 
-        ' This range includes the hidden idalumno column, which the Visible check skips.
-        For i As Integer = index1 + 1 To index2
-            If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
-        Next
-        Rect.Width -= 3
+            'terecer cabecera
+            index1 = uxColumnCodigoCursoRegalo.Index
+            index2 = uxColumnEmailAlumno.Index
+            Rect = uxgrd.GetCellDisplayRectangle(index1, -1, True)
+            Rect.X += 1
+            Rect.Y += 1
 
-        Rect.Height = (Rect.Height / 3) - 3
 
-        'Pintamos el recuadro
-        e.Graphics.FillRectangle(backBrush, Rect)
-        'Pintamos el literal del grupo de columnas
-        e.Graphics.DrawString("Curso regalo", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
+            ' This range includes the hidden idalumno column, which the Visible check skips.
+            For i As Integer = index1 + 1 To index2
+                If uxgrd.Columns(i).Visible Then Rect.Width += uxgrd.GetCellDisplayRectangle(i, -1, True).Width
+            Next
+            Rect.Width -= 3
+
+            Rect.Height = (Rect.Height / 3) - 3
+
+            'Pintamos el recuadro
+            e.Graphics.FillRectangle(backBrush, Rect)
+            'Pintamos el literal del grupo de columnas
+            e.Graphics.DrawString("Curso regalo", uxgrd.ColumnHeadersDefaultCellStyle.Font, foreBrush, Rect, StrFmt)
         End Using
 
     End Sub
