@@ -59,7 +59,7 @@ Partial Public Class AgrupacionesModiForm
 
     Private Sub CargaLogo(ByVal pictureBox As PictureBox, ByVal fileName As String)
         Dim anterior As System.Drawing.Image = pictureBox.Image
-        pictureBox.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(fileName)))
+        pictureBox.Image = Comun.ControlUX.ImagenDeArchivo(fileName)
         If anterior IsNot Nothing Then anterior.Dispose()
     End Sub
 

@@ -211,8 +211,7 @@ Partial Public Class AplicacionesWebModiForm
             ofdAbrir.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.Desktop
 
             ' The extension is checked again because the user can type any file name in the
-            ' dialog. Image.FromStream needs its stream to stay open for as long as the image is
-            ' used, so a copy of the image is shown and the file is closed.
+            ' dialog. A copy of the file's image is shown, so the file is not kept open.
             If ofdAbrir.ShowDialog = DialogResult.OK Then
                 'Comprobamos que la extensión de la imagen es jpg o jpeg.
                 If Not ofdAbrir.FileNames(0).ToLower.EndsWith("jpeg") And Not ofdAbrir.FileNames(0).ToLower.EndsWith("jpg") Then
@@ -223,11 +222,7 @@ Partial Public Class AplicacionesWebModiForm
                     Me.uxErrorProvider.SetError(Me.uxbtnBuscarLogo, String.Empty)
 
                     ' Mostramos la imagen en el control.
-                    Using myStream As Stream = ofdAbrir.OpenFile
-                        Using myImagen As Image = Image.FromStream(myStream)
-                            Me.uxPictureBoxLogo.Image = New Bitmap(myImagen)
-                        End Using
-                    End Using
+                    Me.uxPictureBoxLogo.Image = ControlUX.ImagenDeArchivo(ofdAbrir.FileName)
                 End If
             End If
 

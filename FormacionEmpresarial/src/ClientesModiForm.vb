@@ -830,14 +830,10 @@ Public Class ClientesModiForm
                     uxErrorProvider.SetError(uxbtnBuscarLogo, "La extensión del archivo no es válida")
                 Else
                     uxErrorProvider.SetError(uxbtnBuscarLogo, String.Empty)
-                    ' The image read from OpenFile is copied, so its stream can be closed and the
-                    ' previous image released.
+                    ' A copy of the file's image is shown, so the file is not kept open, and the
+                    ' previous image is released.
                     Dim anterior As Image = uxPictureBoxLogo.Image
-                    Using fs As System.IO.Stream = openFileDialog1.OpenFile()
-                        Using img As Image = Image.FromStream(fs)
-                            uxPictureBoxLogo.Image = New Bitmap(img)
-                        End Using
-                    End Using
+                    uxPictureBoxLogo.Image = ControlUX.ImagenDeArchivo(openFileDialog1.FileName)
                     If anterior IsNot Nothing Then anterior.Dispose()
                 End If
             End If

@@ -40,7 +40,7 @@ Namespace Recursos.Comun
         ''' <summary>
         ''' Imagen del archivo (sin dejarlo bloqueado), o Nothing si no existe.
         ''' </summary>
-        Friend Function ImagenDeArchivo(ruta As String) As Image
+        Public Function ImagenDeArchivo(ruta As String) As Image
             If String.IsNullOrEmpty(ruta) OrElse Not File.Exists(ruta) Then Return Nothing
             Using imagen As Image = Image.FromFile(ruta)
                 Return New Bitmap(imagen)
