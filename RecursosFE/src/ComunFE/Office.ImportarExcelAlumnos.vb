@@ -72,7 +72,7 @@ Partial Public Class Office
             Dim gp As GestorParametros
             Dim dtAlumnos As DataTable
             Dim alumnoYaExiste As Boolean
-            Dim documentosAlumnos As New System.Collections.Generic.List(Of String)
+            Dim documentosAlumnos As New System.Collections.Generic.HashSet(Of String)
 
             'Iniciamos las cadenas
             Dim mensaje As String = String.Empty
@@ -209,10 +209,8 @@ Partial Public Class Office
                     dtAlumnos = New DataTable
                 Else
                     dtAlumnos = [Select]("up_fe_Alumnos_Select", "@Documento", hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString)
-                    If documentosAlumnos.Contains(hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString) Then
+                    If Not documentosAlumnos.Add(hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString) Then
                         mensaje += " - El alumno con documento '" & hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString & "' está repetido en el fichero." & vbNewLine
-                    Else
-                        documentosAlumnos.Add(hojaExcel.Cells(c, ColumnasExcelAlumnos.DocumentoAlumno).Value.ToString)
                     End If
                 End If
                 If dtAlumnos.Rows.Count > 0 Then
