@@ -150,9 +150,8 @@ Public Class CursosHorarioForm
 
 
                     uxtxtObservaciones.Text = Datos.IsNull(.Item("Observaciones"), String.Empty)
-                    ' Starts at "0" because CalcularHorasTotales multiplies this text by 60 when
-                    ' days are marked during loading, and an empty text does not convert to a
-                    ' number.
+                    ' Starts at "0"; each day marked during loading rebuilds it from the day
+                    ' totals.
                     uxtxtHorasCurso.Text = "0"
                     uxtxtHorasAccion.Text = Datos.IsNull(.Item("HorasTotales"), 0)
 
@@ -1036,8 +1035,6 @@ Public Class CursosHorarioForm
     ''' two-decimal text is written once and its rounding does not add up.
     ''' </summary>
     Private Sub CalcularHorasTotalesCurso()
-        'Inicializamos las horas totales del curso a 0
-        uxtxtHorasCurso.Text = 0
         Dim lMinutosTotales As Int64 = 0
 
         'Recorremos el grid para calcular las horas totales del curso.
