@@ -112,7 +112,8 @@ Public Class LoginForm
         GLOBAL_Conexion.Servidor = String.Empty
         GLOBAL_Conexion.BaseDatos = "forcem2001"
         GLOBAL_Conexion.UsuarioLimitado = "intecoflatron"
-        GLOBAL_Conexion.ContrasenaLimitado = "<LIMITED_DB_PASSWORD>"
+        ' The passwords come from the program's configuration (appSettings), not from the code.
+        GLOBAL_Conexion.ContrasenaLimitado = System.Configuration.ConfigurationManager.AppSettings("ContrasenaLimitado")
     End Sub
 
     ''' <summary>
@@ -121,7 +122,7 @@ Public Class LoginForm
     ''' </summary>
     Public Overrides Sub InicializarVariablesGlobalesConexionFinal()
         GLOBAL_Conexion.Usuario = "UsuarioPrograma"
-        GLOBAL_Conexion.Contrasena = "<PROGRAM_DB_PASSWORD>"
+        GLOBAL_Conexion.Contrasena = System.Configuration.ConfigurationManager.AppSettings("ContrasenaPrograma")
     End Sub
 #End Region
 
@@ -133,7 +134,7 @@ Public Class LoginForm
     ''' </summary>
     Public Overrides Sub AccesoDirecto()
         uxtxtUsuario.Text = "control"
-        uxtxtContrasena.Text = "<DIRECT_ACCESS_PASSWORD>"
+        uxtxtContrasena.Text = System.Configuration.ConfigurationManager.AppSettings("ContrasenaAccesoDirecto")
         ClickEnBotonAceptar()
     End Sub
 
