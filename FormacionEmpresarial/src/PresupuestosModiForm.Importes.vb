@@ -68,7 +68,7 @@ Partial Public Class PresupuestosModiForm
                 ' The private contribution percentage is tied to the client and to the year of the
                 ' quote date.
                 myDataTableAportacionPrivada = Datos.Select("up_fe_BonificacionEmpresa_Select", _
-                                                            "@IdEmpresa", uxfndClientes.Valor, _
+                                                            "@IdCliente", uxfndClientes.Valor, _
                                                             "@Ano", uxpckFecha.Value.Year)
 
                 If myDataTableAportacionPrivada.Rows.Count > 0 Then
