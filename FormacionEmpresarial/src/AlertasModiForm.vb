@@ -228,7 +228,7 @@ Public Class AlertasModiForm
 
         Catch ex As Exception
 
-            Log(ex, Me)
+            Throw
 
         End Try
 

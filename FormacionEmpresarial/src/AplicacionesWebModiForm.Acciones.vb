@@ -166,7 +166,7 @@ Partial Public Class AplicacionesWebModiForm
             End With
 
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            Throw
         End Try
     End Sub
 

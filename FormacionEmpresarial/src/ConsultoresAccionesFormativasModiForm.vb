@@ -182,7 +182,7 @@ Public Class ConsultoresAccionesFormativasModiForm
                 sCadenaIdsEliminados = String.Empty
             End If
         Catch ex As Exception
-            Log(ex, Me)
+            Throw
         End Try
     End Sub
 #End Region
