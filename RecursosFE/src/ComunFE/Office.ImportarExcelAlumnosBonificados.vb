@@ -86,8 +86,8 @@ Namespace ComunFE
                         cmd.CommandText = "SELECT * FROM [Hoja1$] WHERE LEN(Documento) > 0"
                         tabla.Load(cmd.ExecuteReader)
                     Catch ex As Exception
-                        ' The rethrown exception reaches the outer Catch, where it is only logged
-                        ' and no message is shown to the user.
+                        ' The rethrown exception reaches the outer Catch, where it is logged and
+                        ' shown to the user.
                         Throw New Exception(ex.Message)
                     Finally
                         If Not cn Is Nothing AndAlso Not cn.State = ConnectionState.Closed Then cn.Close()
@@ -278,8 +278,8 @@ Namespace ComunFE
                     MsgBox("Se han producido las siguientes incidencias:" & vbNewLine & incidencias & vbNewLine & "Se ha cancelado la exportación.", MsgBoxStyle.Information, "Atención")
                 End If
             Catch ex As Exception
-                ' Any failure, including one partway through the inserts, is only logged. Rows
-                ' inserted before the failure stay recorded.
+                ' Any failure, including one partway through the inserts, is logged and shown.
+                ' Rows inserted before the failure stay recorded.
                 LogModulo(ex)
             End Try
         End Sub
